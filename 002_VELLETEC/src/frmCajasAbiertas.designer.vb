@@ -1,0 +1,184 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmCajasAbiertas
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmCajasAbiertas))
+        Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
+        Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
+        Me.dgv = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.btnCerrar = New DevExpress.XtraEditors.SimpleButton()
+        Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
+        Me.btnAbrir = New DevExpress.XtraEditors.SimpleButton()
+        Me.btnSeleccionar = New DevExpress.XtraEditors.SimpleButton()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dgv, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TableLayoutPanel1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'LabelControl1
+        '
+        Me.LabelControl1.Appearance.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl1.Appearance.ForeColor = System.Drawing.Color.WhiteSmoke
+        Me.LabelControl1.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.LabelControl1.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.LabelControl1.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.TableLayoutPanel1.SetColumnSpan(Me.LabelControl1, 2)
+        Me.LabelControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.LabelControl1.Location = New System.Drawing.Point(0, 5)
+        Me.LabelControl1.Margin = New System.Windows.Forms.Padding(0, 5, 0, 0)
+        Me.LabelControl1.Name = "LabelControl1"
+        Me.LabelControl1.Size = New System.Drawing.Size(555, 31)
+        Me.LabelControl1.TabIndex = 0
+        Me.LabelControl1.Text = "SELECCIONE LA CAJA A ENTRAR"
+        '
+        'GridControl1
+        '
+        Me.TableLayoutPanel1.SetColumnSpan(Me.GridControl1, 3)
+        Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GridControl1.Location = New System.Drawing.Point(0, 36)
+        Me.GridControl1.MainView = Me.dgv
+        Me.GridControl1.Margin = New System.Windows.Forms.Padding(0)
+        Me.GridControl1.Name = "GridControl1"
+        Me.TableLayoutPanel1.SetRowSpan(Me.GridControl1, 2)
+        Me.GridControl1.Size = New System.Drawing.Size(659, 274)
+        Me.GridControl1.TabIndex = 1
+        Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.dgv})
+        '
+        'dgv
+        '
+        Me.dgv.GridControl = Me.GridControl1
+        Me.dgv.Name = "dgv"
+        '
+        'btnCerrar
+        '
+        Me.btnCerrar.AllowGlyphSkinning = DevExpress.Utils.DefaultBoolean.[True]
+        Me.btnCerrar.Appearance.BackColor = System.Drawing.Color.Transparent
+        Me.btnCerrar.Appearance.BorderColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.btnCerrar.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnCerrar.Appearance.ForeColor = System.Drawing.Color.WhiteSmoke
+        Me.btnCerrar.Appearance.Options.UseBackColor = True
+        Me.btnCerrar.Appearance.Options.UseBorderColor = True
+        Me.btnCerrar.Appearance.Options.UseFont = True
+        Me.btnCerrar.Appearance.Options.UseForeColor = True
+        Me.btnCerrar.ButtonStyle = DevExpress.XtraEditors.Controls.BorderStyles.HotFlat
+        Me.btnCerrar.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.btnCerrar.Image = CType(resources.GetObject("btnCerrar.Image"), System.Drawing.Image)
+        Me.btnCerrar.ImageLocation = DevExpress.XtraEditors.ImageLocation.MiddleCenter
+        Me.btnCerrar.Location = New System.Drawing.Point(555, 0)
+        Me.btnCerrar.Margin = New System.Windows.Forms.Padding(0)
+        Me.btnCerrar.Name = "btnCerrar"
+        Me.btnCerrar.Size = New System.Drawing.Size(104, 36)
+        Me.btnCerrar.TabIndex = 4
+        Me.btnCerrar.Text = "CERRAR"
+        '
+        'TableLayoutPanel1
+        '
+        Me.TableLayoutPanel1.ColumnCount = 3
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 60.0!))
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 40.0!))
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 104.0!))
+        Me.TableLayoutPanel1.Controls.Add(Me.btnAbrir, 1, 3)
+        Me.TableLayoutPanel1.Controls.Add(Me.LabelControl1, 0, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.GridControl1, 0, 1)
+        Me.TableLayoutPanel1.Controls.Add(Me.btnCerrar, 2, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.btnSeleccionar, 0, 3)
+        Me.TableLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TableLayoutPanel1.Location = New System.Drawing.Point(0, 0)
+        Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
+        Me.TableLayoutPanel1.RowCount = 4
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 36.0!))
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 32.0!))
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 44.0!))
+        Me.TableLayoutPanel1.Size = New System.Drawing.Size(659, 354)
+        Me.TableLayoutPanel1.TabIndex = 0
+        '
+        'btnAbrir
+        '
+        Me.btnAbrir.AllowGlyphSkinning = DevExpress.Utils.DefaultBoolean.[True]
+        Me.btnAbrir.Appearance.BackColor = System.Drawing.Color.Transparent
+        Me.btnAbrir.Appearance.BorderColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.btnAbrir.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnAbrir.Appearance.ForeColor = System.Drawing.Color.WhiteSmoke
+        Me.btnAbrir.Appearance.Options.UseBackColor = True
+        Me.btnAbrir.Appearance.Options.UseBorderColor = True
+        Me.btnAbrir.Appearance.Options.UseFont = True
+        Me.btnAbrir.Appearance.Options.UseForeColor = True
+        Me.btnAbrir.ButtonStyle = DevExpress.XtraEditors.Controls.BorderStyles.HotFlat
+        Me.TableLayoutPanel1.SetColumnSpan(Me.btnAbrir, 2)
+        Me.btnAbrir.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.btnAbrir.Image = CType(resources.GetObject("btnAbrir.Image"), System.Drawing.Image)
+        Me.btnAbrir.ImageLocation = DevExpress.XtraEditors.ImageLocation.MiddleCenter
+        Me.btnAbrir.Location = New System.Drawing.Point(333, 310)
+        Me.btnAbrir.Margin = New System.Windows.Forms.Padding(0)
+        Me.btnAbrir.Name = "btnAbrir"
+        Me.btnAbrir.Size = New System.Drawing.Size(326, 44)
+        Me.btnAbrir.TabIndex = 2
+        Me.btnAbrir.Text = "GENERAR UNA NUEVA CAJA"
+        Me.btnAbrir.ToolTip = "Reestablecer"
+        '
+        'btnSeleccionar
+        '
+        Me.btnSeleccionar.AllowGlyphSkinning = DevExpress.Utils.DefaultBoolean.[True]
+        Me.btnSeleccionar.Appearance.BackColor = System.Drawing.Color.Transparent
+        Me.btnSeleccionar.Appearance.BorderColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.btnSeleccionar.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnSeleccionar.Appearance.ForeColor = System.Drawing.Color.WhiteSmoke
+        Me.btnSeleccionar.Appearance.Options.UseBackColor = True
+        Me.btnSeleccionar.Appearance.Options.UseBorderColor = True
+        Me.btnSeleccionar.Appearance.Options.UseFont = True
+        Me.btnSeleccionar.Appearance.Options.UseForeColor = True
+        Me.btnSeleccionar.ButtonStyle = DevExpress.XtraEditors.Controls.BorderStyles.HotFlat
+        Me.btnSeleccionar.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.btnSeleccionar.Image = CType(resources.GetObject("btnSeleccionar.Image"), System.Drawing.Image)
+        Me.btnSeleccionar.ImageLocation = DevExpress.XtraEditors.ImageLocation.MiddleCenter
+        Me.btnSeleccionar.Location = New System.Drawing.Point(0, 310)
+        Me.btnSeleccionar.Margin = New System.Windows.Forms.Padding(0)
+        Me.btnSeleccionar.Name = "btnSeleccionar"
+        Me.btnSeleccionar.Size = New System.Drawing.Size(333, 44)
+        Me.btnSeleccionar.TabIndex = 3
+        Me.btnSeleccionar.Text = "ABRIR CAJA SELECCIONADA"
+        Me.btnSeleccionar.ToolTip = "Reestablecer"
+        '
+        'frmCajasAbiertas
+        '
+        Me.Appearance.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Appearance.Options.UseBackColor = True
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(659, 354)
+        Me.Controls.Add(Me.TableLayoutPanel1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.Name = "frmCajasAbiertas"
+        Me.Text = "frmCajasAbiertas"
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dgv, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TableLayoutPanel1.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents dgv As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents btnCerrar As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnSeleccionar As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnAbrir As DevExpress.XtraEditors.SimpleButton
+End Class

@@ -1,0 +1,65 @@
+Partial Class frmCompra3
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents txtCosto As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents txtCantidad As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents lblTotal As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblPrecioVenta As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ToolTipController1 As DevExpress.Utils.ToolTipController
+    Friend WithEvents lblSubTotal As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblUltimoCosto As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtUltimoCosto As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel5 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents txtTotalIVA As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtTotal As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtCantidadTotal As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents LabelControl10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtVencimiento As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cbxProveedor As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents cbxDeposito As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TableLayoutPanel4 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents cbxTipoComprobante As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents txtComprobante As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cbxCondicion As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents TableLayoutPanel6 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents LabelControl14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtFechaDocumento As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblFecha As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtFecha As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lklProveedor As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents lkComprobante As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents txtPlazo As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents lblTimbrado As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtObservacion As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblVencimientoTimbrado As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtTimbrado As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtVencimientoTimbrado As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents btnMovimientoStock As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cbxSucursal As DevExpress.XtraEditors.LookUpEdit
+
+    Friend WithEvents txtNro As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents btnAnterior As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnSiguiente As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnUltimo As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnNuevo As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FlowLayoutPanel2 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents lblAnulado As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblRegistroAnulacion As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblRegistro As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ImprimirCodigoBarrasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,36 @@
+Imports DevExpress.XtraEditors
+
+Partial Public Class frmConfiguracion
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    ''' <summary>
+    ''' Prepares the screen for display: sets the tab visibility for the licence, loads the saved
+    ''' settings, applies fixed overrides, then locks the controls.
+    ''' </summary>
+    Public Sub Inicializar()
+        CambiarFormato()
+        ' Only RESTAURANT licences show the kitchen display tab. Every other licence type,
+        ' including any added to the enum later, hides it.
+        Select Case vgLicenciaTipo
+            Case ENUMLicenciaTipo.RESTAURANT
+                tpKDS.PageVisible = True
+            Case Else
+                tpKDS.PageVisible = False
+        End Select
+        ' The new button is never added to the form and has no Click handler, so pressing Enter on
+        ' this screen triggers none of its visible buttons.
+        Me.AcceptButton = New Button()
+        CargarInformacion()
+        ' The button is only ever disabled here. When the flag is not True, it keeps whatever
+        ' enabled state it already had.
+        If vgConfiguracionesTPV("UtilizarMismaImpresora") = True Then
+            Me.btnSeleccionarImpFactura.Enabled = False
+        End If
+        ' This runs after CargarInformacion, so the alert threshold always shows 3, replacing any
+        ' value loaded into this field.
+        txtNotificarCalificacionesMenoresA.EditValue = 3
+        ' Locking comes last, after the saved values and the overrides above have been applied.
+        Bloquear()
+    End Sub
+
+End Class

@@ -1,0 +1,175 @@
+''' <summary>
+''' Tiles for the entity's tables, with open tickets reapplied every ten seconds by a background
+''' loop.
+''' </summary>
+Public Class ocxMesas
+
+    Dim CSistema As New CSistema
+    Public Event MesaSeleccionada(ByVal IDMesa As Integer, ByVal Ticket As Integer)
+    Public Event MesaLiberar(ByVal IDMesa As Integer, ByVal IDTransaccionTicket As Integer)
+    Public Event MesasCambiadas()
+    Dim PMesas As System.Threading.Thread = Nothing
+    Public BMesas As Boolean = True
+
+
+    Sub Inicializar()
+
+        ' Other licence types get no tiles and no refresh thread.
+        If vgLicenciaTipo <> ENUMLicenciaTipo.RESTAURANT Then
+            Exit Sub
+        End If
+
+        ListarMesas()
+
+        PMesas = New System.Threading.Thread(AddressOf Me.ProcesarTicket)
+        PMesas.Start()
+
+    End Sub
+
+    Sub ListarMesas()
+
+        FlowLayoutPanel1.Visible = False
+        FlowLayoutPanel1.Controls.Clear()
+
+        'Listar las mesas
+        Dim Sql As String = "Select * From VMesa Where IDEntidad=" & vgIDEntidad & " Order By IDSalon, Numero"
+        Dim dt As DataTable = CSistema.ExecuteToDataTable(Sql, "", 30, True, True, True)
+
+        Dim ctr As ocxMesa
+
+        For Each row As DataRow In dt.Rows
+
+            ctr = New ocxMesa
+
+            ctr.IDMesa = row("IDMesa")
+            ' Name holds IDMesa so ListarTicket can match ticket rows to the tile by it.
+            ctr.Name = row("IDMesa")
+            ctr.Numero = row("Numero")
+            ctr.Sillas = row("Sillas")
+            ctr.Color = row("Color")
+
+            AddHandler ctr.MesaSeleccionada, AddressOf ctr_MesaSeleccionada
+
+            FlowLayoutPanel1.Controls.Add(ctr)
+            ctr.Inicializar()
+
+        Next
+
+        FlowLayoutPanel1.Visible = True
+
+    End Sub
+
+    Sub ProcesarTicket()
+
+        Do While BMesas
+
+            ListarTicket()
+            ' BMesas is checked only after the sleep, so clearing it stops the loop up to ten
+            ' seconds later.
+            System.Threading.Thread.Sleep(10000)
+
+        Loop
+
+    End Sub
+
+    Sub ListarTicket()
+
+        Try
+
+            Dim SQL As String = "Select * From VTicketMesa Where IDEntidad=" & vgIDEntidad
+            Dim dt As DataTable = CSistema.ExecuteToDataTable(SQL, "", 30, True, True, True)
+
+            For Each ctr As Control In FlowLayoutPanel1.Controls
+
+                If ctr.GetType.Name = "ocxMesa" Then
+
+                    Dim ctrm As ocxMesa = CType(ctr, ocxMesa)
+                    ' Cleared first, so a table with no ticket row shows as free.
+                    ctrm.Limpiar()
+
+                    If dt.Select("IDMesa=" & ctrm.Name).Count > 0 Then
+
+                        Dim filas() As DataRow = dt.Select("IDMesa=" & ctrm.Name)
+
+                        ' Several tickets on one table overwrite each other, so the last row
+                        ' returned wins: tickets 5 then 7 leave the tile showing 7.
+                        For i As Integer = 0 To filas.Length - 1
+
+                            Dim row As DataRow = filas(i)
+
+                            ctrm.Ticket = row("Ticket")
+                            ctrm.Total = row("Total")
+                            ctrm.FechaHora = row("Fecha")
+                            ctrm.IDTransaccionTicket = row("IDTransaccion")
+                            ctrm.Libre = False
+                            ctrm.Configurar()
+
+                        Next
+
+
+                    End If
+
+                End If
+
+            Next
+
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    Sub Liberar()
+
+        For Each ctr As Control In FlowLayoutPanel1.Controls
+
+            If ctr.GetType.Name = "ocxMesa" Then
+
+                Dim ctrm As ocxMesa = CType(ctr, ocxMesa)
+
+                If ctrm.Seleccionado Then
+
+                    RaiseEvent MesaLiberar(ctrm.IDMesa, ctrm.IDTransaccionTicket)
+
+                End If
+
+            End If
+
+        Next
+
+        ' Reload only after every event is raised, so the host's changes are read back.
+        ListarMesas()
+        ListarTicket()
+
+    End Sub
+
+    Private Sub ocxMesas_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+
+    End Sub
+
+    Private Sub btnActualizar_Click(sender As System.Object, e As System.EventArgs) Handles btnActualizar.Click
+        ListarMesas()
+        ListarTicket()
+    End Sub
+
+    Private Sub ctr_MesaSeleccionada(ByVal vIDMesa As Integer, ByVal vTicket As Integer)
+        ' The host hears the selection before the reload and MesasCambiadas after it.
+        RaiseEvent MesaSeleccionada(vIDMesa, vTicket)
+        ListarMesas()
+        ListarTicket()
+        RaiseEvent MesasCambiadas()
+    End Sub
+
+    Private Sub btnLiberar_Click(sender As System.Object, e As System.EventArgs) Handles btnLiberar.Click
+        Liberar()
+        RaiseEvent MesasCambiadas()
+    End Sub
+
+    Private Sub btnUnir_Click(sender As System.Object, e As System.EventArgs) Handles btnUnir.Click
+        RaiseEvent MesasCambiadas()
+    End Sub
+
+    Private Sub btnCambiar_Click(sender As System.Object, e As System.EventArgs) Handles btnCambiar.Click
+        RaiseEvent MesasCambiadas()
+    End Sub
+End Class

@@ -1,0 +1,48 @@
+Partial Public Class ocxReporteCompra
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Public Enum ENUMTipoReporte
+        General = 1
+    End Enum
+
+    Private Sub btnHoy_Click(sender As System.Object, e As System.EventArgs) Handles btnHoy.Click
+        txtDesde.EditValue = Now
+        txtHasta.EditValue = Now
+        Listar()
+    End Sub
+
+    Private Sub btnSemana_Click(sender As System.Object, e As System.EventArgs) Handles btnSemana.Click
+        ' Sunday is 0 and Monday 1: on Thursday (4) the start moves back 3 days to Monday; on
+        ' Sunday and Monday it stays at today.
+        If Now.DayOfWeek > 1 Then
+            txtDesde.EditValue = DateTime.Now.AddDays(+0 - (Now.DayOfWeek - 1))
+        Else
+            txtDesde.EditValue = DateTime.Now
+        End If
+        txtHasta.EditValue = Now
+        Listar()
+    End Sub
+
+    Private Sub btnMes_Click(sender As System.Object, e As System.EventArgs) Handles btnMes.Click
+        ' CDate reads this text in the current culture's date order, which must put the day first.
+        txtDesde.EditValue = CDate("01/" & Now.Month & "/" & Now.Year)
+        txtHasta.EditValue = Now
+        Listar()
+    End Sub
+
+    Private Sub btnEsteAño_Click(sender As System.Object, e As System.EventArgs) Handles btnEsteAño.Click
+        txtDesde.EditValue = CDate("01/01/" & Now.Year)
+        txtHasta.EditValue = Now
+        Listar()
+    End Sub
+
+    Private Sub cbxProveedor_EditValueChanged(sender As System.Object, e As System.EventArgs) Handles cbxProveedor.EditValueChanged
+        Listar()
+    End Sub
+
+    Private Sub btnProveedorNull_Click(sender As System.Object, e As System.EventArgs) Handles btnProveedorNull.Click
+        ' Clearing raises EditValueChanged, which already refreshes the listing.
+        cbxProveedor.EditValue = Nothing
+    End Sub
+
+End Class

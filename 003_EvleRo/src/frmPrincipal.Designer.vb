@@ -1,0 +1,62 @@
+Partial Class frmPrincipal
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LayoutControl1 As DevExpress.XtraLayout.LayoutControl
+    Friend WithEvents LayoutControlGroup1 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents btnAgregarProducto As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents txtPrecioUnitario As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents txtBusqueda As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents gcProducto As DevExpress.XtraGrid.GridControl
+    Friend WithEvents dgvProducto As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents txtCantidad As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents txtCodigo As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LayoutControlItem1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem2 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem3 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem4 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem5 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem6 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents LayoutControlItem11 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblInformacionSistema As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnActualizar As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnCargarXML As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FlowLayoutPanel2 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents SimpleButton6 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnTicketNuevo As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnTicketUltimo As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnTicketSiguiente As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnTicketAnterior As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents txtTicket As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LayoutControlItem7 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem8 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem9 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem10 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem12 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents btnImprimir As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnCobrar As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutControlItem13 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem14 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents GridControl2 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents dgvDetalle As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents LayoutControlItem15 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtTotal As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LayoutControlItem16 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents btnDetalleCantidad As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnDetalleObservacion As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnDetalleMenos As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnDetalleMas As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnDetalleEliminar As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutControlItem17 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem18 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem19 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem20 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem21 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtEstado As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtFechaHora As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LayoutControlItem22 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem23 As DevExpress.XtraLayout.LayoutControlItem
+
+End Class
