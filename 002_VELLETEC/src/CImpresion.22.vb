@@ -243,8 +243,7 @@ Partial Public Class CImpresion
             Parametros = Parametros & " ""0"""
         End If
 
-        ' VGCarpetaAplicacion is expected without a trailing separator.
-        Dim FileName As String = VGCarpetaAplicacion & "\VELLETECTools.exe " & Parametros
+        Dim FileName As String = System.IO.Path.Combine(VGCarpetaAplicacion, "VELLETECTools.exe") & " " & Parametros
 
         If MVariablesGlobales.vgCuadroDialogoAlImprimir Then
 

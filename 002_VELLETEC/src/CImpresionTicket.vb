@@ -321,7 +321,7 @@ Partial Public Class CImpresionTicket
             Retorno = Retorno & """ """ & "0" & """"
         End If
 
-        Dim Ejecutable As String = vgCarpetaAplicacion & "\" & "VELLETECTools.exe" & " " & Retorno
+        Dim Ejecutable As String = System.IO.Path.Combine(vgCarpetaAplicacion, "VELLETECTools.exe") & " " & Retorno
 
         ' When a dialog is shown, the app minimizes its forms and waits for the tool to exit, so
         ' the dialog stays in front. Afterwards every open form is maximized, whatever its state
