@@ -21,7 +21,6 @@ Partial Public Class CImpresion
     Private WithEvents PrintComandaBar As New Printing.PrintDocument
     Private WithEvents printDocumentCompraSugerida As New Printing.PrintDocument
     Private WithEvents PrintDocument As Printing.PrintDocument
-    Public Property IDTransaccion As Integer
     Public Property FormPadre As XtraForm
     Public Property PPD As PrintPreviewDialog
     Public Property PrintPreviewControl1 As PrintPreviewControl

@@ -2,7 +2,6 @@ Imports System.Drawing.Printing
 
 Partial Public Class CImpresion2
 
-    Public Property IDTransaccion As Integer
 
     ''' <summary>
     ''' Draws the whole ticket on one page, using three queries filtered by the current entity and

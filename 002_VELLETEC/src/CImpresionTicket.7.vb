@@ -5,7 +5,6 @@ Partial Public Class CImpresionTicket
 
 
     'Properties
-    Public Property IDTransaccion As Integer
     '
     Private Sub CajaGeneric(ByVal e As PrintPageEventArgs)
 

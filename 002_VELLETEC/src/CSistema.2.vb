@@ -162,7 +162,7 @@ Partial Public Class CSistema
     ''' <param name="TipoDato"></param>
     ''' <remarks>Ejemplo2: SqlParameter("@Prueba", Text1.text, SqlDbType.VarChar, 100)</remarks>
     Public Sub SetSQLParameter(ByRef SQLParametros As SqlClient.SqlParameter(), ByVal NombreParametro As String, ByVal Valor As String,
-                               ByVal Tipo As ParameterDirection,
+                               Optional ByVal Tipo As ParameterDirection = ParameterDirection.Input,
                                Optional ByVal Tamaño As Integer = 0,
                                Optional ByVal TipoDato As SqlDbType = SqlDbType.VarChar)
 
@@ -247,6 +247,23 @@ Partial Public Class CSistema
                 SQL &= " " & vbCrLf & _
                         Campo & "=" & LiteralNumericoSQL(Valor) & " "
             End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Appends " And Campo=value" to Where. A check box adds Campo=1 (Valor True) or Campo=0
+    ''' (Valor False) only while its Checked state equals Valor; an editor adds its EditValue and
+    ''' nothing while it is empty; any other value is compared as text.
+    ''' </summary>
+    Public Sub AgregarCondicion(ByVal ctr As Object, ByVal Campo As String, ByRef Where As String, Optional ByVal Valor As Boolean = True)
+        If TypeOf ctr Is DevExpress.XtraEditors.CheckEdit Then
+            If ctr.Checked = Valor Then Where &= " And " & Campo & "=" & If(Valor, "1", "0")
+        ElseIf TypeOf ctr Is Windows.Forms.Control Then
+            Dim v As Object = ctr.EditValue
+            If v Is Nothing OrElse IsDBNull(v) OrElse v.ToString = "" Then Exit Sub
+            Where &= " And " & Campo & "=" & LiteralNumericoSQL(v.ToString)
+        Else
+            Where &= " And " & Campo & "='" & LiteralSQL(ctr) & "'"
         End If
     End Sub
 
@@ -415,6 +432,14 @@ Partial Public Class CSistema
         Catch ex As Exception
 
         End Try
+    End Function
+
+    ''' <summary>
+    ''' Reports whether the text parses, not its value: "False" returns True, "1" returns False.
+    ''' </summary>
+    Public Function IsBool(ByVal value As String) As Boolean
+        Dim b As Boolean
+        Return Boolean.TryParse(value, b)
     End Function
 
 

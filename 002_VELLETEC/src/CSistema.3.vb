@@ -579,10 +579,10 @@ Partial Public Class CSistema
             Exit Sub
         End If
 
-        Dim opt As ENUMOpcion = CType(frm.Opcion, ENUMOpcion)
+        Dim opt As CReporte.ENUMOpcion = CType(frm.Opcion, CReporte.ENUMOpcion)
 
         Select Case opt
-            Case ENUMOpcion.pdf
+            Case CReporte.ENUMOpcion.pdf
 
                 sfd.Filter = "Archivos PDF|*.pdf"
 
@@ -594,7 +594,7 @@ Partial Public Class CSistema
 
                 oGrid.ExportToPdf(sfd.FileName)
 
-            Case ENUMOpcion.xls
+            Case CReporte.ENUMOpcion.xls
 
                 sfd.Filter = "Archivos Excel|*.xls"
 
@@ -604,7 +604,7 @@ Partial Public Class CSistema
 
                 oGrid.ExportToXls(sfd.FileName)
 
-            Case ENUMOpcion.html
+            Case CReporte.ENUMOpcion.html
 
                 sfd.Filter = "Archivos HTML|*.html"
 
@@ -614,7 +614,7 @@ Partial Public Class CSistema
 
                 oGrid.ExportToHtml(sfd.FileName)
 
-            Case ENUMOpcion.txt
+            Case CReporte.ENUMOpcion.txt
 
                 sfd.Filter = "Archivos de Texto|*.txt"
 

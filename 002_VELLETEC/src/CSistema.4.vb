@@ -213,7 +213,7 @@ Inicio:
                                            ByVal btnNuevo As DevExpress.XtraEditors.SimpleButton, ByVal btnGuardar As DevExpress.XtraEditors.SimpleButton, _
                                            ByVal btnCancelar As DevExpress.XtraEditors.SimpleButton, ByVal btnAnular As DevExpress.XtraEditors.SimpleButton, _
                                             ByVal btnImprimir As DevExpress.XtraEditors.SimpleButton, ByVal btnBuscar As DevExpress.XtraEditors.SimpleButton, ByVal btnAsiento As DevExpress.XtraEditors.SimpleButton, _
-                                            ByRef ctrl() As Object, _
+                                            ByVal ctrl() As Object, _
                                                  Optional ByVal btnModificar As DevExpress.XtraEditors.SimpleButton = Nothing, _
                                                  Optional ByVal btnEliminar As DevExpress.XtraEditors.SimpleButton = Nothing, _
                                                  Optional ByVal ControlarFuncionNuevo As Boolean = True)
@@ -427,6 +427,25 @@ Inicio:
             End Select
         Next
 
+    End Sub
+
+    ''' <summary>
+    ''' Gives ctr a font of the same family with the given size and style.
+    ''' </summary>
+    Public Sub CambiarFuenteControl(ByVal ctr As Control, ByVal Tamaño As Single, ByVal Estilo As FontStyle)
+        ctr.Font = New Font(ctr.Font.FontFamily, Tamaño, Estilo)
+    End Sub
+
+    ''' <summary>
+    ''' The behaviour the editors share: the one with the focus is painted in the focus colour
+    ''' (vgColorFocus) and gets its own colour back when the focus leaves it.
+    ''' </summary>
+    Public Sub EstablecerComprotamientoControles(ByVal ctrls() As Control)
+        For Each ctr As Control In ctrls
+            Dim Fondo As Color = ctr.BackColor
+            AddHandler ctr.Enter, Sub(sender As Object, e As EventArgs) CType(sender, Control).BackColor = Color.FromArgb(CInt(vgColorFocus))
+            AddHandler ctr.Leave, Sub(sender As Object, e As EventArgs) CType(sender, Control).BackColor = Fondo
+        Next
     End Sub
 
     ''' <summary>

@@ -336,6 +336,100 @@ Partial Public Class CSistema : Inherits CError
         RESTO
         ABM
         VENTANA
+        REPORTE
+        MINI
+        FORMAPAGO
+    End Enum
+
+    ''' <summary>
+    ''' INS, UPD and DEL are sent to the procedures as @Operacion by name, so they keep values of
+    ''' their own. The ABM forms hand these values to ControlBotonesABM through EstablecerBotones,
+    ''' where they are read as NUMHabilitacionBotonesABM: 0 the start, INS a new record, UPD a
+    ''' record shown, the Editar buttons' ECT/EDIT/EDITAR (INS + UPD) the record in edition, and
+    ''' the Cancelar and Eliminar ones (DEL, CAN, CANC, Anular, ConsultarUltimoRegistro) none of
+    ''' the cases.
+    ''' </summary>
+    Enum NUMOperacionesABM
+        SIN = 0
+        [SELECT] = SIN
+        SelectOperacion = SIN
+        LISTAR = SIN
+        INS = 1
+        UPD = 2
+        ECT = 3
+        EDIT = ECT
+        EDITAR = ECT
+        DEL = 6
+        CAN = 7
+        CANC = 8
+        Anular = 9
+        ConsultarUltimoRegistro = 10
+        Nuevo = 11
+        Modificacion = 12
+        Baja = 13
+        Consulta = 14
+        Cualquiera = 15
+        Ninguno = 16
+        Imprimir = 17
+    End Enum
+
+    ''' <summary>
+    ''' EDITAR puts the record in edition like NUEVO: Guardar and Cancelar enabled and the editors
+    ''' writable. A record shown, with Nuevo, Editar and Eliminar enabled, is MODEXTDOS.
+    ''' </summary>
+    Enum NUMHabilitacionBotonesABM
+        INICIO = 0
+        NUEVO = 1
+        EDITAR = NUEVO
+        MODEXTDOS = 2
+        AUTORIAR = 3
+        VER = 4
+        MODEXT = 5
+        ELIMINAR = 6
+    End Enum
+
+    Enum NUMOperacionesRegistro
+        INS
+        UPD
+        DEL
+        ANULAR
+    End Enum
+
+    Enum NUMHabilitacionBotonesRegistros
+        Inicial
+        NUEVO
+        CONSULTA
+        LISTADO
+        ModificacionSorteoEmitido
+        CONSULTANUEVO
+        BUSQUEDA
+        CANCELAR
+    End Enum
+
+    ''' <summary>
+    ''' TICKET, the number typed in the ticket box, is the same as Seleccionar.
+    ''' </summary>
+    Enum NUMNavegar
+        Primero = 1
+        Anterior = 2
+        Siguiente = 3
+        Ultimo = 4
+        Seleccionar = 5
+        TICKET = Seleccionar
+    End Enum
+
+    Enum NUMTipoOperaciones
+        INS
+        UPD
+        DEL
+    End Enum
+
+    Enum NUMFechaPreestablecida
+        Hoy
+        Ayer
+        Semana
+        Mes
+        Ano
     End Enum
     ''' <summary>
     ''' Without a type the ABM style is used.
@@ -425,6 +519,33 @@ Partial Public Class CSistema : Inherits CError
                 DG.OptionsView.ShowIndicator = False
                 DG.OptionsView.ShowVerticalLines = DevExpress.Utils.DefaultBoolean.False
 
+            Case CSistema.NUMFormatoGrilla.REPORTE
+
+                DG.Appearance.HeaderPanel.Font = New Font(DG.Appearance.Row.Font.Name, 9, FontStyle.Bold)
+                DG.Appearance.Row.Font = New Font(DG.Appearance.Row.Font.Name, 9, FontStyle.Regular)
+                DG.Appearance.GroupRow.Font = New Font(DG.Appearance.Row.Font.Name, 9, FontStyle.Bold)
+                DG.Appearance.GroupRow.BackColor = Color.WhiteSmoke
+                DG.RowHeight = 22
+                DG.OptionsView.ShowIndicator = False
+                DG.OptionsView.ShowVerticalLines = DevExpress.Utils.DefaultBoolean.False
+
+            Case CSistema.NUMFormatoGrilla.MINI
+
+                DG.Appearance.HeaderPanel.Font = New Font(DG.Appearance.Row.Font.Name, 7, FontStyle.Bold)
+                DG.Appearance.Row.Font = New Font(DG.Appearance.Row.Font.Name, 7, FontStyle.Regular)
+                DG.RowHeight = 18
+                DG.OptionsView.ShowIndicator = False
+
+            Case CSistema.NUMFormatoGrilla.FORMAPAGO
+
+                DG.Appearance.HeaderPanel.Font = New Font(DG.Appearance.Row.Font.Name, 10, FontStyle.Bold)
+                DG.Appearance.Row.Font = New Font(DG.Appearance.Row.Font.Name, 12, FontStyle.Regular)
+                DG.Appearance.Row.ForeColor = Color.Black
+                DG.RowHeight = 30
+                DG.OptionsSelection.MultiSelect = False
+                DG.OptionsView.ShowIndicator = False
+                DG.OptionsView.ShowVerticalLines = DevExpress.Utils.DefaultBoolean.False
+
         End Select
 
     End Sub
@@ -510,6 +631,29 @@ Partial Public Class CSistema : Inherits CError
 
         Return bytes
 
+    End Function
+
+    ''' <summary>
+    ''' A copy of img at exactly Ancho x Alto; Nothing stays Nothing.
+    ''' </summary>
+    Public Function RedimensionarImagen(ByVal img As Image, ByVal Ancho As Integer, ByVal Alto As Integer) As Image
+        If img Is Nothing Then Return Nothing
+        Return frmProducto.ResizeImage(img, New Size(Ancho, Alto), False)
+    End Function
+
+    ''' <summary>
+    ''' Converts a size in bytes to the largest unit it reaches (KB, MB, GB), dividing by 1024, and
+    ''' sets Unidad to that unit; below 1024 it stays in bytes and Unidad is left as it is. For
+    ''' example 1536 gives 1.5 and "KB".
+    ''' </summary>
+    Public Function CalculaTamaño(ByVal Bytes As Decimal, ByRef Unidad As String) As Decimal
+        Dim Unidades() As String = {"KB", "MB", "GB"}
+        For i As Integer = 0 To Unidades.Length - 1
+            If Bytes < 1024 Then Exit For
+            Bytes /= 1024
+            Unidad = Unidades(i)
+        Next
+        Return Bytes
     End Function
 
     Public Shared Function Bytes2Image(bytes() As Byte) As Image

@@ -6,7 +6,7 @@ Imports System.Data.SqlClient
 Partial Public Class CSistema
     Inherits CError
 
-    Public Property Filtros As List(Of Filtro)
+    Public Property Filtros As List(Of CReporte.Filtro)
 
 #Region "STORE PROCEDURE"
 
@@ -360,6 +360,29 @@ Partial Public Class CSistema
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             sw.Close()
+            Return False
+        End Try
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Keeps an imported product in the generic product base (VGCadenaConexionGenerico): the row
+    ''' of that barcode is replaced by this description, tax and price. False when the base can't
+    ''' be reached; the error goes to the error log without a message, so an import goes on.
+    ''' </summary>
+    Public Function ProcesarBaseGenerica(ByVal CodigoBarra As String, ByVal Descripcion As String, ByVal Impuesto As String, ByVal Precio As Decimal) As Boolean
+        Dim SQL As String = "Delete From Producto Where CodigoBarra=@CodigoBarra; Insert Into Producto(CodigoBarra, Descripcion, Impuesto, Precio) Values(@CodigoBarra, @Descripcion, @Impuesto, @Precio)"
+        Try
+            Using cn As New SqlConnection(VGCadenaConexionGenerico), cmd As New SqlCommand(SQL, cn)
+                cmd.Parameters.AddWithValue("@CodigoBarra", CodigoBarra)
+                cmd.Parameters.AddWithValue("@Descripcion", Descripcion)
+                cmd.Parameters.AddWithValue("@Impuesto", Impuesto)
+                cmd.Parameters.AddWithValue("@Precio", Precio)
+                cn.Open()
+                cmd.ExecuteNonQuery()
+            End Using
+        Catch ex As Exception
+            CargarError(ex, "CSistema", "ProcesarBaseGenerica", "", SQL, False)
             Return False
         End Try
         Return True

@@ -64,13 +64,55 @@ Module MVariablesGlobales
     Public VGArchivoINI As String = VGCarpetaAplicacion & "\" & My.Application.Info.ProductName & ".INI"
 
     ''' <summary>
-    ''' Members start at 1, so 0 is not a named licence type.
+    ''' Members start at 1, so 0 is not a named licence type. The value is the licence's
+    ''' IDTipoLicencia; ESTANDAR, RESTAURANTE, SPA and VETERINARIA are other names of the first
+    ''' types.
     ''' </summary>
     Enum ENUMLicenciaTipo
         STANDARD = 1
         DEMO = 2
         RESTAURANT = 3
         SPAMASCOTA = 4
+        ESTANDAR = STANDARD
+        RESTAURANTE = RESTAURANT
+        SPA = SPAMASCOTA
+        VETERINARIA = SPAMASCOTA
+        SALON = 5
+        PIZZERIA = 6
+        ComidaRapida = 7
+        VentasComandado = 8
+        clkRestauranteSaint = 9
+        clkRestauranteMonkey = 10
+    End Enum
+
+    ''' <summary>
+    ''' Values of vgImpresoraTicketFormato ([IMPRESORAS] TICKET FORMATO) for the sales ticket.
+    ''' </summary>
+    Enum ENUM_IMPRESORA_TICKET_FORMATO
+        EPSON_CONTINUO1 = 0
+        EPSON_CONTINUO2 = 1
+        BEMATECH_MP = 2
+        STAR_SP700 = 3
+        STAR_RPI007 = 4
+        STAR_SJ_3n = 5
+        EPSON_TMU = 6
+        EPSON_TMT = 7
+        BEMATECH_MP1 = 8
+        SIN_RAZON_SOCIAL = 9
+        TICKET_REDUCIDO2 = 10
+    End Enum
+
+    ''' <summary>
+    ''' The same values of vgImpresoraTicketFormato, named for the cash closing report.
+    ''' </summary>
+    Enum TipoImpresionTicket
+        VariosItems = 0
+        FormularioContinuo = 1
+        Formato58 = 2
+        EpsonTMU = 6
+        Termica = 7
+        TermicaBematech = 8
+        SinRazonSocial = 9
     End Enum
 
     'Fecha Holatal

@@ -164,9 +164,11 @@ Public Class frmBuscarComprobante
 
     Private Sub GridControl1_Click(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles GridControl1.KeyUp
 
+        ' The form opens without KeyPreview, so the grid answers the form's keys itself (frm_KeyUp):
+        ' Enter and F8 select, Escape closes. The search box keeps Enter for searching.
         Select Case e.KeyCode
 
-            Case Keys.Enter
+            Case Keys.Enter, Keys.F8
                 Call Seleccionar()
 
             Case Keys.Escape

@@ -11,12 +11,10 @@ Partial Public Class frmCompra
     Dim Cantidad As Integer
 
     'PROPIEDADES
-    Property IDTransaccion As Integer
     ''' <summary>
     ''' Sent with the user, branch, depot and terminal as audit data for SpCompra.
     ''' </summary>
     Property IDOperacion As Integer
-    Property Total As Decimal
 
     Sub CargarOperacion(Optional ByVal IDTransaccion As Integer = 0)
 

@@ -8,10 +8,6 @@ Partial Public Class frmCompra
     'VARIABLES
 
     'PROPIEDADES
-    Property IDTransaccionStock As Integer
-    Property IDTransaccion As Integer
-    Property IDOperacion As Integer
-    Property Total As Decimal
     Dim CodigoBarras As String
     Dim Precio As Integer
 

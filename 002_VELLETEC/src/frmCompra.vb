@@ -18,7 +18,6 @@ Partial Public Class frmCompra
 
     Public Property IDTransaccionStock As Integer
     Public Property IDTransaccion As Integer
-    Public Property IDOperacion As Integer
     Public Property Total As Decimal
 
     Sub Inicializar()

@@ -11,10 +11,6 @@ Partial Public Class frmCompra2
     'Controles
 
     'Property
-    Public Property IDTransaccionStock As Integer
-    Public Property IDTransaccion As Integer
-    Public Property IDOperacion As Integer
-    Public Property Total As Decimal
 #End Region
 
 #Region "EVENTOS"

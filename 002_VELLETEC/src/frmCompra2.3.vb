@@ -6,8 +6,6 @@ Partial Public Class frmCompra2
 
     'VARIABLES
 
-    Public Property IDTransaccion As Integer
-    Public Property Total As Decimal
 
     Sub Nuevo()
 

@@ -12,11 +12,6 @@ Partial Public Class frmCompra3
 
     'Delegado
 
-    Public Property IDTransaccionStock As Integer
-    Public Property IDTransaccion As Integer
-    Public Property IDOperacion As Integer
-    Public Property Total As Decimal
-    Public Property EstadoCompra As String
 
     Public Sub Inicializar()
 

@@ -94,7 +94,7 @@ Partial Public Class frmCompra3
 
         cbxProveedor.Focus()
         lblEstado.Text = "NUEVO"
-        lblEstado.ForeColor = Drawing.Color.WhiteSmoke
+        lblEstado.ForeColor = Color.WhiteSmoke
 
         ComportamientoBotones()
 
@@ -119,7 +119,7 @@ Partial Public Class frmCompra3
         Dim FilaExistente As Boolean = False
         Dim TotalDiscriminado As Decimal = 0
         Dim Cantidad As Decimal = 0
-        CalcularImporte()
+        CalcularImporte(True)
 
         Cantidad = txtCantidad.EditValue
 

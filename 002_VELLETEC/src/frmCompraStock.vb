@@ -25,8 +25,6 @@ Partial Public Class frmCompra
     Dim CData As New CData
 
     'VARIABLES
-    Public Property IDTransaccionStock As Integer
-    Public Property IDTransaccion As Integer
 
     ''' <summary>
     ''' These tables exist from construction, so they are never Nothing, but they start with no
@@ -46,12 +44,6 @@ Partial Public Class frmCompra
     Dim Credito As Boolean = False
 
     'PROPIEDADES
-    Public Property IDOperacion As Integer
-    ''' <summary>
-    ''' Without an access modifier a class property is Public, like the properties above. Unlike
-    ''' Precio, it keeps decimal places.
-    ''' </summary>
-    Property Total As Decimal
 
     ''' <summary>
     ''' Field initializers such as the DataTables run before this body, so they already exist when

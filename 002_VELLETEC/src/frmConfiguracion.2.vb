@@ -33,4 +33,33 @@ Partial Public Class frmConfiguracion
         Bloquear()
     End Sub
 
+    Sub CambiarFormato()
+        ' On low resolution screens the title and the buttons shrink, leaving the height to the tabs.
+        If vgConfiguracionesTPV("HabilitarResolucionBaja") = True Then
+            CSistema.CambiarFuenteControl(Label2, 14, FontStyle.Regular)
+            TableLayoutPanel1.RowStyles(2).Height = 45
+            btnGuardar.Appearance.Font = New Font(btnGuardar.Appearance.Font.Name, 10, FontStyle.Bold)
+            btnSalir.Appearance.Font = New Font(btnSalir.Appearance.Font.Name, 10, FontStyle.Bold)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Enables only what each switch governs: the printer pickers that a "same printer" switch
+    ''' replaces, the default list, the half-price option, the rating threshold, the collection
+    ''' platforms link, the ticket message, and the grouping that an active KDS suppresses.
+    ''' </summary>
+    Sub Bloquear()
+        btnSeleccionarImpFactura.Enabled = Not chkUtilizarMismaImpresora.IsOn
+        btnSeleccionarImpresoraComanda.Enabled = Not chkUsarMismaImpresoraComanda.IsOn
+        btnSeleccionarImpresoraBar.Enabled = Not chkMismaImpresoraBar.IsOn
+        cbxListaPredeterminada.Enabled = chkListaPredeterminada.IsOn
+        chkVentaPorMitadPrecioMaximo.Enabled = chkHabilitarVentaPorMitad.IsOn
+        LabelControl44.Visible = chkHabilitarNotificacionCliente.IsOn
+        txtNotificarCalificacionesMenoresA.Visible = chkHabilitarNotificacionCliente.IsOn
+        lklPLataformaCobranza.Visible = chkBocaCobranza.IsOn
+        txtMensajePieTicket.Properties.ReadOnly = Not chkHabilitarMensajeTicket.IsOn
+        If chkKDSActivado.IsOn = True Then chkAgruparProductoIgual.IsOn = False
+        chkAgruparProductoIgual.Enabled = Not chkKDSActivado.IsOn
+    End Sub
+
 End Class

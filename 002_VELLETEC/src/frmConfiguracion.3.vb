@@ -271,4 +271,31 @@ Partial Public Class frmConfiguracion
 
     End Sub
 
+    ''' <summary>
+    ''' The logo is kept with this branch's settings (ConfiguracionesTPV.Logo); GuardarLogo writes it.
+    ''' </summary>
+    Sub CargarLogo()
+
+        Dim param() As SqlClient.SqlParameter = {New SqlClient.SqlParameter("@IDEntidad", SqlDbType.Int) With {.Value = vgIDEntidad},
+                                                New SqlClient.SqlParameter("@IDSucursal", SqlDbType.Int) With {.Value = vgIDSucursal}}
+        Dim dt As DataTable = CSistema.ExecuteToDataTable("Select Logo From VConfiguracionesTPV Where IDEntidad=@IDEntidad And IDSucursal=@IDSucursal", param)
+
+        picLogo.Image = Nothing
+        If dt Is Nothing OrElse dt.Rows.Count = 0 Then
+            Exit Sub
+        End If
+
+        If IsDBNull(dt.Rows(0)("Logo")) = False Then
+            picLogo.Image = CSistema.Bytes2Image(dt.Rows(0)("Logo"))
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Shows the system currency (vgLicenciaMonedaSistema); 0 leaves the combo empty.
+    ''' </summary>
+    Sub SeleccionarMonedaSistema()
+        cbxMonedaSistema.EditValue = vgLicenciaMonedaSistema
+    End Sub
+
 End Class

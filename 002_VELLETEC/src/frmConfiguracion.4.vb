@@ -196,4 +196,196 @@ Partial Public Class frmConfiguracion
 
     End Sub
 
+    ''' <summary>
+    ''' Saves the app account of the App tab where CargarInformacionApp reads it (the licence
+    ''' database), and applies a system currency chosen after "Moneda del Sistema" to this session.
+    ''' </summary>
+    Sub GuardarApp()
+
+        If cbxMonedaSistema.Enabled = True AndAlso IsNumeric(cbxMonedaSistema.EditValue) Then
+            vgLicenciaMonedaSistema = cbxMonedaSistema.EditValue
+        End If
+
+        ' Without an app user there is no account to save.
+        If txtUsuario.Text.Trim = "" Then
+            Exit Sub
+        End If
+
+        Dim param() As SqlParameter = {New SqlParameter("@IDEntidad", SqlDbType.Int) With {.Value = vgIDEntidad},
+                                       New SqlParameter("@Operacion", SqlDbType.VarChar) With {.Value = "GUARDARCONFIGURACION"},
+                                       New SqlParameter("@UsuarioApp", SqlDbType.VarChar) With {.Value = txtUsuario.Text.Trim},
+                                       New SqlParameter("@ContraseñaApp", SqlDbType.VarChar) With {.Value = txtContraseña.Text},
+                                       New SqlParameter("@TelefonoApp", SqlDbType.VarChar) With {.Value = txtTelefonoApp.Text.Trim},
+                                       New SqlParameter("@EmailApp", SqlDbType.VarChar) With {.Value = txtEmail.Text.Trim}}
+        CSistema.ExecuteToDataTable("SPViewApp", param, VGCadenaConexionLicenciaApp, True)
+
+    End Sub
+
+    ''' <summary>
+    ''' Stores picLogo with this branch's settings, or clears it when the logo was removed.
+    ''' </summary>
+    Sub GuardarLogo()
+
+        Dim Logo As Object = DBNull.Value
+        If picLogo.Image IsNot Nothing Then
+            Logo = CSistema.Image2Bytes(picLogo.Image)
+        End If
+
+        Dim param() As SqlParameter = {New SqlParameter("@Logo", SqlDbType.Image) With {.Value = Logo},
+                                       New SqlParameter("@IDEntidad", SqlDbType.Int) With {.Value = vgIDEntidad},
+                                       New SqlParameter("@IDSucursal", SqlDbType.Int) With {.Value = vgIDSucursal}}
+        CSistema.ExecuteToDataTable("Update ConfiguracionesTPV Set Logo=@Logo Where IDEntidad=@IDEntidad And IDSucursal=@IDSucursal", param)
+
+    End Sub
+
+    ''' <summary>
+    ''' "Configurar" of Boca de Cobranza: each collection platform with its switch (ocxPlataformaCobranza
+    ''' without Seleccion); on closing, the ones switched on become the entity's platforms
+    ''' (PlataformaCobranzaEntidad), which frmBocaCobranza offers.
+    ''' </summary>
+    Sub ConfigurarPlataformaCobranza()
+
+        Dim param() As SqlParameter = {New SqlParameter("@IDEntidad", SqlDbType.Int) With {.Value = vgIDEntidad}}
+        Dim dt As DataTable = CSistema.ExecuteToDataTable("Select PC.IDPlataformaCobranza, PC.Imagen, (Select Count(*) From PlataformaCobranzaEntidad PCE Where PCE.IDEntidad=@IDEntidad And PCE.IDPlataformaCobranza=PC.IDPlataformaCobranza) As Activo From PlataformaCobranza PC Order By 1", param)
+        If dt Is Nothing Then
+            Exit Sub
+        End If
+
+        Dim frm As New DevExpress.XtraEditors.XtraForm
+        Dim Panel As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True}
+        frm.Controls.Add(Panel)
+        frm.Size = New Size(560, 320)
+
+        For Each oRow As DataRow In dt.Rows
+            Dim ocx As New ocxPlataformaCobranza
+            ocx.IDPlataformaCobranza = oRow("IDPlataformaCobranza")
+            ocx.Size = New Size(100, 120)
+            ocx.Activo = oRow("Activo") > 0
+            If IsDBNull(oRow("Imagen")) = False Then
+                ocx.Imagen = CSistema.RedimensionarImagen(CSistema.Bytes2Image(oRow("Imagen")), 90, 80)
+            End If
+            Panel.Controls.Add(ocx)
+            ocx.Cargar()
+        Next
+
+        FGMostrarFormulario(Me, frm, "Plataformas de Cobranza", FormBorderStyle.FixedToolWindow, FormStartPosition.CenterScreen, True, False, False, False)
+
+        For Each ocx As ocxPlataformaCobranza In Panel.Controls
+            Dim p() As SqlParameter = {New SqlParameter("@IDEntidad", SqlDbType.Int) With {.Value = vgIDEntidad},
+                                       New SqlParameter("@IDPlataformaCobranza", SqlDbType.Int) With {.Value = ocx.IDPlataformaCobranza}}
+            CSistema.ExecuteToDataTable("Delete From PlataformaCobranzaEntidad Where IDEntidad=@IDEntidad And IDPlataformaCobranza=@IDPlataformaCobranza", p)
+            If ocx.Activo = True Then
+                CSistema.ExecuteToDataTable("Insert Into PlataformaCobranzaEntidad (IDEntidad, IDPlataformaCobranza) Values (@IDEntidad, @IDPlataformaCobranza)", p)
+            End If
+        Next
+
+    End Sub
+
+    ''' <summary>
+    ''' Lets the user pick an installed printer; cancelling keeps Actual.
+    ''' </summary>
+    Function SeleccionarImpresora(ByVal Actual As String) As String
+
+        Dim frm As New frmSeleccionarImpresoras
+        frm.Impresora = Actual
+        FGMostrarFormulario(Me, frm, "Seleccionar Impresora", FormBorderStyle.None, FormStartPosition.CenterScreen, True, False, False, True)
+
+        If frm.Procesado = False Then
+            Return Actual
+        End If
+
+        Return frm.Impresora
+
+    End Function
+
+    Private Sub frmConfiguracion_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Inicializar()
+    End Sub
+
+    Private Sub btnGuardar_Click(sender As Object, e As EventArgs) Handles btnGuardar.Click
+        Guardar()
+    End Sub
+
+    Private Sub btnSalir_Click(sender As Object, e As EventArgs) Handles btnSalir.Click
+        Me.Close()
+    End Sub
+
+    Private Sub frm_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
+        Select Case e.KeyCode
+            Case Keys.Enter
+                CSistema.SelectNextControl(Me, e.KeyCode)
+            Case Keys.F8
+                Guardar()
+            Case Keys.Escape
+                Me.Close()
+        End Select
+    End Sub
+
+    ' Ticket and invoice printers are written to the INI file at once, as frmHerramientas did;
+    ' Guardar writes the comanda and bar printers from their globals.
+    Private Sub btnSeleccionarImpTicket_Click(sender As Object, e As EventArgs) Handles btnSeleccionarImpTicket.Click
+        vgImpresoraTicket = SeleccionarImpresora(vgImpresoraTicket)
+        txtImpresoraTicket.EditValue = vgImpresoraTicket
+        CArchivoInicio.IniWrite(VGArchivoINI, "IMPRESORAS", "TICKET", vgImpresoraTicket)
+    End Sub
+
+    Private Sub btnSeleccionarImpFactura_Click(sender As Object, e As EventArgs) Handles btnSeleccionarImpFactura.Click
+        vgImpresoraFactura = SeleccionarImpresora(vgImpresoraFactura)
+        txtImpresoraFactura.EditValue = vgImpresoraFactura
+        CArchivoInicio.IniWrite(VGArchivoINI, "IMPRESORAS", "FACTURA", vgImpresoraFactura)
+    End Sub
+
+    Private Sub btnSeleccionarImpresoraComanda_Click(sender As Object, e As EventArgs) Handles btnSeleccionarImpresoraComanda.Click
+        vgImpresoraComanda = SeleccionarImpresora(vgImpresoraComanda)
+        txtImpresoraComanda.EditValue = vgImpresoraComanda
+    End Sub
+
+    Private Sub btnSeleccionarImpresoraBar_Click(sender As Object, e As EventArgs) Handles btnSeleccionarImpresoraBar.Click
+        vgImpresoraBar = SeleccionarImpresora(vgImpresoraBar)
+        txtImpresoraBar.EditValue = vgImpresoraBar
+    End Sub
+
+    Private Sub btnAbrirLogo_Click(sender As Object, e As EventArgs) Handles btnAbrirLogo.Click
+
+        Dim Dialogo As New OpenFileDialog
+        Dialogo.Filter = "Imagenes|*.bmp;*.jpg;*.jpeg;*.png;*.gif|Todos|*.*"
+        If Dialogo.ShowDialog() <> DialogResult.OK Then
+            Exit Sub
+        End If
+
+        ' A copy at most 300x300 is kept, so the file is not held open.
+        Using Archivo As New IO.FileStream(Dialogo.FileName, IO.FileMode.Open, IO.FileAccess.Read)
+            picLogo.Image = frmProducto.ResizeImage(Image.FromStream(Archivo), New Size(300, 300), True)
+        End Using
+
+    End Sub
+
+    Private Sub btnEliminarLogo_Click(sender As Object, e As EventArgs) Handles btnEliminarLogo.Click
+        picLogo.Image = Nothing
+    End Sub
+
+    ' "Cambiar" unlocks the trade name, saved as @NombreFantasia.
+    Private Sub HyperLinkEdit1_OpenLink(sender As Object, e As EventArgs) Handles HyperLinkEdit1.Click, HyperLinkEdit1.OpenLink
+        txtNombreFantasia.Properties.ReadOnly = False
+        txtNombreFantasia.Focus()
+    End Sub
+
+    Private Sub HyperLinkEdit2_OpenLink(sender As Object, e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs) Handles HyperLinkEdit2.OpenLink
+        cbxMonedaSistema.Enabled = True
+        cbxMonedaSistema.Focus()
+    End Sub
+
+    Private Sub lklActualizarLicencia_OpenLink(sender As Object, e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs) Handles lklActualizarLicencia.OpenLink
+        Dim frm As New frmLicencia
+        FGMostrarFormulario(Me, frm, "Licencia", FormBorderStyle.None, FormStartPosition.CenterScreen, True, False, True, True)
+    End Sub
+
+    Private Sub lklPLataformaCobranza_OpenLink(sender As Object, e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs) Handles lklPLataformaCobranza.OpenLink
+        ConfigurarPlataformaCobranza()
+    End Sub
+
+    Private Sub chk_Toggled(sender As Object, e As EventArgs) Handles chkAgruparProductoIgual.Toggled, chkBocaCobranza.Toggled, chkHabilitarNotificacionCliente.Toggled, chkHabilitarVentaPorMitad.Toggled, chkListaPredeterminada.Toggled, chkMismaImpresoraBar.Toggled, chkUsarMismaImpresoraComanda.Toggled, chkUtilizarMismaImpresora.Toggled, chkHabilitarMensajeTicket.Toggled, chkKDSActivado.Toggled
+        Bloquear()
+    End Sub
+
 End Class

@@ -373,6 +373,10 @@ Public Class frmConsultaCompra
         cbxSucursal.EditValue = Nothing
     End Sub
 
+    Private Sub btnUsuarioNull_Click(sender As Object, e As EventArgs) Handles btnUsuarioNull.Click
+        cbxUsuario.EditValue = Nothing
+    End Sub
+
     Private Sub btnOpciones_Click(sender As Object, e As EventArgs) Handles btnOpciones.Click
         Me.Close()
     End Sub

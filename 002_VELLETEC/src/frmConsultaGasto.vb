@@ -252,11 +252,15 @@ Public Class frmConsultaGasto
 
     End Sub
 
-    Private Sub btnFiltroTipoComprobanteNull_Click(sender As Object, e As EventArgs)
+    Private Sub btnFiltroTipoComprobanteNull_Click(sender As Object, e As EventArgs) Handles btnFiltroTipoComprobanteNull.Click
         cbxComprobante.EditValue = Nothing
     End Sub
 
-    Private Sub dtpDesde_EditValueChanged(sender As Object, e As EventArgs)
+    Private Sub btnUsuarioNull_Click(sender As Object, e As EventArgs) Handles btnUsuarioNull.Click
+        cbxUsuario.EditValue = Nothing
+    End Sub
+
+    Private Sub dtpDesde_EditValueChanged(sender As Object, e As EventArgs) Handles dtpDesde.KeyUp
 
         Try
             CSistema.FormatoFechaBaseDatos(dtpDesde.EditValue)
@@ -283,7 +287,7 @@ Public Class frmConsultaGasto
     ''' default appearance.
     ''' </summary>
     Private Sub dgv_RowStyle(ByVal sender As Object, _
-                        ByVal e As DevExpress.XtraGrid.Views.Grid.RowStyleEventArgs)
+                        ByVal e As DevExpress.XtraGrid.Views.Grid.RowStyleEventArgs) Handles dgvOperacion.RowStyle
         Dim detailView As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
 
         If e.RowHandle >= 0 Then

@@ -1,7 +1,6 @@
 Partial Public Class frmDeliveryAsignacion
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property IDTransaccionCaja As Integer
 
     ''' <summary>
     ''' Sets up the screen: formats both order grids, loads the courier and service pickers for the

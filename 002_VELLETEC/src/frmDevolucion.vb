@@ -52,7 +52,7 @@ Public Class frmDevolucion
 
         'Comprobantes NCC
         'STOCK DE FACTURAS SIN NOTA DE CREDITO, cargado en el metodo AgregarComprobante
-        dtComprobanteNCR = CSistema.ExecuteToDataTable("Select Top(0) *, Importe = 0 From VTicket Where IDEntidad=" & vgIDEntidad, ColumnasConDecimales:=True).Clone
+        dtComprobanteNCR = CSistema.ExecuteToDataTable("Select Top(0) *, Importe = 0 From VTicket Where IDEntidad=" & vgIDEntidad).Clone
 
         'DETALLE NCR
         dt = CSistema.ExecuteToDataTable("Select 'IDProducto'=0, 'Cantidad'=0, 'Precio'=0 ").Clone
@@ -117,7 +117,7 @@ Public Class frmDevolucion
     Sub ListarProductos()
 
         'Obtener
-        dtProducto = CSistema.ExecuteToDataTable("SELECT IDProducto, CodigoBarra, Producto, Cantidad, PrecioUnitario ,Total ,'Sel'= CAST(0 AS BIT),'Cant. Devolver'= null FROM VDetalleTicket where IDEntidad=" & vgIDEntidad & " And IDTransaccion = " & IDTransaccionFactura, ColumnasConDecimales:=True)
+        dtProducto = CSistema.ExecuteToDataTable("SELECT IDProducto, CodigoBarra, Producto, Cantidad, PrecioUnitario ,Total ,'Sel'= CAST(0 AS BIT),'Cant. Devolver'= null FROM VDetalleTicket where IDEntidad=" & vgIDEntidad & " And IDTransaccion = " & IDTransaccionFactura)
 
         'Listar
         CSistema.dtToGrid(dgvProducto, dtProducto)
@@ -198,7 +198,7 @@ Public Class frmDevolucion
             CSistema.ConcatenarParametro(SQL, "@IDProducto", IDProducto)
             ' Flips the quantity back to positive for the procedure, so -2 is sent as 2.
             CSistema.ConcatenarParametro(SQL, "@Cantidad", CSistema.FormatoNumeroBaseDatos(Cantidad * -1, True))
-            CSistema.ConcatenarParametro(SQL, "@Operacion", Extra:="INS")
+            CSistema.ConcatenarParametro(SQL, "@Operacion", "INS")
             CSistema.ConcatenarParametro(SQL, "@IDUsuario", vgIDUsuario)
             CSistema.ConcatenarParametro(SQL, "@IDTerminal", vgIDTerminal)
 

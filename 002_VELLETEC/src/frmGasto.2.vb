@@ -2,8 +2,6 @@ Partial Public Class frmGasto
     Inherits DevExpress.XtraEditors.XtraForm
 
     'PROPIEDADES
-    Public Property IDTransaccion As Integer
-    Public Property IDOperacion As Integer
 
     ''' <summary>
     ''' Sets up the form in a fixed order: the operation ID must exist before the lookups are

@@ -13,7 +13,7 @@ Partial Public Class frmGasto
         Guardar(CSistema.NUMOperacionesRegistro.DEL)
     End Sub
 
-    Private Sub txtComprobante_GotFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub txtComprobante_GotFocus(sender As System.Object, e As System.EventArgs) Handles txtComprobante.GotFocus
         ' An empty voucher number takes its default from txtNro.
         If txtComprobante.EditValue = Nothing Then
             txtComprobante.EditValue = txtNro.EditValue
@@ -84,7 +84,7 @@ Partial Public Class frmGasto
         End If
     End Sub
 
-    Private Sub txtPlazo_EditValueChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub txtPlazo_EditValueChanged(sender As System.Object, e As System.EventArgs) Handles txtPlazo.EditValueChanged
         ' Recalculates only while the user is in this field, so setting the value from code does
         ' not start a loop with the due date.
         If txtPlazo.Focused Then

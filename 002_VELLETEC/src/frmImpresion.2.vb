@@ -8,9 +8,7 @@ Partial Public Class frmImpresion
 
     Public WithEvents dgvCabecera As DevExpress.XtraGrid.Views.Grid.GridView
 
-    Public Property dtFormularioImpresion As DataTable
 
-    Public Property dtDetalle As DataTable
 
 
     ''' <summary>

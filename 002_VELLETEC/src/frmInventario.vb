@@ -8,6 +8,10 @@ Public Class frmInventario
     'PROPIEDADES
     Property IDTransaccion As Integer
     Property IDOperacion As Integer
+    ''' <summary>
+    ''' True once a count was saved, for frmInventario2 to list it.
+    ''' </summary>
+    Property Procesado As Boolean
     
     Dim dtDetalle As New DataTable
     Dim vControles() As Control
@@ -325,6 +329,7 @@ Public Class frmInventario
             MessageBox.Show(dtRetorno("Mensaje").ToString, "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
+        Procesado = True
 
         'Grabamos
         If Operacion = CSistema.NUMOperacionesRegistro.INS Then

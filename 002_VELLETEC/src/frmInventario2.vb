@@ -74,7 +74,7 @@ Public Class frmInventario2
     End Sub
     Sub Nuevo()
 
-        Dim frm As New frmInventarioAgregar
+        Dim frm As New frmInventario
 
         FGMostrarFormulario(Me, frm, "Inventario", FormBorderStyle.None, FormStartPosition.CenterScreen, True, False, False, True)
 

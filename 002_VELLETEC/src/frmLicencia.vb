@@ -39,7 +39,7 @@ Public Class frmLicencia
 
     End Sub
 
-    Private Sub HyperLinkEdit1_OpenLink(sender As Object, e As OpenLinkEventArgs)
+    Private Sub HyperLinkEdit1_OpenLink(sender As Object, e As OpenLinkEventArgs) Handles HyperLinkEdit1.OpenLink
         Process.Start("http://www.sistemas.example")
     End Sub
 

@@ -32,7 +32,7 @@ Public Class frmMovimientoCaja
         vNuevo = True
 
         'OBTENEMOS INFORMACION DE IDOPERACION
-        IDOperacion = CSistema.ObtenerIDOperacion(Name:=Me.Name, Descripcion:="MOVIMIENTO CAJA", Header:="MCJA")
+        IDOperacion = CSistema.ObtenerIDOperacion(Me.Name, "MOVIMIENTO CAJA", "MCJA")
 
         'CARGAMOS INFORMACION
         CargarInformacion()

@@ -3,10 +3,6 @@ Partial Public Class frmMovimientoStock
 
     ' Declaramos el evento 
 
-    Public Property IDTransaccionStock As Integer
-    Public Property IDTransaccion As Integer
-    Public Property IDOperacion As Integer
-    Public Property Total As Decimal
 
     'Variables
 

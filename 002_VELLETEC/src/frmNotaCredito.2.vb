@@ -14,7 +14,6 @@ Partial Public Class frmNotaCredito
     Public Property dtVenta As DataTable
     Public Property dtComprobanteNCR As DataTable
     Public Property ParaAnularFactura As Boolean
-    Public Property AbrirDesdeCaja As Boolean
 
     Public Sub Inicializar()
 

@@ -15,6 +15,7 @@ Partial Public Class frmNotaCredito
         Anterior = 2
         Siguiente = 3
         Ultimo = 4
+        Inicio = Primero
     End Enum
 
     ''' <summary>

@@ -11,11 +11,6 @@ Partial Public Class frmNotaCreditoProveedor
     Public Event ProductoSeleccionado As ProductoSeleccionadoEventHandler
 
     'PROPIEDADES
-    Public Property IDTransaccionStock As Integer
-    Public Property IDTransaccionCompra As Integer
-    Public Property IDTransaccion As Integer
-    Public Property IDOperacion As Integer
-    Public Property Total As Decimal
 
     'VARIABLES
 

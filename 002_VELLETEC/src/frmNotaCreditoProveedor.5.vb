@@ -18,8 +18,6 @@ Partial Public Class frmNotaCreditoProveedor
     Public Delegate Sub ProductoSeleccionadoEventHandler(ByVal Referencia As Integer, ByVal Descripcion As String, ByVal Cantidad As Decimal, ByVal Costo As Decimal)
 
 #Region "Propiedades"
-    Public Property IDTransaccionCompra() As Integer
-    Public Property IDTransaccion() As Integer
 
 
 #End Region

@@ -100,7 +100,7 @@ Public Class frmNuevoCliente
 
         CSistema.dtToGrid(dgv, dt)
 
-        CSistema.DataGridColumnasBestFill(dgv, "RazonSocial")
+        CSistema.DataGridColumnasBestFill(dgv, {"RazonSocial"})
 
         If dt.Rows.Count > 0 Then
             ' Focusing row 0 raises FocusedRowChanged, which fills txtRuc. With no matches, txtRuc

@@ -14,12 +14,8 @@ Partial Public Class frmOrdenPago
     'EVENTOS
 
     'ENTERO
-    Public Property IDTransaccion As Integer
-    Public Property IDOperacion As Integer
 
     'TABLAS
-    Public Property dtCompras As DataTable
-    Public Property dtOrdenPago As DataTable
 
     Public Sub Inicializar()
 
@@ -40,6 +36,9 @@ Partial Public Class frmOrdenPago
 
         CSistema.DataGridFormat(dgvComprobantes, CSistema.NUMFormatoGrilla.ABM)
         ListarComprobante()
+
+        ' Guardar saves the (empty) tax detail of the order through it.
+        CDetalleImpuesto.Inicializar()
 
     End Sub
 
@@ -78,6 +77,8 @@ Partial Public Class frmOrdenPago
         lblRegistroAnulacion.Visible = False
         lblAnulado.Visible = False
         GridControl1.DataSource = Nothing
+        ' The purchases of the previous order are not carried into the new one.
+        dtCompras?.Rows.Clear()
         BloquearCabecera(False)
         txtObservacion.Text = Nothing
         txtFecha.EditValue = Today
@@ -205,9 +206,9 @@ Partial Public Class frmOrdenPago
         Next
 
         'Formato
-        CSistema.DataGridColumnasVisibles(dgvComprobantes, {})
+        CSistema.DataGridColumnasVisibles(dgvComprobantes, {"Ope.", "Comprobante", "Fecha", "Condicion", "Fec. Venc.", "Total", "Saldo", "Importe"})
         CSistema.DataGridColumnasNumericas(dgvComprobantes, {}, False, 2)
-        CSistema.DataGridColumnasNumericas(dgvComprobantes, {}, True, 3)
+        CSistema.DataGridColumnasNumericas(dgvComprobantes, {"Total", "Saldo", "Importe"}, True, 3)
         dgvComprobantes.MakeRowVisible(dgvComprobantes.RowCount - 1)
         dgvComprobantes.FocusedRowHandle = dgvComprobantes.RowCount - 1
 
@@ -383,18 +384,16 @@ Partial Public Class frmOrdenPago
 
         Dim Orden As Integer = 0
 
-        'Insertar el detalle
-        For Each oRow As DataRow In dtDetalle.Rows
+        'Insertar el detalle: one line per purchase added to the order (dtCompras)
+        For Each oRow As DataRow In dtCompras.Rows
 
-            Dim SQLPrecio As String = ""
-            Dim SQLDetalleImpuesto As String = ""
+            Dim param() As SqlParameter = {New SqlParameter("@IDEntidad", SqlDbType.Int) With {.Value = vgIDEntidad},
+                                           New SqlParameter("@IDTransaccion", SqlDbType.Int) With {.Value = IDTransaccion},
+                                           New SqlParameter("@ID", SqlDbType.Int) With {.Value = Orden + 1},
+                                           New SqlParameter("@IDTransaccionCompra", SqlDbType.Int) With {.Value = oRow("IDTransaccion")},
+                                           New SqlParameter("@Importe", SqlDbType.Decimal) With {.Value = oRow("Importe")}}
 
-            'Costo
-            If CSistema.ExecuteNonQuery(SQLPrecio) = 0 Then
-                Return False
-            End If
-
-            If CSistema.ExecuteNonQuery(SQLDetalleImpuesto) = 0 Then
+            If CSistema.ExecuteToDataTable("Insert Into DetalleOrdenPago (IDEntidad, IDTransaccion, ID, IDTransaccionCompra, Importe) Values (@IDEntidad, @IDTransaccion, @ID, @IDTransaccionCompra, @Importe)", param) Is Nothing Then
                 Return False
             End If
 

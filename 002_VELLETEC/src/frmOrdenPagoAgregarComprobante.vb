@@ -119,19 +119,19 @@ Public Class frmOrdenPagoAgregarComprobante
         Me.Close()
 
     End Sub
-    Private Sub dgv_DoubleClick(sender As System.Object, e As System.EventArgs)
+    Private Sub dgv_DoubleClick(sender As System.Object, e As System.EventArgs) Handles dgv.DoubleClick
 
         SeleccionarRegistro()
 
     End Sub
-    Private Sub dgv_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub dgv_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles dgv.KeyUp
 
         If e.KeyCode = Keys.Enter Then
             SeleccionarRegistro()
         End If
 
     End Sub
-    Private Sub frmConsultaMovimiento_KeyUp(sender As Object, e As KeyEventArgs)
+    Private Sub frmConsultaMovimiento_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
 
         If e.KeyCode = Keys.Escape Then
             Me.Close()
@@ -143,7 +143,7 @@ Public Class frmOrdenPagoAgregarComprobante
         SeleccionarRegistro()
 
     End Sub
-    Private Sub dgv_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles dgv.FocusedRowChanged
+    Private Sub dgv_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs)
 
     End Sub
     ''' <summary>

@@ -263,7 +263,7 @@ Partial Public Class frmOrdenPago
 
     End Sub
 
-    Private Sub frmOrdenPago_KeyUp(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmOrdenPago_KeyUp(sender As System.Object, e As System.Windows.Forms.KeyEventArgs)
 
         'Verificamos si el control con foco acepta al tecla pulsada
         If txtNro.Focused = True Then
@@ -286,6 +286,12 @@ Partial Public Class frmOrdenPago
     End Sub
 
     Private Sub btnGuardar_Click(sender As System.Object, e As System.EventArgs) Handles btnGuardar.Click
+
+        If vNuevo = True Then
+            Guardar(CSistema.NUMOperacionesRegistro.INS)
+        Else
+            Guardar(CSistema.NUMOperacionesRegistro.UPD)
+        End If
 
     End Sub
 

@@ -7,11 +7,6 @@ Partial Public Class frmPedido
     'CLASES
 
     'PROPIEDADES
-    Property NuevoIDTransaccionValue As Integer
-    Property IDTransaccion As Integer
-    Property IDOperacion As Integer
-    Property IDProducto As Integer
-    Property Total As Decimal
 
     'EVENTOS
     Public Event ProductoSeleccionado As ProductoSeleccionadoEventHandler

@@ -43,7 +43,8 @@ Public Class frmPrincipal
             FGMostrarFormulario(Me, frm, "", FormBorderStyle.None, FormStartPosition.CenterScreen, True, True, False, True)
         Else
 
-            Dim frm As New frmTicket
+            ' The default instance, which the ticket controls and dialogs reach as frmTicket.
+            Dim frm As frmTicket = My.Forms.frmTicket
             frm.IDTransaccionCaja = frmCajasAbiertas.IDTransaccion
             ' A register opened on another terminal is entered as a guest.
             If vgIDTerminal <> frmCajasAbiertas.IDTerminal Then

@@ -5,10 +5,6 @@ Imports DevExpress.XtraEditors.Repository
 Partial Public Class frmProducto
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property IDProducto As Integer
-    Public Property Editado As Boolean
-    Public Property Nuevo As Boolean
-    Public Property CodigoBarra As String
 
     Public Sub Inicializar()
 

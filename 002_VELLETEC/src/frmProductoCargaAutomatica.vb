@@ -156,11 +156,7 @@ Public Class frmProductoCargaAutomatica
 
     End Sub
 
-    ''' <summary>
-    ''' This handler also receives clicks from the Guardar/Eliminar panel. Only the "Salir" caption
-    ''' acts here, so those clicks pass through with no effect.
-    ''' </summary>
-    Private Sub WindowsUIButtonPanel1_ButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.ButtonEventArgs) Handles WindowsUIButtonPanel1.ButtonClick, WindowsUIButtonPanel2.ButtonClick
+    Private Sub WindowsUIButtonPanel1_ButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.ButtonEventArgs) Handles WindowsUIButtonPanel1.ButtonClick
 
         Dim Tag As String = e.Button.Properties.Caption
 

@@ -366,7 +366,7 @@ Public Class frmReciboRegistrado
         Anular()
     End Sub
 
-    Private Sub frmMovimientoCaja_KeyUp(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
+    Private Sub frmMovimientoCaja_KeyUp(sender As System.Object, e As System.Windows.Forms.KeyEventArgs)
         Select Case e.KeyCode
             Case Keys.Escape
                 Me.Close()

@@ -260,7 +260,7 @@ Public Class frmSucursal
 
             Case "Editar"
 
-                EstablecerBotones(CSistema.NUMOperacionesABM.UPD)
+                EstablecerBotones(CSistema.NUMOperacionesABM.EDITAR)
                 vNuevo = False
 
                 'Foco

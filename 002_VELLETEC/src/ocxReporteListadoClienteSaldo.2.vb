@@ -314,6 +314,18 @@ Partial Public Class ocxReporteListadoClienteSaldo
         cbxSucursal.EditValue = Nothing
     End Sub
 
+    Private Sub btnDepositoNull_Click(sender As Object, e As EventArgs) Handles btnDepositoNull.Click
+        cbxDeposito.EditValue = Nothing
+    End Sub
+
+    Private Sub btnClasificacion1Null_Click(sender As Object, e As EventArgs) Handles btnClasificacion1Null.Click
+        cbxClasificacion1.EditValue = Nothing
+    End Sub
+
+    Private Sub btnClasificacion2Null_Click(sender As Object, e As EventArgs) Handles btnClasificacion2Null.Click
+        cbxClasificacion2.EditValue = Nothing
+    End Sub
+
     Private Sub cbxSucursal_EditValueChanged(sender As Object, e As EventArgs) Handles cbxSucursal.EditValueChanged
         Listar()
     End Sub

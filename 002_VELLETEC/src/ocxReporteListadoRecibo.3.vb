@@ -6,12 +6,6 @@ Imports DevExpress.Utils
 Partial Public Class ocxReporteListadoRecibo
     Inherits DevExpress.XtraEditors.XtraUserControl
 
-    Public Enum ENUMTipoReporte
-        General = 1
-        Detalle = 2
-        Sucursal = 3
-    End Enum
-
     Sub Listar()
         ' Reentry guard: clearing cbxSucursal raises EditValueChanged, which calls Listar again,
         ' so a run already in progress ignores nested calls.
@@ -153,6 +147,18 @@ Partial Public Class ocxReporteListadoRecibo
 
     Private Sub btnSucursalNull_Click(sender As Object, e As EventArgs) Handles btnSucursalNull.Click
         Me.cbxSucursal.EditValue = Nothing
+    End Sub
+
+    Private Sub btnDepositoNull_Click(sender As Object, e As EventArgs) Handles btnDepositoNull.Click
+        cbxDeposito.EditValue = Nothing
+    End Sub
+
+    Private Sub btnClasificacion1Null_Click(sender As Object, e As EventArgs) Handles btnClasificacion1Null.Click
+        cbxClasificacion1.EditValue = Nothing
+    End Sub
+
+    Private Sub btnClasificacion2Null_Click(sender As Object, e As EventArgs) Handles btnClasificacion2Null.Click
+        cbxClasificacion2.EditValue = Nothing
     End Sub
 
     Private Sub cbxSucursal_EditValueChanged(sender As Object, e As EventArgs) Handles cbxSucursal.EditValueChanged

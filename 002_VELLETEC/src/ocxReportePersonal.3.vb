@@ -11,7 +11,9 @@ Partial Public Class ocxReportePersonal
         ClienteVendedor = 1
         '-------------------------------
         Personal = 5
+        Comision = 6
         ProductoPersonal = 7
+        Producto = ProductoPersonal
         '-------------------------------
         TipoCliente = 10
         ListaPrecio = 11
@@ -99,10 +101,10 @@ Partial Public Class ocxReportePersonal
     Private Sub rdbRanking5_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rdbRanking5.CheckedChanged, rdbRanking10.CheckedChanged, rdbRanking15.CheckedChanged, rdbRanking20.CheckedChanged
         Chart()
     End Sub
-    Private Sub cbxOrdenado_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cbxOrdenado_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbxOrdenado.SelectedIndexChanged
         Listar()
     End Sub
-    Private Sub cbxOrdenadoTipo_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cbxOrdenadoTipo_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbxOrdenadoTipo.SelectedIndexChanged
         Listar()
 
     End Sub

@@ -9,6 +9,7 @@ Partial Public Class ocxReporteProductoCliente
         ClienteVendedor = 1
         Cliente = 5
         ProductoCliente = 7
+        ClienteProducto = ProductoCliente
         TipoCliente = 10
         ListaPrecio = 11
         Clasificacion3 = 12

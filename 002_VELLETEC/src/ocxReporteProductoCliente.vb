@@ -49,21 +49,7 @@ Partial Public Class ocxReporteProductoCliente
     Dim CSistema As New CSistema
 
     ''' <summary>
-    ''' The members have the same names as the five report-type radio buttons. Their underlying
-    ''' values are 0 to 4 in declaration order, so reordering or inserting a member changes the
-    ''' number behind every existing name.
-    ''' </summary>
-    Enum ENUMTipoReporte
-        ClienteResumen
-        ClienteVendedor
-        ProductoCliente
-        TipoCliente
-        ListaPrecio
-    End Enum
-
-    ''' <summary>
-    ''' Until it is assigned, this holds the first member, ClienteResumen, because an enum field
-    ''' defaults to 0.
+    ''' Until it is assigned, this holds 0, which is no member of ENUMTipoReporte.
     ''' </summary>
     Dim TipoReporte As ENUMTipoReporte
     Dim RowChart As Integer = 5

@@ -46,14 +46,4 @@ Partial Public Class ocxReporteProductosMasMenosVendidos
         MyBase.Dispose(disposing)
     End Sub
 
-    ''' <summary>
-    ''' The members start at 1 with explicit numbers. A default 0 therefore never matches a real
-    ''' report type. Renumbering changes any value stored or compared as an integer.
-    ''' </summary>
-    Public Enum ENUMTipoReporte
-        MasVendidos = 1
-        MenosVendidos = 2
-        SinVenta = 3
-    End Enum
-
 End Class

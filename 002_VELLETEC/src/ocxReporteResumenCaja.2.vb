@@ -1,6 +1,9 @@
 Partial Public Class ocxReporteResumenCaja
     Inherits DevExpress.XtraEditors.XtraUserControl
 
+    ' The month last listed, which ACTUALIZAR lists again; the current month until one is chosen.
+    Dim MesListado As Integer = Now.Month
+
     ''' <summary>
     ''' Sets up the grid's report format and defaults the year to the current one.
     ''' </summary>
@@ -26,6 +29,7 @@ Partial Public Class ocxReporteResumenCaja
         End If
 
         Listando = True
+        MesListado = Mes
 
         ' The year comes straight from the spin editor, so the query uses whatever value it holds
         ' when the call is made.

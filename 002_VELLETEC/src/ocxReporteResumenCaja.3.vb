@@ -123,4 +123,8 @@ Partial Public Class ocxReporteResumenCaja
     Private Sub ocxReporteResumenCaja_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Inicializar()
     End Sub
+
+    Private Sub btnActualizar_Click(sender As Object, e As EventArgs) Handles btnActualizar.Click
+        Listar(MesListado)
+    End Sub
 End Class

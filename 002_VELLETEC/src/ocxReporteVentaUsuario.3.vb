@@ -9,7 +9,9 @@ Partial Public Class ocxReporteVentaUsuario
     Public Enum ENUMTipoReporte As Integer
         ClienteUsuario = 1
         Usuario = 5
+        Vendedor = 6
         ProductoUsuario = 7
+        Producto = ProductoUsuario
         TipoCliente = 10
         ListaPrecio = 11
         Clasificacion3 = 12
@@ -124,11 +126,11 @@ Partial Public Class ocxReporteVentaUsuario
     End Sub
 
 
-    Private Sub cbxOrdenado_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cbxOrdenado_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbxOrdenado.SelectedIndexChanged
         Listar()
     End Sub
 
-    Private Sub cbxOrdenadoTipo_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cbxOrdenadoTipo_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbxOrdenadoTipo.SelectedIndexChanged
         Listar()
     End Sub
 End Class

@@ -87,8 +87,8 @@ Partial Public Class ocxReporteVentaVendedor
         ' designer sizes.
         If vgConfiguracionesTPV("HabilitarResolucionBaja") = True Then
 
-            Me.btnHoy.Size = New Drawing.Size(60, 22)
-            Me.btnMes.Size = New Drawing.Size(60, 22)
+            Me.btnHoy.Size = New Size(60, 22)
+            Me.btnMes.Size = New Size(60, 22)
 
         End If
 

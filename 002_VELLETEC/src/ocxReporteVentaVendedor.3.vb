@@ -111,15 +111,15 @@ Partial Public Class ocxReporteVentaVendedor
         Chart()
     End Sub
 
-    Private Sub cbxOrdenado_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cbxOrdenado_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbxOrdenado.SelectedIndexChanged
         Listar()
     End Sub
 
-    Private Sub cbxOrdenadoTipo_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cbxOrdenadoTipo_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbxOrdenadoTipo.SelectedIndexChanged
         Listar()
     End Sub
 
-    Private Sub rdbProductoCliente_CheckedChanged(sender As Object, e As EventArgs) Handles rdbProductoVendedor.CheckedChanged
+    Private Sub rdbProductoCliente_CheckedChanged(sender As Object, e As EventArgs)
 
     End Sub
 
@@ -131,6 +131,7 @@ Partial Public Class ocxReporteVentaVendedor
         ClienteVendedor = 1
         Vendedor = 5
         ProductoVendedor = 7
+        Producto = ProductoVendedor
         TipoCliente = 10
         ListaPrecio = 11
         Clasificacion3 = 12

@@ -33,19 +33,7 @@ Partial Public Class ocxTicket
 
 #Region "VARIABLES"
 
-    Public Property TicketIDTransaccionCaja As Integer
-    Public Property TicketIDTransaccion As Integer
-    Public Property TicketRegistro As DataRow
-    Public Property TicketDetalle As DataRow
-    Public Property TicketIDOperacion As Integer
-    Public Property TicketIDSucursal As Integer
-    Public Property TicketIDDeposito As Integer
-    Public Property TicketIDVendedor As Integer
-    Public Property TicketVendedor As String
 
-    Public Property TicketIDCliente As Integer
-    Public Property TicketCliente As String
-    Public Property TicketInvitado As Boolean
 
     ''' <summary>
     ''' Setting this also writes the value to lblCliente, so the label always shows the last value
@@ -62,7 +50,6 @@ Partial Public Class ocxTicket
         End Set
     End Property
 
-    Public Property TicketIDListaPrecio As Integer
 
     ''' <summary>
     ''' Like TicketClienteRUC, this mirrors every assignment into lblListaPrecio.

@@ -100,11 +100,5 @@ Partial Public Class ocxTicket
 
     Private TicketCajaValue As String
 
-    ''' <summary>
-    ''' Despite the Value suffix this is a public property, unlike the private fields above.
-    ''' </summary>
-    Property TicketVendedorNroDocumentoValue As String
-
-    Property TicketDeliveryValue As String
 
 End Class

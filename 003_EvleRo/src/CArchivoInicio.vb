@@ -1,6 +1,7 @@
 ''' <summary>
-''' Wraps the kernel32 ANSI profile functions. IniGet and IniWrite always use the INI named after
-''' the product in the program folder. The other methods take the file path from the caller.
+''' Wraps the kernel32 ANSI profile functions. IniGet and IniWrite without a file use the INI named
+''' after the product in the program folder; the file-first overloads and the other methods take
+''' the file path from the caller.
 ''' </summary>
 Public Class CArchivoInicio
 
@@ -37,11 +38,15 @@ Public Class CArchivoInicio
     End Sub
 
     Public Function IniGet(ByVal sSection As String, ByVal sKeyName As String, Optional ByVal sDefault As String = "") As String
+        Return IniGet(Path, sSection, sKeyName, sDefault)
+    End Function
+
+    Public Function IniGet(ByVal sFileName As String, ByVal sSection As String, ByVal sKeyName As String, ByVal sDefault As String) As String
         Dim nLength As Integer
         Dim sRet As String
         ' Values longer than 254 characters come back truncated.
         sRet = New String(ControlChars.NullChar, 255)
-        nLength = GetPrivateProfileString(sSection, sKeyName, sDefault, sRet, Len(sRet), Path)
+        nLength = GetPrivateProfileString(sSection, sKeyName, sDefault, sRet, Len(sRet), sFileName)
         ' Zero covers both a missing key and a key present with an empty value, so an empty value
         ' reads back as sDefault.
         If nLength = 0 Then
@@ -53,7 +58,12 @@ Public Class CArchivoInicio
 
     Public Sub IniWrite(ByVal sSection As String, ByVal sKeyName As String, ByVal sValue As String)
 
-        WritePrivateProfileString(sSection, sKeyName, sValue, Path)
+        IniWrite(Path, sSection, sKeyName, sValue)
+    End Sub
+
+    Public Sub IniWrite(ByVal sFileName As String, ByVal sSection As String, ByVal sKeyName As String, ByVal sValue As String)
+
+        WritePrivateProfileString(sSection, sKeyName, sValue, sFileName)
     End Sub
 
     Public Function IniGetSection(ByVal sFileName As String, ByVal sSection As String) As String()

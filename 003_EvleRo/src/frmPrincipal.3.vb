@@ -4,10 +4,6 @@ Imports DevExpress.XtraGrid.Views.Grid
 Partial Public Class frmPrincipal
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Must be assigned before Inicializar, since CargarDatos clears it.
-    ''' </summary>
-    Public Property DS As DataSet
     Public Property PathXML As String
     Public Property IDTransaccion As Integer
 

@@ -6,14 +6,6 @@ Partial Public Class frmPrincipal
 
 #Region "Extra Partials"
 
-    ''' <summary>
-    ''' Holds the Ticket, DetalleTicket and Producto tables. Ticket and detail lookups are keyed by
-    ''' the number shown in txtTicket.
-    ''' </summary>
-    Public Property DS As DataSet
-
-    Public Property IDTransaccion As Integer
-
     Public Sub AgregarProducto(ByVal IDProducto As Integer, Optional ByVal Cantidad As Decimal = 1, Optional ByVal PrecioUnitario As Decimal = 0, Optional ByVal PorcentajeDescuento As Decimal = 0)
 
         ' Edits are allowed only on a pending ticket, so voided, charged or unknown tickets are

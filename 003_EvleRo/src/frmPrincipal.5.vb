@@ -19,6 +19,8 @@ Partial Public Class frmPrincipal
         Siguiente = 2
         Ultimo = 3
         Especifico = 4
+        Actual = 5
+        Buscar = 6
     End Enum
 
     Private Sub gcProducto_KeyUp(ByVal sender As Object, ByVal e As KeyEventArgs) Handles gcProducto.KeyUp

@@ -1,10 +1,12 @@
 Imports System.Windows.Forms
-Public Class frmMitad
+Public Class frmVentaPorMitad
 
     Dim CSistema As New CSistema
 
     'PROPIEDADES
-    Public Property IDProductoPrimario As Integer
+    Public Property IDProducto As Integer
+    Public Property Producto As String
+    Public Property Precio As Decimal
     Public Property IDProductoSecundario As Integer
 
     ''' <summary>
@@ -13,12 +15,13 @@ Public Class frmMitad
     ''' </summary>
     Public Property Procesado As Boolean
     Public Property Cantidad As Decimal
-    Public Property PrecioUnitario As Decimal
+    Public Property PrecioProductoSecundario As Decimal
     Public Property Total As Decimal
 
     'FUNCIONES
     Sub Inicializar()
 
+        LayoutControlGroup2.Text = "VENTA POR MITAD: " & Producto
         Listar()
 
         Me.ActiveControl = GridControl1
@@ -30,7 +33,12 @@ Public Class frmMitad
         ' Both values come from the focused row; ID is hidden in Listar but must stay in the query
         ' result for this lookup.
         Me.IDProductoSecundario = CInt(CSistema.DataGridGetCellValue(Me.dgv, "ID"))
-        Me.PrecioUnitario = CDec(CSistema.DataGridGetCellValue(Me.dgv, "Precio"))
+        Me.PrecioProductoSecundario = CDec(CSistema.DataGridGetCellValue(Me.dgv, "Precio"))
+
+        ' Choosing the product itself sells it whole, with no second half.
+        If Me.IDProductoSecundario = Me.IDProducto Then
+            Me.IDProductoSecundario = 0
+        End If
         Me.Procesado = True
         Me.Close()
 
@@ -45,9 +53,9 @@ Public Class frmMitad
 
     Sub Listar(Optional ByVal Busqueda As String = "", Optional ByVal Operacion As String = "CONSULTA")
 
-        ' IDProductoPrimario must be set before the form is shown, because Listar runs from Load
+        ' IDProducto must be set before the form is shown, because Listar runs from Load
         ' and builds the query from it.
-        Dim Consulta As String = "Exec SpProductoListar @IDEntidad=" & vgIDEntidad & ", @Tipo='PORMITAD', @IDProducto=" & Me.IDProductoPrimario & " "
+        Dim Consulta As String = "Exec SpProductoListar @IDEntidad=" & vgIDEntidad & ", @Tipo='PORMITAD', @IDProducto=" & Me.IDProducto & " "
 
         dgv.Columns.Clear()
         CSistema.SqlToDataGrid(dgv, Consulta, "", 30, True)

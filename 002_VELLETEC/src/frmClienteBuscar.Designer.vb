@@ -1,0 +1,175 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmClienteBuscar
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
+        Me.lblTitulo = New System.Windows.Forms.Label()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.lblBusqueda = New DevExpress.XtraEditors.LabelControl()
+        Me.txtBusqueda = New DevExpress.XtraEditors.TextEdit()
+        Me.btnBuscar = New DevExpress.XtraEditors.SimpleButton()
+        Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
+        Me.dgv = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.btnOpciones = New DevExpress.XtraBars.Docking2010.WindowsUIButtonPanel()
+        CType(Me.txtBusqueda.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dgv, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TableLayoutPanel1.SuspendLayout()
+        Me.Panel1.SuspendLayout()
+        Me.Panel2.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'TableLayoutPanel1
+        '
+        Me.TableLayoutPanel1.BackColor = System.Drawing.Color.FromArgb(CType(CType(60, Byte), Integer), CType(CType(60, Byte), Integer), CType(CType(60, Byte), Integer))
+        Me.TableLayoutPanel1.ColumnCount = 1
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TableLayoutPanel1.Margin = New System.Windows.Forms.Padding(0)
+        Me.TableLayoutPanel1.Padding = New System.Windows.Forms.Padding(1)
+        Me.TableLayoutPanel1.RowCount = 4
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 67.0!))
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 50.0!))
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 68.0!))
+        Me.TableLayoutPanel1.Controls.Add(Me.lblTitulo, 0, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.Panel1, 0, 1)
+        Me.TableLayoutPanel1.Controls.Add(Me.GridControl1, 0, 2)
+        Me.TableLayoutPanel1.Controls.Add(Me.Panel2, 0, 3)
+        Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
+        Me.TableLayoutPanel1.TabIndex = 0
+        '
+        'lblTitulo
+        '
+        Me.lblTitulo.BackColor = System.Drawing.Color.FromArgb(CType(CType(60, Byte), Integer), CType(CType(60, Byte), Integer), CType(CType(60, Byte), Integer))
+        Me.lblTitulo.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lblTitulo.Font = New System.Drawing.Font("Tahoma", 20.0!)
+        Me.lblTitulo.ForeColor = System.Drawing.Color.White
+        Me.lblTitulo.Margin = New System.Windows.Forms.Padding(0)
+        Me.lblTitulo.Text = "BUSCAR CLIENTE"
+        Me.lblTitulo.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblTitulo.Name = "lblTitulo"
+        Me.lblTitulo.TabIndex = 1
+        '
+        'Panel1
+        '
+        Me.Panel1.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.Panel1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Panel1.Margin = New System.Windows.Forms.Padding(0)
+        Me.Panel1.Controls.Add(Me.lblBusqueda)
+        Me.Panel1.Controls.Add(Me.txtBusqueda)
+        Me.Panel1.Controls.Add(Me.btnBuscar)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.TabIndex = 2
+        '
+        'lblBusqueda
+        '
+        Me.lblBusqueda.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!)
+        Me.lblBusqueda.Appearance.ForeColor = System.Drawing.Color.FromArgb(CType(CType(60, Byte), Integer), CType(CType(60, Byte), Integer), CType(CType(60, Byte), Integer))
+        Me.lblBusqueda.Appearance.Options.UseFont = True
+        Me.lblBusqueda.Appearance.Options.UseForeColor = True
+        Me.lblBusqueda.Location = New System.Drawing.Point(10, 14)
+        Me.lblBusqueda.Text = "Buscar:"
+        Me.lblBusqueda.Name = "lblBusqueda"
+        Me.lblBusqueda.TabIndex = 3
+        '
+        'txtBusqueda
+        '
+        Me.txtBusqueda.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!)
+        Me.txtBusqueda.Properties.Appearance.Options.UseFont = True
+        Me.txtBusqueda.Location = New System.Drawing.Point(75, 11)
+        Me.txtBusqueda.Size = New System.Drawing.Size(420, 26)
+        Me.txtBusqueda.Name = "txtBusqueda"
+        Me.txtBusqueda.TabIndex = 4
+        '
+        'btnBuscar
+        '
+        Me.btnBuscar.Appearance.Font = New System.Drawing.Font("Tahoma", 11.0!, System.Drawing.FontStyle.Bold)
+        Me.btnBuscar.Appearance.Options.UseFont = True
+        Me.btnBuscar.Text = "BUSCAR"
+        Me.btnBuscar.Location = New System.Drawing.Point(505, 9)
+        Me.btnBuscar.Size = New System.Drawing.Size(110, 30)
+        Me.btnBuscar.Name = "btnBuscar"
+        Me.btnBuscar.TabIndex = 5
+        '
+        'GridControl1
+        '
+        Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GridControl1.MainView = Me.dgv
+        Me.GridControl1.Margin = New System.Windows.Forms.Padding(0)
+        Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.dgv})
+        Me.GridControl1.Name = "GridControl1"
+        Me.GridControl1.TabIndex = 6
+        '
+        'dgv
+        '
+        Me.dgv.GridControl = Me.GridControl1
+        Me.dgv.OptionsBehavior.Editable = False
+        Me.dgv.OptionsView.ShowGroupPanel = False
+        Me.dgv.Name = "dgv"
+        '
+        'Panel2
+        '
+        Me.Panel2.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.Panel2.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Panel2.Margin = New System.Windows.Forms.Padding(0)
+        Me.Panel2.Controls.Add(Me.btnOpciones)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.TabIndex = 8
+        '
+        'btnOpciones
+        '
+        Me.btnOpciones.Buttons.AddRange(New DevExpress.XtraEditors.ButtonPanel.IBaseButton() {New DevExpress.XtraBars.Docking2010.WindowsUIButton("Aceptar", Nothing, -1, DevExpress.XtraBars.Docking2010.ImageLocation.[Default], DevExpress.XtraBars.Docking2010.ButtonStyle.PushButton, "", True, -1, True, Nothing, True, False, True, Nothing, Nothing, -1, False, False), New DevExpress.XtraBars.Docking2010.WindowsUIButton("Salir", Nothing, -1, DevExpress.XtraBars.Docking2010.ImageLocation.[Default], DevExpress.XtraBars.Docking2010.ButtonStyle.PushButton, "", True, -1, True, Nothing, True, False, True, Nothing, Nothing, -1, False, False)})
+        Me.btnOpciones.ContentAlignment = System.Drawing.ContentAlignment.MiddleRight
+        Me.btnOpciones.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.btnOpciones.Padding = New System.Windows.Forms.Padding(10, 0, 10, 0)
+        Me.btnOpciones.Name = "btnOpciones"
+        Me.btnOpciones.TabIndex = 9
+        '
+        'frmClienteBuscar
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(640, 460)
+        Me.Controls.Add(Me.TableLayoutPanel1)
+        Me.KeyPreview = True
+        Me.Name = "frmClienteBuscar"
+        Me.Text = "frmClienteBuscar"
+        CType(Me.txtBusqueda.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dgv, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Panel2.ResumeLayout(False)
+        Me.Panel1.ResumeLayout(False)
+        Me.TableLayoutPanel1.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents lblTitulo As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents lblBusqueda As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtBusqueda As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents btnBuscar As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents dgv As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents btnOpciones As DevExpress.XtraBars.Docking2010.WindowsUIButtonPanel
+End Class
