@@ -1,6 +1,6 @@
 // Stand-in for the DevExpress WinForms suite (a vendor library that can't be had here), written from
-// the program's callers: printing links and export targets, the bar code control and its QR generator,
-// the print preview, and the document control that one report form declares.
+// the program's callers: printing links and export targets, the grid's exports, the print preview,
+// the bar code control and its QR generator, and the document control that one report form declares.
 using System;
 using System.ComponentModel;
 using System.Windows.Forms;
@@ -37,6 +37,18 @@ namespace DevExpress.XtraPrinting.Preview
     public class DocumentViewer : Control
     {
         public object DocumentSource { get; set; }
+    }
+}
+
+namespace DevExpress.XtraGrid
+{
+    /// <summary>The grid's exports, called late-bound with the file to write.</summary>
+    public partial class GridControl
+    {
+        public void ExportToPdf(string filePath) => throw new NotImplementedException("GridControl.ExportToPdf");
+        public void ExportToXls(string filePath) => throw new NotImplementedException("GridControl.ExportToXls");
+        public void ExportToHtml(string filePath) => throw new NotImplementedException("GridControl.ExportToHtml");
+        public void ExportToText(string filePath) => throw new NotImplementedException("GridControl.ExportToText");
     }
 }
 

@@ -68,9 +68,18 @@ namespace DevExpress.XtraBars.Docking2010
 
     public delegate void ButtonEventHandler(object sender, ButtonEventArgs e);
 
+    /// <summary>The buttons of a panel; a caption finds its button (null when none has it).</summary>
+    public class WindowsUIButtonCollection : DXCollection<IBaseButton>
+    {
+        public IBaseButton this[string caption]
+        {
+            get { foreach (var b in this) if (b.Properties.Caption == caption) return b; return null; }
+        }
+    }
+
     public class WindowsUIButtonPanel : Panel
     {
-        public DXCollection<IBaseButton> Buttons { get; } = new DXCollection<IBaseButton>();
+        public WindowsUIButtonCollection Buttons { get; } = new WindowsUIButtonCollection();
         public ContentAlignment ContentAlignment { get; set; } = ContentAlignment.MiddleCenter;
         public Orientation Orientation { get; set; }
         public int ButtonInterval { get; set; }
