@@ -63,7 +63,13 @@ Public Class CArchivoInicio
 
     Public Sub IniWrite(ByVal sFileName As String, ByVal sSection As String, ByVal sKeyName As String, ByVal sValue As String)
 
-        WritePrivateProfileString(sSection, sKeyName, sValue, sFileName)
+        ' Nothing deletes the key; it goes as a null pointer through the Integer overload, since a
+        ' null String can't be marshalled by reference under Mono.
+        If sValue Is Nothing Then
+            WritePrivateProfileString(sSection, sKeyName, 0, sFileName)
+        Else
+            WritePrivateProfileString(sSection, sKeyName, sValue, sFileName)
+        End If
     End Sub
 
     Public Function IniGetSection(ByVal sFileName As String, ByVal sSection As String) As String()
