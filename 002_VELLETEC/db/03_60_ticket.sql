@@ -87,6 +87,23 @@ CREATE TABLE TicketDevolucion (
   KEY (IDTransaccionTicketDevolucion, IDProducto)
 );
 
+-- Bills of collection platforms paid at the register with a ticket (frmBocaCobranza; written by part 4's
+-- SpBocaCobranza, read by VTicket's BocaCobranza / BocaCobranzaTotal).
+CREATE TABLE BocaCobranza (
+  IDEntidad INT NOT NULL,
+  ID INT NOT NULL,
+  IDTransaccionTicket INT NOT NULL,
+  IDTransaccionCaja INT NOT NULL,
+  IDPlataformaCobranza INT NOT NULL,
+  Referencia VARCHAR(100) NOT NULL DEFAULT '',
+  Importe DECIMAL(18,2) NOT NULL DEFAULT 0,
+  IDUsuario INT NULL,
+  IDTerminal INT NULL,
+  Fecha DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
+  PRIMARY KEY (IDEntidad, ID),
+  KEY (IDTransaccionTicket)
+);
+
 DELIMITER $$
 
 CREATE FUNCTION FTicketEstado(p_Anulado INT, p_Facturado INT, p_Credito INT, p_Cancelado INT, p_Presupuesto INT)

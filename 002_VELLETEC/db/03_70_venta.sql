@@ -230,7 +230,9 @@ CREATE VIEW VTicket AS
          T.TotalDescuento, IF(T.Credito = 1 AND T.Anulado = 0, T.Saldo, 0) AS Saldo, T.FechaUltimoPago,
          FBit(EXISTS (SELECT 1 FROM NotaCredito N WHERE N.IDTransaccionVenta = T.IDTransaccionVenta AND T.Facturado = 1
                       AND N.Anulado = 0)) AS NC,
-         FBit(0) AS BocaCobranza, CAST(0 AS DECIMAL(18,2)) AS BocaCobranzaTotal, T.KDSEstado, T.KDSHoraEntrada, T.KDSHoraInicio
+         FBit(EXISTS (SELECT 1 FROM BocaCobranza B WHERE B.IDTransaccionTicket = T.IDTransaccion)) AS BocaCobranza,
+         IFNULL((SELECT SUM(B.Importe) FROM BocaCobranza B WHERE B.IDTransaccionTicket = T.IDTransaccion), 0) AS BocaCobranzaTotal,
+         T.KDSEstado, T.KDSHoraEntrada, T.KDSHoraInicio
   FROM Ticket T
   LEFT JOIN Caja K ON K.IDTransaccion = T.IDTransaccionCaja
   LEFT JOIN Sucursal S ON S.IDEntidad = T.IDEntidad AND S.ID = T.IDSucursal
