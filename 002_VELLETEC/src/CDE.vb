@@ -196,6 +196,8 @@ Public Class CDE
 
         If Estado Is Nothing Then
             ' Mensaje says why it wasn't generated.
+        ElseIf CBool(Estado("DEInutilizado")) = True Then
+            Mensaje = "El numero del documento fue inutilizado!"
         ElseIf CBool(Estado("DEAprobado")) = True Then
             Mensaje = "El documento ya fue aprobado!"
             Aprobado = True
@@ -224,8 +226,7 @@ Public Class CDE
     End Sub
 
     ''' <summary>
-    ''' Cancels an approved document; the invoice is then voided in the system too, as SpVenta ANULAR
-    ''' does for a printed one.
+    ''' Cancels an approved document; it is then voided in the system too.
     ''' </summary>
     Sub Anular(Motivo As String)
 
@@ -237,17 +238,16 @@ Public Class CDE
 
         Cuerpo("motivo") = Motivo
         Dim Procesado As Boolean = Registrar("CANCELACION", Solicitar("cancelar", Cuerpo))
-        Avisar(Procesado)
-
         If Procesado = True Then
-            AnularVenta(Motivo)
+            AnularDocumento(Motivo)
         End If
+        Avisar(Procesado)
 
     End Sub
 
     ''' <summary>
     ''' Voids the number range of a document that was never sent (from its number to its number);
-    ''' the invoice is then voided in the system too.
+    ''' the document is then voided in the system too.
     ''' </summary>
     Sub Inutilizar(Motivo As String)
 
@@ -268,11 +268,10 @@ Public Class CDE
             {"punto", DE("punto")}, {"desde", DE("numero")}, {"hasta", DE("numero")}, {"motivo", Motivo}}
 
         Dim Procesado As Boolean = Registrar("INUTILIZACION", Solicitar("inutilizar", Cuerpo))
-        Avisar(Procesado)
-
         If Procesado = True Then
-            AnularVenta(Motivo)
+            AnularDocumento(Motivo)
         End If
+        Avisar(Procesado)
 
     End Sub
 
@@ -382,28 +381,31 @@ Public Class CDE
     End Function
 
     ''' <summary>
-    ''' Voids the invoice in the system (SpVenta ANULAR) once the service cancelled or voided its
-    ''' document; a credit note has no such operation.
+    ''' Voids the document in the system once the service cancelled or voided it: the invoice as
+    ''' SpVenta ANULAR does for a printed one, the credit note as SpNotaCredito DEL.
     ''' </summary>
-    Private Sub AnularVenta(Motivo As String)
+    Private Sub AnularDocumento(Motivo As String)
 
         Dim Estado As DataRow = Fila("VDEComprobante")
-        If Estado Is Nothing OrElse Estado("Documento").ToString <> "FACTURA" Then
+        If Estado Is Nothing Then
             Exit Sub
         End If
 
+        Dim Factura As Boolean = Estado("Documento").ToString = "FACTURA"
         Dim Parametros(-1) As SqlParameter
         CSistema.SetSQLParameter(Parametros, "@IDEntidad", vgIDEntidad.ToString)
         CSistema.SetSQLParameter(Parametros, "@IDTransaccion", IDTransaccion.ToString)
-        CSistema.SetSQLParameter(Parametros, "@Operacion", "ANULAR")
-        CSistema.SetSQLParameter(Parametros, "@FechaAnulado", CSistema.FormatoFechaBaseDatos(Today, True, False))
-        CSistema.SetSQLParameter(Parametros, "@Observacion", Motivo)
+        CSistema.SetSQLParameter(Parametros, "@Operacion", If(Factura, "ANULAR", "DEL"))
+        If Factura = True Then
+            CSistema.SetSQLParameter(Parametros, "@FechaAnulado", CSistema.FormatoFechaBaseDatos(Today, True, False))
+            CSistema.SetSQLParameter(Parametros, "@Observacion", Motivo)
+        End If
         CSistema.SetSQLParameter(Parametros, "@IDUsuario", vgIDUsuario.ToString)
         CSistema.SetSQLParameter(Parametros, "@IDSucursal", vgIDSucursal.ToString)
         CSistema.SetSQLParameter(Parametros, "@IDDeposito", vgIDDeposito.ToString)
         CSistema.SetSQLParameter(Parametros, "@IDTerminal", vgIDTerminal.ToString)
 
-        Dim dt As DataTable = CSistema.ExecuteToDataTable("SpVenta", Parametros, "", True)
+        Dim dt As DataTable = CSistema.ExecuteToDataTable(If(Factura, "SpVenta", "SpNotaCredito"), Parametros, "", True)
         If dt IsNot Nothing AndAlso dt.Rows.Count > 0 AndAlso CBool(dt.Rows(0)("Procesado")) = False Then
             MessageBox.Show(dt.Rows(0)("Mensaje").ToString, "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
@@ -437,11 +439,12 @@ Public Class CDE
 
         Dim Archivo As String = Escribir(Estado("Documento").ToString, Estado("Comprobante").ToString, Estado("Archivo").ToString)
 
-        Dim frm As New Form With {.Text = Archivo, .Size = New Size(800, 600), .StartPosition = FormStartPosition.CenterParent, .ShowIcon = False}
+        Dim frm As New Form With {.Text = Archivo, .Size = New Size(800, 600), .StartPosition = FormStartPosition.CenterScreen, .ShowIcon = False}
         Dim txt As New TextBox With {.Multiline = True, .ReadOnly = True, .ScrollBars = ScrollBars.Both, .WordWrap = False,
                                      .Dock = DockStyle.Fill, .Font = New Font(FontFamily.GenericMonospace, 9),
                                      .Text = File.ReadAllText(Archivo).Replace(vbCrLf, vbLf).Replace(vbLf, vbCrLf)}
         frm.Controls.Add(txt)
+        txt.Select(0, 0)
         frm.ShowDialog(Padre)
 
     End Sub
@@ -472,7 +475,7 @@ Public Class CDE
         AddHandler pd.BeginPrint, Sub() ItemSiguiente = 0
 
         If Operacion = ENUMKudeOperacion.Visualizar Then
-            Dim ppd As New PrintPreviewDialog With {.Document = pd, .WindowState = FormWindowState.Maximized}
+            Dim ppd As New PrintPreviewDialog With {.Document = pd, .Size = Screen.PrimaryScreen.WorkingArea.Size, .WindowState = FormWindowState.Maximized}
             ppd.ShowDialog(FormPadre)
             Exit Sub
         End If
@@ -490,15 +493,21 @@ Public Class CDE
 
     Private Sub DibujarPagina(sender As Object, e As PrintPageEventArgs)
 
-        ' Drawn in points: the margins come in hundredths of an inch.
+        ' Drawn in hundredths of an inch on the preview and in points on the printer, where Mono's
+        ' printing places text by points; the margins come in hundredths of an inch.
         Dim g As Graphics = e.Graphics
-        g.PageUnit = GraphicsUnit.Point
-        Dim m As New RectangleF(e.MarginBounds.X * 0.72F, e.MarginBounds.Y * 0.72F, e.MarginBounds.Width * 0.72F, e.MarginBounds.Height * 0.72F)
+        Dim k As Single = 1
+        If CType(sender, PrintDocument).PrintController.IsPreview = False Then
+            g.PageUnit = GraphicsUnit.Point
+            k = 0.72F
+        End If
+        Dim m As New RectangleF(e.MarginBounds.X * k, e.MarginBounds.Y * k, e.MarginBounds.Width * k, e.MarginBounds.Height * k)
         Dim Normal As New Font("Arial", 8)
         Dim Negrita As New Font("Arial", 8, FontStyle.Bold)
         Dim Titulo As New Font("Arial", 11, FontStyle.Bold)
         Dim Alto As Single = Normal.GetHeight(g) + 2
-        Dim Derecha As New StringFormat With {.Alignment = StringAlignment.Far}
+        Dim Izquierda As New StringFormat With {.FormatFlags = StringFormatFlags.NoWrap, .Trimming = StringTrimming.EllipsisCharacter}
+        Dim Derecha As New StringFormat(Izquierda) With {.Alignment = StringAlignment.Far}
         Dim y As Single = m.Top
 
         Dim Emisor As JObject = Documento("emisor")
@@ -506,7 +515,7 @@ Public Class CDE
         Dim Comprobante As String = Documento("establecimiento").ToString & "-" & Documento("punto").ToString & "-" & Documento("numero").ToString
 
         ' Header: the issuer on the left, the stamp and number on the right.
-        Dim Mitad As Single = m.Left + m.Width * 0.6F
+        Dim Mitad As Single = m.Left + m.Width * 0.52F
         g.DrawRectangle(Pens.Black, m.Left, y, m.Width, Alto * 7)
         g.DrawLine(Pens.Black, Mitad, y, Mitad, y + Alto * 7)
         g.DrawString(Emisor("razonSocial").ToString, Titulo, Brushes.Black, m.Left + 4, y + 4)
@@ -518,7 +527,7 @@ Public Class CDE
         Lineas = {"TIMBRADO N° " & Documento("timbrado").ToString, "Inicio de vigencia: " & Documento("inicioVigencia").ToString,
                   "RUC: " & Emisor("ruc").ToString, "KuDE de " & Documento("documento").ToString & " ELECTRONICA", "N° " & Comprobante}
         For i As Integer = 0 To Lineas.Length - 1
-            g.DrawString(Lineas(i), If(i >= 3, Negrita, Normal), Brushes.Black, Mitad + 4, y + 4 + Alto * (i + 0.5F))
+            g.DrawString(Lineas(i), If(i >= 3, Negrita, Normal), Brushes.Black, New RectangleF(Mitad + 4, y + 4 + Alto * (i + 0.5F), m.Right - Mitad - 6, Alto))
         Next
         y += Alto * 7 + 6
 
@@ -529,8 +538,8 @@ Public Class CDE
                   "Direccion: " & Receptor("direccion").ToString & "   Tel.: " & Receptor("telefono").ToString,
                   "Correo electronico: " & Receptor("email").ToString}
         If Documento("documentoAsociado") IsNot Nothing Then
-            Lineas = Lineas.Concat({"Documento asociado: " & Documento("documentoAsociado")("comprobante").ToString & " " &
-                                    Documento("documentoAsociado")("cdc").ToString}).ToArray
+            Lineas = Lineas.Concat({"Documento asociado: " & Documento("documentoAsociado")("comprobante").ToString,
+                                    "CDC del documento asociado: " & Documento("documentoAsociado")("cdc").ToString}).ToArray
         End If
         g.DrawRectangle(Pens.Black, m.Left, y, m.Width, Alto * Lineas.Length + 4)
         For Each Linea As String In Lineas
@@ -540,13 +549,13 @@ Public Class CDE
         y += 10
 
         ' Items: code, description, quantity, price, discount and the value under its tax rate.
-        Dim Columnas() As Single = {0, 0.12F, 0.46F, 0.54F, 0.64F, 0.71F, 0.8F, 0.9F, 1}
+        Dim Columnas() As Single = {0, 0.15F, 0.45F, 0.52F, 0.62F, 0.69F, 0.8F, 0.9F, 1}
         Dim Encabezado() As String = {"Codigo", "Descripcion", "Cant.", "Precio", "Desc.", "Exentas", "5%", "10%"}
         Dim x = Function(i As Integer) m.Left + m.Width * Columnas(i)
         Dim Celda = Function(i As Integer) New RectangleF(x(i) + 2, y, x(i + 1) - x(i) - 4, Alto)
         g.FillRectangle(Brushes.Gainsboro, m.Left, y, m.Width, Alto)
         For i As Integer = 0 To Encabezado.Length - 1
-            g.DrawString(Encabezado(i), Negrita, Brushes.Black, Celda(i), If(i < 2, StringFormat.GenericDefault, Derecha))
+            g.DrawString(Encabezado(i), Negrita, Brushes.Black, Celda(i), If(i < 2, Izquierda, Derecha))
         Next
         y += Alto + 2
 
@@ -563,7 +572,7 @@ Public Class CDE
                                        Importe(Item("precioUnitario")), Importe(Item("descuento")), "", "", ""}
             Valores({0, 5, 10}.ToList.IndexOf(CInt(Item("iva"))) + 5) = Importe(Item("total"))
             For i As Integer = 0 To Valores.Length - 1
-                g.DrawString(Valores(i), Normal, Brushes.Black, Celda(i), If(i < 2, StringFormat.GenericDefault, Derecha))
+                g.DrawString(Valores(i), Normal, Brushes.Black, Celda(i), If(i < 2, Izquierda, Derecha))
             Next
             y += Alto
             ItemSiguiente += 1
@@ -573,12 +582,13 @@ Public Class CDE
         Dim Totales As JObject = Documento("totales")
         y = Math.Max(y + 4, Pie)
         g.DrawLine(Pens.Black, m.Left, y, m.Right, y)
+        y += 2
         Dim Filas(,) As String = {{"SUBTOTAL", Importe(Totales("exenta")), Importe(Totales("total5")), Importe(Totales("total10"))},
                                   {"TOTAL DE LA OPERACION", "", "", Importe(Totales("total"))},
                                   {"LIQUIDACION IVA", "", Importe(Totales("iva5")), Importe(Totales("iva10"))},
                                   {"TOTAL IVA", "", "", Importe(Totales("totalIVA"))}}
         For f As Integer = 0 To Filas.GetLength(0) - 1
-            g.DrawString(Filas(f, 0), Negrita, Brushes.Black, m.Left + 2, y + 2)
+            g.DrawString(Filas(f, 0), Negrita, Brushes.Black, m.Left + 2, y)
             For c As Integer = 1 To 3
                 g.DrawString(Filas(f, c), Negrita, Brushes.Black, Celda(c + 4), Derecha)
             Next
