@@ -15,6 +15,7 @@ CREATE TABLE ConfiguracionesTPV (
   HabilitarNotificacionCliente BIT(1) NOT NULL DEFAULT 0,
   NotificarCalificacionesMenoresA INT NOT NULL DEFAULT 3,
   BocaCobranza BIT(1) NOT NULL DEFAULT 0,
+  Logo LONGBLOB NULL,
   TecladoPOS BIT(1) NOT NULL DEFAULT 0,
   ImprimirDatoEmpresaTicket BIT(1) NOT NULL DEFAULT 1,
   TicketControlarStock BIT(1) NOT NULL DEFAULT 0,

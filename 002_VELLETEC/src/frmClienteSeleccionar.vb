@@ -222,4 +222,8 @@ Public Class frmClienteSeleccionar
     End Sub
 
 
+    Private Sub EditarToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EditarToolStripMenuItem.Click
+        Editar()
+    End Sub
+
 End Class

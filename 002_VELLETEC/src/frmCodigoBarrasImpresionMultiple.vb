@@ -316,4 +316,8 @@ Public Class frmCodigoBarrasImpresionMultiple
     Private Sub lueConfiguracion_EditValueChanged(sender As Object, e As EventArgs) Handles lueConfiguracion.EditValueChanged
         CantidadColumnasEtiqueta()
     End Sub
+    Private Sub ToolStripMenuItem3_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem3.Click
+        Imprimir()
+    End Sub
+
 End Class

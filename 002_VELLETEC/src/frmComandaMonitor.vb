@@ -39,6 +39,20 @@ Public Class frmComandaMonitor
     'FUNCIONES PRIVADAS DEL FORMULARIO
     '------------------------------------------------------------------------------------------
 
+    ''' <summary>
+    ''' Moves every checked comanda that is at Estado on to its next stage, as its own button does.
+    ''' </summary>
+    Private Sub OperacionSeleccionadas(ByVal Estado As ocxComanda.ENUMEstado)
+
+        For Each ctr As Control In OcxComandas1.flpComandas.Controls
+            Dim oItem As ocxComanda = TryCast(ctr, ocxComanda)
+            If oItem IsNot Nothing AndAlso oItem.chkSeleccionar.Checked = True AndAlso oItem.Estado = Estado Then
+                oItem.Operacion()
+            End If
+        Next
+
+    End Sub
+
 
 #End Region
 
@@ -76,7 +90,25 @@ Public Class frmComandaMonitor
     End Sub
 
     Private Sub SimpleButton5_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton5.Click
+        OperacionSeleccionadas(ocxComanda.ENUMEstado.PENDIENTE)
+    End Sub
 
+    Private Sub SimpleButton1_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton1.Click
+        OperacionSeleccionadas(ocxComanda.ENUMEstado.ESPERA)
+    End Sub
+
+    Private Sub SimpleButton2_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton2.Click
+        OperacionSeleccionadas(ocxComanda.ENUMEstado.PROCESO)
+    End Sub
+
+    ' CANCELAR drops the selection.
+    Private Sub SimpleButton3_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton3.Click
+        For Each ctr As Control In OcxComandas1.flpComandas.Controls
+            Dim oItem As ocxComanda = TryCast(ctr, ocxComanda)
+            If oItem IsNot Nothing Then
+                oItem.chkSeleccionar.Checked = False
+            End If
+        Next
     End Sub
 
 #End Region

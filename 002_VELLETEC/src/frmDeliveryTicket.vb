@@ -236,6 +236,16 @@ Public Class frmDeliveryTicket
         Procesar("LIBERAR")
     End Sub
 
+    ' Takes the ticket customer's registered address again, in place of the one typed.
+    Private Sub btnSeleccionarDireccion1_Click(sender As Object, e As EventArgs) Handles btnSeleccionarDireccion1.Click
+        Dim param() As SqlClient.SqlParameter = {New SqlClient.SqlParameter("@IDEntidad", SqlDbType.Int) With {.Value = vgIDEntidad},
+                                                New SqlClient.SqlParameter("@IDTransaccion", SqlDbType.Int) With {.Value = IDTransaccionTicket}}
+        Dim dt As DataTable = CSistema.ExecuteToDataTable("Select C.Direccion From VTicket T Join VCliente C On T.IDEntidad=C.IDEntidad And T.IDCliente=C.ID Where T.IDEntidad=@IDEntidad And T.IDTransaccion=@IDTransaccion", param)
+        If dt IsNot Nothing AndAlso dt.Rows.Count > 0 Then
+            txtDireccion.EditValue = dt.Rows(0)("Direccion").ToString
+        End If
+    End Sub
+
     Private Sub btnBotones_ButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.ButtonEventArgs) Handles btnBotones.ButtonClick
 
         Dim Titulo As String = e.Button.Properties.Caption

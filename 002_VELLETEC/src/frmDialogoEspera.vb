@@ -36,6 +36,10 @@ Public Class frmDialogoEspera
 
     End Sub
 
+    Private Sub frmDialogoEspera_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Inicializar()
+    End Sub
+
     ' Evento que se dispara cada vez que el temporizador "avanza"
     Private Sub temporizador_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles temporizador.Tick
 

@@ -123,6 +123,27 @@ Public Class frmFacturacionElectronica
 
     End Sub
 
+    ''' <summary>
+    ''' Builds the focused document again from the current data of the sale and the customer, so
+    ''' that a rejected document goes out corrected; an approved one stays as it is.
+    ''' </summary>
+    Sub Corregir()
+
+        If dgvComprobante.SelectedRowsCount = 0 Then
+            Exit Sub
+        End If
+
+        If CBool(CSistema.DataGridGetCellValue(dgvComprobante, "DEAprobado")) = True Then
+            MessageBox.Show("El documento ya fue aprobado!", "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
+        End If
+
+        CDE.IDTransaccion = CSistema.DataGridGetCellValue(dgvComprobante, "IDTransaccion")
+        CDE.GenerarArchivo()
+        ListarRespuesta()
+
+    End Sub
+
     Sub ListarRespuesta()
 
         If dgvComprobante.SelectedRowsCount = 0 Then
@@ -439,6 +460,10 @@ Public Class frmFacturacionElectronica
 
     Private Sub btnAnular_Click(sender As Object, e As EventArgs) Handles btnAnular.Click
         Anular()
+    End Sub
+
+    Private Sub btnCorregir_Click(sender As Object, e As EventArgs) Handles btnCorregir.Click
+        Corregir()
     End Sub
 
 End Class

@@ -76,6 +76,14 @@ Partial Public Class frmGasto
 
     End Sub
 
+    ' "Sucursal:" opens the branches; the list is read again afterwards.
+    Private Sub HyperLinkEdit1_OpenLink(sender As Object, e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs) Handles HyperLinkEdit1.OpenLink
+        Dim frm As New frmSucursal
+        FGMostrarFormulario(Me, frm, "Sucursales", FormBorderStyle.None, FormStartPosition.CenterScreen, True, False, False, True)
+        Dim param() As SqlClient.SqlParameter = {New SqlClient.SqlParameter("@IDEntidad", SqlDbType.Int) With {.Value = vgIDEntidad}}
+        CSistema.SqlToComboBox(cbxSucursal, CSistema.ExecuteToDataTable("Select ID, Descripcion From VSucursal Where IDEntidad=@IDEntidad", param), "ID", "Descripcion")
+    End Sub
+
     Private Sub txtVencimiento_EditValueChanged(sender As System.Object, e As System.EventArgs) Handles txtVencimiento.EditValueChanged
         ' Recalculates only while the user is in this field, so clearing or setting the date from
         ' code does not start a loop with the term.

@@ -405,6 +405,30 @@ Public Class frmMascota
         cbxCliente.EditValue = Nothing
     End Sub
 
+    ''' <summary>
+    ''' "Cliente:" registers a new customer, who joins the list and is selected; a pet opened for a
+    ''' given customer keeps that one.
+    ''' </summary>
+    Private Sub lklCliente_OpenLink(sender As Object, e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs) Handles lklCliente.OpenLink
+
+        If cbxCliente.Properties.ReadOnly = True Then
+            Exit Sub
+        End If
+
+        Dim frm As New frmCliente
+        frm.Nuevo = True
+        FGMostrarFormulario(Me, frm, "Cliente", FormBorderStyle.None, FormStartPosition.CenterScreen, True, False, False, True)
+
+        If frm.Editado = False Then
+            Exit Sub
+        End If
+
+        Dim param() As SqlClient.SqlParameter = {New SqlClient.SqlParameter("@IDEntidad", SqlDbType.Int) With {.Value = vgIDEntidad}}
+        cbxCliente.Properties.DataSource = CSistema.ExecuteToDataTable("Select ID, RazonSocial, RUC From VCliente Where IDEntidad=@IDEntidad Order By 2", param)
+        cbxCliente.EditValue = frm.IDCliente
+
+    End Sub
+
     Private Sub chkFallecido_CheckedChanged(sender As Object, e As EventArgs) Handles chkFallecido.CheckedChanged
         txtFechaFallecido.Enabled = chkFallecido.EditValue
     End Sub

@@ -273,4 +273,8 @@ Public Class frmMascotaSeleccionar
 #End Region
 
 
+    Private Sub EditarToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EditarToolStripMenuItem.Click
+        Editar()
+    End Sub
+
 End Class

@@ -420,5 +420,17 @@ Partial Public Class frmNotaCredito
 
     End Sub
 
+    ' Takes the focused line out of the note.
+    Private Sub btnBorrarDetalle_Click(sender As System.Object, e As System.EventArgs) Handles btnBorrarDetalle.Click
+
+        If dgvProducto.FocusedRowHandle < 0 Then
+            Exit Sub
+        End If
+
+        dtDetalle.Rows.Remove(dgvProducto.GetFocusedDataRow())
+        ListarProductos()
+
+    End Sub
+
 
 End Class

@@ -209,6 +209,39 @@ Partial Public Class frmPedido
     End Sub
 
     Private Sub btnImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImprimir.Click
+        Imprimir()
+    End Sub
+
+    ' Labels for the focused line, as the other documents print them.
+    Private Sub ImprimirCodigoBarrasToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ImprimirCodigoBarrasToolStripMenuItem.Click
+
+        If dgvDetalle.SelectedRowsCount = 0 Then
+            Exit Sub
+        End If
+
+        Dim frm As New frmCodigoBarrasImprimir
+        frm.Descripcion = CSistema.DataGridGetCellValue(dgvDetalle, "Producto")
+        frm.CodigoBarras = CSistema.DataGridGetCellValue(dgvDetalle, "CodigoBarra")
+        frm.Precio = CSistema.DataGridGetCellValue(dgvDetalle, "PrecioUnitario")
+        frm.Cantidad = CSistema.DataGridGetCellValue(dgvDetalle, "Cantidad")
+        frm.ShowDialog()
+
+    End Sub
+
+    Private Sub btnOpcionesDetalle_ButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.ButtonEventArgs) Handles btnOpcionesDetalle.ButtonClick
+
+        Select Case e.Button.Properties.Caption
+            Case "Eliminar"
+                EliminarProducto()
+            Case "Mas"
+                MasMenos("MAS")
+            Case "Menos"
+                MasMenos("MENOS")
+            Case "Obs."
+                Observacion()
+            Case "Cantidad"
+                CantidadProducto("CANTIDAD", True)
+        End Select
 
     End Sub
 

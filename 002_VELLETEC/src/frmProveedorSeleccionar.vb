@@ -243,4 +243,8 @@ Public Class frmProveedorSeleccionar
 #End Region
 
 
+    Private Sub EditarToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EditarToolStripMenuItem.Click
+        Editar()
+    End Sub
+
 End Class

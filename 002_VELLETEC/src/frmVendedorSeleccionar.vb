@@ -239,4 +239,8 @@ Public Class frmVendedorSeleccionar
         End If
     End Sub
 
+    Private Sub EditarToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EditarToolStripMenuItem.Click
+        Editar()
+    End Sub
+
 End Class

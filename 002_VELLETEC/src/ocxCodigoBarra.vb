@@ -431,6 +431,10 @@ Public Class ocxCodigoBarra
         txtCodigo.Focus()
     End Sub
 
+    Private Sub ocxCodigoBarra_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Inicializar()
+    End Sub
+
     Private Sub btnBuscar_Click(sender As Object, e As EventArgs) Handles btnBuscar.Click
         Seleccionar()
     End Sub

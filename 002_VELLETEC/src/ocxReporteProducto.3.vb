@@ -17,6 +17,14 @@ Partial Public Class ocxReporteProducto
         Dim SQL As String = "Exec SpViewReporteProducto @IDEntidad=" & vgIDEntidad & ", @IDProducto=" & IDProducto & ", @Reporte='COMPRA'"
         Dim dt As DataTable = CSistema.ExecuteToDataTable(SQL, "", 30, True, True, True)
 
+        ' Only the purchases between the dates of Hoy, Semana, Mes or Año; Todos clears the dates.
+        If dt IsNot Nothing AndAlso IsDate(txtDesde.EditValue) AndAlso IsDate(txtHasta.EditValue) Then
+            For Each dr As DataRow In dt.Select()
+                If IsDate(dr("Fecha")) AndAlso (CDate(dr("Fecha")).Date < CDate(txtDesde.EditValue).Date Or CDate(dr("Fecha")).Date > CDate(txtHasta.EditValue).Date) Then dr.Delete()
+            Next
+            dt.AcceptChanges()
+        End If
+
         Dim CData As New CData
         CData.OrderDataTable(dt, "Cantidad", True)
 
@@ -157,6 +165,40 @@ Partial Public Class ocxReporteProducto
     End Sub
 
     Private Sub btnActualizar_Click(sender As System.Object, e As System.EventArgs) Handles btnActualizar.Click
+        Listar()
+    End Sub
+
+    Private Sub ocxReporteProducto_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Inicializar()
+    End Sub
+
+    Private Sub btnHoy_Click(sender As Object, e As EventArgs) Handles btnHoy.Click
+        txtDesde.EditValue = Now
+        txtHasta.EditValue = Now
+        Listar()
+    End Sub
+
+    Private Sub btnSemana_Click(sender As Object, e As EventArgs) Handles btnSemana.Click
+        txtDesde.EditValue = CSistema.PrimerDiaSemana
+        txtHasta.EditValue = Now
+        Listar()
+    End Sub
+
+    Private Sub btnMes_Click(sender As Object, e As EventArgs) Handles btnMes.Click
+        txtDesde.EditValue = CSistema.PrimerDiaMes
+        txtHasta.EditValue = Now
+        Listar()
+    End Sub
+
+    Private Sub btnEsteAño_Click(sender As Object, e As EventArgs) Handles btnEsteAño.Click
+        txtDesde.EditValue = CSistema.PrimerDiaAño
+        txtHasta.EditValue = Now
+        Listar()
+    End Sub
+
+    Private Sub btnTodos_Click(sender As Object, e As EventArgs) Handles btnTodos.Click
+        txtDesde.EditValue = Nothing
+        txtHasta.EditValue = Nothing
         Listar()
     End Sub
 
