@@ -43,9 +43,9 @@ Partial Public Class ocxRG90Venta
         CSistema.SetSQLParameter(param, "@IDEntidad", vgIDEntidad)
         CSistema.SetSQLParameter(param, "@Año", CInt(txtAño.EditValue))
         CSistema.SetSQLParameter(param, "@Mes", vMes)
-        CSistema.SetSQLParameter(param, "@Compra", "False")
-        CSistema.SetSQLParameter(param, "@Venta", "True")
-        CSistema.SetSQLParameter(param, "@IRE", chkIRE.IsOn.ToString)
+        CSistema.SetSQLParameter(param, "@Compra", "0")
+        CSistema.SetSQLParameter(param, "@Venta", "1")
+        CSistema.SetSQLParameter(param, "@IRE", If(chkIRE.IsOn, "1", "0"))
         CSistema.SetSQLParameter(param, "@Operacion", "LISTAR")
 
         Dim dt As DataTable = CSistema.ExecuteToDataTable("SpRG90", param, "", True)

@@ -303,7 +303,9 @@ Partial Class ocxReporteProducto
         '
         Me.GridControl1.MainView = Me.dgvCompra
         Me.GridControl1.Margin = New System.Windows.Forms.Padding(0)
+        Me.GridControl1.Location = New System.Drawing.Point(232, 18)
         Me.GridControl1.Name = "GridControl1"
+        Me.GridControl1.Size = New System.Drawing.Size(836, 150)
         Me.GridControl1.TabIndex = 0
         Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.dgvCompra})
         '
@@ -316,14 +318,18 @@ Partial Class ocxReporteProducto
         'ccCantidad
         '
         Me.ccCantidad.Margin = New System.Windows.Forms.Padding(0)
+        Me.ccCantidad.Location = New System.Drawing.Point(232, 188)
         Me.ccCantidad.Name = "ccCantidad"
+        Me.ccCantidad.Size = New System.Drawing.Size(416, 209)
         Me.ccCantidad.SeriesSerializable = New DevExpress.XtraCharts.Series(-1) {}
         Me.ccCantidad.TabIndex = 1
         '
         'ccCostoUnitario
         '
         Me.ccCostoUnitario.Margin = New System.Windows.Forms.Padding(0)
+        Me.ccCostoUnitario.Location = New System.Drawing.Point(652, 188)
         Me.ccCostoUnitario.Name = "ccCostoUnitario"
+        Me.ccCostoUnitario.Size = New System.Drawing.Size(416, 209)
         Me.ccCostoUnitario.SeriesSerializable = New DevExpress.XtraCharts.Series(-1) {}
         Me.ccCostoUnitario.TabIndex = 2
         '
@@ -345,12 +351,16 @@ Partial Class ocxReporteProducto
         '
         'tarStock
         '
+        Me.tarStock.Location = New System.Drawing.Point(2, 2)
         Me.tarStock.Name = "tarStock"
+        Me.tarStock.Size = New System.Drawing.Size(226, 186)
         Me.tarStock.TabIndex = 5
         '
         'tarVenta
         '
+        Me.tarVenta.Location = New System.Drawing.Point(2, 192)
         Me.tarVenta.Name = "tarVenta"
+        Me.tarVenta.Size = New System.Drawing.Size(226, 186)
         Me.tarVenta.TabIndex = 6
         '
         'LayoutControl1

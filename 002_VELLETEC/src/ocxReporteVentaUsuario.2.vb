@@ -116,7 +116,7 @@ Partial Public Class ocxReporteVentaUsuario
             'Usuario
             Case ENUMTipoReporte.Usuario
                 oReporte.ColumnasAgrupado = {"Usuario"}
-                oReporte.Columnas = {"Usuario"}
+                oReporte.Columnas = {"Cliente"}
                 oReporte.OrderBy = {"Usuario", "Cliente"}
 
             'Vendedor

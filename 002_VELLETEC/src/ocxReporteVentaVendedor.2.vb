@@ -129,7 +129,7 @@ Partial Public Class ocxReporteVentaVendedor
 
                 Case ENUMTipoReporte.Vendedor
                     .ColumnasAgrupado = {"Vendedor"}
-                    .Columnas = {"Vendedor"}
+                    .Columnas = {"Cliente"}
                     .OrderBy = {"Vendedor", "Cliente"}
 
                 ' Groups by Vendedor but keeps the default Comprobante detail column. The Grupo1
