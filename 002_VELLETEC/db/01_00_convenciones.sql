@@ -58,7 +58,7 @@
 --    SELECT ... INTO; check first and refuse without writing anything; on success write at
 --    least one row. A procedure called both ways sets the INOUT parameters and also ends with
 --    the SELECT. Messages are short Spanish texts for a message box.
--- 9. Values arrive as the stand-in converts them (DB-CONTRACT.md §4): '' for a number is NULL,
+-- 9. Values arrive as the stand-in converts them (stubs/SqlServer/Translator.cs, Convert): '' for a number is NULL,
 --    'True'/'False' are 1/0, dates 'yyyyMMdd[ H:m:s]' become DATETIME.
 -- 10. Shared data: the numbers every entity gets (branch 1, depot 1, terminal 1, user admin,
 --    taxes, currencies, operations, voucher types ...) are listed at the top of 01_60_entidad.sql;

@@ -7,17 +7,17 @@
 //   Every login to the licence database VELLETECLicencia is refused, always.
 // - SQL batches, RPC calls by procedure name (input and output parameters) and sp_executesql.
 // - Procedures: the client's named arguments go to the MariaDB procedure's parameters p_<Name> in the
-//   order information_schema declares them, NULL for those left out, values converted as
-//   DB-CONTRACT.md §4 says; OUT/INOUT parameters come back as output parameters.
+//   order information_schema declares them, NULL for those left out, values converted to
+//   the declared type (Translator.Convert); OUT/INOUT parameters come back as output parameters.
 //
-// Where MariaDB behaves differently from what DB-CONTRACT.md assumes, the stand-in adapts:
+// Where MariaDB behaves differently from SQL Server, the stand-in adapts:
 // - MariaDB reads only the date of 'yyyyMMdd H:m:s' and 'yyyyMMdd HH:mm:ss.fff': such string literals
 //   are rewritten to 'yyyy-MM-dd HH:mm:ss.fff' in all SQL, and converted for date parameters.
 // - IFNULL(bit, 1) is a DECIMAL in MariaDB and IFNULL(int, '1') a string, while SQL Server's IsNull keeps
 //   the first argument's type: a 'True' / 'False' given to IsNull becomes FBit(1) / FBit(0), a quoted
 //   number a number; elsewhere 'True' / 'False' become 1 / 0.
 // - A procedure call's row count is the one MariaDB reports for the CALL: not that of its last statement
-//   (as DB-CONTRACT.md §5 assumes) but the sum over its statements, SELECT ... INTO included (an UPDATE
+//   but the sum over its statements, SELECT ... INTO included (an UPDATE
 //   counts the rows it matched, as in SQL Server). The database files' conventions follow this.
 // - MariaDB takes only variables for OUT/INOUT arguments: Exec passes such arguments through session
 //   variables (@_p_Name) set just before the CALL.
@@ -346,7 +346,7 @@ class Session
         return cmd;
     }
 
-    /// <summary>The TDS column types for a MariaDB result (DB-CONTRACT.md §6).</summary>
+    /// <summary>The TDS column types for a MariaDB result.</summary>
     static List<Col> Columns(MySqlDataReader rd)
     {
         var cols = new List<Col>();

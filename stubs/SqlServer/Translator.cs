@@ -452,14 +452,14 @@ class Translator
         return st;
     }
 
-    /// <summary>p_Name (DB-CONTRACT §3) stands for the client's @Name.</summary>
+    /// <summary>p_Name (002_VELLETEC/db/01_00_convenciones.sql) stands for the client's @Name.</summary>
     public static bool Matches(string declared, string sent)
     {
         sent = sent.Trim().TrimStart('@');
         return declared.Equals("p_" + sent, StringComparison.OrdinalIgnoreCase) || declared.Equals(sent, StringComparison.OrdinalIgnoreCase);
     }
 
-    /// <summary>An argument of Exec: a quoted value is converted to the declared type (DB-CONTRACT §4).</summary>
+    /// <summary>An argument of Exec: a quoted value is converted to the declared type.</summary>
     List<Node> Value(List<Node> v, string dataType)
     {
         if (v is [{ Kind: K.Str } s])
@@ -478,7 +478,7 @@ class Translator
         "tinyint", "smallint", "mediumint", "int", "integer", "bigint", "decimal", "numeric", "float", "double", "real", "bit", "bool", "boolean", "year" };
 
     /// <summary>Text sent for a parameter of the given MariaDB type: 'True'/'False' -> 1/0 and '' -> NULL for
-    /// numbers and bits, 'yyyyMMdd[ H:m:s[.fff]]' -> a date for dates; otherwise the text as it is.</summary>
+    /// numbers and bits, a decimal comma read as a point, 'yyyyMMdd[ H:m:s[.fff]]' -> a date for dates; otherwise the text as it is.</summary>
     public static object Convert(string text, string dataType)
     {
         string t = text.Trim();
@@ -489,6 +489,9 @@ class Translator
             if (t.Equals("True", StringComparison.OrdinalIgnoreCase)) return 1m;
             if (t.Equals("False", StringComparison.OrdinalIgnoreCase)) return 0m;
             if (decimal.TryParse(t, NumberStyles.Float, CultureInfo.InvariantCulture, out var d)) return d;
+            // The workstation culture (es-PY) writes a decimal comma: '12,5'.
+            if (t.IndexOf(',') == t.LastIndexOf(',') && !t.Contains('.') &&
+                decimal.TryParse(t.Replace(',', '.'), NumberStyles.Float, CultureInfo.InvariantCulture, out d)) return d;
         }
         else if (dataType is "date" or "datetime" or "timestamp")
         {

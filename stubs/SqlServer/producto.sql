@@ -7,5 +7,5 @@ INSERT INTO Cliente (Ruc, RazonSocial) VALUES
   ('80000002-3', 'DISTRIBUIDORA EJEMPLO S.R.L.'),
   ('1234567-8', 'PÉREZ GÓMEZ, JUAN'),
   ('2345678-9', 'NÚÑEZ, MARÍA');
--- The stand-in translates Convert(bit, x) / Cast(x As Bit) to FBit(x) (see DB-CONTRACT.md).
+-- The stand-in translates Convert(bit, x) / Cast(x As Bit) to FBit(x).
 CREATE FUNCTION FBit(v INT) RETURNS BIT(1) DETERMINISTIC RETURN v;
