@@ -112,10 +112,8 @@ Public Class CSistema
         With dt
             .Columns.Add(col)
             For Each dr As DataRow In .Rows
-                ' The conversion below uses the current culture, so it expects a comma as decimal
-                ' separator: "12.5" becomes "12,5", read as 12.5.
-                dr(Campo) = dr(Campo).ToString.Replace(".", ",")
-                dr(Campo + "2") = Convert.ToDecimal(dr(Campo))
+                ' The XML files hold numbers as WriteXml writes them, with a point in every culture.
+                dr(Campo + "2") = Convert.ToDecimal(dr(Campo), Globalization.CultureInfo.InvariantCulture)
             Next
             ' The replacement column takes the original name but moves to the end of the table.
             .Columns.Remove(Campo)

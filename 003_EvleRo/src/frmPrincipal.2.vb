@@ -268,7 +268,6 @@ Partial Public Class frmPrincipal
         '
         'btnDetalleCantidad
         '
-        Me.btnDetalleCantidad.Enabled = False
         Me.btnDetalleCantidad.Image = CType(resources.GetObject("btnDetalleCantidad.Image"), System.Drawing.Image)
         Me.btnDetalleCantidad.Location = New System.Drawing.Point(186, 517)
         Me.btnDetalleCantidad.Name = "btnDetalleCantidad"

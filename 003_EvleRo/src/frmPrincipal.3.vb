@@ -322,6 +322,27 @@ Partial Public Class frmPrincipal
         MessageBox.Show("Registro Anulado!", "", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
+    Public Sub Liberar()
+        ' Validaciones
+        ' Solo un ticket cobrado se libera: vuelve a pendiente para poder editarlo
+        If EstadoTicket() <> ENUMEstadoTicket.Cobrado Then
+            MessageBox.Show("El ticket no esta cobrado!", "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End If
+
+        ' Pedir confirmacion
+        If MessageBox.Show("Desea liberar el ticket?", "Liberar", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then
+            Exit Sub
+        End If
+
+        ' Marcar Cerrado como falso
+        For Each fila As DataRow In DS.Tables("Ticket").Select("Numero='" & txtTicket.EditValue & "'")
+            fila("Cerrado") = False
+        Next
+
+        CargarTicket(txtTicket.EditValue)
+    End Sub
+
     Public Sub Navegar(ByVal Direccion As ENUMDireccion, Optional ByVal Numero As Integer = 0)
         Select Case Direccion
             Case ENUMDireccion.Anterior

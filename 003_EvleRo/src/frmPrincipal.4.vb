@@ -57,7 +57,7 @@ Partial Public Class frmPrincipal
         End If
 
         NewRow("IDTransaccion") = IDTransaccion
-        NewRow("ID") = DS.Tables("Producto").Select("ID='" & IDProducto & "'").Count + 1
+        NewRow("ID") = ObtenerSiguienteID(DS, "DetalleTicket", "ID")
         NewRow("Numero") = txtTicket.EditValue
         NewRow("IDProducto") = RowProducto("ID").ToString
         NewRow("Producto") = RowProducto("Descripcion").ToString
@@ -363,6 +363,62 @@ Partial Public Class frmPrincipal
 
     End Sub
 
+    Public Sub CantidadDetalle()
+
+        If EstadoTicket() <> ENUMEstadoTicket.Pendiente Then
+            MessageBox.Show("El ticket no esta habilitado para su edicion!", "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
+        End If
+
+        Dim frm As New frmCantidad
+        Me.FGMostrarFormulario(Me, frm, "Cantidad", FormBorderStyle.None, FormStartPosition.CenterScreen, True)
+
+        If frm.Procesado = False Then
+            Exit Sub
+        End If
+
+        ' The focused line is found by its ID, as in EliminarDetalle.
+        For Each Fila As DataRow In DS.Tables("DetalleTicket").Select("Numero='" & txtTicket.EditValue & "' And ID='" & CSistema.GetRowCellValue(dgvDetalle, "ID") & "'")
+            Fila("Cantidad") = frm.Cantidad
+            Fila("Total") = Fila("PrecioUnitario") * Fila("Cantidad")
+            ListarDetalle(False, dgvDetalle.FocusedRowHandle)
+            Exit For
+        Next
+
+    End Sub
+
+    Public Sub ObservacionDetalle()
+
+        If EstadoTicket() <> ENUMEstadoTicket.Pendiente Then
+            MessageBox.Show("El ticket no esta habilitado para su edicion!", "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
+        End If
+
+        ' The observation is kept in the line and written with DetalleTicket.XML.
+        For Each Fila As DataRow In DS.Tables("DetalleTicket").Select("Numero='" & txtTicket.EditValue & "' And ID='" & CSistema.GetRowCellValue(dgvDetalle, "ID") & "'")
+            Fila("Observacion") = InputBox("Observacion", FGVariablesGlobales.VGSoftwareNombre, Fila("Observacion").ToString)
+            Exit For
+        Next
+
+    End Sub
+
+    Public Sub CambiarPrecio()
+
+        If dgvProducto.SelectedRowsCount = 0 Then
+            MessageBox.Show("Seleccione un producto para continuar!", "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
+        End If
+
+        ' The product is loaded as the "+code" entry loads it, with the focus on the price: Enter
+        ' there (or btnAgregarProducto) adds it at the price typed.
+        txtID.EditValue = dgvProducto.GetRowCellValue(dgvProducto.FocusedRowHandle, "ID")
+        txtCodigo.EditValue = dgvProducto.GetRowCellValue(dgvProducto.FocusedRowHandle, "CodigoBarra")
+        txtPrecioUnitario.EditValue = dgvProducto.GetRowCellValue(dgvProducto.FocusedRowHandle, "Precio")
+        txtPrecioUnitario.SelectAll()
+        txtPrecioUnitario.Focus()
+
+    End Sub
+
     Public Function FGMostrarFormulario(ByVal Padre As DevExpress.XtraEditors.XtraForm, ByVal frm As DevExpress.XtraEditors.XtraForm, ByVal Nombre As String, Optional ByVal Estilo As FormBorderStyle = FormBorderStyle.Sizable, Optional ByVal Localizacion As FormStartPosition = FormStartPosition.CenterScreen, Optional ByVal ShowDialog As Boolean = False, Optional ByVal AjustarTamañoCompleto As Boolean = False, Optional ByVal SelectNextControl As Boolean = True) As Boolean
 
         FGMostrarFormulario = False
@@ -371,9 +427,9 @@ Partial Public Class frmPrincipal
         frm.FormBorderStyle = Estilo
         frm.MinimizeBox = True
         frm.StartPosition = Localizacion
-        ' Enter is bound to a button that is never added to the form, so pressing Enter triggers
-        ' none of the form's own buttons.
-        frm.AcceptButton = New Button
+        ' With no accept button, pressing Enter triggers none of the form's own buttons (a button
+        ' that is not on the form, as before, makes Enter throw under Mono).
+        frm.AcceptButton = Nothing
         frm.Icon = My.Resources.tpv
         frm.FormBorderEffect = DevExpress.XtraEditors.FormBorderEffect.Shadow
 
@@ -408,7 +464,7 @@ Partial Public Class frmPrincipal
         frm.FormBorderStyle = Estilo
         frm.MinimizeBox = True
         frm.StartPosition = Localizacion
-        frm.AcceptButton = New Button
+        frm.AcceptButton = Nothing
         frm.Icon = My.Resources.tpv
         frm.FormBorderEffect = DevExpress.XtraEditors.FormBorderEffect.Shadow
 
@@ -626,5 +682,21 @@ Partial Public Class frmPrincipal
 
     Private Sub CantidadToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CantidadToolStripMenuItem.Click
         SeleccionarEnLista(True)
+    End Sub
+
+    Private Sub CambiarPrecioToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CambiarPrecioToolStripMenuItem.Click
+        CambiarPrecio()
+    End Sub
+
+    Private Sub btnLiberar_Click(sender As Object, e As EventArgs) Handles btnLiberar.Click
+        Liberar()
+    End Sub
+
+    Private Sub btnDetalleCantidad_Click(sender As Object, e As EventArgs) Handles btnDetalleCantidad.Click
+        CantidadDetalle()
+    End Sub
+
+    Private Sub btnDetalleObservacion_Click(sender As Object, e As EventArgs) Handles btnDetalleObservacion.Click
+        ObservacionDetalle()
     End Sub
 End Class

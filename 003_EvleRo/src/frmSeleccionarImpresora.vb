@@ -35,6 +35,9 @@ Public Class frmSeleccionarImpresora
             CArchivoInicio.IniWrite("IMPRESORAS", "TICKET", CSistema.GetRowCellValue(dgv, "Nombre"))
             CArchivoInicio.IniWrite("IMPRESORAS", "IMPRIMIR AUTOMATICAMENTE", chkImprimirAutomaticamente.EditValue)
             CArchivoInicio.IniWrite("IMPRESORAS", "FORMATO", rdbFormato.EditValue.ToString)
+            ' Imprimir reads the printer from these, not from the INI.
+            vgImpresoraTicket = CSistema.GetRowCellValue(dgv, "Nombre")
+            vgImprimirAutomaticamente = chkImprimirAutomaticamente.EditValue
             Me.Close()
         End If
     End Sub
