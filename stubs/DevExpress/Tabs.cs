@@ -1,7 +1,10 @@
 // Stand-in for the DevExpress WinForms suite (a vendor library that can't be had here), written from
-// the program's callers: the tab control (XtraTabControl / XtraTabPage on WinForms' TabControl) and the
-// navigation bar (NavBarControl, groups, items and their links).
+// the program's callers: the tab control (XtraTabControl / XtraTabPage on WinForms' TabControl; a page with
+// PageVisible false is taken off the tabs) and the navigation bar (NavBarControl showing its groups' item
+// links as links that raise LinkClicked).
 using System;
+using System.Drawing;
+using System.Linq;
 using System.ComponentModel;
 using System.Windows.Forms;
 using DevExpress.LookAndFeel;
@@ -28,6 +31,7 @@ namespace DevExpress.XtraTab
         protected override void InsertItem(int index, XtraTabPage page)
         {
             base.InsertItem(index, page);
+            page.Owner = owner;
             owner.ShowPage(page);
         }
 
@@ -68,9 +72,12 @@ namespace DevExpress.XtraTab
             set { selected = value; if (value != null && base.TabPages.Contains(value)) SelectedTab = value; }
         }
 
+        /// <summary>Puts the page on the tabs, after the shown pages that come before it (unless PageVisible is false).</summary>
         internal void ShowPage(XtraTabPage page)
         {
-            base.TabPages.Insert(Math.Min(TabPages.IndexOf(page), base.TabPages.Count), page);
+            if (!page.PageVisible || base.TabPages.Contains(page)) return;
+            var before = TabPages.Take(TabPages.IndexOf(page)).Count(p => base.TabPages.Contains(p));
+            base.TabPages.Insert(before, page);
             if (page == selected) SelectedTab = page;
         }
 
@@ -90,7 +97,20 @@ namespace DevExpress.XtraTab
 
     public class XtraTabPage : TabPage
     {
-        public bool PageVisible { get; set; } = true;
+        private bool pageVisible = true;
+        internal XtraTabControl Owner { get; set; }
+
+        public bool PageVisible
+        {
+            get => pageVisible;
+            set
+            {
+                pageVisible = value;
+                if (Owner == null) return;
+                if (value) Owner.ShowPage(this); else Owner.HidePage(this);
+            }
+        }
+
         public PageAppearance Appearance { get; } = new PageAppearance();
     }
 
@@ -111,14 +131,38 @@ namespace DevExpress.XtraNavBar
         public int ExpandedWidth { get; set; }
     }
 
+    /// <summary>Lists each group's caption with its item links under it; a click on a link raises LinkClicked
+    /// on the item and on the control.</summary>
     public class NavBarControl : Panel, ISupportInitialize
     {
+        public NavBarControl() { AutoScroll = true; BackColor = SystemColors.Window; }
         public NavBarGroup ActiveGroup { get; set; }
         public DXCollection<NavBarGroup> Groups { get; } = new DXCollection<NavBarGroup>();
         public DXCollection<NavBarItem> Items { get; } = new DXCollection<NavBarItem>();
         public OptionsNavPane OptionsNavPane { get; } = new OptionsNavPane();
+        public event NavBarLinkEventHandler LinkClicked;
         public void BeginInit() { }
-        public void EndInit() { }
+        public void EndInit() => BuildLinks();
+        protected override void OnHandleCreated(EventArgs e) { base.OnHandleCreated(e); BuildLinks(); }
+
+        private void BuildLinks()
+        {
+            Controls.Clear();
+            var y = 4;
+            foreach (var group in Groups)
+            {
+                var header = new Label { Text = group.Caption, Font = new Font(Font, FontStyle.Bold), BackColor = SystemColors.Control, Bounds = new Rectangle(0, y, Width, Font.Height + 10), TextAlign = ContentAlignment.MiddleLeft, Anchor = AnchorStyles.Left | AnchorStyles.Right | AnchorStyles.Top };
+                Controls.Add(header);
+                y = header.Bottom + 4;
+                foreach (var link in group.ItemLinks)
+                {
+                    var label = new LinkLabel { Text = link.Item.Caption, Bounds = new Rectangle(12, y, Width - 16, Font.Height + 6), Anchor = AnchorStyles.Left | AnchorStyles.Right | AnchorStyles.Top };
+                    label.LinkClicked += (s, e) => { var args = new NavBarLinkEventArgs(link); link.Item.OnLinkClicked(args); LinkClicked?.Invoke(this, args); };
+                    Controls.Add(label);
+                    y = label.Bottom + 2;
+                }
+            }
+        }
     }
 
     public class NavBarGroup : Component
@@ -133,6 +177,8 @@ namespace DevExpress.XtraNavBar
     {
         public string Name { get; set; }
         public string Caption { get; set; }
+        public event NavBarLinkEventHandler LinkClicked;
+        internal void OnLinkClicked(NavBarLinkEventArgs e) => LinkClicked?.Invoke(this, e);
     }
 
     public class NavBarItemLink
@@ -140,4 +186,12 @@ namespace DevExpress.XtraNavBar
         public NavBarItemLink(NavBarItem item) { Item = item; }
         public NavBarItem Item { get; }
     }
+
+    public class NavBarLinkEventArgs : EventArgs
+    {
+        public NavBarLinkEventArgs(NavBarItemLink link) { Link = link; }
+        public NavBarItemLink Link { get; }
+    }
+
+    public delegate void NavBarLinkEventHandler(object sender, NavBarLinkEventArgs e);
 }
