@@ -211,4 +211,22 @@ BEGIN
   END IF;
 END $$
 
+-- frmPuntoExpedicionAutoImpresor (RPC): how an auto-printer point prints (SpConfiguracionImpresion reads it).
+CREATE PROCEDURE SpPuntoExpedicionAutoImpresor(p_IDEntidad INT, p_IDPuntoExpedicion INT, p_Ticket TINYINT, p_A4 TINYINT,
+  p_Formato VARCHAR(100), p_IDUsuario INT, p_IDTerminal INT, INOUT p_Mensaje VARCHAR(200), INOUT p_Procesado VARCHAR(5))
+BEGIN
+  SET p_Procesado = 'False';
+  IF NOT EXISTS (SELECT 1 FROM PuntoExpedicion WHERE IDEntidad = p_IDEntidad AND ID = p_IDPuntoExpedicion) THEN
+    SET p_Mensaje = 'El punto de expedicion no existe!';
+  ELSEIF IFNULL(p_Ticket, 0) = IFNULL(p_A4, 0) THEN
+    SET p_Mensaje = 'Seleccione como se imprime: Ticket o A4!';
+  ELSEIF p_A4 = 1 AND NULLIF(TRIM(p_Formato), '') IS NULL THEN
+    SET p_Mensaje = 'Seleccione un formato valido!';
+  ELSE
+    UPDATE PuntoExpedicion SET Ticket = p_Ticket, A4 = p_A4, Formato = IFNULL(TRIM(p_Formato), '')
+    WHERE IDEntidad = p_IDEntidad AND ID = p_IDPuntoExpedicion;
+    SET p_Procesado = 'True', p_Mensaje = 'Registro guardado!';
+  END IF;
+END $$
+
 DELIMITER ;
