@@ -222,7 +222,7 @@ CREATE VIEW VImportarProducto AS
   SELECT P.ID AS IDProducto, P.Referencia, P.CodigoBarra, P.Descripcion,
          IFNULL(T.Descripcion, '') AS Clasificacion1, IFNULL(L.Descripcion, '') AS Clasificacion2,
          IFNULL(S.Descripcion, '') AS Clasificacion3, IFNULL(I.Referencia, '') AS Impuesto,
-         IF(P.IncluirFavorito = 1, 'SI', 'NO') AS Favorito, P.CostoPromedio AS Costo, '' AS Mensaje, '' AS Procesado,
+         IF(P.IncluirFavorito = 1, 'SI', 'NO') AS Favorito, P.CostoPromedio AS Costo,
          P.IDEntidad
   FROM Producto P
   LEFT JOIN TipoProducto T ON T.IDEntidad = P.IDEntidad AND T.ID = P.IDTipoProducto
@@ -438,8 +438,8 @@ BEGIN
          IFNULL(P.HabilitarVentaPorMitad, FBit(0)) AS HabilitarVentaPorMitad,
          FBit(P.IDComplemento IS NOT NULL) AS Complemento, P.IDComplemento,
          FBit(EXISTS (SELECT 1 FROM ProductoPrecioEspecial X WHERE X.IDEntidad = p_IDEntidad AND X.IDProducto = v_ID)) AS PrecioEspecial,
-         IFNULL(P.CostoPromedio, 0) AS Costo, IFNULL(P.ControlarExistencia, FBit(0)) AS ControlarExistencia,
-         v_Lista AS IDListaPrecio
+         IFNULL(P.CostoPromedio, 0) AS Costo, IFNULL(P.UltimoCosto, 0) AS UltimoCosto,
+         IFNULL(P.ControlarExistencia, FBit(0)) AS ControlarExistencia, v_Lista AS IDListaPrecio
   FROM (SELECT 1 AS Uno) D
   LEFT JOIN Producto P ON P.IDEntidad = p_IDEntidad AND P.ID = v_ID AND v_Cantidad = 1
   LEFT JOIN Impuesto I ON I.IDEntidad = P.IDEntidad AND I.ID = P.IDImpuesto
@@ -502,7 +502,8 @@ BEGIN
            P.Kilo, P.ExigirPersonal, P.ExigirMascota, P.ExigirObservacion, P.Guarnicion, P.HabilitarVentaPorMitad,
            FBit(P.IDComplemento IS NOT NULL) AS Complemento, P.IDComplemento,
            FBit(EXISTS (SELECT 1 FROM ProductoPrecioEspecial X WHERE X.IDEntidad = P.IDEntidad AND X.IDProducto = P.ID)) AS PrecioEspecial,
-           P.Color, P.IDImpuesto, P.FactorDiscriminado, P.IDTipoProducto, P.IDLinea, P.IDSubLinea, P.CostoPromedio AS Costo
+           P.Color, P.IDImpuesto, P.FactorDiscriminado, P.IDTipoProducto, P.IDLinea, P.IDSubLinea, P.CostoPromedio AS Costo,
+           P.TipoProducto, P.TipoProducto AS Clasificacion1, P.Linea AS Clasificacion2, P.SubLinea AS Clasificacion3
     FROM VProducto P
     LEFT JOIN ProductoListaPrecio PLP ON PLP.IDEntidad = P.IDEntidad AND PLP.IDProducto = P.ID AND PLP.IDListaPrecio = v_Lista
     WHERE P.IDEntidad = p_IDEntidad AND P.Estado = 1
@@ -694,3 +695,91 @@ CREATE VIEW VProductoListaPrecio AS
   FROM ProductoListaPrecio PLP
   JOIN Producto P ON P.IDEntidad = PLP.IDEntidad AND P.ID = PLP.IDProducto
   LEFT JOIN ProductoPrecioMayorista M ON M.IDEntidad = PLP.IDEntidad AND M.IDProducto = PLP.IDProducto AND M.Activado = 1;
+
+DELIMITER $$
+
+-- frmClasificacion1 / 2 / 3 (RPC SpTipoProducto, SpLinea, SpSubLinea): INS / UPD / DEL of one level of the
+-- product classification (table TipoProducto, Linea or SubLinea, the product's IDTipoProducto, IDLinea or IDSubLinea).
+CREATE PROCEDURE SpClasificacionGuardar(p_Tabla VARCHAR(20), p_IDEntidad INT, p_ID INT, p_Descripcion VARCHAR(100),
+  p_Operacion VARCHAR(50), INOUT p_Mensaje VARCHAR(200), INOUT p_Procesado VARCHAR(5))
+proc: BEGIN
+  DECLARE v_Op VARCHAR(50) DEFAULT UPPER(TRIM(IFNULL(p_Operacion, '')));
+  DECLARE v_Descripcion VARCHAR(100) DEFAULT TRIM(IFNULL(p_Descripcion, ''));
+  DECLARE v_Existe, v_Repetida, v_Usada INT;
+  SET p_Procesado = 'False';
+  SET v_Existe = CASE p_Tabla
+        WHEN 'TipoProducto' THEN (SELECT COUNT(*) FROM TipoProducto WHERE IDEntidad = p_IDEntidad AND ID = p_ID)
+        WHEN 'Linea' THEN (SELECT COUNT(*) FROM Linea WHERE IDEntidad = p_IDEntidad AND ID = p_ID)
+        ELSE (SELECT COUNT(*) FROM SubLinea WHERE IDEntidad = p_IDEntidad AND ID = p_ID) END,
+      v_Repetida = CASE p_Tabla
+        WHEN 'TipoProducto' THEN (SELECT COUNT(*) FROM TipoProducto WHERE IDEntidad = p_IDEntidad AND Descripcion = v_Descripcion AND ID <> IFNULL(p_ID, 0))
+        WHEN 'Linea' THEN (SELECT COUNT(*) FROM Linea WHERE IDEntidad = p_IDEntidad AND Descripcion = v_Descripcion AND ID <> IFNULL(p_ID, 0))
+        ELSE (SELECT COUNT(*) FROM SubLinea WHERE IDEntidad = p_IDEntidad AND Descripcion = v_Descripcion AND ID <> IFNULL(p_ID, 0)) END,
+      v_Usada = (SELECT COUNT(*) FROM Producto WHERE IDEntidad = p_IDEntidad
+                 AND p_ID = CASE p_Tabla WHEN 'TipoProducto' THEN IDTipoProducto WHEN 'Linea' THEN IDLinea ELSE IDSubLinea END);
+  IF v_Op NOT IN ('INS', 'UPD', 'DEL') THEN SET p_Mensaje = 'Operacion no valida!'; LEAVE proc; END IF;
+  IF v_Op IN ('UPD', 'DEL') AND v_Existe = 0 THEN SET p_Mensaje = 'El registro no existe!'; LEAVE proc; END IF;
+  IF v_Op = 'DEL' AND v_Usada > 0 THEN SET p_Mensaje = 'La clasificacion esta asignada a productos, no se puede eliminar!'; LEAVE proc; END IF;
+  IF v_Op <> 'DEL' AND v_Descripcion = '' THEN SET p_Mensaje = 'Debe ingresar una descripcion valida!'; LEAVE proc; END IF;
+  IF v_Op <> 'DEL' AND v_Repetida > 0 THEN SET p_Mensaje = 'Ya existe una clasificacion con la misma descripcion!'; LEAVE proc; END IF;
+  SET @e = p_IDEntidad, @i = p_ID, @d = v_Descripcion;
+  IF v_Op = 'DEL' THEN
+    SET @q = CONCAT('DELETE FROM ', p_Tabla, ' WHERE IDEntidad = ? AND ID = ?');
+    PREPARE s FROM @q; EXECUTE s USING @e, @i; DEALLOCATE PREPARE s;
+    SET p_Procesado = 'True', p_Mensaje = 'Registro eliminado!'; LEAVE proc;
+  END IF;
+  IF v_Op = 'INS' AND (p_ID IS NULL OR v_Existe > 0) THEN
+    SET @q = CONCAT('SELECT IFNULL(MAX(ID), 0) + 1 INTO @i FROM ', p_Tabla, ' WHERE IDEntidad = ?');
+    PREPARE s FROM @q; EXECUTE s USING @e; DEALLOCATE PREPARE s;
+  END IF;
+  SET @q = CONCAT('INSERT INTO ', p_Tabla, ' (IDEntidad, ID, Descripcion) VALUES (?, ?, ?) ON DUPLICATE KEY UPDATE Descripcion = VALUES(Descripcion)');
+  PREPARE s FROM @q; EXECUTE s USING @e, @i, @d; DEALLOCATE PREPARE s;
+  SET p_Procesado = 'True', p_Mensaje = 'Registro guardado!';
+END $$
+
+CREATE PROCEDURE SpTipoProducto(p_IDEntidad INT, p_ID INT, p_Descripcion VARCHAR(100), p_Operacion VARCHAR(50),
+  INOUT p_Mensaje VARCHAR(200), INOUT p_Procesado VARCHAR(5), p_IDUsuario INT, p_IDTerminal INT)
+  CALL SpClasificacionGuardar('TipoProducto', p_IDEntidad, p_ID, p_Descripcion, p_Operacion, p_Mensaje, p_Procesado) $$
+
+CREATE PROCEDURE SpLinea(p_IDEntidad INT, p_ID INT, p_Descripcion VARCHAR(100), p_Operacion VARCHAR(50),
+  INOUT p_Mensaje VARCHAR(200), INOUT p_Procesado VARCHAR(5), p_IDUsuario INT, p_IDTerminal INT)
+  CALL SpClasificacionGuardar('Linea', p_IDEntidad, p_ID, p_Descripcion, p_Operacion, p_Mensaje, p_Procesado) $$
+
+CREATE PROCEDURE SpSubLinea(p_IDEntidad INT, p_ID INT, p_Descripcion VARCHAR(100), p_Operacion VARCHAR(50),
+  INOUT p_Mensaje VARCHAR(200), INOUT p_Procesado VARCHAR(5), p_IDUsuario INT, p_IDTerminal INT)
+  CALL SpClasificacionGuardar('SubLinea', p_IDEntidad, p_ID, p_Descripcion, p_Operacion, p_Mensaje, p_Procesado) $$
+
+-- frmProductoPrecioEspecial (RPC): INS a price for a quantity of the product (the sale screen offers it), DEL one by @ID.
+CREATE PROCEDURE SpProductoPrecioEspecial(p_IDEntidad INT, p_IDProducto INT, p_ID INT, p_Cantidad DECIMAL(18,3),
+  p_PrecioUnitario DECIMAL(18,2), p_Operacion VARCHAR(50), INOUT p_Mensaje VARCHAR(200), INOUT p_Procesado VARCHAR(5),
+  p_IDUsuario INT, p_IDTerminal INT)
+proc: BEGIN
+  DECLARE v_Op VARCHAR(50) DEFAULT UPPER(TRIM(IFNULL(p_Operacion, '')));
+  SET p_Procesado = 'False';
+  IF NOT EXISTS (SELECT 1 FROM Producto WHERE IDEntidad = p_IDEntidad AND ID = p_IDProducto) THEN
+    SET p_Mensaje = 'El producto no existe!'; LEAVE proc;
+  END IF;
+  IF v_Op = 'DEL' THEN
+    DELETE FROM ProductoPrecioEspecial WHERE IDEntidad = p_IDEntidad AND IDProducto = p_IDProducto AND ID = p_ID;
+    SET p_Procesado = 'True', p_Mensaje = 'Registro eliminado!'; LEAVE proc;
+  END IF;
+  IF v_Op <> 'INS' THEN SET p_Mensaje = 'Operacion no valida!'; LEAVE proc; END IF;
+  IF IFNULL(p_Cantidad, 0) <= 0 THEN SET p_Mensaje = 'Ingrese una cantidad valida!'; LEAVE proc; END IF;
+  IF IFNULL(p_PrecioUnitario, 0) <= 0 THEN SET p_Mensaje = 'Ingrese un precio valido!'; LEAVE proc; END IF;
+  INSERT INTO ProductoPrecioEspecial (IDEntidad, IDProducto, ID, Descripcion, Cantidad, PrecioUnitario)
+  SELECT p_IDEntidad, p_IDProducto, IFNULL(MAX(ID), 0) + 1, CONCAT(CAST(p_Cantidad AS DOUBLE), ' x ', CAST(p_PrecioUnitario AS DOUBLE)), p_Cantidad, p_PrecioUnitario
+  FROM ProductoPrecioEspecial WHERE IDEntidad = p_IDEntidad AND IDProducto = p_IDProducto;
+  SET p_Procesado = 'True', p_Mensaje = 'Registro guardado!';
+END $$
+
+-- frmControlExistencia (RPC): whether the product's stock is controlled (counted by the inventory, checked on sale).
+CREATE PROCEDURE SpProductoControlarExistencia(p_IDEntidad INT, p_IDProducto INT, p_ControlarExistencia TINYINT,
+  INOUT p_Mensaje VARCHAR(200), INOUT p_Procesado VARCHAR(5), p_IDUsuario INT, p_IDTerminal INT)
+BEGIN
+  UPDATE Producto SET ControlarExistencia = IFNULL(p_ControlarExistencia, ControlarExistencia)
+  WHERE IDEntidad = p_IDEntidad AND ID = p_IDProducto;
+  SET p_Procesado = IF(ROW_COUNT() >= 0 AND EXISTS (SELECT 1 FROM Producto WHERE IDEntidad = p_IDEntidad AND ID = p_IDProducto), 'True', 'False'),
+      p_Mensaje = IF(p_Procesado = 'True', 'Registro guardado!', 'El producto no existe!');
+END $$
+
+DELIMITER ;

@@ -613,3 +613,42 @@ BEGIN
 END $$
 
 DELIMITER ;
+
+-- The minimum stock of a product in a depot (frmExistenciaMinima); products under it are shown in red.
+CREATE TABLE ExistenciaMinima (
+  IDEntidad INT NOT NULL,
+  IDDeposito INT NOT NULL,
+  IDProducto INT NOT NULL,
+  ExistenciaMinima DECIMAL(18,3) NOT NULL DEFAULT 0,
+  PRIMARY KEY (IDEntidad, IDDeposito, IDProducto)
+);
+
+-- Every active product in every depot, with its stock and minimum (0 when none is set).
+CREATE VIEW VExistenciaMinima AS
+  SELECT P.IDEntidad, D.ID AS IDDeposito, P.ID AS IDProducto, P.Referencia, P.CodigoBarra, P.Descripcion AS Producto,
+         IFNULL(E.Existencia, 0) AS Existencia, IFNULL(M.ExistenciaMinima, 0) AS ExistenciaMinima
+  FROM Producto P
+  JOIN Deposito D ON D.IDEntidad = P.IDEntidad
+  LEFT JOIN ExistenciaDeposito E ON E.IDEntidad = P.IDEntidad AND E.IDDeposito = D.ID AND E.IDProducto = P.ID
+  LEFT JOIN ExistenciaMinima M ON M.IDEntidad = P.IDEntidad AND M.IDDeposito = D.ID AND M.IDProducto = P.ID
+  WHERE P.Estado = 1;
+
+DELIMITER $$
+
+-- frmExistenciaMinima (RPC): the minimum stock of a product in a depot.
+CREATE PROCEDURE SpExistenciaMinima(p_IDEntidad INT, p_IDProducto INT, p_IDDeposito INT, p_ExistenciaMinima DECIMAL(18,3),
+  INOUT p_Mensaje VARCHAR(200), INOUT p_Procesado VARCHAR(5), p_IDUsuario INT, p_IDTerminal INT)
+proc: BEGIN
+  SET p_Procesado = 'False';
+  IF NOT EXISTS (SELECT 1 FROM Producto WHERE IDEntidad = p_IDEntidad AND ID = p_IDProducto)
+     OR NOT EXISTS (SELECT 1 FROM Deposito WHERE IDEntidad = p_IDEntidad AND ID = p_IDDeposito) THEN
+    SET p_Mensaje = 'Seleccione un producto y un deposito validos!'; LEAVE proc;
+  END IF;
+  IF IFNULL(p_ExistenciaMinima, 0) < 0 THEN SET p_Mensaje = 'Ingrese una existencia minima valida!'; LEAVE proc; END IF;
+  INSERT INTO ExistenciaMinima (IDEntidad, IDDeposito, IDProducto, ExistenciaMinima)
+  VALUES (p_IDEntidad, p_IDDeposito, p_IDProducto, IFNULL(p_ExistenciaMinima, 0))
+  ON DUPLICATE KEY UPDATE ExistenciaMinima = VALUES(ExistenciaMinima);
+  SET p_Procesado = 'True', p_Mensaje = 'Registro guardado!';
+END $$
+
+DELIMITER ;

@@ -115,11 +115,13 @@ CREATE VIEW VNotaCreditoProveedor AS
 CREATE VIEW VDetalleNotaCreditoProveedor AS
   SELECT D.IDEntidad, D.IDTransaccion, D.ID, D.IDProducto, P.CodigoBarra, P.Referencia,
          IF(D.Observacion = '', P.Descripcion, D.Observacion) AS Descripcion, IFNULL(C.NroComprobante, '') AS NroComprobante,
-         D.IDTransaccionCompra, D.IDDeposito, D.IDImpuesto, D.Cantidad, D.PrecioUnitario, D.CostoUnitario, D.DescuentoUnitario,
+         D.IDTransaccionCompra, D.IDDeposito, D.IDImpuesto, IFNULL(I.Descripcion, '') AS Impuesto, D.Cantidad, D.PrecioUnitario,
+         D.CostoUnitario, D.DescuentoUnitario,
          D.PorcentajeDescuento, D.Total, D.TotalImpuesto, D.TotalDiscriminado, ROUND(D.DescuentoUnitario * D.Cantidad, 2) AS TotalDescuento,
          D.TotalCosto, D.TotalCostoImpuesto, D.TotalCostoDiscriminado
   FROM DetalleNotaCreditoProveedor D
   JOIN Producto P ON P.IDEntidad = D.IDEntidad AND P.ID = D.IDProducto
+  LEFT JOIN Impuesto I ON I.IDEntidad = D.IDEntidad AND I.ID = D.IDImpuesto
   LEFT JOIN Compra C ON C.IDTransaccion = D.IDTransaccionCompra;
 
 CREATE VIEW VOrdenPago AS

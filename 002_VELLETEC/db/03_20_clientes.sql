@@ -311,3 +311,35 @@ BEGIN
 END $$
 
 DELIMITER ;
+
+DELIMITER $$
+
+-- frmTipoCliente (RPC): INS / UPD / DEL of a customer type; one that customers have is not deleted.
+CREATE PROCEDURE SpTipoCliente(p_IDEntidad INT, p_ID INT, p_Descripcion VARCHAR(100), p_Operacion VARCHAR(50),
+  INOUT p_Mensaje VARCHAR(200), INOUT p_Procesado VARCHAR(5), p_IDUsuario INT, p_IDTerminal INT)
+proc: BEGIN
+  DECLARE v_Op VARCHAR(50) DEFAULT UPPER(TRIM(IFNULL(p_Operacion, '')));
+  DECLARE v_Existe INT DEFAULT (SELECT COUNT(*) FROM TipoCliente WHERE IDEntidad = p_IDEntidad AND ID = p_ID);
+  SET p_Procesado = 'False';
+  IF v_Op NOT IN ('INS', 'UPD', 'DEL') THEN SET p_Mensaje = 'Operacion no valida!'; LEAVE proc; END IF;
+  IF v_Op IN ('UPD', 'DEL') AND v_Existe = 0 THEN SET p_Mensaje = 'El registro no existe!'; LEAVE proc; END IF;
+  IF v_Op = 'DEL' THEN
+    IF EXISTS (SELECT 1 FROM Cliente WHERE IDEntidad = p_IDEntidad AND IDTipoCliente = p_ID) THEN
+      SET p_Mensaje = 'El tipo de cliente esta asignado a clientes, no se puede eliminar!'; LEAVE proc;
+    END IF;
+    DELETE FROM TipoCliente WHERE IDEntidad = p_IDEntidad AND ID = p_ID;
+    SET p_Procesado = 'True', p_Mensaje = 'Registro eliminado!'; LEAVE proc;
+  END IF;
+  IF NULLIF(TRIM(p_Descripcion), '') IS NULL THEN SET p_Mensaje = 'Debe ingresar una descripcion valida!'; LEAVE proc; END IF;
+  IF EXISTS (SELECT 1 FROM TipoCliente WHERE IDEntidad = p_IDEntidad AND Descripcion = TRIM(p_Descripcion) AND ID <> IFNULL(p_ID, 0)) THEN
+    SET p_Mensaje = 'Ya existe un tipo de cliente con la misma descripcion!'; LEAVE proc;
+  END IF;
+  IF v_Op = 'INS' AND (p_ID IS NULL OR v_Existe > 0) THEN
+    SET p_ID = (SELECT IFNULL(MAX(ID), 0) + 1 FROM TipoCliente WHERE IDEntidad = p_IDEntidad);
+  END IF;
+  INSERT INTO TipoCliente (IDEntidad, ID, Descripcion) VALUES (p_IDEntidad, p_ID, TRIM(p_Descripcion))
+  ON DUPLICATE KEY UPDATE Descripcion = VALUES(Descripcion);
+  SET p_Procesado = 'True', p_Mensaje = 'Registro guardado!';
+END $$
+
+DELIMITER ;

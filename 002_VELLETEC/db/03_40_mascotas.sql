@@ -73,7 +73,7 @@ CREATE PROCEDURE SpMascota(p_IDEntidad INT, p_IDMascota INT, p_IDCliente INT, p_
 BEGIN
   DECLARE v_Procesado BIT(1) DEFAULT 0;
   DECLARE v_Op VARCHAR(50) DEFAULT UPPER(TRIM(IFNULL(p_Operacion, '')));
-  SET p_IDMascota = IFNULL(p_IDMascota, p_ID), p_IDRaza = NULLIF(p_IDRaza, 0);
+  SET p_IDMascota = IFNULL(NULLIF(p_IDMascota, 0), p_ID), p_IDRaza = NULLIF(p_IDRaza, 0);
   IF v_Op NOT IN ('INS', 'UPD', 'DEL') THEN
     SET p_Mensaje = 'Operacion no valida!';
   ELSEIF v_Op IN ('UPD', 'DEL') AND NOT EXISTS (SELECT 1 FROM Mascota WHERE IDEntidad = p_IDEntidad AND IDMascota = p_IDMascota) THEN

@@ -52,7 +52,7 @@ Partial Public Class frmCompra2
         btnOpcionesDetalles.Enabled = True
         OcxCodigoBarra1.Enabled = True
 
-        cbxDeposito.ItemIndex = vgIDDeposito
+        cbxDeposito.EditValue = vgIDDeposito
 
         txtCantidad.Enabled = True
         txtCosto.Enabled = True

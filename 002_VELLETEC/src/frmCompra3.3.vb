@@ -14,6 +14,7 @@ Partial Public Class frmCompra3
         lblRegistroAnulacion.Visible = False
         lblAnulado.Visible = False
         GridControl1.DataSource = Nothing
+        dtDetalle.Rows.Clear()
         BloquearCabecera(False)
         cbxProveedor.EditValue = Nothing
         txtObservacion.Text = vbNullString

@@ -15,7 +15,6 @@ Partial Public Class frmGasto
         ' none of the visible buttons.
         Me.AcceptButton = New Button
 
-        Navegar(ENUMNavegar.Ultimo)
         vNuevo = True
 
         ' Must run before CargarInformacion, because the receipt type query filters on
@@ -40,8 +39,6 @@ Partial Public Class frmGasto
 
         ' Reset first so that a repeated load does not register the same controls twice.
         vControles = {}
-
-        Navegar(ENUMNavegar.Ultimo)
 
         'Cargamos los controles que reinician la carga del detalle
         CSistema.CargaControl(vControles, txtComprobante)

@@ -30,7 +30,7 @@ Public Class frmHistoricoProductoPrecio
         Dim SQL As String
 
         'ACTUALIZA GRILLA
-        SQL = "Select * From VHistoricoProducto Where IDEntidad=" & vgIDEntidad & " And IDProducto=" & IDProducto & " And (Fecha Between '" & CSistema.FormatoFechaBaseDatos(txtDesde.EditValue) & "' And '" & CSistema.FormatoFechaBaseDatos(txtHasta.EditValue) & "') Order By Fecha"
+        SQL = "Select * From VHistoricoProducto Where IDEntidad=" & vgIDEntidad & " And IDProducto=" & IDProducto & " And (Fecha Between '" & CSistema.FormatoFechaBaseDatos(txtDesde.EditValue) & "' And '" & CSistema.FormatoFechaDesdeHastaBaseDatos(txtHasta.EditValue, False, True) & "') Order By Fecha"
         ' The column names read below must match those returned by VHistoricoProducto.
         CSistema.SqlToDataGrid(dgv, SQL, "", 30, True)
 

@@ -190,6 +190,7 @@ Partial Public Class frmMovimientoStock
     Sub Imprimir()
         Dim VarImprimir As New CImpresionTicket
         VarImprimir.IDTransaccion = IDTransaccion
+        VarImprimir.FormPadre = Me
         VarImprimir.ImprimirMovimientoStock()
 
     End Sub

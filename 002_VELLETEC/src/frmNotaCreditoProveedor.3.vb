@@ -265,6 +265,7 @@ Partial Public Class frmNotaCreditoProveedor
                 End Try
 
                 'Detalle de Impuestos
+                CDetalleImpuesto.EstablecerImpuestosDetalle(dtDetalle, False)
                 CDetalleImpuesto.Guardar(IDTransaccion)
 
                 CargarOperacion(IDTransaccion)

@@ -1,0 +1,154 @@
+Imports System.Data.SqlClient
+
+''' <summary>Clientes, vendedores, personal, sucursales, depositos y terminales (CLI). Lo que una prueba crea
+''' lleva su nombre propio y se borra al final.</summary>
+Public Class ClienteTests
+    Implements IDisposable
+
+    ReadOnly Nombre As String = "PRUEBA " & (Now.Ticks Mod 1000000000).ToString
+
+    Public Sub New()
+        Preparar()
+        IniciarSesion()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CerrarFormularios()
+        Ejecutar("Delete From Cliente Where IDEntidad=1 And (RazonSocial=@N Or RUC='80000001-5')", New SqlParameter("@N", Nombre))
+        Ejecutar("Delete From Terminal Where IDEntidad=1 And Descripcion=@N", New SqlParameter("@N", Nombre))
+        Ejecutar("Delete From Deposito Where IDEntidad=1 And Descripcion=@N", New SqlParameter("@N", Nombre))
+        Ejecutar("Delete From ConfiguracionesTPV Where IDEntidad=1 And IDSucursal In (Select ID From Sucursal Where IDEntidad=1 And Descripcion=@N)", New SqlParameter("@N", Nombre))
+        Ejecutar("Delete From Sucursal Where IDEntidad=1 And Descripcion=@N", New SqlParameter("@N", Nombre))
+    End Sub
+
+    Private Sub Cliente(frm As frmCliente, RUC As String)
+        frm.txtReferencia.EditValue = "REF"
+        frm.txtRazonSocial.EditValue = Nombre
+        frm.txtRuc.EditValue = RUC
+        frm.cbxListaPrecio.EditValue = 1
+        frm.Procesar(CSistema.NUMOperacionesABM.INS)
+    End Sub
+
+    Private Function Fila(Grilla As DevExpress.XtraGrid.Views.Grid.GridView, Campo As String, Dato As Object) As Integer
+        Return Enumerable.Range(0, Grilla.RowCount).Single(Function(i) Grilla.GetRowCellValue(i, Campo).ToString = Dato.ToString)
+    End Function
+
+    'CLI-01
+    <Fact>
+    Public Sub ClienteNuevoSeBuscaEnLaListaYSeElimina()
+        Dialogos.Add("frmCliente", Sub(f) Cliente(DirectCast(f, frmCliente), "9999999-1"))
+        Dim frm As New frmClienteSeleccionar With {.Administrador = True}
+        frm.Show()
+        frm.Editar(True)
+        frm.txtBusqueda.EditValue = Nombre
+        frm.Busqueda()
+        Assert.Equal("9999999-1", frm.dgv.GetRowCellValue(0, "RUC"))
+        Respuesta = DialogResult.Yes
+        frm.Eliminar()
+        Assert.Equal(0, Valor("Select Count(*) From VCliente Where IDEntidad=1 And RazonSocial=@N", New SqlParameter("@N", Nombre)))
+    End Sub
+
+    'CLI-02
+    <Fact>
+    Public Sub ClienteEditadoGuardaSusDatosYElRucRepetidoSeRechaza()
+        Dim Nuevo As New frmCliente With {.Nuevo = True}
+        Nuevo.Show()
+        Cliente(Nuevo, "9999999-2")
+        Dim frm As New frmCliente With {.IDCliente = Nuevo.IDCliente}
+        frm.Show()
+        frm.txtTelefono.EditValue = "0981 222 333"
+        frm.Procesar(CSistema.NUMOperacionesABM.UPD)
+        Assert.Equal("0981 222 333", Valor("Select Telefono From VCliente Where IDEntidad=1 And ID=@ID", New SqlParameter("@ID", Nuevo.IDCliente)))
+        Dim Repetido As New frmCliente With {.Nuevo = True}
+        Repetido.Show()
+        Cliente(Repetido, "1234567-9")
+        Assert.Equal({"Atencion: Ya existe un cliente con ese RUC!"}, Mensajes)
+    End Sub
+
+    'CLI-03
+    <Fact>
+    Public Sub ClienteNuevoDesdeElRegistroDeRuc()
+        Dim frm As New frmNuevoCliente With {.RUC = "80000001"}
+        frm.Show()
+        Assert.Equal("80000001-5 - COMERCIAL DEMO S.A.", frm.txtRuc.Text)
+        Pulsar(frm.btnOpciones, "GUARDAR")
+        Assert.True(frm.Procesado)
+        Assert.Equal("COMERCIAL DEMO S.A.", Valor("Select RazonSocial From VCliente Where IDEntidad=1 And ID=@ID", New SqlParameter("@ID", frm.IDCliente)))
+    End Sub
+
+    'CLI-04
+    <Fact>
+    Public Sub TipoDeClienteNuevoSeGuardaYSeElimina()
+        Dim frm As New frmTipoCliente
+        frm.Show()
+        Pulsar(frm.btnBotones, "Nuevo")
+        frm.txtDescripcion.EditValue = Nombre
+        Pulsar(frm.btnBotones, "Guardar")
+        Dim ID As Integer = Valor("Select ID From VTipoCliente Where IDEntidad=1 And Descripcion=@N", New SqlParameter("@N", Nombre))
+        frm.dgv.FocusedRowHandle = Fila(frm.dgv, "ID", ID)
+        Respuesta = DialogResult.Yes
+        Pulsar(frm.btnBotones, "Eliminar")
+        Assert.Equal(0, Valor("Select Count(*) From VTipoCliente Where IDEntidad=1 And ID=@ID", New SqlParameter("@ID", ID)))
+    End Sub
+
+    'CLI-05
+    <Fact>
+    Public Sub VendedorNuevoSeGuardaYSeElimina()
+        Dim frm As New frmVendedor
+        frm.Show()
+        Pulsar(frm.btnBotones, "Nuevo")
+        frm.txtNombres.EditValue = Nombre
+        Pulsar(frm.btnBotones, "Guardar")
+        Dim ID As Integer = Valor("Select ID From VVendedor Where IDEntidad=1 And Nombres=@N", New SqlParameter("@N", Nombre))
+        frm.dgv.FocusedRowHandle = Fila(frm.dgv, "ID", ID)
+        Respuesta = DialogResult.Yes
+        Pulsar(frm.btnBotones, "Eliminar")
+        Assert.Equal(0, Valor("Select Count(*) From VVendedor Where IDEntidad=1 And ID=@ID", New SqlParameter("@ID", ID)))
+    End Sub
+
+    'CLI-06
+    <Fact>
+    Public Sub PersonalNuevoSeGuardaYSinNombreNo()
+        Dim frm As New frmPersonal
+        frm.Show()
+        Pulsar(frm.btnBotones, "Nuevo")
+        Pulsar(frm.btnBotones, "Guardar")
+        frm.txtNombres.EditValue = Nombre
+        Pulsar(frm.btnBotones, "Guardar")
+        Assert.Equal({"Atencion: Debe ingresar un Nombre valido!"}, Mensajes)
+        Dim ID As Integer = Valor("Select ID From VPersonal Where IDEntidad=1 And Nombres=@N", New SqlParameter("@N", Nombre))
+        frm.dgv.FocusedRowHandle = Fila(frm.dgv, "ID", ID)
+        Respuesta = DialogResult.Yes
+        Pulsar(frm.btnBotones, "Eliminar")
+        Assert.Equal(0, Valor("Select Count(*) From VPersonal Where IDEntidad=1 And ID=@ID", New SqlParameter("@ID", ID)))
+    End Sub
+
+    'CLI-07, CLI-08, CLI-09
+    <Fact>
+    Public Sub SucursalConSuDepositoYSuTerminal()
+        Dim Sucursal As New frmSucursal
+        Sucursal.Show()
+        Pulsar(Sucursal.btnBotones, "Nuevo")
+        Sucursal.txtDescripcion.EditValue = Nombre
+        Sucursal.txtCodigo.EditValue = "T"
+        Pulsar(Sucursal.btnBotones, "Guardar")
+        Dim IDSucursal As Integer = Valor("Select ID From VSucursal Where IDEntidad=1 And Descripcion=@N", New SqlParameter("@N", Nombre))
+        Dim Deposito As New frmDeposito
+        Deposito.Show()
+        Pulsar(Deposito.btnBotones, "Nuevo")
+        Deposito.txtDescripcion.EditValue = Nombre
+        Deposito.cbxSucursal.EditValue = IDSucursal
+        Pulsar(Deposito.btnBotones, "Guardar")
+        Dim IDDeposito As Integer = Valor("Select ID From VDeposito Where IDEntidad=1 And IDSucursal=@S", New SqlParameter("@S", IDSucursal))
+        Dim Terminal As New frmTerminal
+        Terminal.Show()
+        Pulsar(Terminal.btnBotones, "Nuevo")
+        Terminal.txtDescripcion.EditValue = Nombre
+        Terminal.cbxDeposito.EditValue = IDDeposito
+        Terminal.txtCodigoActivacion.EditValue = Nombre
+        Pulsar(Terminal.btnBotones, "Guardar")
+        Assert.Equal({"Terminal: Registro guardado!"}, Mensajes)
+        Assert.Equal(IDSucursal, Valor("Select IDSucursal From VTerminal Where IDEntidad=1 And CodigoActivacion=@N", New SqlParameter("@N", Nombre)))
+    End Sub
+
+End Class

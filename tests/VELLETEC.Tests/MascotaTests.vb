@@ -1,0 +1,51 @@
+Imports System.Data.SqlClient
+
+''' <summary>Mascotas (MAS): la lista y la ficha de la mascota, con un nombre propio que se borra al final.</summary>
+Public Class MascotaTests
+    Implements IDisposable
+
+    ReadOnly Nombre As String = "PRUEBA " & (Now.Ticks Mod 1000000000).ToString
+
+    Public Sub New()
+        Preparar()
+        IniciarSesion()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CerrarFormularios()
+        Ejecutar("Delete From Mascota Where IDEntidad=1 And Nombre=@N", New SqlParameter("@N", Nombre))
+    End Sub
+
+    'MAS-01, MAS-02
+    <Fact>
+    Public Sub MascotaNuevaConSuDuenoSeBuscaYSeElimina()
+        Dialogos.Add("frmMascota", Sub(f)
+                                       Dim frmM = DirectCast(f, frmMascota)
+                                       frmM.txtNombre.EditValue = Nombre
+                                       frmM.cbxCliente.EditValue = 2
+                                       frmM.cbxRaza.EditValue = 1
+                                       frmM.btnAceptar.PerformClick()
+                                   End Sub)
+        Dim frm As New frmMascotaSeleccionar
+        frm.Show()
+        frm.Editar(True)
+        frm.txtBusqueda.EditValue = Nombre
+        frm.Busqueda()
+        Assert.Equal("JUAN PEREZ", frm.dgv.GetRowCellValue(0, "RazonSocial"))
+        Assert.NotEqual(0, CInt(frm.dgv.GetRowCellValue(0, "ID")))
+        Respuesta = DialogResult.Yes
+        frm.Eliminar()
+        Assert.Equal(0, Valor("Select Count(*) From VMascota Where IDEntidad=1 And Nombre=@N", New SqlParameter("@N", Nombre)))
+    End Sub
+
+    <Fact>
+    Public Sub MascotaSinDuenoNoSeGuarda()
+        Dim frm As New frmMascota With {.Nuevo = True}
+        frm.Show()
+        frm.txtNombre.EditValue = Nombre
+        frm.Procesar(CSistema.NUMOperacionesABM.INS)
+        Assert.Equal({"Atencion: Seleccione un cliente para continuar!"}, Mensajes)
+        Assert.False(frm.Editado)
+    End Sub
+
+End Class
