@@ -327,6 +327,38 @@ BEGIN
   END IF;
 END $$
 
+-- frmPerfil (RPC). A profile given to users is not deleted; its access rows go with it.
+CREATE PROCEDURE SpPerfil(p_IDEntidad INT, p_ID INT, p_Descripcion VARCHAR(100), p_Estado TINYINT, p_Operacion VARCHAR(50),
+  p_IDUsuario INT, p_IDTerminal INT, INOUT p_Mensaje VARCHAR(200), INOUT p_Procesado VARCHAR(5))
+BEGIN
+  DECLARE v_Op VARCHAR(50) DEFAULT UPPER(TRIM(IFNULL(p_Operacion, '')));
+  SET p_Procesado = 'False';
+  IF v_Op NOT IN ('INS', 'UPD', 'DEL') THEN
+    SET p_Mensaje = 'Operacion no valida!';
+  ELSEIF v_Op IN ('UPD', 'DEL') AND NOT EXISTS (SELECT 1 FROM Perfil WHERE IDEntidad = p_IDEntidad AND ID = p_ID) THEN
+    SET p_Mensaje = 'El registro no existe!';
+  ELSEIF v_Op = 'DEL' THEN
+    IF EXISTS (SELECT 1 FROM Usuario WHERE IDEntidad = p_IDEntidad AND IDPerfil = p_ID) THEN
+      SET p_Mensaje = 'El perfil esta asignado a usuarios, no se puede eliminar!';
+    ELSE
+      DELETE FROM AccesoPerfilTPV WHERE IDEntidad = p_IDEntidad AND IDPerfil = p_ID;
+      DELETE FROM Perfil WHERE IDEntidad = p_IDEntidad AND ID = p_ID;
+      SET p_Procesado = 'True', p_Mensaje = 'Registro eliminado!';
+    END IF;
+  ELSEIF NULLIF(TRIM(p_Descripcion), '') IS NULL THEN
+    SET p_Mensaje = 'Debe ingresar una descripcion valida!';
+  ELSEIF v_Op = 'INS' THEN
+    IF p_ID IS NULL OR EXISTS (SELECT 1 FROM Perfil WHERE IDEntidad = p_IDEntidad AND ID = p_ID) THEN
+      SET p_ID = (SELECT IFNULL(MAX(ID), 0) + 1 FROM Perfil WHERE IDEntidad = p_IDEntidad);
+    END IF;
+    INSERT INTO Perfil (IDEntidad, ID, Descripcion, Estado) VALUES (p_IDEntidad, p_ID, TRIM(p_Descripcion), IFNULL(p_Estado, 1));
+    SET p_Procesado = 'True', p_Mensaje = 'Registro guardado!';
+  ELSE
+    UPDATE Perfil SET Descripcion = TRIM(p_Descripcion), Estado = IFNULL(p_Estado, Estado) WHERE IDEntidad = p_IDEntidad AND ID = p_ID;
+    SET p_Procesado = 'True', p_Mensaje = 'Registro guardado!';
+  END IF;
+END $$
+
 -- frmCambiarUsuarioContraseña (RPC): the session user's own password.
 CREATE PROCEDURE `SpCambiarContraseña`(p_IDEntidad INT, p_IDUsuario INT, p_IDPerfil INT, p_IDSucursal INT,
   p_IDTerminal INT, `p_ContraseñaActual` VARCHAR(100), `p_ContraseñaNueva` VARCHAR(100),

@@ -433,7 +433,9 @@ Partial Public Class CImpresionTicket
     Private Sub ImprimirCentradoPOS80(ByVal e As PrintPageEventArgs, ByVal Valor As String, ByRef Linea As Integer, Optional ByVal X As Integer = 0, Optional ByVal NuevaLinea As Boolean = True, Optional ByVal vFuente As String = "Ticketing", Optional ByVal vEstilo As FontStyle = FontStyle.Regular, Optional ByVal vTamaño As Integer = 8, Optional vInterlineado As Integer = 13)
 
         Dim myFont As Font = New Font(vFuente, vTamaño, vEstilo)
-        Dim sf As New StringFormat With {.Alignment = StringAlignment.Center, .Trimming = StringTrimming.EllipsisWord}
+        ' NoClip: Mono's printer graphics clip the box in hundredths of an inch while it draws in
+        ' points, which dropped every centered line below the second.
+        Dim sf As New StringFormat With {.Alignment = StringAlignment.Center, .Trimming = StringTrimming.EllipsisWord, .FormatFlags = StringFormatFlags.NoClip}
 
         ' The text is cut to 35 characters before measuring; longer text is then trimmed by word
         ' with an ellipsis inside the box.

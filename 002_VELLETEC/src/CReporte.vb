@@ -59,7 +59,7 @@ Public Class CReporte
 
         If Not Columnas Is Nothing Then
             For I As Integer = 0 To Columnas.Count() - 1
-                If Agrupado = True Then
+                If Agrupado = True AndAlso Not ColumnasAgrupado Is Nothing Then
                     SQL &= vbCrLf & "," & Columnas(I)
                 Else
                     If I = 0 Then
@@ -116,7 +116,7 @@ Public Class CReporte
             If Agrupado = True Then
                 If Not Columnas Is Nothing Then
                     For I As Integer = 0 To Columnas.Count() - 1
-                        SQL &= vbCrLf & "," & Columnas(I)
+                        SQL &= vbCrLf & If(I = 0 And ColumnasAgrupado Is Nothing, " Group By ", ",") & Columnas(I)
                     Next
                 End If
             End If

@@ -55,7 +55,7 @@ Public Class frmDevolucion
         dtComprobanteNCR = CSistema.ExecuteToDataTable("Select Top(0) *, Importe = 0 From VTicket Where IDEntidad=" & vgIDEntidad).Clone
 
         'DETALLE NCR
-        dt = CSistema.ExecuteToDataTable("Select 'IDProducto'=0, 'Cantidad'=0, 'Precio'=0 ").Clone
+        dt = CSistema.ExecuteToDataTable("Select 'IDProducto'=0, 'Cantidad'=0, 'Precio'=0 ", "", 30, False).Clone
 
     End Sub
 

@@ -316,7 +316,7 @@ Public Class frmReporte
                 lblTitulo.Text = "Delivery"
 
             Case ocxReporteFormaPago.GetType.Name
-                pclGridControl.Component = ocxReporteDelivery.GridControl1
+                pclGridControl.Component = ocxReporteFormaPago.GridControl1
                 ctr = ocxReporteFormaPago
                 lblTitulo.Text = "Forma de Pago"
 

@@ -131,7 +131,7 @@ Partial Public Class ocxReporteExtractoProducto
             Case ENUMTipoReporte.Resumido
                 rep.Agrupado = True
                 rep.ColumnasSuma = New String() {}
-                rep.Columnas = {"Fecha", "Operacion", "ComprobanteRelacionado", "[Cliente/Proveedor]", "Entrada", "Salida", "Saldo"}
+                rep.Columnas = {"Fecha", "Movimiento", "NroComprobante", "Deposito", "[Cliente/Proveedor]", "Entrada", "Salida", "Saldo"}
 
         End Select
 

@@ -35,6 +35,9 @@ Partial Public Class ocxReporteFormaPago
                     "' And '" & CSistema.FormatoFechaDesdeHastaBaseDatos(txtHasta.EditValue, False, True) & "') "
 
 
+        Dim ColumnasFiltro(-1) As String
+        AplicarFiltro(Where, cbxTerminal, "IDTerminal", ColumnasFiltro, Where)
+        AplicarFiltro(Where, cbxUsuario, "IDUsuario", ColumnasFiltro, Where)
         ' Rows inside each group keep ticket order, then Orden within a ticket.
         OrderBy = " Order By Ticket, Orden"
 

@@ -53,7 +53,7 @@ Partial Public Class ocxReporteLibroCompra
         End If
 
         'Where
-        CReporte.Where = " Where IDEntidad=" & vgIDEntidad & " And Fecha Between '" & CSistema.FormatoFechaDesdeHastaBaseDatos(txtDesde.EditValue, True, False) & "' And '" & CSistema.FormatoFechaDesdeHastaBaseDatos(txtHasta.EditValue, False, True) & "' "
+        CReporte.Where = " Where IDEntidad=" & vgIDEntidad & " And Fecha Between '" & CSistema.FormatoFechaDesdeHastaBaseDatos(txtDesde.EditValue, True, False) & "' And '" & CSistema.FormatoFechaDesdeHastaBaseDatos(txtHasta.EditValue, False, True) & "' " & Where
         CReporte.AgregarFiltros(cbxSucursal, "IDSucursal")
 
         'Armamos el SQL

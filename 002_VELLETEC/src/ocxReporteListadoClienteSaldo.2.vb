@@ -203,7 +203,7 @@ Partial Public Class ocxReporteListadoClienteSaldo
         End Select
 
 
-        Listado.Where = " Where Anulado = 0 and FechaEmision Between '" & CSistema.FormatoFechaDesdeHastaBaseDatos(txtDesde.EditValue, True, False) & "' And '" & CSistema.FormatoFechaDesdeHastaBaseDatos(txtHasta.EditValue, False, True) & "' "
+        Listado.Where = " Where IDEntidad=" & vgIDEntidad & " And Anulado = 0 and FechaEmision Between '" & CSistema.FormatoFechaDesdeHastaBaseDatos(txtDesde.EditValue, True, False) & "' And '" & CSistema.FormatoFechaDesdeHastaBaseDatos(txtHasta.EditValue, False, True) & "' "
 
         Listado.AgregarFiltros(cbxSucursal, "IDSucursal")
         Listado.AgregarFiltros(cbxDeposito, "IDDeposito")

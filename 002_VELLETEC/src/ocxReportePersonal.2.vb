@@ -105,7 +105,7 @@ Partial Public Class ocxReportePersonal
         Select Case TipoReporte
             Case ENUMTipoReporte.Personal
                 Reporte.ColumnasAgrupado = {"Personal"}
-                Reporte.Columnas = {"Personal"}
+                Reporte.Columnas = {"Cliente"}
                 Reporte.OrderBy = {"Personal", "Cliente"}
             Case ENUMTipoReporte.Comision
                 Reporte.ColumnasAgrupado = {"Personal"}

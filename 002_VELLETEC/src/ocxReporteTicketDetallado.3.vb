@@ -31,7 +31,7 @@ Partial Public Class ocxReporteTicketDetallado
         End If
 
         'Filtros
-        Where = " Where IDEntidad=" & vgIDEntidad & " And Fecha Between '" & CSistema.FormatoFechaBaseDatos(txtDesde.EditValue) & "' And '" & CSistema.FormatoFechaBaseDatos(txtHasta.EditValue) & "'"
+        Where = " Where IDEntidad=" & vgIDEntidad & " And Fecha Between '" & CSistema.FormatoFechaDesdeHastaBaseDatos(txtDesde.EditValue, True, False) & "' And '" & CSistema.FormatoFechaDesdeHastaBaseDatos(txtHasta.EditValue, False, True) & "'"
 
         OrderBy = " Order By Fecha"
 

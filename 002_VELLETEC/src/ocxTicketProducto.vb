@@ -1028,6 +1028,8 @@ Public Class ocxTicketProducto
         End If
 
         Cantidad = 1
+        IDProducto = frm.IDProducto
+        Precio = dgvProducto.GetRowCellValue(dgvProducto.FocusedRowHandle, "Precio")
 
         RaiseEvent ProductoSeleccionado(IDProducto, Cantidad, Precio, 0, 0, dgvProducto.GetRowCellValue(dgvProducto.FocusedRowHandle, "Kilo"), OcxMascotas1.IDMascota, ComplementoTexto, 0)
 

@@ -1,6 +1,6 @@
 // Stand-in for the Crystal Reports runtime's ReportClass (a report renderer that can't be had here).
 // It keeps the layout file name and the data set it is given, and prints each table's rows as plain
-// text lines through System.Drawing.Printing to the printer named in PrintOptions.
+// text lines (column: value) through System.Drawing.Printing to the printer named in PrintOptions.
 using System.Collections.Generic;
 using System.Data;
 using System.Drawing;
@@ -22,17 +22,27 @@ namespace CrystalDecisions.CrystalReports.Engine
 
         public void SetDataSource(DataSet dataSet) { _data = dataSet; }
 
-        /// <summary>The lines printed: the layout name, then each table with its columns and rows.</summary>
+        /// <summary>The lines printed: the layout name, then each table with its rows as "column: value" pairs,
+        /// wrapped between pairs at Width characters so that every value lands on the page.</summary>
         private List<string> Lines()
         {
+            const int Width = 80;
             var lines = new List<string> { System.IO.Path.GetFileNameWithoutExtension(FileName ?? "") };
             foreach (DataTable table in _data?.Tables ?? new DataSet().Tables)
             {
                 lines.Add("");
                 lines.Add(table.TableName);
-                lines.Add(string.Join(" | ", table.Columns.Cast<DataColumn>().Select(c => c.ColumnName)));
                 foreach (DataRow row in table.Rows)
-                    lines.Add(string.Join(" | ", row.ItemArray.Select(v => v?.ToString())));
+                {
+                    var line = "";
+                    foreach (DataColumn column in table.Columns)
+                    {
+                        var pair = column.ColumnName + ": " + row[column];
+                        if (line.Length > 0 && line.Length + 3 + pair.Length > Width) { lines.Add(line); line = ""; }
+                        line += (line.Length > 0 ? " | " : "") + pair;
+                    }
+                    lines.Add(line);
+                }
             }
             return lines;
         }

@@ -148,18 +148,10 @@ namespace DevExpress.XtraCharts
             DrawChart(e.Graphics, ClientRectangle);
         }
 
-        /// <summary>The chart as a picture of its current size, for printing.</summary>
-        internal Bitmap ToBitmap()
-        {
-            var bitmap = new Bitmap(Math.Max(Width, 600), Math.Max(Height, 300));
-            using (var g = Graphics.FromImage(bitmap)) { g.Clear(Color.White); DrawChart(g, new Rectangle(Point.Empty, bitmap.Size)); }
-            return bitmap;
-        }
-
         private static string ArgumentText(object argument) =>
             argument is DateTime d ? (d.TimeOfDay == TimeSpan.Zero ? d.ToShortDateString() : d.ToString(CultureInfo.CurrentCulture)) : Convert.ToString(argument, CultureInfo.CurrentCulture);
 
-        internal void DrawChart(Graphics g, Rectangle bounds)
+        private void DrawChart(Graphics g, Rectangle bounds)
         {
             var xy = Diagram as XYDiagram ?? new XYDiagram();
             var series = new List<Series>();
@@ -183,20 +175,22 @@ namespace DevExpress.XtraCharts
             else if (arguments.TrueForAll(a => a is DateTime)) arguments.Sort((a, b) => ((DateTime)a).CompareTo((DateTime)b));
             for (int i = 0; i < arguments.Count; i++) slotOf[ArgumentText(arguments[i])] = i;
 
-            // Y scale with round steps.
-            if (max == min) max = min + 1;
-            double step = Math.Pow(10, Math.Floor(Math.Log10((max - min) / 5)));
-            foreach (var m in new[] { 1, 2, 5, 10 }) if ((max - min) / (step * m) <= 6) { step *= m; break; }
-            min = Math.Floor(min / step) * step; max = Math.Ceiling(max / step) * step;
-
             var font = Font;
             int textHeight = (int)Math.Ceiling(g.MeasureString("0", font).Height);
+            int top = bounds.Top + 10 + (Legend.Visible ? textHeight + 8 : 0);
+            int bottom = bounds.Bottom - 8 - textHeight - (xy.AxisX.Title.Visible ? textHeight + 4 : 0);
+
+            // Y scale with round steps, as many as fit the height (at most six).
+            if (max == min) max = min + 1;
+            int ticks = Math.Max(1, Math.Min(6, (bottom - top) / (textHeight + 4)));
+            double step = Math.Pow(10, Math.Floor(Math.Log10((max - min) / ticks)));
+            foreach (var m in new[] { 1, 2, 5, 10 }) if ((max - min) / (step * m) <= ticks) { step *= m; break; }
+            min = Math.Floor(min / step) * step; max = Math.Ceiling(max / step) * step;
+
             var labels = xy.AxisY.Label.NumericOptions;
             float labelWidth = 0;
             for (double v = min; v <= max + step / 2; v += step) labelWidth = Math.Max(labelWidth, g.MeasureString(labels.GetText(v), font).Width);
             int left = bounds.Left + 8 + (int)labelWidth + (xy.AxisY.Title.Visible ? textHeight + 4 : 0);
-            int top = bounds.Top + 10 + (Legend.Visible ? textHeight + 8 : 0);
-            int bottom = bounds.Bottom - 8 - textHeight - (xy.AxisX.Title.Visible ? textHeight + 4 : 0);
             var plot = new Rectangle(left, top, Math.Max(10, bounds.Right - 12 - left), Math.Max(10, bottom - top));
             float Y(double v) => (float)(plot.Bottom - (v - min) / (max - min) * plot.Height);
 

@@ -1,19 +1,20 @@
 // Stand-in for the DevExpress WinForms suite (a vendor library that can't be had here), written from
 // the program's callers: printing links and export targets, the grid's exports, the print preview,
 // the bar code control and its QR generator, and the document control that one report form declares.
-// A grid is printed and exported as its visible columns (captions) and rows (display text); a chart as
-// its picture. Spreadsheets are written by NPOI, PDF files by PDFsharp, HTML and text here.
+// A grid is printed and exported as its view shows it: visible columns (captions), rows (display text)
+// under their group rows, and the footer of summaries.
+// Spreadsheets are written by NPOI, PDF files by PDFsharp, HTML and text here.
 using System;
 using System.Collections.Generic;
 using System.ComponentModel;
 using System.Drawing;
 using System.Drawing.Printing;
 using System.IO;
+using System.Linq;
 using System.Net;
 using System.Text;
 using System.Windows.Forms;
 using DevExpress.Utils;
-using DevExpress.XtraCharts;
 using DevExpress.XtraGrid;
 using DevExpress.XtraGrid.Views.Base;
 using DevExpress.XtraPrinting;
@@ -25,7 +26,7 @@ using PdfSharp.Pdf;
 namespace DevExpress.XtraPrinting
 {
     /// <summary>Export formats. The program converts its own option lists (PDF, XLS, TXT, HTML) to this type by value.</summary>
-    public enum ExportTarget { Pdf, Xls, Text, Html, Xlsx, Csv, Mht, Rtf, Image }
+    public enum ExportTarget { Pdf, Xls, Text, Html, Xlsx, Csv }
 
     /// <summary>A grid's visible columns and its rows, as values and as the text the grid shows.</summary>
     internal class GridTable
@@ -33,18 +34,38 @@ namespace DevExpress.XtraPrinting
         public readonly List<string> Captions = new List<string>();
         public readonly List<float> Widths = new List<float>();
         public readonly List<bool> Numeric = new List<bool>();
+        /// <summary>Each column's number format for a spreadsheet ("#,##0.00" for N2), null when it has none.</summary>
+        public readonly List<string> SheetFormats = new List<string>();
         public readonly List<object[]> Values = new List<object[]>();
         public readonly List<string[]> Texts = new List<string[]>();
+        /// <summary>Rows that are one text across the table (group rows), and the footer of summaries (-1: none).</summary>
+        public readonly HashSet<int> Spans = new HashSet<int>();
+        public int Footer = -1;
 
-        /// <summary>The rows of the grid's view as it shows them (filtered and sorted), in its visible columns.</summary>
+        /// <summary>The rows of the grid's view as it shows them (filtered, sorted, under their group rows), in its
+        /// visible columns, with the footer's summaries when the view shows them.</summary>
         public static GridTable From(GridControl grid)
         {
             var table = new GridTable();
             if (!(grid.MainView is ColumnView view)) return table;
             var columns = view.VisibleColumns;
-            foreach (var c in columns) { table.Captions.Add(c.GetCaption()); table.Widths.Add(c.Width * 0.75f); table.Numeric.Add(true); }
-            for (int row = 0; row < view.RowCount; row++)
+            foreach (var c in columns)
             {
+                table.Captions.Add(c.GetCaption()); table.Widths.Add(c.Width * 0.75f); table.Numeric.Add(true);
+                var n = System.Text.RegularExpressions.Regex.Match(c.DisplayFormat.FormatString ?? "", @"^(?:\{0:)?[Nn](\d?)\}?$");
+                table.SheetFormats.Add(!n.Success ? null : "#,##0" + (n.Groups[1].Value == "0" ? "" : "." + new string('0', n.Groups[1].Value == "" ? 2 : int.Parse(n.Groups[1].Value))));
+            }
+            var shown = view is XtraGrid.Views.Grid.GridView gv ? gv.ShownRows(columns) : Enumerable.Range(0, view.RowCount).Select(h => new KeyValuePair<int, string[]>(h, null));
+            foreach (var item in shown)
+            {
+                int row = item.Key;
+                if (row < 0)
+                {
+                    table.Spans.Add(table.Texts.Count);
+                    table.Values.Add(new object[columns.Count]);
+                    table.Texts.Add(item.Value);
+                    continue;
+                }
                 var values = new object[columns.Count];
                 var texts = new string[columns.Count];
                 for (int i = 0; i < columns.Count; i++)
@@ -57,6 +78,13 @@ namespace DevExpress.XtraPrinting
                 table.Values.Add(values);
                 table.Texts.Add(texts);
             }
+            if (view is XtraGrid.Views.Grid.GridView g && g.OptionsView.ShowFooter && columns.Any(c => c.SummaryItem.SummaryType != DevExpress.Data.SummaryItemType.None))
+            {
+                var all = Enumerable.Range(0, view.RowCount).ToList();
+                table.Footer = table.Texts.Count;
+                table.Values.Add(new object[columns.Count]);
+                table.Texts.Add(columns.Select(c => c.SummaryItem.GetText(view, all, c.FieldName)).ToArray());
+            }
             return table;
         }
     }
@@ -64,56 +92,54 @@ namespace DevExpress.XtraPrinting
     /// <summary>Where a page is drawn: the printer's or preview's Graphics, or a PDF page; sizes in points.</summary>
     internal interface IPageCanvas
     {
+        float Size { set; }
         float Measure(string text, bool bold);
         float LineHeight { get; }
         void Text(string text, RectangleF r, bool bold, bool right);
         void Shade(RectangleF r);
         void Line(float x1, float y1, float x2, float y2);
-        void Picture(Image image, RectangleF r);
     }
 
     internal class GdiCanvas : IPageCanvas
     {
         private readonly Graphics g;
-        private readonly Font font = new Font(FontFamily.GenericSansSerif, 8f, GraphicsUnit.Point), bold = new Font(FontFamily.GenericSansSerif, 8f, FontStyle.Bold, GraphicsUnit.Point);
+        private Font font, bold;
         public GdiCanvas(Graphics g) { this.g = g; g.PageUnit = GraphicsUnit.Point; }
+        public float Size { set { font = new Font(FontFamily.GenericSansSerif, value, GraphicsUnit.Point); bold = new Font(font, FontStyle.Bold); } }
         public float Measure(string text, bool isBold) => g.MeasureString(text, isBold ? bold : font, PointF.Empty, StringFormat.GenericTypographic).Width;
         public float LineHeight => font.GetHeight(g);
         public void Text(string text, RectangleF r, bool isBold, bool right) =>
             g.DrawString(text, isBold ? bold : font, Brushes.Black, r, new StringFormat(StringFormat.GenericTypographic) { Alignment = right ? StringAlignment.Far : StringAlignment.Near, FormatFlags = StringFormatFlags.NoWrap });
         public void Shade(RectangleF r) => g.FillRectangle(Brushes.Gainsboro, r);
         public void Line(float x1, float y1, float x2, float y2) => g.DrawLine(Pens.Gray, x1, y1, x2, y2);
-        public void Picture(Image image, RectangleF r) => g.DrawImage(image, r);
     }
 
     internal class PdfCanvas : IPageCanvas
     {
         static PdfCanvas() { if (GlobalFontSettings.FallbackFontResolver == null) GlobalFontSettings.FallbackFontResolver = new PdfSharp.Snippets.Font.FailsafeFontResolver(); }
         private readonly XGraphics g;
-        private readonly XFont font = new XFont("Arial", 8), bold = new XFont("Arial", 8, XFontStyleEx.Bold);
+        private XFont font, bold;
         public PdfCanvas(XGraphics g) { this.g = g; }
+        public float Size { set { font = new XFont("Arial", value); bold = new XFont("Arial", value, XFontStyleEx.Bold); } }
         public float Measure(string text, bool isBold) => (float)g.MeasureString(text, isBold ? bold : font).Width;
         public float LineHeight => (float)font.GetHeight();
         public void Text(string text, RectangleF r, bool isBold, bool right) =>
             g.DrawString(text, isBold ? bold : font, XBrushes.Black, new XRect(r.X, r.Y, r.Width, r.Height), right ? XStringFormats.TopRight : XStringFormats.TopLeft);
         public void Shade(RectangleF r) => g.DrawRectangle(XBrushes.Gainsboro, r.X, r.Y, r.Width, r.Height);
         public void Line(float x1, float y1, float x2, float y2) => g.DrawLine(XPens.Gray, x1, y1, x2, y2);
-        public void Picture(Image image, RectangleF r)
-        {
-            var stream = new MemoryStream();
-            image.Save(stream, System.Drawing.Imaging.ImageFormat.Png);
-            stream.Position = 0;
-            g.DrawImage(XImage.FromStream(stream), r.X, r.Y, r.Width, r.Height);
-        }
     }
 
-    /// <summary>Lays a document (grid tables and pictures) out page by page, the header row on each page of a table.</summary>
+    /// <summary>Lays a document (grid tables) out page by page, the header row on each page of a table; a table
+    /// wider than the page is narrowed to fit, with smaller text.</summary>
     internal class DocumentPager
     {
-        private readonly IList<object> parts;
+        private readonly IList<GridTable> parts;
         private int part, row;
-        public DocumentPager(IList<object> parts) { this.parts = parts; }
+        public DocumentPager(IList<GridTable> parts) { this.parts = parts; }
         public bool HasMore => part < parts.Count;
+
+        /// <summary>Whether a table is wider than a portrait page, so PDF pages go landscape.</summary>
+        public static bool Wide(IEnumerable<GridTable> parts) => parts.Any(t => t.Widths.Sum() > 523);
 
         private static string Fit(IPageCanvas c, string text, float width, bool bold)
         {
@@ -122,7 +148,7 @@ namespace DevExpress.XtraPrinting
             return text + "…";
         }
 
-        private static void Row(IPageCanvas c, GridTable t, IList<string> texts, float x, float y, float scale, bool header)
+        private static void Row(IPageCanvas c, GridTable t, IList<string> texts, float x, float y, float scale, bool header, bool footer = false)
         {
             float h = c.LineHeight + 4, start = x;
             for (int i = 0; i < texts.Count; i++)
@@ -130,38 +156,41 @@ namespace DevExpress.XtraPrinting
                 float w = t.Widths[i] * scale;
                 var cell = new RectangleF(x, y, w, h);
                 if (header) c.Shade(cell);
-                c.Text(Fit(c, texts[i] ?? "", w - 6, header), new RectangleF(x + 3, y + 2, w - 6, h - 2), header, !header && t.Numeric[i]);
+                c.Text(Fit(c, texts[i] ?? "", w - 6, header || footer), new RectangleF(x + 3, y + 2, w - 6, h - 2), header || footer, !header && t.Numeric[i]);
                 x += w;
             }
             c.Line(start, y + h, x, y + h);
         }
 
+        /// <summary>A group row, shaded and bold: its text across the columns up to the first summary, then the summaries.</summary>
+        private static void Span(IPageCanvas c, GridTable t, string[] texts, float x, float y, float scale)
+        {
+            float h = c.LineHeight + 4, w = t.Widths.Sum() * scale;
+            c.Shade(new RectangleF(x, y, w, h));
+            int next = texts.Length > 1 ? Array.FindIndex(texts, 1, s => s != "") : -1;
+            float textWidth = t.Widths.Take(next < 0 ? texts.Length : next).Sum() * scale;
+            c.Text(Fit(c, texts.FirstOrDefault() ?? "", textWidth - 6, true), new RectangleF(x + 3, y + 2, textWidth - 6, h - 2), true, false);
+            for (int i = 0; i < texts.Length; x += t.Widths[i] * scale, i++)
+                if (i > 0 && texts[i] != "") c.Text(Fit(c, texts[i], t.Widths[i] * scale - 6, true), new RectangleF(x + 3, y + 2, t.Widths[i] * scale - 6, h - 2), true, true);
+        }
+
         public void RenderPage(IPageCanvas c, RectangleF area)
         {
-            float y = area.Top, h = c.LineHeight + 4;
+            float y = area.Top;
             while (part < parts.Count)
             {
-                if (parts[part] is Image image)
-                {
-                    float scale = Math.Min(area.Width / image.Width, (area.Bottom - y) / image.Height);
-                    if (scale < 0.5f && y > area.Top) return;
-                    scale = Math.Min(area.Width / image.Width, area.Height / image.Height);
-                    c.Picture(image, new RectangleF(area.Left, y, image.Width * scale, image.Height * scale));
-                    y += image.Height * scale + 12;
-                    part++;
-                    continue;
-                }
-                var t = (GridTable)parts[part];
-                float total = 0;
-                foreach (var w in t.Widths) total += w;
-                float fit = total > area.Width ? area.Width / total : 1;
+                var t = parts[part];
+                float total = t.Widths.Sum(), fit = total > area.Width ? area.Width / total : 1;
+                c.Size = 8 * Math.Max(0.6f, fit);
+                float h = c.LineHeight + 4;
                 if (y + 2 * h > area.Bottom && y > area.Top) return;
                 Row(c, t, t.Captions, area.Left, y, fit, true);
                 y += h;
                 for (; row < t.Texts.Count; row++, y += h)
                 {
                     if (y + h > area.Bottom) return;
-                    Row(c, t, t.Texts[row], area.Left, y, fit, false);
+                    if (t.Spans.Contains(row)) Span(c, t, t.Texts[row], area.Left, y, fit);
+                    else Row(c, t, t.Texts[row], area.Left, y, fit, false, row == t.Footer);
                 }
                 part++; row = 0; y += 12;
             }
@@ -171,13 +200,14 @@ namespace DevExpress.XtraPrinting
     /// <summary>Writes documents and tables to files of each kind.</summary>
     internal static class DocumentWriter
     {
-        public static void Pdf(IList<object> parts, string path)
+        public static void Pdf(IList<GridTable> parts, string path)
         {
             var document = new PdfDocument();
             var pager = new DocumentPager(parts);
             do
             {
                 var page = document.AddPage();
+                if (DocumentPager.Wide(parts)) page.Orientation = PdfSharp.PageOrientation.Landscape;
                 using (var g = XGraphics.FromPdfPage(page))
                     pager.RenderPage(new PdfCanvas(g), new RectangleF(36, 36, (float)page.Width.Point - 72, (float)page.Height.Point - 72));
             } while (pager.HasMore);
@@ -191,6 +221,7 @@ namespace DevExpress.XtraPrinting
             var font = book.CreateFont();
             font.Boldweight = (short)NPOI.SS.UserModel.FontBoldWeight.Bold;
             bold.SetFont(font);
+            var formats = new Dictionary<string, NPOI.SS.UserModel.ICellStyle>();
             foreach (var t in tables)
             {
                 var sheet = book.CreateSheet("Sheet" + (book.NumberOfSheets + 1));
@@ -208,8 +239,16 @@ namespace DevExpress.XtraPrinting
                     for (int i = 0; i < t.Captions.Count; i++)
                     {
                         var value = t.Values[r][i];
-                        if (t.Numeric[i] && value != null && !(value is DBNull)) line.CreateCell(i).SetCellValue(Convert.ToDouble(value));
+                        if (t.Numeric[i] && value != null && !(value is DBNull))
+                        {
+                            line.CreateCell(i).SetCellValue(Convert.ToDouble(value));
+                            if (t.SheetFormats[i] == null) continue;
+                            if (!formats.TryGetValue(t.SheetFormats[i], out var style))
+                                (formats[t.SheetFormats[i]] = style = book.CreateCellStyle()).DataFormat = book.CreateDataFormat().GetFormat(t.SheetFormats[i]);
+                            line.GetCell(i).CellStyle = style;
+                        }
                         else line.CreateCell(i).SetCellValue(t.Texts[r][i]);
+                        if (t.Spans.Contains(r) || r == t.Footer) line.GetCell(i).CellStyle = bold;
                     }
                 }
             }
@@ -221,38 +260,24 @@ namespace DevExpress.XtraPrinting
             var html = new StringBuilder("<html><head><meta charset=\"utf-8\"></head><body>\n<table border=\"1\" cellspacing=\"0\" cellpadding=\"3\">\n<tr>");
             foreach (var caption in t.Captions) html.Append("<th>").Append(WebUtility.HtmlEncode(caption)).Append("</th>");
             html.Append("</tr>\n");
-            foreach (var texts in t.Texts)
+            for (int r = 0; r < t.Texts.Count; r++)
             {
+                var texts = t.Texts[r];
                 html.Append("<tr>");
-                for (int i = 0; i < texts.Length; i++)
-                    html.Append(t.Numeric[i] ? "<td align=\"right\">" : "<td>").Append(WebUtility.HtmlEncode(texts[i])).Append("</td>");
+                int first = !t.Spans.Contains(r) ? 0 : texts.Length > 1 ? Array.FindIndex(texts, 1, s => s != "") : -1;
+                if (first != 0) html.Append("<th align=\"left\" colspan=\"" + (first < 0 ? texts.Length : first) + "\">").Append(WebUtility.HtmlEncode(texts[0])).Append("</th>");
+                for (int i = Math.Max(first, 0); i < texts.Length && first >= 0; i++)
+                    html.Append(r == t.Footer || first != 0 ? "<th" : "<td").Append(t.Numeric[i] ? " align=\"right\">" : ">").Append(WebUtility.HtmlEncode(texts[i])).Append(r == t.Footer || first != 0 ? "</th>" : "</td>");
                 html.Append("</tr>\n");
             }
             File.WriteAllText(path, html.Append("</table>\n</body></html>\n").ToString(), Encoding.UTF8);
         }
 
-        public static void Text(GridTable t, string path, string separator)
+        public static void Text(GridTable t, string path)
         {
-            string Field(string s) => separator == "," && (s.Contains(",") || s.Contains("\"")) ? "\"" + s.Replace("\"", "\"\"") + "\"" : s;
-            var lines = new List<string> { string.Join(separator, t.Captions.ConvertAll(Field)) };
-            foreach (var texts in t.Texts) lines.Add(string.Join(separator, Array.ConvertAll(texts, Field)));
+            var lines = new List<string> { string.Join("\t", t.Captions) };
+            foreach (var texts in t.Texts) lines.Add(string.Join("\t", texts));
             File.WriteAllLines(path, lines, Encoding.UTF8);
-        }
-
-        /// <summary>Writes a grid to a file of the target's kind.</summary>
-        public static void Export(GridControl grid, ExportTarget target, string path)
-        {
-            var table = GridTable.From(grid);
-            switch (target)
-            {
-                case ExportTarget.Pdf: Pdf(new object[] { table }, path); break;
-                case ExportTarget.Xls: Sheet(new[] { table }, path, false); break;
-                case ExportTarget.Xlsx: Sheet(new[] { table }, path, true); break;
-                case ExportTarget.Html: Html(table, path); break;
-                case ExportTarget.Text: Text(table, path, "\t"); break;
-                case ExportTarget.Csv: Text(table, path, ","); break;
-                default: throw new NotSupportedException("Export to " + target);
-            }
         }
     }
 
@@ -273,7 +298,7 @@ namespace DevExpress.XtraPrinting
     {
         public PrintingSystem() { Links = new LinkCollection(this); }
         public LinkCollection Links { get; }
-        internal List<object> Document { get; } = new List<object>();
+        internal List<GridTable> Document { get; } = new List<GridTable>();
 
         /// <summary>A print document that draws the document's pages from the start each time it prints.</summary>
         internal PrintDocument CreatePrintDocument()
@@ -299,30 +324,20 @@ namespace DevExpress.XtraPrinting
 
         public void ExportToPdf(string filePath) => DocumentWriter.Pdf(Document, filePath);
 
-        public void ExportToXls(string filePath) => DocumentWriter.Sheet(Document.FindAll(p => p is GridTable).ConvertAll(p => (GridTable)p), filePath, false);
+        public void ExportToXls(string filePath) => DocumentWriter.Sheet(Document, filePath, false);
     }
 
-    /// <summary>Prints a component (a grid or a chart) through a printing system.</summary>
+    /// <summary>Prints a component through the printing system it was added to (a grid makes the document).</summary>
     public class PrintableComponentLink : Component
     {
-        public PrintableComponentLink() { }
-        public PrintableComponentLink(PrintingSystem printingSystem) { PrintingSystem = printingSystem; }
         public PrintingSystem PrintingSystem { get; set; }
         public object Component { get; set; }
 
-        /// <summary>Makes the printing system's document from the component as it is now.</summary>
+        /// <summary>Makes the printing system's document from the component (a grid) as it is now.</summary>
         public void CreateDocument()
         {
-            var document = PrintingSystem.Document;
-            document.Clear();
-            if (Component is GridControl grid) document.Add(GridTable.From(grid));
-            else if (Component is ChartControl chart) document.Add(chart.ToBitmap());
-            else if (Component is Control control && control.Width > 0 && control.Height > 0)
-            {
-                var bitmap = new Bitmap(control.Width, control.Height);
-                control.DrawToBitmap(bitmap, new Rectangle(Point.Empty, bitmap.Size));
-                document.Add(bitmap);
-            }
+            PrintingSystem.Document.Clear();
+            if (Component is GridControl grid) PrintingSystem.Document.Add(GridTable.From(grid));
         }
     }
 }
@@ -348,11 +363,11 @@ namespace DevExpress.XtraGrid
     /// <summary>The grid's exports, called late-bound with the file to write.</summary>
     public partial class GridControl
     {
-        public void ExportToPdf(string filePath) => DocumentWriter.Export(this, ExportTarget.Pdf, filePath);
-        public void ExportToXls(string filePath) => DocumentWriter.Export(this, ExportTarget.Xls, filePath);
-        public void ExportToXlsx(string filePath) => DocumentWriter.Export(this, ExportTarget.Xlsx, filePath);
-        public void ExportToHtml(string filePath) => DocumentWriter.Export(this, ExportTarget.Html, filePath);
-        public void ExportToText(string filePath) => DocumentWriter.Export(this, ExportTarget.Text, filePath);
+        public void ExportToPdf(string filePath) => DocumentWriter.Pdf(new[] { GridTable.From(this) }, filePath);
+        public void ExportToXls(string filePath) => DocumentWriter.Sheet(new[] { GridTable.From(this) }, filePath, false);
+        public void ExportToXlsx(string filePath) => DocumentWriter.Sheet(new[] { GridTable.From(this) }, filePath, true);
+        public void ExportToHtml(string filePath) => DocumentWriter.Html(GridTable.From(this), filePath);
+        public void ExportToText(string filePath) => DocumentWriter.Text(GridTable.From(this), filePath);
     }
 }
 
@@ -363,7 +378,6 @@ namespace DevExpress.XtraGrid.Views.Grid
     {
         public void ExportToPdf(string filePath) => GridControl.ExportToPdf(filePath);
         public void ExportToXls(string filePath) => GridControl.ExportToXls(filePath);
-        public void ExportToXlsx(string filePath) => GridControl.ExportToXlsx(filePath);
         public void ExportToHtml(string filePath) => GridControl.ExportToHtml(filePath);
         public void ExportToText(string filePath) => GridControl.ExportToText(filePath);
     }

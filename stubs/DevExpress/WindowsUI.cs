@@ -13,18 +13,16 @@ using DevExpress.XtraEditors.ButtonPanel;
 
 namespace DevExpress.XtraEditors.ButtonPanel
 {
-    /// <summary>What a panel button shows and whether it can be pressed; a change repaints its panel.</summary>
+    /// <summary>What a panel button shows and whether it can be pressed; Enabled and Visible repaint its panel.</summary>
     public class ButtonProperties
     {
-        private string caption = "";
-        private Image image;
-        private bool enabled = true, visible = true, isChecked;
+        private bool enabled = true, visible = true;
         internal Action Changed;
-        public string Caption { get => caption; set { caption = value ?? ""; Changed?.Invoke(); } }
-        public Image Image { get => image; set { image = value; Changed?.Invoke(); } }
+        public string Caption { get; set; } = "";
+        public Image Image { get; set; }
         public bool Enabled { get => enabled; set { enabled = value; Changed?.Invoke(); } }
         public bool Visible { get => visible; set { visible = value; Changed?.Invoke(); } }
-        public bool Checked { get => isChecked; set { isChecked = value; Changed?.Invoke(); } }
+        public bool Checked { get; set; }
         public object Tag { get; set; }
         public string ToolTip { get; set; } = "";
         public ButtonStyle Style { get; set; }
@@ -91,15 +89,12 @@ namespace DevExpress.XtraBars.Docking2010
             item.Properties.Changed = owner.Invalidate;
             owner.Invalidate();
         }
-
-        protected override void RemoveItem(int index) { base.RemoveItem(index); owner.Invalidate(); }
-        protected override void ClearItems() { base.ClearItems(); owner.Invalidate(); }
     }
 
     /// <summary>
     /// Draws its visible buttons as round glyphs with the caption below, side by side (or stacked when
     /// Orientation is Vertical), placed by ContentAlignment and ButtonInterval. A click on an enabled button
-    /// raises ButtonClick; a CheckButton toggles first and raises ButtonChecked or ButtonUnchecked.
+    /// raises ButtonClick.
     /// </summary>
     public class WindowsUIButtonPanel : Panel
     {
@@ -121,7 +116,6 @@ namespace DevExpress.XtraBars.Docking2010
         public bool WrapButtons { get; set; }
         public ToolTipController ToolTipController { get; set; }
         public event ButtonEventHandler ButtonClick;
-        public event ButtonEventHandler ButtonChecked;
         public event ButtonEventHandler ButtonUnchecked;
         protected virtual void OnButtonClick(ButtonEventArgs e) => ButtonClick?.Invoke(this, e);
 
@@ -179,7 +173,7 @@ namespace DevExpress.XtraBars.Docking2010
                 bool active = p.Enabled && Enabled;
                 var color = active ? ForeColor : SystemColors.GrayText;
                 var circle = new Rectangle(r.X + (r.Width - Glyph) / 2, r.Y, Glyph - 1, Glyph - 1);
-                if (active && (item.Key == pressed || p.Checked))
+                if (active && item.Key == pressed)
                     using (var fill = new SolidBrush(Color.FromArgb(90, color))) g.FillEllipse(fill, circle);
                 else if (active && item.Key == hot)
                     using (var fill = new SolidBrush(Color.FromArgb(40, color))) g.FillEllipse(fill, circle);
@@ -216,14 +210,7 @@ namespace DevExpress.XtraBars.Docking2010
             pressed = null;
             Invalidate();
             base.OnMouseUp(e);
-            if (b == null || b != HitTest(e.Location) || !b.Properties.Enabled || !Enabled) return;
-            var args = new ButtonEventArgs(b);
-            if (b.Properties.Style == ButtonStyle.CheckButton)
-            {
-                b.Properties.Checked = !b.Properties.Checked;
-                (b.Properties.Checked ? ButtonChecked : ButtonUnchecked)?.Invoke(this, args);
-            }
-            OnButtonClick(args);
+            if (b != null && b == HitTest(e.Location) && b.Properties.Enabled && Enabled) OnButtonClick(new ButtonEventArgs(b));
         }
     }
 }
@@ -245,22 +232,11 @@ namespace DevExpress.XtraEditors
         public StateAppearances Appearance { get; } = new StateAppearances();
     }
 
-    /// <summary>A list of tiles or groups that repaints its tile control when it changes.</summary>
-    public class TileCollection<T> : DXCollection<T>
-    {
-        internal Func<Control> Owner = () => null;
-        protected override void InsertItem(int index, T item) { base.InsertItem(index, item); Owner()?.Invalidate(); }
-        protected override void RemoveItem(int index) { base.RemoveItem(index); Owner()?.Invalidate(); }
-        protected override void ClearItems() { base.ClearItems(); Owner()?.Invalidate(); }
-    }
-
     /// <summary>A tile; its Text is the text of its first element.</summary>
     public class TileItem : Component
     {
-        private string text = "";
         private bool visible = true;
         internal TileGroup Group;
-        public TileItem() { Elements.Owner = () => Group?.Control; }
         public string Name { get; set; }
         public int Id { get; set; }
         public object Tag { get; set; }
@@ -268,17 +244,18 @@ namespace DevExpress.XtraEditors
         public TileItemSize ItemSize { get; set; }
         public TileItemContentShowMode TextShowMode { get; set; }
         public StateAppearances AppearanceItem { get; } = new StateAppearances();
-        public TileCollection<TileItemElement> Elements { get; } = new TileCollection<TileItemElement>();
-        public string Text { get => Elements.Count > 0 ? Elements[0].Text : text; set { if (Elements.Count > 0) Elements[0].Text = value; else text = value; Group?.Control?.Invalidate(); } }
+        public DXCollection<TileItemElement> Elements { get; } = new DXCollection<TileItemElement>();
+        public string Text => Elements.Count > 0 ? Elements[0].Text : "";
         public event TileItemClickEventHandler ItemClick;
         protected internal virtual void OnItemClick(TileItemEventArgs e) => ItemClick?.Invoke(this, e);
     }
 
-    public class TileItemCollection : TileCollection<TileItem>
+    /// <summary>The tiles of a group; a tile added shows in the group's control.</summary>
+    public class TileItemCollection : DXCollection<TileItem>
     {
         private readonly TileGroup group;
-        internal TileItemCollection(TileGroup group) { this.group = group; Owner = () => group.Control; }
-        protected override void InsertItem(int index, TileItem item) { item.Group = group; base.InsertItem(index, item); }
+        internal TileItemCollection(TileGroup group) { this.group = group; }
+        protected override void InsertItem(int index, TileItem item) { item.Group = group; base.InsertItem(index, item); group.Control?.Invalidate(); }
     }
 
     public class TileGroup : Component
@@ -290,11 +267,11 @@ namespace DevExpress.XtraEditors
         public TileItemCollection Items { get; }
     }
 
-    public class TileGroupCollection : TileCollection<TileGroup>
+    public class TileGroupCollection : DXCollection<TileGroup>
     {
         private readonly TileControl control;
-        internal TileGroupCollection(TileControl control) { this.control = control; Owner = () => control; }
-        protected override void InsertItem(int index, TileGroup group) { group.Control = control; base.InsertItem(index, group); }
+        internal TileGroupCollection(TileControl control) { this.control = control; }
+        protected override void InsertItem(int index, TileGroup group) { group.Control = control; base.InsertItem(index, group); control.Invalidate(); }
     }
 
     /// <summary>

@@ -6,6 +6,7 @@ Public Class ClienteTests
     Implements IDisposable
 
     ReadOnly Nombre As String = "PRUEBA " & (Now.Ticks Mod 1000000000).ToString
+    ReadOnly RUC As String = Nombre.Substring(7) & "-1"
 
     Public Sub New()
         Preparar()
@@ -36,13 +37,13 @@ Public Class ClienteTests
     'CLI-01
     <Fact>
     Public Sub ClienteNuevoSeBuscaEnLaListaYSeElimina()
-        Dialogos.Add("frmCliente", Sub(f) Cliente(DirectCast(f, frmCliente), "9999999-1"))
+        Dialogos.Add("frmCliente", Sub(f) Cliente(DirectCast(f, frmCliente), RUC))
         Dim frm As New frmClienteSeleccionar With {.Administrador = True}
         frm.Show()
         frm.Editar(True)
         frm.txtBusqueda.EditValue = Nombre
         frm.Busqueda()
-        Assert.Equal("9999999-1", frm.dgv.GetRowCellValue(0, "RUC"))
+        Assert.Equal(RUC, frm.dgv.GetRowCellValue(0, "RUC"))
         Respuesta = DialogResult.Yes
         frm.Eliminar()
         Assert.Equal(0, Valor("Select Count(*) From VCliente Where IDEntidad=1 And RazonSocial=@N", New SqlParameter("@N", Nombre)))
@@ -53,7 +54,7 @@ Public Class ClienteTests
     Public Sub ClienteEditadoGuardaSusDatosYElRucRepetidoSeRechaza()
         Dim Nuevo As New frmCliente With {.Nuevo = True}
         Nuevo.Show()
-        Cliente(Nuevo, "9999999-2")
+        Cliente(Nuevo, RUC)
         Dim frm As New frmCliente With {.IDCliente = Nuevo.IDCliente}
         frm.Show()
         frm.txtTelefono.EditValue = "0981 222 333"

@@ -21,9 +21,10 @@ Public Class DeliveryTests
         Ejecutar("Delete From Delivery Where IDEntidad=1 And Nombres=@N", New SqlParameter("@N", Nombre))
     End Sub
 
-    ''' <summary>Un ticket nuevo de la caja abierta del cliente 3 (con direccion), con una linea del producto 2.</summary>
+    ''' <summary>Un ticket nuevo de la caja abierta de esta terminal, del cliente 3 (con direccion), con una linea del producto 2.</summary>
     Private Function Ticket() As Integer
-        Dim Caja = New SqlParameter("@C", Valor("Select Max(IDTransaccion) From Caja Where IDEntidad=1 And Cerrado=0"))
+        AsegurarCaja()
+        Dim Caja = New SqlParameter("@C", Valor("Select IDTransaccion From Caja Where IDEntidad=1 And IDTerminal=1 And Cerrado=0"))
         Dim ID As Integer = New CSistema().ExecuteToDataTable("Exec SpTicket @IDEntidad=1, @IDTransaccionCaja=@C, @Operacion='INS', @IDUsuario=1", {Caja}).Rows(0)(2)
         Tickets.Add(ID)
         Ejecutar("Update Ticket Set IDCliente=3 Where IDTransaccion=@ID", New SqlParameter("@ID", ID))

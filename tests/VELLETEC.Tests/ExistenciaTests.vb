@@ -11,6 +11,12 @@ Public Class ExistenciaTests
     Public Sub New()
         Preparar()
         IniciarSesion()
+        ' Las ventas de las otras pruebas bajan la existencia del producto 4: una entrada propia, que se anula al final, deja 10.
+        If Existencia() < 10 Then
+            Movimiento(1, 10 - Existencia())
+            CerrarFormularios()
+            Mensajes.Clear()
+        End If
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -27,13 +33,13 @@ Public Class ExistenciaTests
         Return Valor("Select Existencia From VExistenciaDeposito Where IDEntidad=1 And IDDeposito=1 And IDProducto=4")
     End Function
 
-    ''' <summary>Una salida del deposito 1 del producto 4 en frmMovimientoStock, hasta el boton GUARDAR.</summary>
-    Private Function Salida(Cantidad As Decimal) As frmMovimientoStock
+    ''' <summary>Un movimiento del producto 4 en frmMovimientoStock (tipo 1 entrada al deposito 1, 2 salida de el), hasta el boton GUARDAR.</summary>
+    Private Function Movimiento(Tipo As Integer, Cantidad As Decimal) As frmMovimientoStock
         Dim frm As New frmMovimientoStock
         frm.Show()
         frm.Nuevo()
-        frm.cbxTipoOperacion.EditValue = 2
-        frm.cbxDepositoSalida.EditValue = 1
+        frm.cbxTipoOperacion.EditValue = Tipo
+        If Tipo = 1 Then frm.cbxDepositoEntrada.EditValue = 1 Else frm.cbxDepositoSalida.EditValue = 1
         frm.txtObservacion.EditValue = Observacion
         frm.OcxCodigoBarra2.txtCodigo.EditValue = "7840001000042"
         frm.OcxCodigoBarra2.Buscar()
@@ -41,6 +47,10 @@ Public Class ExistenciaTests
         frm.CargarProducto()
         frm.Guardar(CSistema.NUMOperacionesRegistro.INS)
         Return frm
+    End Function
+
+    Private Function Salida(Cantidad As Decimal) As frmMovimientoStock
+        Return Movimiento(2, Cantidad)
     End Function
 
     'STK-01

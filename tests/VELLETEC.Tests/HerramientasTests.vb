@@ -1,0 +1,125 @@
+Imports System.Data.SqlClient
+
+Public Class HerramientasTests
+    Implements IDisposable
+
+    Public Sub New()
+        Preparar()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CerrarFormularios()
+    End Sub
+
+    Private Sub Esperar(Hasta As Func(Of Boolean), Optional Segundos As Integer = 5)
+        Dim Limite = Now.AddSeconds(Segundos)
+        Do Until Hasta() OrElse Now > Limite
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
+    'TOL-01 (sin camino en la interfaz): los productos sin existencia se notifican
+    <Fact>
+    Public Sub NotificacionesListanLosProductosSinExistencia()
+        Dim ID As Integer = Valor("Select Max(ID)+1 From Producto Where IDEntidad=1")
+        Dim Descripcion = "SIN STOCK " & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Ejecutar("Insert Into Producto(IDEntidad, ID, Referencia, Descripcion, ControlarExistencia) Values(1, @ID, @ID, @D, 1)", New SqlParameter("@ID", ID), New SqlParameter("@D", Descripcion))
+        Ejecutar("Insert Into ExistenciaDeposito(IDEntidad, IDDeposito, IDProducto, Existencia) Values(1, 1, @ID, 0)", New SqlParameter("@ID", ID))
+        Try
+            Dim frm As New frmNotificaciones
+            frm.Show()
+            Dim Fila = Enumerable.Range(0, frm.dgv.RowCount).Single(Function(i) frm.dgv.GetRowCellValue(i, "Producto") = Descripcion)
+            Assert.Equal("SIN EXISTENCIA", frm.dgv.GetRowCellValue(Fila, "Notificacion"))
+        Finally
+            Ejecutar("Delete From ExistenciaDeposito Where IDEntidad=1 And IDProducto=@ID", New SqlParameter("@ID", ID))
+            Ejecutar("Delete From Producto Where IDEntidad=1 And ID=@ID", New SqlParameter("@ID", ID))
+        End Try
+    End Sub
+
+    'TOL-02 (sin camino en la interfaz): la version publicada se compara con la del programa
+    <Fact>
+    Public Sub ActualizacionSoloSeOfreceConVersionMayor()
+        Dim Servidor As New Net.HttpListener
+        Dim Puerto = New Random().Next(20000, 30000)
+        Servidor.Prefixes.Add("http://127.0.0.1:" & Puerto & "/")
+        Servidor.Start()
+        Dim Publicada = "1.0.0.0"
+        Dim Atender = Sub()
+                          Dim Contexto = Servidor.GetContext()
+                          Dim Datos = Text.Encoding.ASCII.GetBytes(Publicada & "|VELLETEC.zip")
+                          Contexto.Response.OutputStream.Write(Datos, 0, Datos.Length)
+                          Contexto.Response.Close()
+                      End Sub
+        Try
+            Dim Linea As String = ""
+            Threading.Tasks.Task.Run(Atender)
+            Assert.False(AutoUpdate.esActualizar(Linea, "http://127.0.0.1:" & Puerto, "", "", "1.0.0.0", True, True))
+            Assert.Contains("última versión", Assert.Single(Mensajes))
+
+            Publicada = "1.0.0.1"
+            Respuesta = DialogResult.No
+            Threading.Tasks.Task.Run(Atender)
+            Assert.False(AutoUpdate.esActualizar(Linea, "http://127.0.0.1:" & Puerto, "", "", "1.0.0.0", True, True))
+            Assert.Contains("nueva versión", Mensajes(1))
+        Finally
+            Servidor.Stop()
+        End Try
+    End Sub
+
+    'TOL-03: una consulta que falla queda en el registro de errores del mes
+    <Fact>
+    Public Sub ErrorDeConsultaQuedaEnElRegistroDelMes()
+        Assert.Null(New CSistema().ExecuteToDataTable("Select * From TablaQueNoExiste Where IDEntidad=1"))
+        Dim CError As New CError
+        Dim Registro = IO.File.ReadAllText(CError.PathLog & CError.DirectoryLog & CError.FileName)
+        Assert.Contains("TablaQueNoExiste", Registro)
+        Assert.Contains("Funcion: ExecuteToDataTable", Registro)
+        Assert.StartsWith("Error:", Assert.Single(Mensajes))
+    End Sub
+
+    'TOL-04: el reloj del menu principal
+    <Fact>
+    Public Sub RelojDelPrincipalMuestraFechaYHora()
+        Dim frm = IniciarSesion()
+        Dim Hoy = Now
+        Esperar(Function() frm.lblFecha.Text.EndsWith(Hoy.Year.ToString))
+        Assert.Equal(Hoy.Day.ToString("00") & " - " & New CSistema().MesLetra(Hoy.Month) & " - " & Hoy.Year, frm.lblFecha.Text)
+        Assert.Equal(Hoy.Hour.ToString("00"), frm.lblHora.Text)
+    End Sub
+
+    'TOL-05: el aviso de guardado y el dialogo de espera se cierran solos; Aceptar lo confirma
+    <Fact>
+    Public Sub AvisosSeCierranSolosYLaEsperaSeConfirmaConAceptar()
+        Dim Inicio = Now
+        FGMensajeGuardado("Registro guardado", "Actualizado")
+        Assert.InRange((Now - Inicio).TotalSeconds, 1.5, 5)
+
+        Dim Espera As New frmDialogoEspera With {.Mensaje = "Espere", .TiempoEspera = 1}
+        Espera.Show()
+        Esperar(Function() Espera.IsDisposed)
+        Assert.True(Espera.IsDisposed)
+        Assert.False(Espera.Procesado)
+
+        Espera = New frmDialogoEspera With {.Mensaje = "Espere", .TiempoEspera = 30}
+        Espera.Show()
+        Pulsar(Espera.btnBotones, "Aceptar")
+        Assert.True(Espera.Procesado)
+    End Sub
+
+    'TOL-05: el ping a este equipo responde; sin servidor no se envia
+    <Fact>
+    Public Sub PingAEsteEquipoRespondeYSinServidorNoSeEnvia()
+        Dim Ping As New CPing With {.Servidor = "127.0.0.1"}
+        Dim Respondio = False
+        AddHandler Ping.PingCompleted, Sub() Respondio = True
+        Ping.Consultar()
+        Esperar(Function() Respondio)
+        Assert.InRange(Ping.RoundtripTime, 0, 1000)
+
+        Dim SinServidor As New CPing
+        SinServidor.Consultar()
+        Assert.Equal(9999, SinServidor.RoundtripTime)
+    End Sub
+
+End Class

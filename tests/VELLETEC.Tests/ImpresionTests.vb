@@ -1,0 +1,199 @@
+Imports System.Data.SqlClient
+
+''' <summary>
+''' Los motores de impresion sobre los datos de demostracion, a la impresora PDF de CUPS: cada
+''' documento se imprime desde la pantalla que lo imprime y se lee el PDF que deja.
+''' </summary>
+Public Class ImpresionTests
+    Implements IDisposable
+
+    Dim CArchivoInicio As New CArchivoInicio
+    ReadOnly Impresoras As New Dictionary(Of String, String)
+
+    Public Sub New()
+        Preparar()
+        IniciarSesion()
+        ' Las impresoras de ticket y factura son la cola PDF, y el ticket sale en su formato por defecto (2, POS80).
+        For Each Clave In {"TICKET", "FACTURA", "TICKET FORMATO"}
+            Impresoras(Clave) = CArchivoInicio.IniGet(VGArchivoINI, "IMPRESORAS", Clave, "")
+            CArchivoInicio.IniWrite(VGArchivoINI, "IMPRESORAS", Clave, If(Clave = "TICKET FORMATO", "2", "PDF"))
+        Next
+        Dialogos("DialogForm") = Aceptar()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CerrarFormularios()
+        For Each Impresora In Impresoras
+            CArchivoInicio.IniWrite(VGArchivoINI, "IMPRESORAS", Impresora.Key, Impresora.Value)
+        Next
+    End Sub
+
+    ''' <summary>Hace lo pedido y devuelve el texto del PDF nuevo en el que se hallan todos los Patrones (el que la
+    ''' prueba imprimio: otras pruebas imprimen a la vez en la misma cola), o "" si no llega en 20 segundos.</summary>
+    Friend Shared Function Impreso(Accion As Action, ParamArray Patrones() As String) As String
+        Dim Carpeta = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim Vistos As New HashSet(Of String)(IO.Directory.GetFiles(Carpeta, "*.pdf"))
+        Accion()
+        Dim Limite = Now.AddSeconds(20)
+        While Now < Limite
+            Application.DoEvents()
+            For Each Pdf In IO.Directory.GetFiles(Carpeta, "*.pdf").Where(Function(f) Not Vistos.Contains(f))
+                ' cups-pdf escribe el archivo de a poco: se lee cuando ya tiene su final.
+                Dim Contenido = IO.File.ReadAllBytes(Pdf)
+                If Not Text.Encoding.ASCII.GetString(Contenido, Math.Max(0, Contenido.Length - 32), Math.Min(32, Contenido.Length)).Contains("%%EOF") Then Continue For
+                Vistos.Add(Pdf)
+                Dim Proceso = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & Pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = Text.Encoding.UTF8})
+                Dim Salida = Proceso.StandardOutput.ReadToEnd
+                Proceso.WaitForExit()
+                If Patrones.All(Function(p) Text.RegularExpressions.Regex.IsMatch(Salida, p)) Then Return Salida
+            Next
+            Threading.Thread.Sleep(100)
+        End While
+        Return ""
+    End Function
+
+    'PRN-01
+    <Fact>
+    Public Sub TicketSeImprimeDesdeLaPantallaDeVenta()
+        Dim Funciones As New ocxTicketFunciones With {.IDTransaccion = 6}
+        Dim Texto = Impreso(AddressOf Funciones.Imprimir, "TICKET NRO: 000002", "ESTADO: Cancelado")
+        Assert.Contains("AGUA", Texto)
+        Assert.Matches("TOTAL:\s+12\.000", Texto)
+    End Sub
+
+    'PRN-02
+    <Fact>
+    Public Sub FacturaDeAutoimpresorSaleEnTicketTimbrado()
+        Dim frm As New frmTicketFactura With {.IDTransaccion = 5}
+        frm.Show()
+        Dim Texto = Impreso(Sub() Pulsar(frm.btnOpciones, "Imprimir"), "TIMBRADO Nro 12345678", "FACTURA CONTADO NRO:0000001\b")
+        Assert.Contains("ARROZ 1 KG", Texto)
+        Assert.Contains("Cliente: JUAN PEREZ", Texto)
+        Assert.Contains("RUC: 80000001-1", Texto)
+    End Sub
+
+    'PRN-03
+    <Fact>
+    Public Sub FacturaSinAutoimpresorSaleEnElFormularioDiseñado()
+        Ejecutar("Update PuntoExpedicion Set AutoImpresor=0 Where IDEntidad=1 And ID=1")
+        vgIDFormularioImpresionFacura = "1"
+        vgImpresoraFactura = "PDF"
+        Try
+            Dim frm As New frmTicketFactura With {.IDTransaccion = 5}
+            frm.Show()
+            ' Los campos del formulario 1 que caben en la hoja: Mono imprime en puntos, no en centesimas de
+            ' pulgada, y los de la columna derecha (X 600 a 780) quedan fuera de la hoja A4.
+            Dim Texto = Impreso(Sub() Pulsar(frm.btnOpciones, "Imprimir"), "(?m)^\s*JUAN PEREZ\s*$")
+            Assert.Contains("Calle Palma 456", Texto)
+            Assert.Matches("1\s+ARROZ 1 KG", Texto)
+        Finally
+            vgIDFormularioImpresionFacura = Nothing
+            vgImpresoraFactura = Nothing
+            Ejecutar("Update PuntoExpedicion Set AutoImpresor=1 Where IDEntidad=1 And ID=1")
+        End Try
+    End Sub
+
+    'PRN-04
+    <Fact>
+    Public Sub FacturaA4SaleDelAutoimpresorDeHerramientas()
+        ' La observacion de la factura marca el PDF de esta prueba; VELLETECTools.exe esta junto al programa.
+        Dim Marca = "PRUEBA A4 " & Now.Ticks
+        Dim Carpeta = VGCarpetaAplicacion
+        Dim Dialogo = vgCuadroDialogoAlImprimir
+        Dim Observacion = Valor("Select Observacion From Venta Where IDEntidad=1 And IDTransaccion=5")
+        Ejecutar("Update PuntoExpedicion Set Ticket=0, A4=1 Where IDEntidad=1 And ID=1")
+        Ejecutar("Update Venta Set Observacion=@M Where IDEntidad=1 And IDTransaccion=5", New SqlParameter("@M", Marca))
+        vgCuadroDialogoAlImprimir = False
+        VGCarpetaAplicacion = AppDomain.CurrentDomain.BaseDirectory
+        Try
+            Dim frm As New frmTicketFactura With {.IDTransaccion = 5}
+            frm.Show()
+            Dim Texto = Impreso(Sub() Pulsar(frm.btnOpciones, "Imprimir"), "Observacion: " & Marca)
+            Assert.StartsWith("FACTURA A4", Texto.TrimStart)
+            Assert.Contains("Comprobante: 001-001-0000001", Texto)
+            Assert.Contains("Descripcion: ARROZ 1 KG", Texto)
+        Finally
+            VGCarpetaAplicacion = Carpeta
+            vgCuadroDialogoAlImprimir = Dialogo
+            Ejecutar("Update Venta Set Observacion=@O Where IDEntidad=1 And IDTransaccion=5", New SqlParameter("@O", Observacion))
+            Ejecutar("Update PuntoExpedicion Set Ticket=1, A4=0 Where IDEntidad=1 And ID=1")
+        End Try
+    End Sub
+
+    'PRN-05
+    <Fact>
+    Public Sub ComandaSaleALaImpresoraDeCocina()
+        Dim Ticket = New CSistema().ExecuteToDataTable("Select Numero, Orden From VTicket Where IDEntidad=1 And IDTransaccion=6").Rows(0)
+        Dim KDS = vgConfiguracionesTPV("KDSActivado")
+        Ejecutar("Update Producto Set MandarCocina=1 Where IDEntidad=1 And ID=2")
+        vgConfiguracionesTPV("KDSActivado") = False
+        Try
+            Dim Funciones As New ocxTicketFunciones With {.IDTransaccion = 6}
+            Dim Texto = Impreso(AddressOf Funciones.ImprimirComanda, "ORDEN #: " & CInt(Ticket("Orden")).ToString("00000"), "AGUA MINERAL 500 ML")
+            Assert.Contains("NRO. TICKET: " & Ticket("Numero").ToString & "-1", Texto)
+            Assert.Equal(0, CInt(Valor("Select Sum(ImpresosPendientes) From VDetalleTicket Where IDTransaccion=6")))
+        Finally
+            vgConfiguracionesTPV("KDSActivado") = KDS
+            Ejecutar("Update Producto Set MandarCocina=0 Where IDEntidad=1 And ID=2")
+            Ejecutar("Update DetalleTicket Set Impresos=0 Where IDTransaccion=6")
+        End Try
+    End Sub
+
+    'PRN-06
+    <Fact>
+    Public Sub CierreDeCajaImpresoConSusFormasDePago()
+        Dim frm As New frmReporteCaja With {.IDTransaccionCaja = 3}
+        frm.Show()
+        Dim Texto = Impreso(AddressOf frm.btnImprimir.PerformClick, "COMPROBANTE: CAJ-000001", "FORMAS DE PAGO")
+        Assert.Matches("EFECTIVO\s+1\s+29\.500", Texto)
+        Assert.Contains("TARJETA DEBITO", Texto)
+    End Sub
+
+    ''' <summary>El movimiento sale en el formato matricial, el unico que lo imprime.</summary>
+    <Fact>
+    Public Sub MovimientoDeStockImpresoConSuProducto()
+        Dim Motivo = "PRUEBA IMPRESION " & (Now.Ticks Mod 1000000000).ToString
+        CArchivoInicio.IniWrite(VGArchivoINI, "IMPRESORAS", "TICKET FORMATO", "3")
+        Dim frm As New frmMovimientoStock
+        frm.Show()
+        frm.Nuevo()
+        frm.cbxTipoOperacion.EditValue = 1
+        frm.cbxDepositoEntrada.EditValue = 1
+        frm.txtObservacion.EditValue = Motivo
+        frm.OcxCodigoBarra2.txtCodigo.EditValue = "7840001000042"
+        frm.OcxCodigoBarra2.Buscar()
+        frm.txtCantidad.EditValue = 1D
+        frm.CargarProducto()
+        frm.Guardar(CSistema.NUMOperacionesRegistro.INS)
+        Try
+            Dim Texto = Impreso(AddressOf frm.btnImprimir.PerformClick, "MOTIVO: " & Motivo)
+            Assert.Contains("DEP. ENTRADA: CASA CENTRAL", Texto)
+            Assert.Matches("\*1000042\s+ARROZ 1KG\s+1\b", Texto)
+        Finally
+            If Valor("Select Observacion From Movimiento Where IDTransaccion=@ID", New SqlParameter("@ID", frm.IDTransaccion)) = Motivo Then
+                Ejecutar("Exec SpMovimientoTPV @IDEntidad=1, @IDTransaccion=@ID, @Operacion='ANULAR', @IDUsuario=1", New SqlParameter("@ID", frm.IDTransaccion))
+            End If
+        End Try
+    End Sub
+
+    'PRN-07
+    <Fact>
+    Public Sub ReposicionSugeridaSeImprime()
+        ' Una venta del queso mayor que su existencia, de una transaccion propia que luego se revierte.
+        Dim Transaccion = -CInt(Now.Ticks Mod 1000000000)
+        Dim Existencia = CDec(Valor("Select IFNULL(Sum(Existencia), 0) From ExistenciaDeposito Where IDEntidad=1 And IDDeposito=1 And IDProducto=5"))
+        Ejecutar("Exec SpExistenciaMover @IDEntidad=1, @IDTransaccion=@T, @IDDeposito=1, @IDProducto=5, @Cantidad=@C, @Operacion='VENTA', @Comprobante='PRUEBA', @CostoUnitario=1000, @PrecioUnitario=0, @Fecha=NULL",
+                 New SqlParameter("@T", Transaccion), New SqlParameter("@C", -Math.Max(Existencia, 0) - 1))
+        Try
+            Dim ocx = ReporteTests.Abrir(Of ocxReporteReposicionSugerida)()
+            ocx.cbxDeposito.EditValue = 1
+            ocx.btnActualizar.PerformClick()
+            Assert.Contains(Enumerable.Range(0, ocx.dgv.RowCount), Function(i) ocx.dgv.GetRowCellValue(i, "Producto") = "QUESO PARAGUAY POR KG")
+            Dim Texto = Impreso(AddressOf ocx.btnImprimir.PerformClick, "REPOSICION", "QUESO PARA")
+            Assert.Contains("USUARIO: admin", Texto)
+        Finally
+            Ejecutar("Exec SpExistenciaRevertir @IDEntidad=1, @IDTransaccion=@T", New SqlParameter("@T", Transaccion))
+        End Try
+    End Sub
+
+End Class
