@@ -757,7 +757,7 @@ BEGIN
 END $$
 
 -- ocxComanda: a kitchen order goes one step on from @EstadoActual (PENDIENTE, ESPERA, PROCESO,
--- TERMINADO -> ENTREGADO); HoraInicio is when its preparation started.
+-- TERMINADO -> ENTREGADO); HoraInicio is the time of day its preparation started.
 CREATE PROCEDURE SpComandaOperacion(p_IDEntidad INT, p_IDTransaccion INT, p_EstadoActual VARCHAR(50), p_IDUsuario INT,
   p_IDTerminal INT)
 BEGIN
@@ -778,7 +778,7 @@ BEGIN
      WHERE IDTransaccion = p_IDTransaccion;
     SET v_Procesado = 1, v_Mensaje = 'Comanda actualizada';
   END IF;
-  SELECT v_Procesado AS Procesado, v_Mensaje AS Mensaje, T.KDSHoraInicio AS HoraInicio, T.KDSHoraEntrada AS HoraEntrada,
+  SELECT v_Procesado AS Procesado, v_Mensaje AS Mensaje, TIME(T.KDSHoraInicio) AS HoraInicio, T.KDSHoraEntrada AS HoraEntrada,
          FBit(IFNULL(T.KDSEstado, 0) = 2) AS EnEspera, FBit(IFNULL(T.KDSEstado, 0) = 3) AS EnProceso,
          FBit(IFNULL(T.KDSEstado, 0) = 4) AS Terminado, FBit(IFNULL(T.KDSEstado, 0) = 5) AS Entregado
   FROM (SELECT 1 AS X) X LEFT JOIN Ticket T ON T.IDEntidad = p_IDEntidad AND T.IDTransaccion = p_IDTransaccion;

@@ -172,7 +172,7 @@ BEGIN
 END $$
 
 -- ocxComandas (the kitchen monitor): CABECERA the kitchen orders not delivered yet (Estado = KDSEstado,
--- 1 pending .. 4 finished), DETALLE their kitchen (COCINA) and bar (BAR) lines.
+-- 1 pending .. 4 finished; Hora and HoraInicio as times of day), DETALLE their kitchen (COCINA) and bar (BAR) lines.
 CREATE PROCEDURE SpViewComandaMonitor(p_IDEntidad INT, p_Tipo VARCHAR(50))
 BEGIN
   IF UPPER(TRIM(IFNULL(p_Tipo, 'CABECERA'))) = 'DETALLE' THEN
@@ -190,7 +190,8 @@ BEGIN
   ELSE
     SELECT T.IDTransaccion, T.Orden, T.Numero AS Ticket,
            IFNULL(CONCAT('MESA ', M.Numero), IF(T.IDDelivery IS NOT NULL OR T.Pickup = 1, 'DELIVERY', 'MOSTRADOR')) AS Mesa,
-           T.KDSHoraEntrada AS HoraEntrada, T.KDSHoraInicio AS HoraInicio, T.KDSEstado AS Estado, T.Observacion
+           T.KDSHoraEntrada AS HoraEntrada, TIME(T.KDSHoraEntrada) AS Hora, TIME(T.KDSHoraInicio) AS HoraInicio,
+           T.KDSEstado AS Estado, T.Observacion
     FROM Ticket T LEFT JOIN Mesa M ON M.IDEntidad = T.IDEntidad AND M.IDMesa = T.IDMesa
     WHERE T.IDEntidad = p_IDEntidad AND T.Anulado = 0 AND T.KDSEstado BETWEEN 1 AND 4
     ORDER BY T.KDSHoraEntrada, T.IDTransaccion;

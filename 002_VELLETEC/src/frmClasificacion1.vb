@@ -1,5 +1,6 @@
 ''' <summary>
 ''' First product classification: lists VTipoProducto and saves through SpTipoProducto.
+''' frmClasificacion2, frmClasificacion3 and frmTipoCliente inherit it with their own view and procedure.
 ''' </summary>
 Public Class frmClasificacion1
 
@@ -9,6 +10,8 @@ Public Class frmClasificacion1
     'VARIABLES
     Dim vNuevo As Boolean
     Dim vControles() As Control
+    Protected Vista As String = "VTipoProducto"
+    Protected Procedimiento As String = "SpTipoProducto"
 
     ''' <summary>
     ''' With Seleccionar the form closes after a successful save, with Procesado and IDTipoProducto set
@@ -69,7 +72,7 @@ Public Class frmClasificacion1
         Dim param(-1) As SqlClient.SqlParameter
         CSistema.SetSQLParameter(param, "@IDEntidad", vgIDEntidad)
 
-        CSistema.dtToGrid(dgv, CSistema.ExecuteToDataTable("Select ID, Descripcion From VTipoProducto Where IDEntidad=@IDEntidad Order By Descripcion", param))
+        CSistema.dtToGrid(dgv, CSistema.ExecuteToDataTable("Select ID, Descripcion From " & Vista & " Where IDEntidad=@IDEntidad Order By Descripcion", param))
         CSistema.DataGridColumnasBestFill(dgv, {"Descripcion"})
 
         For i As Integer = 0 To dgv.RowCount - 1
@@ -91,7 +94,7 @@ Public Class frmClasificacion1
         If vNuevo = True Then
             Dim param(-1) As SqlClient.SqlParameter
             CSistema.SetSQLParameter(param, "@IDEntidad", vgIDEntidad)
-            Dim dt As DataTable = CSistema.ExecuteToDataTable("Select 'ID'=IsNull(Max(ID)+1, 1) From VTipoProducto Where IDEntidad=@IDEntidad", param)
+            Dim dt As DataTable = CSistema.ExecuteToDataTable("Select 'ID'=IsNull(Max(ID)+1, 1) From " & Vista & " Where IDEntidad=@IDEntidad", param)
             If dt IsNot Nothing AndAlso dt.Rows.Count > 0 Then
                 txtID.EditValue = CInt(dt.Rows(0)("ID"))
             End If
@@ -134,7 +137,7 @@ Public Class frmClasificacion1
         CSistema.SetSQLParameter(param, "@Procesado", "", ParameterDirection.Output, 0, SqlDbType.VarChar)
 
         Dim Mensaje As String = ""
-        If CSistema.ExecuteStoreProcedure(param, "SpTipoProducto", False, False, Mensaje, "", True, "") = False Then
+        If CSistema.ExecuteStoreProcedure(param, Procedimiento, False, False, Mensaje, "", True, "") = False Then
             MessageBox.Show(Mensaje, "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
         End If

@@ -1,9 +1,16 @@
 ''' <summary>
 ''' Finds a stock movement (VMovimiento) by date range or number, with its lines (VDetalleMovimiento), for frmMovimientoStock.
+''' frmConsultaNotaCreditoProveedor inherits it with its own queries.
 ''' </summary>
 Public Class frmConsultaMovimiento
 
     Dim CSistema As New CSistema
+
+    'The list's query and its widest column, and the lines' query (by @IDTransaccion) and theirs
+    Protected Consulta As String = "Select Numero, Comprobante, Fecha, Operacion, 'Salida'=DepositoSalida, 'Entrada'=DepositoEntrada, Observacion, Total, Anulado, Usuario, IDTransaccion From VMovimiento Where IDEntidad=@IDEntidad"
+    Protected ColumnaAncha As String = "Observacion"
+    Protected ConsultaDetalle As String = "Select CodigoBarra, Producto, Cantidad, 'Costo Uni.'=PrecioUnitario, Total From VDetalleMovimiento Where IDEntidad=@IDEntidad And IDTransaccion=@IDTransaccion"
+    Protected ColumnaAnchaDetalle As String = "Producto"
 
     ''' <summary>
     ''' In: the document shown by the caller. Out: the one chosen with Seleccionar (Procesado), or the
@@ -27,7 +34,7 @@ Public Class frmConsultaMovimiento
 
     Sub ListarOperaciones(ByVal Desde As Date, ByVal Hasta As Date, Optional ByVal Numero As Integer = 0)
 
-        Dim SQL As String = "Select Numero, Comprobante, Fecha, Operacion, 'Salida'=DepositoSalida, 'Entrada'=DepositoEntrada, Observacion, Total, Anulado, Usuario, IDTransaccion From VMovimiento Where IDEntidad=@IDEntidad"
+        Dim SQL As String = Consulta
 
         Dim param() As SqlClient.SqlParameter = {New SqlClient.SqlParameter("@IDEntidad", SqlDbType.Int) With {.Value = vgIDEntidad},
                                                 New SqlClient.SqlParameter("@Desde", SqlDbType.DateTime) With {.Value = Desde.Date},
@@ -48,7 +55,7 @@ Public Class frmConsultaMovimiento
         CSistema.dtToGrid(dgvOperacion, CSistema.ExecuteToDataTable(SQL & " Order By Numero", param))
         CSistema.DataGridColumnasOculas(dgvOperacion, {"IDTransaccion"})
         CSistema.DataGridColumnasNumericas(dgvOperacion, {"Total"}, False, 2)
-        CSistema.DataGridColumnasBestFill(dgvOperacion, {"Observacion"})
+        CSistema.DataGridColumnasBestFill(dgvOperacion, {ColumnaAncha})
 
         ListarDetalle()
 
@@ -66,9 +73,9 @@ Public Class frmConsultaMovimiento
         CSistema.SetSQLParameter(param, "@IDEntidad", vgIDEntidad)
         CSistema.SetSQLParameter(param, "@IDTransaccion", CStr(dgvOperacion.GetRowCellValue(dgvOperacion.FocusedRowHandle, "IDTransaccion")))
 
-        CSistema.dtToGrid(dgvDetalle, CSistema.ExecuteToDataTable("Select CodigoBarra, Producto, Cantidad, 'Costo Uni.'=PrecioUnitario, Total From VDetalleMovimiento Where IDEntidad=@IDEntidad And IDTransaccion=@IDTransaccion", param))
+        CSistema.dtToGrid(dgvDetalle, CSistema.ExecuteToDataTable(ConsultaDetalle, param))
         CSistema.DataGridColumnasNumericas(dgvDetalle, {"Cantidad", "Costo Uni.", "Total"}, False, 2)
-        CSistema.DataGridColumnasBestFill(dgvDetalle, {"Producto"})
+        CSistema.DataGridColumnasBestFill(dgvDetalle, {ColumnaAnchaDetalle})
 
     End Sub
 

@@ -1,148 +1,18 @@
 ''' <summary>
-''' Finds a supplier credit note (VNotaCreditoProveedor) by date range or number, with its lines (VDetalleNotaCreditoProveedor), for frmNotaCreditoProveedor.
+''' Finds a supplier credit note (VNotaCreditoProveedor) by date range or number, with its lines (VDetalleNotaCreditoProveedor), for frmNotaCreditoProveedor,
+''' with the form of frmConsultaMovimiento.
 ''' </summary>
 Public Class frmConsultaNotaCreditoProveedor
+    Inherits frmConsultaMovimiento
 
-    Dim CSistema As New CSistema
-
-    ''' <summary>
-    ''' In: the document shown by the caller. Out: the one chosen with Seleccionar (Procesado), or the
-    ''' same one when the form is closed without choosing.
-    ''' </summary>
-    Public Property IDTransaccion As Integer
-    Public Property Procesado As Boolean
-
-    Public Sub Inicializar()
-
-        Me.KeyPreview = True
-
-        dtpDesde.EditValue = Date.Today
-        dtpHasta.EditValue = Date.Today
-        chkIncluirAnulados.Checked = True
-
-        CSistema.DataGridFormat(dgvOperacion, CSistema.NUMFormatoGrilla.ABM)
-        CSistema.DataGridFormat(dgvDetalle, CSistema.NUMFormatoGrilla.ABM)
-
-    End Sub
-
-    Sub ListarOperaciones(ByVal Desde As Date, ByVal Hasta As Date, Optional ByVal Numero As Integer = 0)
-
-        Dim SQL As String = "Select N.Numero, N.Comprobante, N.Fecha, 'Proveedor'=(Select P.RazonSocial From VProveedor P Where P.IDEntidad=N.IDEntidad And P.ID=N.IDProveedor), N.Observacion, N.Total, N.Anulado, N.Usuario, N.IDTransaccion From VNotaCreditoProveedor N Where N.IDEntidad=@IDEntidad"
-
-        Dim param() As SqlClient.SqlParameter = {New SqlClient.SqlParameter("@IDEntidad", SqlDbType.Int) With {.Value = vgIDEntidad},
-                                                New SqlClient.SqlParameter("@Desde", SqlDbType.DateTime) With {.Value = Desde.Date},
-                                                New SqlClient.SqlParameter("@Hasta", SqlDbType.DateTime) With {.Value = Hasta.Date.AddDays(1).AddSeconds(-1)},
-                                                New SqlClient.SqlParameter("@Numero", SqlDbType.Int) With {.Value = Numero}}
-
-        ' A number searches every date; otherwise the range is listed.
-        If Numero > 0 Then
-            SQL = SQL & " And N.Numero=@Numero"
-        Else
-            SQL = SQL & " And N.Fecha Between @Desde And @Hasta"
-        End If
-
-        If chkIncluirAnulados.Checked = False Then
-            SQL = SQL & " And N.Anulado=0"
-        End If
-
-        CSistema.dtToGrid(dgvOperacion, CSistema.ExecuteToDataTable(SQL & " Order By N.Numero", param))
-        CSistema.DataGridColumnasOculas(dgvOperacion, {"IDTransaccion"})
-        CSistema.DataGridColumnasNumericas(dgvOperacion, {"Total"}, False, 2)
-        CSistema.DataGridColumnasBestFill(dgvOperacion, {"Proveedor"})
-
-        ListarDetalle()
-
-    End Sub
-
-    Sub ListarDetalle()
-
-        GridDetalle.DataSource = Nothing
-
-        If dgvOperacion.SelectedRowsCount = 0 Then
-            Exit Sub
-        End If
-
-        Dim param(-1) As SqlClient.SqlParameter
-        CSistema.SetSQLParameter(param, "@IDEntidad", vgIDEntidad)
-        CSistema.SetSQLParameter(param, "@IDTransaccion", CStr(dgvOperacion.GetRowCellValue(dgvOperacion.FocusedRowHandle, "IDTransaccion")))
-
-        CSistema.dtToGrid(dgvDetalle, CSistema.ExecuteToDataTable("Select CodigoBarra, Descripcion, Cantidad, 'Costo Uni.'=CostoUnitario, Total From VDetalleNotaCreditoProveedor Where IDEntidad=@IDEntidad And IDTransaccion=@IDTransaccion", param))
-        CSistema.DataGridColumnasNumericas(dgvDetalle, {"Cantidad", "Costo Uni.", "Total"}, False, 2)
-        CSistema.DataGridColumnasBestFill(dgvDetalle, {"Descripcion"})
-
-    End Sub
-
-    Sub SeleccionarRegistro()
-
-        If dgvOperacion.SelectedRowsCount = 0 Then
-            MessageBox.Show("Seleccione correctamente un registro!", "Atención", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            Exit Sub
-        End If
-
-        IDTransaccion = dgvOperacion.GetRowCellValue(dgvOperacion.FocusedRowHandle, "IDTransaccion")
-        Procesado = True
-        Me.Close()
-
-    End Sub
-
-    Private Sub frm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Inicializar()
-        ListarOperaciones(CSistema.PrimerDiaAño, CSistema.UltimoDiaAño)
-    End Sub
-
-    Private Sub btnRegistrosDelDia_Click(sender As Object, e As EventArgs) Handles btnRegistrosDelDia.Click
-        ListarOperaciones(Date.Today, Date.Today)
-    End Sub
-
-    Private Sub btnRegistrosDelMes_Click(sender As Object, e As EventArgs) Handles btnRegistrosDelMes.Click
-        ListarOperaciones(CSistema.PrimerDiaMes, CSistema.UltimoDiaMes)
-    End Sub
-
-    Private Sub btnRegistrosAnuales_Click(sender As Object, e As EventArgs) Handles btnRegistrosAnuales.Click
-        ListarOperaciones(CSistema.PrimerDiaAño, CSistema.UltimoDiaAño)
-    End Sub
-
-    Private Sub btnRegistrosPorFecha_Click(sender As Object, e As EventArgs) Handles btnRegistrosPorFecha.Click
-
-        If IsDate(dtpDesde.EditValue) = False Or IsDate(dtpHasta.EditValue) = False Then
-            MessageBox.Show("Ingrese un rango de fechas valido!", "Atención", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            Exit Sub
-        End If
-
-        ListarOperaciones(CDate(dtpDesde.EditValue), CDate(dtpHasta.EditValue))
-
-    End Sub
-
-    Private Sub dgvOperacion_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles dgvOperacion.FocusedRowChanged
-        ListarDetalle()
-    End Sub
-
-    Private Sub dgvOperacion_DoubleClick(sender As Object, e As EventArgs) Handles dgvOperacion.DoubleClick
-        SeleccionarRegistro()
-    End Sub
-
-    Private Sub frm_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
-        Select Case e.KeyCode
-            Case Keys.Enter
-                If txtNumero.Focused And IsNumeric(txtNumero.Text) Then
-                    ListarOperaciones(Date.Today, Date.Today, CInt(txtNumero.Text))
-                ElseIf GridOperacion.Focused Then
-                    SeleccionarRegistro()
-                End If
-            Case Keys.F8
-                SeleccionarRegistro()
-            Case Keys.Escape
-                Me.Close()
-        End Select
-    End Sub
-
-    Private Sub btnOpciones_ButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.ButtonEventArgs) Handles btnOpciones.ButtonClick
-        Select Case e.Button.Properties.Caption
-            Case "Seleccionar"
-                SeleccionarRegistro()
-            Case "Salir"
-                Me.Close()
-        End Select
+    Sub New()
+        Consulta = "Select N.Numero, N.Comprobante, N.Fecha, 'Proveedor'=(Select P.RazonSocial From VProveedor P Where P.IDEntidad=N.IDEntidad And P.ID=N.IDProveedor), N.Observacion, N.Total, N.Anulado, N.Usuario, N.IDTransaccion From VNotaCreditoProveedor N Where N.IDEntidad=@IDEntidad"
+        ColumnaAncha = "Proveedor"
+        ConsultaDetalle = "Select CodigoBarra, Descripcion, Cantidad, 'Costo Uni.'=CostoUnitario, Total From VDetalleNotaCreditoProveedor Where IDEntidad=@IDEntidad And IDTransaccion=@IDTransaccion"
+        ColumnaAnchaDetalle = "Descripcion"
+        lblTitulo.Text = "CONSULTA DE NOTAS DE CREDITO DE PROVEEDORES"
+        Name = "frmConsultaNotaCreditoProveedor"
+        Text = "frmConsultaNotaCreditoProveedor"
     End Sub
 
 End Class

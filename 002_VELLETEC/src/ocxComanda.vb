@@ -337,8 +337,8 @@ Public Class ocxComanda
     End Sub
 
     Private Sub tPendiente_Tick(sender As System.Object, e As System.EventArgs) Handles tPendiente.Tick
-        ' This runs the loop on the timer's thread, and it returns at once when the flag is False.
-        ComportamientoPendiente()
+        ' The loop runs on its own thread: run on the timer's (the window's) thread it froze the monitor.
+        If vComportamientoPendiente AndAlso (Tarea Is Nothing OrElse Not Tarea.IsAlive) Then IniciarComportamientoPendiente()
     End Sub
 
 #End Region

@@ -369,6 +369,7 @@ class Session
                 MySqlDbType.Float => new Col { Ty = Ty.Flt, Size = 4 },
                 MySqlDbType.Double => new Col { Ty = Ty.Flt, Size = 8 },
                 MySqlDbType.DateTime or MySqlDbType.Timestamp or MySqlDbType.Date or MySqlDbType.Newdate => new Col { Ty = Ty.Date },
+                MySqlDbType.Time => new Col { Ty = Ty.Time },
                 MySqlDbType.Binary or MySqlDbType.VarBinary or MySqlDbType.TinyBlob or MySqlDbType.Blob or MySqlDbType.MediumBlob
                     or MySqlDbType.LongBlob or MySqlDbType.Geometry => new Col { Ty = Ty.Bin, Size = size is > 0 and <= 8000 ? size : -1 },
                 _ => new Col { Ty = Ty.NStr, Size = size > 4000 ? -1 : Math.Max(size, 1) }

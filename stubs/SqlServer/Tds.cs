@@ -8,7 +8,7 @@ using System.Text;
 namespace SqlServerStandIn;
 
 /// <summary>How a value travels in a result column or output parameter.</summary>
-enum Ty { Bit, Int, Dec, Flt, Date, NStr, Bin }
+enum Ty { Bit, Int, Dec, Flt, Date, Time, NStr, Bin }
 
 class Col
 {
@@ -101,6 +101,7 @@ class TdsWriter
             case Ty.Dec: Byte(0x6A); Byte(DecLen(c.Prec)); Byte(c.Prec); Byte(c.Scale); break;
             case Ty.Flt: Byte(0x6D); Byte(c.Size); break;
             case Ty.Date: Byte(0x6F); Byte(8); break;
+            case Ty.Time: Byte(0x29); Byte(7); break;  // time(7): TDS 7.3 and later
             case Ty.NStr: Byte(0xE7); U16(c.Size < 0 ? 0xFFFF : c.Size * 2); Bytes(Collation); break;
             case Ty.Bin: Byte(0xA5); U16(c.Size < 0 ? 0xFFFF : c.Size); break;
         }
@@ -143,6 +144,11 @@ class TdsWriter
                 int days = (t.Date - new DateTime(1900, 1, 1)).Days;
                 if (ticks >= 25920000) { days++; ticks = 0; }
                 Byte(8); U32(days); U32(ticks);
+                break;
+            case Ty.Time:
+                long units = ((TimeSpan)v).Ticks;  // scale 7: 100 ns units, as TimeSpan ticks
+                Byte(5);
+                for (int i = 0; i < 5; i++) Byte((int)(units >> (8 * i)));
                 break;
             case Ty.NStr:
             case Ty.Bin:

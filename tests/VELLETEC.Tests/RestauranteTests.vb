@@ -27,9 +27,10 @@ Public Class RestauranteTests
         Next
     End Sub
 
-    ''' <summary>Un ticket nuevo de la caja abierta con una linea del producto dado.</summary>
+    ''' <summary>Un ticket nuevo de la caja abierta de esta terminal, con una linea del producto dado.</summary>
     Private Function Ticket(IDProducto As Integer) As Integer
-        Dim Caja = New SqlParameter("@C", Valor("Select Max(IDTransaccion) From Caja Where IDEntidad=1 And Cerrado=0"))
+        AsegurarCaja()
+        Dim Caja = New SqlParameter("@C", Valor("Select IDTransaccion From Caja Where IDEntidad=1 And IDTerminal=1 And Cerrado=0"))
         Dim ID As Integer = New CSistema().ExecuteToDataTable("Exec SpTicket @IDEntidad=1, @IDTransaccionCaja=@C, @Operacion='INS', @IDUsuario=1", {Caja}).Rows(0)(2)
         Tickets.Add(ID)
         Ejecutar("Exec SpDetalleTicket @IDEntidad=1, @IDTransaccion=@ID, @IDProducto=@P, @Cantidad=1, @Operacion='INS', @IDUsuario=1", New SqlParameter("@ID", ID), New SqlParameter("@P", IDProducto))
@@ -85,11 +86,16 @@ Public Class RestauranteTests
         vgConfiguracionesTPV("KDSActivado") = True
         Dim Funciones As New ocxTicketFunciones With {.IDTransaccion = ID}
         Funciones.ImprimirComanda()
-        Dim Monitor As New frmComandaMonitor
-        Monitor.Show()
-        Dim Comanda = Monitor.OcxComandas1.flpComandas.Controls.OfType(Of ocxComanda).Single(Function(c) c.Comanda("IDTransaccion") = ID)
-        Comanda.Operacion()
-        Assert.Equal(ocxComanda.ENUMEstado.ESPERA, Comanda.Estado)
+        ' Lo que lista el monitor de cocina (frmComandaMonitor.Inicializar), sin el hilo que relee las comandas
+        ' cada 5 segundos y le pondria a la tarjeta el estado que leyo antes de atenderla.
+        Using Comandas As New ocxComandas
+            Comandas.Inicializar()
+            Comandas.Cargar()
+            Dim Comanda = Comandas.flpComandas.Controls.OfType(Of ocxComanda).Single(Function(c) c.Comanda("IDTransaccion") = ID)
+            Comanda.Operacion()
+            Assert.Equal(ocxComanda.ENUMEstado.ESPERA, Comanda.Estado)
+            Comanda.CalcularTiempoEspera() ' el reloj de cada segundo de la tarjeta: la hora de entrada como TimeSpan
+        End Using
         Assert.Equal(2, Valor("Select KDSEstado From Ticket Where IDTransaccion=@ID", New SqlParameter("@ID", ID)))
     End Sub
 

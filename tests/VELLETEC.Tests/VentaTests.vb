@@ -284,7 +284,7 @@ Public Class VentaTests
         CType(Mosaicos.flpProductos.Controls(1), ocxProducto).Seleccionar()
         AlAbrir("frmSeleccionarClasificacion1", Sub(f)
                                                          Dim c = DirectCast(f, frmSeleccionarClasificacion1)
-                                                         c.dgv.FocusedRowHandle = Enumerable.Range(0, c.dgv.RowCount).Single(Function(i) CInt(c.dgv.GetRowCellValue(i, "ID")) = 2)
+                                                         c.dgv.FocusedRowHandle = Enumerable.Range(0, c.dgv.RowCount).Single(Function(i) c.dgv.GetRowCellValue(i, "ID").ToString = "2")
                                                          c.Seleccionar()
                                                      End Sub)
         Mosaicos.btnClasificacion1.PerformClick()
