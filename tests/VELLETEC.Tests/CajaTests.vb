@@ -56,7 +56,7 @@ Public Class CajaTests
         vgTerminal = "OTRA"
         AlAbrir("frmCajasAbiertas", Sub(f)
                                         Dim c = DirectCast(f, frmCajasAbiertas)
-                                        c.dgv.FocusedRowHandle = Enumerable.Range(0, c.dgv.RowCount).Single(Function(i) CInt(c.dgv.GetRowCellValue(i, "IDTransaccion")) = Otra)
+                                        c.dgv.FocusedRowHandle = BuscarFila(c.dgv, "IDTransaccion", Otra)
                                         c.btnSeleccionar.PerformClick()
                                     End Sub)
         Principal.Caja()
@@ -85,7 +85,7 @@ Public Class CajaTests
         AlAbrir("frmCajasAbiertas", Sub(f)
                                         Dim c = DirectCast(f, frmCajasAbiertas)
                                         c.btnAbrir.PerformClick()
-                                        c.dgv.FocusedRowHandle = Enumerable.Range(0, c.dgv.RowCount).Single(Function(i) c.dgv.GetRowCellValue(i, "Terminal") = Nombre)
+                                        c.dgv.FocusedRowHandle = BuscarFila(c.dgv, "Terminal", Nombre)
                                         c.btnSeleccionar.PerformClick()
                                     End Sub)
         Principal.Caja()
@@ -229,7 +229,7 @@ Public Class CajaTests
         IniciarSesion()
         Dim frm As New frmAdministrarCierre
         frm.Show()
-        frm.dgv.FocusedRowHandle = Enumerable.Range(0, frm.dgv.RowCount).Single(Function(i) CInt(frm.dgv.GetRowCellValue(i, "IDTransaccion")) = Caja)
+        frm.dgv.FocusedRowHandle = BuscarFila(frm.dgv, "IDTransaccion", Caja)
         Respuesta = DialogResult.No
         AlAbrir("frmCierreCaja", Sub(f)
                                      DirectCast(f, frmCierreCaja).txtImporte.EditValue = 50000
@@ -237,7 +237,7 @@ Public Class CajaTests
                                  End Sub)
         Pulsar(frm.btnBotones, "Cerrar Caja")
         Assert.True(CBool(Valor("Select Cerrado From VCaja Where IDTransaccion=" & Caja)))
-        frm.dgv.FocusedRowHandle = Enumerable.Range(0, frm.dgv.RowCount).Single(Function(i) CInt(frm.dgv.GetRowCellValue(i, "IDTransaccion")) = Caja)
+        frm.dgv.FocusedRowHandle = BuscarFila(frm.dgv, "IDTransaccion", Caja)
         Assert.True(CBool(frm.dgv.GetRowCellValue(frm.dgv.FocusedRowHandle, "Cerrado")))
         Pulsar(frm.btnBotones, "Cerrar Caja")
         Assert.Contains("Atencion: La caja ya se encuentra cerrada!", Avisos())

@@ -30,10 +30,6 @@ Public Class ClienteTests
         frm.Procesar(CSistema.NUMOperacionesABM.INS)
     End Sub
 
-    Private Function Fila(Grilla As DevExpress.XtraGrid.Views.Grid.GridView, Campo As String, Dato As Object) As Integer
-        Return Enumerable.Range(0, Grilla.RowCount).Single(Function(i) Grilla.GetRowCellValue(i, Campo).ToString = Dato.ToString)
-    End Function
-
     'CLI-01
     <Fact>
     Public Sub ClienteNuevoSeBuscaEnLaListaYSeElimina()
@@ -86,7 +82,7 @@ Public Class ClienteTests
         frm.txtDescripcion.EditValue = Nombre
         Pulsar(frm.btnBotones, "Guardar")
         Dim ID As Integer = Valor("Select ID From VTipoCliente Where IDEntidad=1 And Descripcion=@N", New SqlParameter("@N", Nombre))
-        frm.dgv.FocusedRowHandle = Fila(frm.dgv, "ID", ID)
+        frm.dgv.FocusedRowHandle = BuscarFila(frm.dgv, "ID", ID)
         Respuesta = DialogResult.Yes
         Pulsar(frm.btnBotones, "Eliminar")
         Assert.Equal(0, Valor("Select Count(*) From VTipoCliente Where IDEntidad=1 And ID=@ID", New SqlParameter("@ID", ID)))
@@ -101,7 +97,7 @@ Public Class ClienteTests
         frm.txtNombres.EditValue = Nombre
         Pulsar(frm.btnBotones, "Guardar")
         Dim ID As Integer = Valor("Select ID From VVendedor Where IDEntidad=1 And Nombres=@N", New SqlParameter("@N", Nombre))
-        frm.dgv.FocusedRowHandle = Fila(frm.dgv, "ID", ID)
+        frm.dgv.FocusedRowHandle = BuscarFila(frm.dgv, "ID", ID)
         Respuesta = DialogResult.Yes
         Pulsar(frm.btnBotones, "Eliminar")
         Assert.Equal(0, Valor("Select Count(*) From VVendedor Where IDEntidad=1 And ID=@ID", New SqlParameter("@ID", ID)))
@@ -118,7 +114,7 @@ Public Class ClienteTests
         Pulsar(frm.btnBotones, "Guardar")
         Assert.Equal({"Atencion: Debe ingresar un Nombre valido!"}, Mensajes)
         Dim ID As Integer = Valor("Select ID From VPersonal Where IDEntidad=1 And Nombres=@N", New SqlParameter("@N", Nombre))
-        frm.dgv.FocusedRowHandle = Fila(frm.dgv, "ID", ID)
+        frm.dgv.FocusedRowHandle = BuscarFila(frm.dgv, "ID", ID)
         Respuesta = DialogResult.Yes
         Pulsar(frm.btnBotones, "Eliminar")
         Assert.Equal(0, Valor("Select Count(*) From VPersonal Where IDEntidad=1 And ID=@ID", New SqlParameter("@ID", ID)))

@@ -148,7 +148,7 @@ Public Class CompraTests
         Dim frm As New frmConsultaCompra
         frm.Show()
         frm.btnRegistrosDelMes.PerformClick()
-        Dim Fila = Enumerable.Range(0, frm.dgvOperacion.RowCount).Single(Function(i) frm.dgvOperacion.GetRowCellValue(i, "IDTransaccion") = IDTransaccion)
+        Dim Fila = BuscarFila(frm.dgvOperacion, "IDTransaccion", IDTransaccion)
         frm.dgvOperacion.FocusedRowHandle = Fila
         Assert.Equal(6000D, CDec(frm.txtTotalDetalle.Text))
         frm.SeleccionarRegistro()
@@ -199,7 +199,7 @@ Public Class CompraTests
         Dim IDTransaccion As Integer = Compra("IDTransaccion")
         Dialogos.Add("frmOrdenPagoAgregarComprobante", Sub(f)
                                                             Dim Agregar = DirectCast(f, frmOrdenPagoAgregarComprobante)
-                                                            Agregar.dgv.FocusedRowHandle = Enumerable.Range(0, Agregar.dgv.RowCount).Single(Function(i) Agregar.dgv.GetRowCellValue(i, "IDTransaccion") = IDTransaccion)
+                                                            Agregar.dgv.FocusedRowHandle = BuscarFila(Agregar.dgv, "IDTransaccion", IDTransaccion)
                                                             Agregar.txtImporte.Value = Importe
                                                             Agregar.btnAceptar.PerformClick()
                                                         End Sub)
@@ -229,7 +229,7 @@ Public Class CompraTests
         Comprar(5, True)
         Dim frm As New frmOrdenPagoAgregarComprobante With {.IDProveedor = 1}
         frm.Show()
-        frm.dgv.FocusedRowHandle = Enumerable.Range(0, frm.dgv.RowCount).Single(Function(i) frm.dgv.GetRowCellValue(i, "IDTransaccion") = Compra("IDTransaccion"))
+        frm.dgv.FocusedRowHandle = BuscarFila(frm.dgv, "IDTransaccion", Compra("IDTransaccion"))
         Assert.Equal(30000D, frm.txtImporte.Value)
         frm.txtImporte.Value = 30001
         frm.SeleccionarRegistro()
@@ -245,7 +245,7 @@ Public Class CompraTests
         frm.cbxProveedor.EditValue = 1
         frm.cbxConcepto.EditValue = 2
         frm.txtComprobante.EditValue = Comprobante
-        frm.dgvTotales.SetRowCellValue(Enumerable.Range(0, frm.dgvTotales.RowCount).Single(Function(i) frm.dgvTotales.GetRowCellValue(i, "ID") = 1), "Total", Total)
+        frm.dgvTotales.SetRowCellValue(BuscarFila(frm.dgvTotales, "ID", 1), "Total", Total)
         frm.Guardar(CSistema.NUMOperacionesRegistro.INS)
         Return frm
     End Function
@@ -303,7 +303,7 @@ Public Class CompraTests
             Cuenta.txtNumero.EditValue = Comprobante
             Pulsar(Cuenta.btnBotones, "Guardar")
             Assert.Equal("BANCO " & Comprobante & " - " & Comprobante, Valor("Select Descripcion From VCuentaBancaria Where IDEntidad=1 And IDBanco=@B", New SqlParameter("@B", IDBanco)))
-            Banco.dgv.FocusedRowHandle = Enumerable.Range(0, Banco.dgv.RowCount).Single(Function(i) Banco.dgv.GetRowCellValue(i, "ID") = IDBanco)
+            Banco.dgv.FocusedRowHandle = BuscarFila(Banco.dgv, "ID", IDBanco)
             Respuesta = DialogResult.Yes
             Pulsar(Banco.btnBotones, "Eliminar")
             Assert.Contains("Atencion: El banco tiene cuentas bancarias, no se puede eliminar!", Mensajes)

@@ -14,21 +14,15 @@ Public Class DeliveryTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         CerrarFormularios()
-        For Each ID In Tickets
-            Ejecutar("Delete From DetalleTicket Where IDTransaccion=@ID", New SqlParameter("@ID", ID))
-            Ejecutar("Delete From Ticket Where IDTransaccion=@ID", New SqlParameter("@ID", ID))
-        Next
+        Tickets.ForEach(AddressOf BorrarTicket)
         Ejecutar("Delete From Delivery Where IDEntidad=1 And Nombres=@N", New SqlParameter("@N", Nombre))
     End Sub
 
     ''' <summary>Un ticket nuevo de la caja abierta de esta terminal, del cliente 3 (con direccion), con una linea del producto 2.</summary>
     Private Function Ticket() As Integer
-        AsegurarCaja()
-        Dim Caja = New SqlParameter("@C", Valor("Select IDTransaccion From Caja Where IDEntidad=1 And IDTerminal=1 And Cerrado=0"))
-        Dim ID As Integer = New CSistema().ExecuteToDataTable("Exec SpTicket @IDEntidad=1, @IDTransaccionCaja=@C, @Operacion='INS', @IDUsuario=1", {Caja}).Rows(0)(2)
+        Dim ID = TicketDeCaja(2)
         Tickets.Add(ID)
         Ejecutar("Update Ticket Set IDCliente=3 Where IDTransaccion=@ID", New SqlParameter("@ID", ID))
-        Ejecutar("Exec SpDetalleTicket @IDEntidad=1, @IDTransaccion=@ID, @IDProducto=2, @Cantidad=1, @Operacion='INS', @IDUsuario=1", New SqlParameter("@ID", ID))
         Return ID
     End Function
 
@@ -45,7 +39,7 @@ Public Class DeliveryTests
         frm.txtNombres.EditValue = Nombre
         Pulsar(frm.btnBotones, "Guardar")
         Dim ID As Integer = Valor("Select ID From VDelivery Where IDEntidad=1 And Nombres=@N", New SqlParameter("@N", Nombre))
-        frm.dgv.FocusedRowHandle = Enumerable.Range(0, frm.dgv.RowCount).Single(Function(i) frm.dgv.GetRowCellValue(i, "ID") = ID)
+        frm.dgv.FocusedRowHandle = BuscarFila(frm.dgv, "ID", ID)
         Respuesta = DialogResult.Yes
         Pulsar(frm.btnBotones, "Eliminar")
         Assert.Equal(0, Valor("Select Count(*) From VDelivery Where IDEntidad=1 And ID=@ID", New SqlParameter("@ID", ID)))
@@ -78,11 +72,11 @@ Public Class DeliveryTests
         Dim ID = Ticket()
         Dim frm As New frmDeliveryAsignacion With {.IDTransaccionCaja = Valor("Select IDTransaccionCaja From Ticket Where IDTransaccion=@ID", New SqlParameter("@ID", ID))}
         frm.Show()
-        frm.dgvPendiente.SetRowCellValue(Enumerable.Range(0, frm.dgvPendiente.RowCount).Single(Function(i) frm.dgvPendiente.GetRowCellValue(i, "IDTransaccion") = ID), "Sel", True)
+        frm.dgvPendiente.SetRowCellValue(BuscarFila(frm.dgvPendiente, "IDTransaccion", ID), "Sel", True)
         frm.cbxDelivery.EditValue = 1
         frm.Asignar()
         Assert.Equal(1, Repartidor(ID))
-        frm.dgvAsignados.SetRowCellValue(Enumerable.Range(0, frm.dgvAsignados.RowCount).Single(Function(i) frm.dgvAsignados.GetRowCellValue(i, "IDTransaccion") = ID), "Sel", True)
+        frm.dgvAsignados.SetRowCellValue(BuscarFila(frm.dgvAsignados, "IDTransaccion", ID), "Sel", True)
         frm.Liberar()
         Assert.Equal(DBNull.Value, Repartidor(ID))
     End Sub

@@ -40,7 +40,7 @@ Public Class DocumentoElectronicoTests
     Private Function Consola(Venta As Integer) As frmFacturacionElectronica
         Dim c As New frmFacturacionElectronica
         c.Show()
-        c.dgvComprobante.FocusedRowHandle = Enumerable.Range(0, c.dgvComprobante.RowCount).Single(Function(i) CInt(c.dgvComprobante.GetRowCellValue(i, "IDTransaccion")) = Venta)
+        c.dgvComprobante.FocusedRowHandle = BuscarFila(c.dgvComprobante, "IDTransaccion", Venta)
         Return c
     End Function
 

@@ -64,6 +64,11 @@ Public Module Entorno
         End Using
     End Function
 
+    ''' <summary>La unica fila de la grilla cuyo campo tiene ese dato (las celdas vacias no cuentan).</summary>
+    Public Function BuscarFila(Grilla As DevExpress.XtraGrid.Views.Base.ColumnView, Campo As String, Dato As Object) As Integer
+        Return Enumerable.Range(0, Grilla.RowCount).Single(Function(i) Not IsDBNull(Grilla.GetRowCellValue(i, Campo)) AndAlso Grilla.GetRowCellValue(i, Campo) = Dato)
+    End Function
+
     ''' <summary>Pulsa el boton de ese titulo de un panel de botones (WindowsUIButtonPanel).</summary>
     Public Sub Pulsar(Panel As Object, Titulo As String)
         Panel.GetType.GetMethod("OnButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Panel, {New DevExpress.XtraBars.Docking2010.ButtonEventArgs(Panel.Buttons(Titulo))})

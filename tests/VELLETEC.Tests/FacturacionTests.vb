@@ -43,7 +43,7 @@ Public Class FacturacionTests
         ' frmTicketVenta abre el selector de timbrados al cargarse: se atiende cuando ya se eligio el timbrado.
         AlAbrir("frmTimbradoSeleccionar", Sub(f)
                                               Dim t = DirectCast(f, frmTimbradoSeleccionar)
-                                              t.dgv.FocusedRowHandle = Enumerable.Range(0, t.dgv.RowCount).Single(Function(i) CInt(t.dgv.GetRowCellValue(i, "ID")) = 1)
+                                              t.dgv.FocusedRowHandle = BuscarFila(t.dgv, "ID", 1)
                                               AlAbrir("frmTicketVenta", Sub(g)
                                                                             Dim v = DirectCast(g, frmTicketVenta)
                                                                             Assert.Equal("12345678", v.txtTimbrado.EditValue)
@@ -128,7 +128,7 @@ Public Class FacturacionTests
         Respuesta = DialogResult.Yes
         AlAbrir("frmTimbradoSeleccionar", Sub(f)
                                               Dim t = DirectCast(f, frmTimbradoSeleccionar)
-                                              t.dgv.FocusedRowHandle = Enumerable.Range(0, t.dgv.RowCount).Single(Function(i) CInt(t.dgv.GetRowCellValue(i, "ID")) = 3)
+                                              t.dgv.FocusedRowHandle = BuscarFila(t.dgv, "ID", 3)
                                               Pulsar(t.WindowsUIButtonPanel1, "Aceptar")
                                           End Sub)
         AlAbrir("frmNotaCredito", Sub(f)
@@ -183,7 +183,7 @@ Public Class FacturacionTests
         Pulsar(t.btnBotones, "Guardar")
         Assert.Equal("PRB", Valor("Select Codigo From VTipoComprobante Where IDEntidad=1 And Descripcion=@N", New SqlParameter("@N", Nombre)))
         ' La lista vuelve a la primera fila al guardar: se elige la propia, como el usuario, antes de eliminar.
-        t.dgv.FocusedRowHandle = Enumerable.Range(0, t.dgv.RowCount).Single(Function(i) t.dgv.GetRowCellValue(i, "Descripcion") = Nombre)
+        t.dgv.FocusedRowHandle = BuscarFila(t.dgv, "Descripcion", Nombre)
         Dim Total = CInt(Valor("Select Count(*) From TipoComprobante Where IDEntidad=1"))
         Respuesta = DialogResult.Yes
         Pulsar(t.btnBotones, "Eliminar")

@@ -29,7 +29,7 @@ Public Class HerramientasTests
         Try
             Dim frm As New frmNotificaciones
             frm.Show()
-            Dim Fila = Enumerable.Range(0, frm.dgv.RowCount).Single(Function(i) frm.dgv.GetRowCellValue(i, "Producto") = Descripcion)
+            Dim Fila = BuscarFila(frm.dgv, "Producto", Descripcion)
             Assert.Equal("SIN EXISTENCIA", frm.dgv.GetRowCellValue(Fila, "Notificacion"))
         Finally
             Ejecutar("Delete From ExistenciaDeposito Where IDEntidad=1 And IDProducto=@ID", New SqlParameter("@ID", ID))

@@ -146,7 +146,7 @@ Public Class ProductoTests
         frm.txtDescripcion.EditValue = Nombre
         Pulsar(frm.btnBotones, "Guardar")
         Assert.Equal(1, Valor("Select Count(*) From VTipoProducto Where IDEntidad=1 And Descripcion=@N", New SqlParameter("@N", Nombre)))
-        frm.dgv.FocusedRowHandle = Enumerable.Range(0, frm.dgv.RowCount).Single(Function(i) frm.dgv.GetRowCellValue(i, "ID") = 1)
+        frm.dgv.FocusedRowHandle = BuscarFila(frm.dgv, "ID", 1)
         Respuesta = DialogResult.Yes
         Pulsar(frm.btnBotones, "Eliminar")
         Assert.Contains("Atencion: La clasificacion esta asignada a productos, no se puede eliminar!", Mensajes)
@@ -172,7 +172,7 @@ Public Class ProductoTests
         Dim ID = Producto()
         Dim frm As New frmProductoListaPrecio
         frm.Show()
-        Dim Fila = Enumerable.Range(0, frm.dgv.RowCount).Single(Function(i) frm.dgv.GetRowCellValue(i, "IDProducto") = ID)
+        Dim Fila = BuscarFila(frm.dgv, "IDProducto", ID)
         frm.dgv.FocusedRowHandle = Fila
         frm.dgv.FocusedColumn = frm.dgv.Columns("1")
         frm.dgv.SetRowCellValue(Fila, "1", 5800D)
@@ -189,7 +189,7 @@ Public Class ProductoTests
         frm.txtDescripcion.EditValue = Nombre
         Pulsar(frm.btnBotones, "Guardar")
         Dim ID As Integer = Valor("Select ID From VListaPrecio Where IDEntidad=1 And Descripcion=@N", New SqlParameter("@N", Nombre))
-        frm.dgv.FocusedRowHandle = Enumerable.Range(0, frm.dgv.RowCount).Single(Function(i) frm.dgv.GetRowCellValue(i, "ID") = ID)
+        frm.dgv.FocusedRowHandle = BuscarFila(frm.dgv, "ID", ID)
         Respuesta = DialogResult.Yes
         Pulsar(frm.btnBotones, "Eliminar")
         Assert.Equal(0, Valor("Select Count(*) From VListaPrecio Where IDEntidad=1 And ID=@ID", New SqlParameter("@ID", ID)))
@@ -201,7 +201,7 @@ Public Class ProductoTests
         Dim ID = Producto()
         Dim frm As New frmClasificacionesProducto
         frm.Show()
-        frm.dgvProducto.SetRowCellValue(Enumerable.Range(0, frm.dgvProducto.RowCount).Single(Function(i) frm.dgvProducto.GetRowCellValue(i, "ID") = ID), "Sel", True)
+        frm.dgvProducto.SetRowCellValue(BuscarFila(frm.dgvProducto, "ID", ID), "Sel", True)
         frm.lbClasificacion1.SelectedValue = 2
         frm.Asociar()
         Assert.Equal(2, Valor("Select IDTipoProducto From VProducto Where IDEntidad=1 And ID=@ID", New SqlParameter("@ID", ID)))
@@ -214,7 +214,7 @@ Public Class ProductoTests
         frm.Show()
         frm.txtComplemento.EditValue = Nombre
         frm.AgregarComplemento()
-        frm.dgvComplemento.FocusedRowHandle = Enumerable.Range(0, frm.dgvComplemento.RowCount).Single(Function(i) frm.dgvComplemento.GetRowCellValue(i, "Descripcion") = Nombre)
+        frm.dgvComplemento.FocusedRowHandle = BuscarFila(frm.dgvComplemento, "Descripcion", Nombre)
         frm.txtDetalleComplemento.EditValue = "KETCHUP"
         frm.AgregarDetalle()
         Assert.Equal("KETCHUP", frm.dgvDetalleComplemento.GetRowCellValue(0, "Descripcion"))

@@ -111,7 +111,7 @@ Public Class ReporteTests
     Public Sub ExistenciaEnDepositoPorProducto()
         Dim ocx = Abrir(Of ocxReporteExistenciaDeposito)()
         ocx.btnActualizar.PerformClick()
-        Dim Fila = Enumerable.Range(0, ocx.dgv.RowCount).Single(Function(i) CInt(ocx.dgv.GetRowCellValue(i, "IDProducto")) = 4)
+        Dim Fila = BuscarFila(ocx.dgv, "IDProducto", 4)
         Assert.Equal(CDec(Valor("Select Sum(Entrada - Salida) From MovimientoExistencia Where IDEntidad=1 And IDProducto=4 And IDDeposito=1")), CDec(ocx.dgv.GetRowCellValue(Fila, "Existencia")))
     End Sub
 
@@ -146,7 +146,7 @@ Public Class ReporteTests
         Dim ocx = Abrir(Of ocxListaPrecioProducto)()
         ocx.cbxListaPrecio.EditValue = 1
         Assert.Equal(CInt(Valor("Select Count(*) From VProductoListaPrecio Where IDEntidad=1 And IDListaPrecio=1")), ocx.dgv.RowCount)
-        Dim Fila = Enumerable.Range(0, ocx.dgv.RowCount).Single(Function(i) ocx.dgv.GetRowCellValue(i, "Referencia") = "00004")
+        Dim Fila = BuscarFila(ocx.dgv, "Referencia", "00004")
         Assert.Equal(CDec(Valor("Select Precio From VProductoListaPrecio Where IDEntidad=1 And IDListaPrecio=1 And IDProducto=4")), CDec(ocx.dgv.GetRowCellValue(Fila, "Precio")))
     End Sub
 
@@ -183,7 +183,7 @@ Public Class ReporteTests
             Dim ocx = Abrir(Of ocxReporteListadoRecibo)()
             Periodo(ocx.txtDesde, ocx.txtHasta)
             ocx.btnActualizar.PerformClick()
-            Dim Fila = Enumerable.Range(0, ocx.dgv.RowCount).Single(Function(i) CInt(ocx.dgv.GetRowCellValue(i, "Numero")) = 990011)
+            Dim Fila = BuscarFila(ocx.dgv, "Numero", 990011)
             Assert.Equal("COMERCIAL EJEMPLO S.A.", ocx.dgv.GetRowCellValue(Fila, "Grupo1"))
             Assert.Equal(15000D, CDec(ocx.dgv.GetRowCellValue(Fila, "Importe")))
         Finally
@@ -324,7 +324,7 @@ Public Class ReporteTests
         Periodo(ocx.txtDesdeCompras, ocx.txtHastaCompras)
         Periodo(ocx.txtDesdeVentas, ocx.txtHastaVentas)
         ocx.rdbAgrupado.Checked = True
-        Dim Fila = Enumerable.Range(0, ocx.dgv.RowCount).Single(Function(i) ocx.dgv.GetRowCellValue(i, "Grupo1") = "ARROZ 1 KG")
+        Dim Fila = BuscarFila(ocx.dgv, "Grupo1", "ARROZ 1 KG")
         Assert.Equal(EnPeriodo("Select Sum(Entrada) From VCompraVentaProducto Where IDEntidad=1 And IDProducto=4 And Fecha >= @D And Fecha < @H"), CDec(ocx.dgv.GetRowCellValue(Fila, "Entrada")))
         Assert.Equal(EnPeriodo("Select Sum(Salida) From VCompraVentaProducto Where IDEntidad=1 And IDProducto=4 And Fecha >= @D And Fecha < @H"), CDec(ocx.dgv.GetRowCellValue(Fila, "Salida")))
     End Sub
@@ -374,7 +374,7 @@ Public Class ReporteTests
         Try
             ocx.cbxDeposito.EditValue = 1
             ocx.btnActualizar.PerformClick()
-            Dim Fila = Enumerable.Range(0, ocx.dgv.RowCount).Single(Function(i) CInt(ocx.dgv.GetRowCellValue(i, "IDProducto")) = 3)
+            Dim Fila = BuscarFila(ocx.dgv, "IDProducto", 3)
             Dim Vendido = CDec(Valor("Select Sum(Salida - Entrada) From MovimientoExistencia Where IDEntidad=1 And IDDeposito=1 And IDProducto=3 And Operacion='VENTA' And Fecha >= @D", New SqlParameter("@D", Today.AddMonths(-3))))
             Assert.Equal(Vendido, CDec(ocx.dgv.GetRowCellValue(Fila, "Venta")))
             Assert.Equal(Vendido - Math.Max(0, Existencia), CDec(ocx.dgv.GetRowCellValue(Fila, "Sugerido")))
@@ -419,7 +419,7 @@ Public Class ReporteTests
         Dim ocx = Abrir(Of ocxReporteResumenCaja)()
         ocx.txtAño.EditValue = Dia.Year
         BotonDelMes(ocx.btnEnero, ocx.btnFebrero, ocx.btnMarzo, ocx.btnAbril, ocx.btnMayo, ocx.btnJunio, ocx.btnJulio, ocx.btnAgosto, ocx.btnSeptiembre, ocx.btnOctubre, ocx.btnNoviembre, ocx.btnDiciembre).PerformClick()
-        Dim Fila = Enumerable.Range(0, ocx.dgv.RowCount).Single(Function(i) ocx.dgv.GetRowCellValue(i, "Caja") = "CAJ-000001")
+        Dim Fila = BuscarFila(ocx.dgv, "Caja", "CAJ-000001")
         Const Caja = "(Select IDTransaccion From Caja Where IDEntidad=1 And Numero=1)"
         Assert.Equal(CDec(Valor("Select Sum(Importe) From FormaPago Where IDTransaccionCaja=" & Caja & " And Tipo='EFECTIVO' And Anulado=0")), CDec(ocx.dgv.GetRowCellValue(Fila, "Efectivo")))
         Assert.Equal(CDec(Valor("Select Sum(Total) From MovimientoCaja Where IDTransaccionCaja=" & Caja & " And Egreso=1 And Anulado=0")), CDec(ocx.dgv.GetRowCellValue(Fila, "Salidas")))

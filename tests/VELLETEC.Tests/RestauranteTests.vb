@@ -16,10 +16,7 @@ Public Class RestauranteTests
     Public Sub Dispose() Implements IDisposable.Dispose
         CerrarFormularios()
         vgConfiguracionesTPV("KDSActivado") = False
-        For Each ID In Tickets
-            Ejecutar("Delete From DetalleTicket Where IDTransaccion=@ID", New SqlParameter("@ID", ID))
-            Ejecutar("Delete From Ticket Where IDTransaccion=@ID", New SqlParameter("@ID", ID))
-        Next
+        Tickets.ForEach(AddressOf BorrarTicket)
         Ejecutar("Delete From Mesa Where IDEntidad=1 And IDSalon In (Select IDSalon From Salon Where IDEntidad=1 And Descripcion=@N)", New SqlParameter("@N", Nombre))
         Ejecutar("Delete From Salon Where IDEntidad=1 And Descripcion=@N", New SqlParameter("@N", Nombre))
         For Each Fila As DataRow In New CSistema().ExecuteToDataTable("Select ID From Producto Where IDEntidad=1 And Descripcion=@N", {New SqlParameter("@N", Nombre)}).Rows
@@ -29,11 +26,8 @@ Public Class RestauranteTests
 
     ''' <summary>Un ticket nuevo de la caja abierta de esta terminal, con una linea del producto dado.</summary>
     Private Function Ticket(IDProducto As Integer) As Integer
-        AsegurarCaja()
-        Dim Caja = New SqlParameter("@C", Valor("Select IDTransaccion From Caja Where IDEntidad=1 And IDTerminal=1 And Cerrado=0"))
-        Dim ID As Integer = New CSistema().ExecuteToDataTable("Exec SpTicket @IDEntidad=1, @IDTransaccionCaja=@C, @Operacion='INS', @IDUsuario=1", {Caja}).Rows(0)(2)
+        Dim ID = TicketDeCaja(IDProducto)
         Tickets.Add(ID)
-        Ejecutar("Exec SpDetalleTicket @IDEntidad=1, @IDTransaccion=@ID, @IDProducto=@P, @Cantidad=1, @Operacion='INS', @IDUsuario=1", New SqlParameter("@ID", ID), New SqlParameter("@P", IDProducto))
         Return ID
     End Function
 

@@ -13,6 +13,20 @@ Public Module PantallaVenta
         Call New CArchivoInicio().IniWrite(VGArchivoINI, "FORMATO IMPRESION", "SELECCIONADO", "1")
     End Sub
 
+    ''' <summary>Un ticket nuevo de la caja abierta de esta terminal, con una linea del producto dado.</summary>
+    Public Function TicketDeCaja(IDProducto As Integer) As Integer
+        AsegurarCaja()
+        Dim Caja = New SqlParameter("@C", Valor("Select IDTransaccion From Caja Where IDEntidad=1 And IDTerminal=1 And Cerrado=0"))
+        Dim ID As Integer = New CSistema().ExecuteToDataTable("Exec SpTicket @IDEntidad=1, @IDTransaccionCaja=@C, @Operacion='INS', @IDUsuario=1", {Caja}).Rows(0)(2)
+        Ejecutar("Exec SpDetalleTicket @IDEntidad=1, @IDTransaccion=@ID, @IDProducto=@P, @Cantidad=1, @Operacion='INS', @IDUsuario=1", New SqlParameter("@ID", ID), New SqlParameter("@P", IDProducto))
+        Return ID
+    End Function
+
+    Public Sub BorrarTicket(ID As Integer)
+        Ejecutar("Delete From DetalleTicket Where IDTransaccion=@ID", New SqlParameter("@ID", ID))
+        Ejecutar("Delete From Ticket Where IDTransaccion=@ID", New SqlParameter("@ID", ID))
+    End Sub
+
     ''' <summary>Entra a la caja de la terminal desde el menu principal y empieza un ticket.</summary>
     Public Function AbrirVenta() As frmTicket
         AsegurarCaja()
@@ -161,7 +175,7 @@ Public Class VentaTests
         AlAbrir("frmTicketRecuperar", Sub(f) Pulsar(DirectCast(f, frmTicketRecuperar).btnOpciones, "Presupuesto"))
         AlAbrir("frmTicketPresupuesto", Sub(f)
                                                  Dim p = DirectCast(f, frmTicketPresupuesto).dgvPresupuesto
-                                                 p.FocusedRowHandle = Enumerable.Range(0, p.RowCount).Single(Function(i) CInt(p.GetRowCellValue(i, "IDTransaccion")) = ID)
+                                                 p.FocusedRowHandle = BuscarFila(p, "IDTransaccion", ID)
                                                  DirectCast(f, frmTicketPresupuesto).Seleccionar()
                                              End Sub)
         frm.OcxTicket1.btnTicket.PerformClick()
@@ -221,7 +235,7 @@ Public Class VentaTests
     Public Sub ListaDePrecioElegidaPasaAlTicketYALosProductos()
         AlAbrir("frmListaPrecioSeleccionar", Sub(f)
                                                       Dim l = DirectCast(f, frmListaPrecioSeleccionar)
-                                                      l.dgv.FocusedRowHandle = Enumerable.Range(0, l.dgv.RowCount).Single(Function(i) l.dgv.GetRowCellValue(i, "Descripcion").ToString = "MAYORISTA")
+                                                      l.dgv.FocusedRowHandle = BuscarFila(l.dgv, "Descripcion", "MAYORISTA")
                                                       l.btnAceptar.PerformClick()
                                                   End Sub)
         frm.OcxTicket1.btnListaPrecio.PerformClick()
@@ -284,7 +298,7 @@ Public Class VentaTests
         CType(Mosaicos.flpProductos.Controls(1), ocxProducto).Seleccionar()
         AlAbrir("frmSeleccionarClasificacion1", Sub(f)
                                                          Dim c = DirectCast(f, frmSeleccionarClasificacion1)
-                                                         c.dgv.FocusedRowHandle = Enumerable.Range(0, c.dgv.RowCount).Single(Function(i) c.dgv.GetRowCellValue(i, "ID").ToString = "2")
+                                                         c.dgv.FocusedRowHandle = BuscarFila(c.dgv, "ID", 2)
                                                          c.Seleccionar()
                                                      End Sub)
         Mosaicos.btnClasificacion1.PerformClick()
@@ -392,7 +406,7 @@ Public Class VentaTests
         Dim Devolver = 1
         AlAbrir("frmNotaCreditoSeleccionarFactura", Sub(f)
                                                         Dim s = DirectCast(f, frmNotaCreditoSeleccionarFactura)
-                                                        s.dgv.FocusedRowHandle = Enumerable.Range(0, s.dgv.RowCount).Single(Function(i) s.dgv.GetRowCellValue(i, "IDTransaccion") = Compra)
+                                                        s.dgv.FocusedRowHandle = BuscarFila(s.dgv, "IDTransaccion", Compra)
                                                         s.SeleccionarRegistro()
                                                     End Sub)
         AlAbrir("frmDevolucion", Sub(f)
@@ -432,7 +446,7 @@ Public Class VentaTests
                                    End Sub)
         AlAbrir("frmTicketCredito", Sub(f)
                                         Dim c = DirectCast(f, frmTicketCredito)
-                                        c.dgv.SetRowCellValue(Enumerable.Range(0, c.dgv.RowCount).Single(Function(i) c.dgv.GetRowCellValue(i, "IDTransaccion") = ID), "Sel", True)
+                                        c.dgv.SetRowCellValue(BuscarFila(c.dgv, "IDTransaccion", ID), "Sel", True)
                                         c.btnAceptar.PerformClick()
                                     End Sub)
         Dim Total As Object = Nothing
@@ -453,7 +467,7 @@ Public Class VentaTests
                                                  Dim b = DirectCast(f, frmBuscarComprobante)
                                                  b.txtBusqueda.EditValue = "001-001-0000001"
                                                  b.Busqueda()
-                                                 b.dgv.FocusedRowHandle = Enumerable.Range(0, b.dgv.RowCount).Single(Function(i) CInt(b.dgv.GetRowCellValue(i, "IDTransaccion")) = 4)
+                                                 b.dgv.FocusedRowHandle = BuscarFila(b.dgv, "IDTransaccion", 4)
                                                  b.Seleccionar()
                                              End Sub)
         Dim Factura = 0
