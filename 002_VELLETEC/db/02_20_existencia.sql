@@ -375,8 +375,8 @@ BEGIN
     (SELECT CostoPromedio FROM Producto WHERE IDEntidad = p_IDEntidad AND ID = p_IDProducto), NULL, v_Fecha);
 END $$
 
--- frmInventario: one counted product. @Sistema is the quantity the screen sends for the product
--- (its count; @Conteo when a caller sends one); the stock before is kept in Sistema.
+-- frmInventario: one counted product. @Conteo is the quantity counted (without one, @Sistema, the
+-- figure the screen showed); the stock becomes it and the stock before is kept in Sistema.
 CREATE PROCEDURE SpDetalleInventario(p_IDEntidad INT, p_IDTransaccion INT, p_IDProducto INT, p_Sistema DECIMAL(18,3),
   p_Conteo DECIMAL(18,3), p_CostoUnitario DECIMAL(18,2), p_Operacion VARCHAR(50))
 BEGIN

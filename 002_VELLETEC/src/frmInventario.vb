@@ -364,6 +364,7 @@ Public Class frmInventario
             CSistema.ConcatenarParametro(SQL, "@IDTransaccion", IDTransaccion, False)
             CSistema.ConcatenarParametro(SQL, "@IDProducto", oRow("IdProducto").ToString, False)
             CSistema.ConcatenarParametro(SQL, "@Sistema", CSistema.FormatoNumeroBaseDatos(oRow("Sistema"), False, 2), False)
+            CSistema.ConcatenarParametro(SQL, "@Conteo", CSistema.FormatoNumeroBaseDatos(oRow("Conteo").ToString, False, 2), False)
             CSistema.ConcatenarParametro(SQL, "@CostoUnitario", CSistema.FormatoNumeroBaseDatos(oRow("CostoUnitario").ToString, False, 2), False)
             CSistema.ConcatenarParametro(SQL, "@Operacion", "INS", False)
 
@@ -387,9 +388,11 @@ Public Class frmInventario
         If vNuevo = True Then
             OcxCodigoBarra2.SoloLectura = False
             btnOpcionesDetalles.Enabled = True
+            CSistema.DataGridColumnasEditables(dgvProducto, {"Conteo"})
         Else
             OcxCodigoBarra2.SoloLectura = True
             btnOpcionesDetalles.Enabled = False
+            dgvProducto.OptionsBehavior.Editable = False
         End If
 
     End Sub
@@ -620,6 +623,12 @@ Public Class frmInventario
             Guardar(CSistema.NUMOperacionesRegistro.UPD)
         End If
 
+    End Sub
+
+    Private Sub btnProcesar_Click(sender As Object, e As EventArgs) Handles btnProcesar.Click
+        If vNuevo = True Then
+            Guardar(CSistema.NUMOperacionesRegistro.INS)
+        End If
     End Sub
 
     Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles btnSalir.Click

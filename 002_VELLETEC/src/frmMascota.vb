@@ -88,6 +88,7 @@ Public Class frmMascota
             CSistema.CargarRowEnControl(dRow, "Hembra", rdbSexo, 1)
             CSistema.CargarRowEnControl(dRow, "Fallecido", chkFallecido, False)
             CSistema.CargarRowEnControl(dRow, "FechaFallecido", txtFechaFallecido, False)
+            CSistema.CargarRowEnControl(dRow, "Observacion", txtObservacion, False)
 
             'Si no se tiene una Raza o Cliente, se marca como Nulo
             If cbxRaza.EditValue = 0 Then

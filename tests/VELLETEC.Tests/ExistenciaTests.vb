@@ -90,23 +90,27 @@ Public Class ExistenciaTests
 
     'STK-02, STK-03
     <Fact>
-    Public Sub InventarioGuardadoSeListaEnLosDelDia()
+    Public Sub InventarioProcesadoDejaElConteoYSeListaEnLosDelDia()
         Dim Antes = Existencia()
-        Dim frm As New frmInventario
-        frm.Show()
-        frm.Nuevo()
-        frm.cbxDepositoSalida.EditValue = 1
-        frm.txtObservacion.EditValue = Observacion
-        frm.OcxCodigoBarra2.txtCodigo.EditValue = "7840001000042"
-        frm.OcxCodigoBarra2.Buscar()
-        frm.Guardar(CSistema.NUMOperacionesRegistro.INS)
-        Assert.True(frm.Procesado)
-        Assert.Equal(Antes, CDec(Valor("Select Sistema From VDetalleInventario Where IDEntidad=1 And IDTransaccion=@ID And IDProducto=4", New SqlParameter("@ID", frm.IDTransaccion))))
-        Assert.Equal(Antes, Existencia())
+        Dim ID As Integer
+        Dialogos.Add("frmInventario", Sub(f)
+                                          Dim frm = DirectCast(f, frmInventario)
+                                          frm.btnNuevo.PerformClick()
+                                          frm.cbxDepositoSalida.EditValue = 1
+                                          frm.txtObservacion.EditValue = Observacion
+                                          frm.OcxCodigoBarra2.txtCodigo.EditValue = "7840001000042"
+                                          frm.OcxCodigoBarra2.Buscar()
+                                          frm.dgvProducto.SetRowCellValue(0, "Conteo", 7D)
+                                          frm.btnProcesar.PerformClick()
+                                          ID = frm.IDTransaccion
+                                          frm.Close()
+                                      End Sub)
         Dim Lista As New frmInventario2
         Lista.Show()
-        Lista.btnRegistrosDelDia.PerformClick()
-        Assert.Contains(Enumerable.Range(0, Lista.dgv.RowCount), Function(i) Lista.dgv.GetRowCellValue(i, "IDTransaccion") = frm.IDTransaccion)
+        Lista.btnAgregar.PerformClick()
+        Assert.Equal(7D, Existencia())
+        Assert.Equal(Antes, CDec(Valor("Select Sistema From DetalleInventario Where IDEntidad=1 And IDTransaccion=@ID And IDProducto=4", New SqlParameter("@ID", ID))))
+        Assert.Equal(7D, CDec(Lista.dgv.GetRowCellValue(BuscarFila(Lista.dgv, "IDTransaccion", ID), "Conteo")))
     End Sub
 
     'STK-04

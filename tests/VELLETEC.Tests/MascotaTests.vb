@@ -24,6 +24,7 @@ Public Class MascotaTests
                                        frmM.txtNombre.EditValue = Nombre
                                        frmM.cbxCliente.EditValue = 2
                                        frmM.cbxRaza.EditValue = 1
+                                       frmM.txtObservacion.EditValue = "ALERGICO"
                                        frmM.btnAceptar.PerformClick()
                                    End Sub)
         Dim frm As New frmMascotaSeleccionar
@@ -33,6 +34,10 @@ Public Class MascotaTests
         frm.Busqueda()
         Assert.Equal("JUAN PEREZ", frm.dgv.GetRowCellValue(0, "RazonSocial"))
         Assert.NotEqual(0, CInt(frm.dgv.GetRowCellValue(0, "ID")))
+        ' Editada sin tocar la observacion, la conserva.
+        Dialogos("frmMascota") = Sub(f) DirectCast(f, frmMascota).btnAceptar.PerformClick()
+        frm.Editar()
+        Assert.Equal("ALERGICO", Valor("Select Observacion From Mascota Where IDEntidad=1 And Nombre=@N", New SqlParameter("@N", Nombre)))
         Respuesta = DialogResult.Yes
         frm.Eliminar()
         Assert.Equal(0, Valor("Select Count(*) From VMascota Where IDEntidad=1 And Nombre=@N", New SqlParameter("@N", Nombre)))
