@@ -285,32 +285,37 @@ BEGIN
   END IF;
 END $$
 
--- ocxTicket.Generar / frmTicketPresupuesto: a new ticket of the register; returns its IDTransaccion.
+-- ocxTicket.Generar / frmTicketPresupuesto: a new ticket of the register (at table @IDMesa, if given);
+-- returns its IDTransaccion.
 CREATE PROCEDURE SpTicketGenerar(p_IDEntidad INT, p_IDSucursalOperacion INT, p_IDTransaccionCaja INT,
-  p_IDDepositoOperacion INT, p_IDOperacion INT, p_IDUsuario INT, p_IDSucursal INT, p_IDDeposito INT, p_IDTerminal INT)
+  p_IDDepositoOperacion INT, p_IDOperacion INT, p_IDUsuario INT, p_IDSucursal INT, p_IDDeposito INT, p_IDTerminal INT,
+  p_IDMesa INT)
 BEGIN
   DECLARE v_ID INT;
   DECLARE v_Mensaje VARCHAR(200);
   CALL SpTicketNuevo(p_IDEntidad, p_IDTransaccionCaja, IFNULL(p_IDSucursalOperacion, p_IDSucursal),
                      IFNULL(p_IDDepositoOperacion, p_IDDeposito), p_IDTerminal, p_IDUsuario, p_IDOperacion, v_ID, v_Mensaje);
+  UPDATE Ticket SET IDMesa = NULLIF(p_IDMesa, 0) WHERE IDTransaccion = v_ID;
   SELECT FBit(v_ID IS NOT NULL) AS Procesado, IFNULL(v_Mensaje, 'Ticket generado') AS Mensaje, IFNULL(v_ID, 0) AS IDTransaccion;
 END $$
 
 -- The ticket's operations: INS (a new ticket), OBSERVACION, LISTAPRECIO, FACTURAR (its sale, from
 -- frmTicketVenta), FACTURARVARIOS (a sale with no ticket yet) and FACTURARVARIOSDETALLE (a ticket
--- added to that sale as one line per tax, described by @DetalleVenta), ANULAR.
+-- added to that sale as one line per tax, described by @DetalleVenta), ANULAR, CAMBIAR (the ticket to
+-- table @IDMesa) and UNIR (the ticket's lines into the open ticket of table @IDMesa; it leaves its table).
 CREATE PROCEDURE SpTicket(p_IDEntidad INT, p_IDTransaccion INT, p_IDTransaccionCaja INT, p_Operacion VARCHAR(50),
   p_Observacion VARCHAR(500), p_IDOperacion INT, p_IDUsuario INT, p_IDSucursal INT, p_IDDeposito INT, p_IDTerminal INT,
   p_IDTransaccionVenta INT, p_DetalleVenta VARCHAR(500), p_IDCliente INT, p_IDPuntoExpedicion INT, p_NroComprobante INT,
   p_Telefono VARCHAR(100), p_Direccion VARCHAR(200), p_Email VARCHAR(200), p_FechaVencimiento DATETIME, p_Credito TINYINT,
   p_IDMonedaSistema INT, p_Cotizacion DECIMAL(18,4), p_IDSucursalOperacion INT, p_IDDepositoOperacion INT,
-  p_IDListaPrecio INT)
+  p_IDListaPrecio INT, p_IDMesa INT)
 BEGIN
   DECLARE v_Procesado BIT(1) DEFAULT 0;
   DECLARE v_Mensaje VARCHAR(200);
   DECLARE v_Op VARCHAR(50) DEFAULT UPPER(TRIM(IFNULL(p_Operacion, '')));
   DECLARE v_Estado VARCHAR(20);
   DECLARE v_Venta INT DEFAULT NULL;
+  DECLARE v_Destino, v_Lineas INT;
   DECLARE v_Credito TINYINT;
   SET v_Estado = (SELECT FTicketEstado(Anulado, Facturado, Credito, Cancelado, Presupuesto) FROM Ticket
                   WHERE IDEntidad = p_IDEntidad AND IDTransaccion = p_IDTransaccion);
@@ -342,6 +347,15 @@ BEGIN
       CALL SpTicketAnularTicket(p_IDEntidad, p_IDTransaccion, p_Observacion, p_IDUsuario, v_Mensaje);
       IF v_Mensaje IS NOT NULL THEN LEAVE body; END IF;
       SET v_Mensaje = 'Ticket anulado';
+    ELSEIF v_Op = 'CAMBIAR' THEN
+      UPDATE Ticket SET IDMesa = p_IDMesa WHERE IDTransaccion = p_IDTransaccion;
+    ELSEIF v_Op = 'UNIR' THEN
+      SET v_Destino = (SELECT MAX(IDTransaccion) FROM VTicketMesa WHERE IDEntidad = p_IDEntidad AND IDMesa = p_IDMesa
+                       AND IDTransaccion <> p_IDTransaccion);
+      IF v_Destino IS NULL THEN SET v_Mensaje = 'La mesa no tiene ticket!'; LEAVE body; END IF;
+      SET v_Lineas = (SELECT IFNULL(MAX(ID), 0) FROM DetalleTicket WHERE IDTransaccion = v_Destino);
+      UPDATE DetalleTicket SET IDTransaccion = v_Destino, ID = ID + v_Lineas WHERE IDTransaccion = p_IDTransaccion;
+      UPDATE Ticket SET IDMesa = NULL WHERE IDTransaccion = p_IDTransaccion;
     ELSEIF v_Op IN ('FACTURAR', 'FACTURARVARIOS', 'FACTURARVARIOSDETALLE') THEN
       IF v_Estado = 'Facturado' THEN SET v_Mensaje = 'El ticket ya esta facturado!'; LEAVE body; END IF;
       IF v_Estado NOT IN ('Cancelado', 'Credito') THEN SET v_Mensaje = 'El ticket debe estar cobrado para facturarlo!'; LEAVE body; END IF;

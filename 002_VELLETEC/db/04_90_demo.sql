@@ -30,17 +30,17 @@ CALL SpCaja(1, 100000, 'Apertura demo', NULL, 'APERTURA', 4, 1, 1, 1, 1, NULL, N
 SET @caja = (SELECT MAX(IDTransaccion) FROM Caja WHERE IDEntidad = 1);
 
 -- Ticket 1: two colas, biscuits and rice, paid in cash and invoiced to Juan Perez.
-CALL SpTicketGenerar(1, 1, @caja, 1, 3, 1, 1, 1, 1);
+CALL SpTicketGenerar(1, 1, @caja, 1, 3, 1, 1, 1, 1, NULL);
 SET @t = (SELECT MAX(IDTransaccion) FROM Ticket WHERE IDEntidad = 1);
 CALL SpDetalleTicket(1, @t, 1, NULL, 2, 1, 'INS', 1, 1, 1, 1, NULL, 0, NULL, 0, 0, 0, NULL, NULL, NULL);
 CALL SpDetalleTicket(1, @t, 3, NULL, 1, 1, 'INS', 1, 1, 1, 1, NULL, 0, NULL, 0, 0, 0, NULL, NULL, NULL);
 CALL SpDetalleTicket(1, @t, 4, NULL, 1, 1, 'INS', 1, 1, 1, 1, NULL, 0, NULL, 0, 0, 0, NULL, NULL, NULL);
 CALL SpEfectivo(1, 'TICKET', @t, 29500, 50000, 3, 1, 1, 1, 1, NULL);
 CALL SpTicketCobrar(1, @t, @caja, 0, NULL, 'COBRAR', 3, 1, 1, 1, 1, NULL);
-CALL SpTicket(1, @t, @caja, 'FACTURAR', NULL, 3, 1, 1, 1, 1, NULL, NULL, 2, 1, NULL, NULL, NULL, NULL, NULL, 0, NULL, NULL, NULL, NULL, NULL);
+CALL SpTicket(1, @t, @caja, 'FACTURAR', NULL, 3, 1, 1, 1, 1, NULL, NULL, 2, 1, NULL, NULL, NULL, NULL, NULL, 0, NULL, NULL, NULL, NULL, NULL, NULL);
 
 -- Ticket 2: three waters paid by debit card, with a collection-point bill paid alongside.
-CALL SpTicketGenerar(1, 1, @caja, 1, 3, 1, 1, 1, 1);
+CALL SpTicketGenerar(1, 1, @caja, 1, 3, 1, 1, 1, 1, NULL);
 SET @t = (SELECT MAX(IDTransaccion) FROM Ticket WHERE IDEntidad = 1);
 CALL SpDetalleTicket(1, @t, 2, NULL, 3, 1, 'INS', 1, 1, 1, 1, NULL, 0, NULL, 0, 0, 0, NULL, NULL, NULL);
 CALL SpPagoTarjeta(1, 'TICKET', @t, 12000, 12000, 1, '778899', '', 3, 1, 1, 1, 1, NULL, NULL);
@@ -48,13 +48,13 @@ CALL SpTicketCobrar(1, @t, @caja, 0, NULL, 'COBRAR', 3, 1, 1, 1, 1, NULL);
 CALL SpBocaCobranza(1, 'INS', NULL, @t, @caja, 1, 'ANDE 123456', 85000, 1, 1);
 
 -- Ticket 3: half a kilo of cheese and two rice on the account of Comercial Ejemplo, invoiced on credit.
-CALL SpTicketGenerar(1, 1, @caja, 1, 3, 1, 1, 1, 1);
+CALL SpTicketGenerar(1, 1, @caja, 1, 3, 1, 1, 1, 1, NULL);
 SET @t = (SELECT MAX(IDTransaccion) FROM Ticket WHERE IDEntidad = 1);
 CALL SpTicketCliente(1, @t, 3, @caja, 3, 1, 1, 1, 1);
 CALL SpDetalleTicket(1, @t, 5, NULL, 0.5, 1, 'INS', 1, 1, 1, 1, NULL, 0, NULL, 0, 0, 0, NULL, NULL, NULL);
 CALL SpDetalleTicket(1, @t, 4, NULL, 2, 1, 'INS', 1, 1, 1, 1, NULL, 0, NULL, 0, 0, 0, NULL, NULL, NULL);
 CALL SpTicketCredito(1, @t, @caja, 3, 1, 1, 1, 1);
-CALL SpTicket(1, @t, @caja, 'FACTURAR', NULL, 3, 1, 1, 1, 1, NULL, NULL, 3, 1, NULL, NULL, NULL, NULL, NULL, 1, NULL, NULL, NULL, NULL, NULL);
+CALL SpTicket(1, @t, @caja, 'FACTURAR', NULL, 3, 1, 1, 1, 1, NULL, NULL, 3, 1, NULL, NULL, NULL, NULL, NULL, 1, NULL, NULL, NULL, NULL, NULL, NULL);
 
 -- 20,000 taken out of the drawer, then the register closed with what it should hold.
 CALL SpMovimientoCaja(1, NULL, NULL, NOW(), NULL, '', 1, 0, 'PROVEEDOR HIELO', 'Compra de hielo', 20000, 0, @caja, 'INS', 5, 1, 1, 1, 1);

@@ -65,7 +65,7 @@ Module MVariablesGlobales
 
     ''' <summary>
     ''' Members start at 1, so 0 is not a named licence type. The value is the licence's
-    ''' IDTipoLicencia; ESTANDAR, RESTAURANTE, SPA and VETERINARIA are other names of the first
+    ''' IDTipoLicencia; ESTANDAR, RESTAURANTE, PIZZERIA, SPA and VETERINARIA are other names of the first
     ''' types.
     ''' </summary>
     Enum ENUMLicenciaTipo
@@ -78,7 +78,7 @@ Module MVariablesGlobales
         SPA = SPAMASCOTA
         VETERINARIA = SPAMASCOTA
         SALON = 5
-        PIZZERIA = 6
+        PIZZERIA = RESTAURANT
         ComidaRapida = 7
         VentasComandado = 8
         clkRestauranteSaint = 9

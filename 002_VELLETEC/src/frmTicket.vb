@@ -202,11 +202,12 @@ Public Class frmTicket
     End Sub
 
     ''' <summary>
-    ''' A table with an open ticket shows that ticket.
+    ''' A table with an open ticket shows that ticket; a free table starts a new ticket at it.
     ''' </summary>
     Private Sub OcxTicketProducto1_MesaSeleccionada(IDMesa As Integer, Ticket As Integer) Handles OcxTicketProducto1.MesaSeleccionada
 
         If Ticket = 0 Then
+            OcxTicket1.Generar(IDMesa)
             Exit Sub
         End If
 

@@ -143,6 +143,93 @@ Public Class ocxMesas
 
     End Sub
 
+    ''' <summary>
+    ''' The tickets of the other picked tables join the ticket of the first picked table that has
+    ''' one.
+    ''' </summary>
+    Sub Unir()
+
+        Dim Destino As ocxMesa = Nothing
+
+        For Each ctr As Control In FlowLayoutPanel1.Controls
+
+            If ctr.GetType.Name = "ocxMesa" Then
+
+                Dim ctrm As ocxMesa = CType(ctr, ocxMesa)
+
+                If ctrm.Seleccionado And ctrm.Libre = False Then
+
+                    If Destino Is Nothing Then
+                        Destino = ctrm
+                    Else
+                        Mover("UNIR", ctrm.IDTransaccionTicket, Destino.IDMesa)
+                    End If
+
+                End If
+
+            End If
+
+        Next
+
+        ListarMesas()
+        ListarTicket()
+
+    End Sub
+
+    ''' <summary>
+    ''' The ticket of the picked table that has one moves to the picked free table.
+    ''' </summary>
+    Sub Cambiar()
+
+        Dim Origen As ocxMesa = Nothing
+        Dim Destino As ocxMesa = Nothing
+
+        For Each ctr As Control In FlowLayoutPanel1.Controls
+
+            If ctr.GetType.Name = "ocxMesa" Then
+
+                Dim ctrm As ocxMesa = CType(ctr, ocxMesa)
+
+                If ctrm.Seleccionado And ctrm.Libre Then
+                    Destino = ctrm
+                ElseIf ctrm.Seleccionado Then
+                    Origen = ctrm
+                End If
+
+            End If
+
+        Next
+
+        If Origen IsNot Nothing And Destino IsNot Nothing Then
+            Mover("CAMBIAR", Origen.IDTransaccionTicket, Destino.IDMesa)
+        End If
+
+        ListarMesas()
+        ListarTicket()
+
+    End Sub
+
+    ''' <summary>
+    ''' SpTicket's UNIR and CAMBIAR: the ticket goes into the ticket of table IDMesa, or to table IDMesa.
+    ''' </summary>
+    Sub Mover(ByVal Operacion As String, ByVal IDTransaccionTicket As Integer, ByVal IDMesa As Integer)
+
+        Dim SQL As String = "Exec SpTicket "
+        CSistema.ConcatenarParametro(SQL, "@Operacion", Operacion, False)
+        CSistema.ConcatenarParametro(SQL, "@IDTransaccion", IDTransaccionTicket, False)
+        CSistema.ConcatenarParametro(SQL, "@IDMesa", IDMesa, False)
+
+        Dim dRow As DataRow = Nothing
+        If CSistema.ExecuteToDataTable(dRow, SQL, "", 30) = False Then
+            Exit Sub
+        End If
+
+        If CBool(dRow("Procesado")) = False Then
+            MessageBox.Show(dRow("Mensaje").ToString, "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
+
+    End Sub
+
     Private Sub ocxMesas_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
     End Sub
@@ -166,10 +253,12 @@ Public Class ocxMesas
     End Sub
 
     Private Sub btnUnir_Click(sender As System.Object, e As System.EventArgs) Handles btnUnir.Click
+        Unir()
         RaiseEvent MesasCambiadas()
     End Sub
 
     Private Sub btnCambiar_Click(sender As System.Object, e As System.EventArgs) Handles btnCambiar.Click
+        Cambiar()
         RaiseEvent MesasCambiadas()
     End Sub
 End Class

@@ -305,9 +305,10 @@ Partial Public Class ocxTicket
     End Sub
 
     ''' <summary>
-    ''' Creates a new ticket through SpTicketGenerar and loads it on success.
+    ''' Creates a new ticket through SpTicketGenerar, at table IDMesa when one is given, and loads
+    ''' it on success.
     ''' </summary>
-    Sub Generar()
+    Sub Generar(Optional ByVal IDMesa As Integer = 0)
 
         'Armamos el SQL
         Dim SQL As String = "Exec SpTicketGenerar "
@@ -321,6 +322,7 @@ Partial Public Class ocxTicket
         CSistema.ConcatenarParametro(SQL, "@IDSucursal", vgIDSucursal, False)
         CSistema.ConcatenarParametro(SQL, "@IDDeposito", vgIDDeposito, False)
         CSistema.ConcatenarParametro(SQL, "@IDTerminal", vgIDTerminal, False)
+        CSistema.ConcatenarParametro(SQL, "@IDMesa", IDMesa, False)
 
         'Ejecutamos
         Dim oRow As DataRow = Nothing

@@ -278,6 +278,15 @@ Partial Public Class ocxTicket
     End Sub
 
     ''' <summary>
+    ''' Opens the table map of the sale screen's product panel.
+    ''' </summary>
+    Private Sub btnMesa_Click(sender As System.Object, e As System.EventArgs) Handles btnMesa.Click
+
+        frmTicket.OcxTicketProducto1.XtraTabControl1.SelectedTabPage = frmTicket.OcxTicketProducto1.xtpMesa
+
+    End Sub
+
+    ''' <summary>
     ''' This handler is the one wired to btnReportes. btnReportes_Click has no Handles clause.
     ''' </summary>
     Private Sub SimpleButton2_Click(sender As System.Object, e As System.EventArgs) Handles btnReportes.Click

@@ -7,6 +7,7 @@ Public Class RestauranteTests
 
     ReadOnly Nombre As String = "PRUEBA " & (Now.Ticks Mod 1000000000).ToString
     ReadOnly Tickets As New List(Of Integer)
+    ReadOnly Licencia As ENUMLicenciaTipo = vgLicenciaTipo
 
     Public Sub New()
         Preparar()
@@ -16,6 +17,7 @@ Public Class RestauranteTests
     Public Sub Dispose() Implements IDisposable.Dispose
         CerrarFormularios()
         vgConfiguracionesTPV("KDSActivado") = False
+        vgLicenciaTipo = Licencia
         Tickets.ForEach(AddressOf BorrarTicket)
         Ejecutar("Delete From Mesa Where IDEntidad=1 And IDSalon In (Select IDSalon From Salon Where IDEntidad=1 And Descripcion=@N)", New SqlParameter("@N", Nombre))
         Ejecutar("Delete From Salon Where IDEntidad=1 And Descripcion=@N", New SqlParameter("@N", Nombre))
@@ -57,18 +59,78 @@ Public Class RestauranteTests
 
     'RES-02
     <Fact>
-    Public Sub MapaDeMesasMuestraLaMesaOcupadaPorSuTicket()
-        Dim ID = Ticket(2)
-        Ejecutar("Update Ticket Set IDMesa=1 Where IDTransaccion=@ID", New SqlParameter("@ID", ID))
-        Dim Mapa As New ocxMesas
-        Mapa.ListarMesas()
-        Mapa.ListarTicket()
-        Dim Mesas = Mapa.FlowLayoutPanel1.Controls.OfType(Of ocxMesa).ToList
-        Assert.Equal(CInt(Valor("Select Count(*) From VMesa Where IDEntidad=1")), Mesas.Count)
-        Dim Mesa1 = Mesas.Single(Function(m) m.IDMesa = 1)
-        Assert.False(Mesa1.Libre)
-        Assert.Equal(ID, Mesa1.IDTransaccionTicket)
+    Public Sub TicketDeMesaSeCambiaSeUneYSeLibera()
+        Dim frm = VentaConMesas()
+        Dim Mapa = frm.OcxTicketProducto1.OcxMesas1
+        frm.OcxTicket1.btnMesa.PerformClick()
+        Assert.Same(frm.OcxTicketProducto1.xtpMesa, frm.OcxTicketProducto1.XtraTabControl1.SelectedTabPage)
+        Dim Uno = TocarMesa(frm, 1)
+        Escanear(frm, "7840001000042")
+        Assert.Equal("1:" & Uno, Ocupadas())
+        Marcar(frm, 1, 2)
+        Mapa.btnCambiar.PerformClick()
+        Assert.Equal("2:" & Uno, Ocupadas())
+        TocarMesa(frm, 3)
+        Escanear(frm, "7840001000042")
+        Marcar(frm, 2, 3)
+        Mapa.btnUnir.PerformClick()
+        Assert.Equal("2:" & Uno, Ocupadas())
+        Assert.Equal(2, Valor("Select Count(*) From DetalleTicket Where IDTransaccion=@ID", New SqlParameter("@ID", Uno)))
+        Marcar(frm, 2)
+        Mapa.btnLiberar.PerformClick()
+        Assert.Equal("", Ocupadas())
     End Sub
+
+    'RES-02
+    <Fact>
+    Public Sub MesaConTicketAbreSuTicketSinEmpezarOtro()
+        Dim frm = VentaConMesas()
+        Dim Uno = TocarMesa(frm, 1)
+        frm.OcxTicket1.btnNuevo.PerformClick()
+        Tickets.Add(frm.OcxTicket1.TicketIDTransaccion)
+        Assert.Equal(Uno, TocarMesa(frm, 1))
+        Assert.Equal("1:" & Uno, Ocupadas())
+    End Sub
+
+    ''' <summary>Las mesas 1 a 3 de un salon propio, y la pantalla de venta abierta desde el menu principal con
+    ''' licencia de restaurante, sin el hilo que relee los tickets de las mesas cada 10 segundos.</summary>
+    Private Function VentaConMesas() As frmTicket
+        Ejecutar("Exec SpSalon @IDEntidad=1, @Descripcion=@N, @IDSucursal=1, @Operacion='INS'", New SqlParameter("@N", Nombre))
+        Dim IDSalon = Valor("Select IDSalon From Salon Where IDEntidad=1 And Descripcion=@N", New SqlParameter("@N", Nombre))
+        For Each Numero In {1, 2, 3}
+            Ejecutar("Exec SpMesa @IDEntidad=1, @Numero=@Num, @IDSalon=@S, @Operacion='INS'", New SqlParameter("@Num", Numero), New SqlParameter("@S", IDSalon))
+        Next
+        vgLicenciaTipo = ENUMLicenciaTipo.RESTAURANT
+        AsegurarCaja()
+        Application.OpenForms.OfType(Of frmPrincipal).Single.Caja()
+        Dim frm = Application.OpenForms.OfType(Of frmTicket).Single
+        frm.OcxTicketProducto1.OcxMesas1.BMesas = False
+        Return frm
+    End Function
+
+    Private Function Mesa(frm As frmTicket, Numero As Integer) As ocxMesa
+        Dim IDMesa As Integer = Valor("Select IDMesa From VMesa Where IDEntidad=1 And Salon=@N And Numero=@Num", New SqlParameter("@N", Nombre), New SqlParameter("@Num", Numero))
+        Return frm.OcxTicketProducto1.OcxMesas1.FlowLayoutPanel1.Controls.OfType(Of ocxMesa).Single(Function(m) m.IDMesa = IDMesa)
+    End Function
+
+    ''' <summary>Doble clic en la mesa; devuelve el ticket que queda en pantalla.</summary>
+    Private Function TocarMesa(frm As frmTicket, Numero As Integer) As Integer
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Mesa(frm, Numero), {EventArgs.Empty})
+        Tickets.Add(frm.OcxTicket1.TicketIDTransaccion)
+        Return frm.OcxTicket1.TicketIDTransaccion
+    End Function
+
+    Private Sub Marcar(frm As frmTicket, ParamArray Numeros() As Integer)
+        For Each Numero In Numeros
+            Mesa(frm, Numero).chkSeleccion.Checked = True
+        Next
+    End Sub
+
+    ''' <summary>Las mesas del salon propio con su ticket abierto (VTicketMesa, por Ticket.IDMesa): "numero:ticket".</summary>
+    Private Function Ocupadas() As String
+        Dim dt = New CSistema().ExecuteToDataTable("Select NumeroMesa, IDTransaccion From VTicketMesa Where IDEntidad=1 And Salon=@N Order By NumeroMesa", {New SqlParameter("@N", Nombre)})
+        Return String.Join(" ", dt.Rows.Cast(Of DataRow).Select(Function(r) r(0) & ":" & r(1)))
+    End Function
 
     'RES-03, RES-04
     <Fact>
