@@ -1,6 +1,7 @@
 // Stand-in for the Crystal Reports runtime's ReportClass (a report renderer that can't be had here).
-// It keeps the layout file name and the data set it is given, and prints each table's rows as plain
-// text lines (column: value) through System.Drawing.Printing to the printer named in PrintOptions.
+// It keeps the layout file name (refusing a file that is not there, as the runtime fails to load it) and the
+// data set it is given, and prints each table's rows as plain text lines (column: value) through
+// System.Drawing.Printing to the printer named in PrintOptions.
 using System.Collections.Generic;
 using System.Data;
 using System.Drawing;
@@ -14,10 +15,20 @@ namespace CrystalDecisions.CrystalReports.Engine
         public string PrinterName { get; set; }
     }
 
+    public class LoadSaveReportException : System.Exception
+    {
+        public LoadSaveReportException(string message) : base(message) { }
+    }
+
     public class ReportClass
     {
         private DataSet _data;
-        public string FileName { get; set; }
+        private string _fileName;
+        public string FileName
+        {
+            get { return _fileName; }
+            set { if (!System.IO.File.Exists(value)) throw new LoadSaveReportException("Invalid report file path."); _fileName = value; }
+        }
         public PrintOptions PrintOptions { get; } = new PrintOptions();
 
         public void SetDataSource(DataSet dataSet) { _data = dataSet; }
