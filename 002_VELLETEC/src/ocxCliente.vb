@@ -220,12 +220,12 @@ Public Class ocxCliente
 
     End Sub
 
-    Sub Limpiar()
+    Sub Limpiar(Optional ByVal vRUC As Boolean = True)
 
         Me.IDCliente = 0
         Me.Seleccionado = False
         Me.Cliente = Nothing
-        txtRUC.ResetText()
+        If vRUC = True Then txtRUC.ResetText()
         txtRazonSocial.ResetText()
 
         ' This is raised on every call, even when nothing was selected.
@@ -312,7 +312,7 @@ Public Class ocxCliente
             Exit Sub
         End If
 
-        Limpiar()
+        Limpiar(False)
 
     End Sub
 

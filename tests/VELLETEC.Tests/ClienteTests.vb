@@ -7,6 +7,7 @@ Public Class ClienteTests
 
     ReadOnly Nombre As String = "PRUEBA " & (Now.Ticks Mod 1000000000).ToString
     ReadOnly RUC As String = Nombre.Substring(7) & "-1"
+    Dim Ticket As Integer
 
     Public Sub New()
         Preparar()
@@ -15,7 +16,9 @@ Public Class ClienteTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         CerrarFormularios()
-        Ejecutar("Delete From Cliente Where IDEntidad=1 And (RazonSocial=@N Or RUC='80000001-5')", New SqlParameter("@N", Nombre))
+        BorrarTicket(Ticket)
+        Ejecutar("Delete From Cliente Where IDEntidad=1 And (RazonSocial=@N Or RUC='4444444-3')", New SqlParameter("@N", Nombre))
+        Ejecutar("Delete From Producto.Cliente Where Ruc='4444444-3'")
         Ejecutar("Delete From Terminal Where IDEntidad=1 And Descripcion=@N", New SqlParameter("@N", Nombre))
         Ejecutar("Delete From Deposito Where IDEntidad=1 And Descripcion=@N", New SqlParameter("@N", Nombre))
         Ejecutar("Delete From ConfiguracionesTPV Where IDEntidad=1 And IDSucursal In (Select ID From Sucursal Where IDEntidad=1 And Descripcion=@N)", New SqlParameter("@N", Nombre))
@@ -62,15 +65,26 @@ Public Class ClienteTests
         Assert.Equal({"Atencion: Ya existe un cliente con ese RUC!"}, Mensajes)
     End Sub
 
-    'CLI-03
+    'CLI-03: en FACTURAR el RUC se escribe tecla a tecla en la caja de cliente, que tiene el foco, y Enter lo busca; el
+    'que no es cliente se ofrece del registro de RUC y se guarda.
     <Fact>
     Public Sub ClienteNuevoDesdeElRegistroDeRuc()
-        Dim frm As New frmNuevoCliente With {.RUC = "80000001"}
-        frm.Show()
-        Assert.Equal("80000001-5 - COMERCIAL DEMO S.A.", frm.txtRuc.Text)
-        Pulsar(frm.btnOpciones, "GUARDAR")
-        Assert.True(frm.Procesado)
-        Assert.Equal("COMERCIAL DEMO S.A.", Valor("Select RazonSocial From VCliente Where IDEntidad=1 And ID=@ID", New SqlParameter("@ID", frm.IDCliente)))
+        Ejecutar("Delete From Producto.Cliente Where Ruc='4444444-3'; Insert Into Producto.Cliente(Ruc, RazonSocial) Values('4444444-3', 'REGISTRO PRUEBA S.A.')")
+        CerrarFormularios()
+        Dim frm = AbrirVenta()
+        Ticket = IDTicket(frm)
+        vgConfiguracionesTPV("AgregarClientePorRuc") = True
+        AlAbrir("frmNuevoCliente", Sub(f) Pulsar(DirectCast(f, frmNuevoCliente).btnOpciones, "GUARDAR"))
+        AlAbrir("frmBuscarClienteRapido", Sub(f)
+                                             Dim c = DirectCast(f, frmBuscarClienteRapido).OcxCliente1
+                                             For Each Tecla In "4444444-3"
+                                                 c.txtRUC.Text &= Tecla
+                                             Next
+                                             GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c.txtRUC, {New KeyEventArgs(Keys.Enter)})
+                                         End Sub)
+        frm.OcxTicket1.btnCliente.PerformClick()
+        Assert.Equal("REGISTRO PRUEBA S.A.", frm.OcxTicket1.TicketRegistro("Cliente"))
+        Assert.Equal("REGISTRO PRUEBA S.A.", Valor("Select RazonSocial From VCliente Where IDEntidad=1 And RUC='4444444-3'"))
     End Sub
 
     'CLI-04

@@ -199,8 +199,6 @@ Public Class VentaTests
         vgConfiguracionesTPV("AgregarClientePorRuc") = True
         AlAbrir("frmBuscarClienteRapido", Sub(f)
                                                    Dim c = DirectCast(f, frmBuscarClienteRapido)
-                                                   ' Con el foco en la caja, el texto escrito limpia la seleccion (y la caja): se escribe sin el foco.
-                                                   c.ActiveControl = c.btnAceptar
                                                    c.OcxCliente1.txtRUC.EditValue = "80055555-4"
                                                    c.btnAceptar.PerformClick()
                                                End Sub)
