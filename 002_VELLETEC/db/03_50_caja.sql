@@ -112,8 +112,8 @@ BEGIN
              ObservacionCierre = IFNULL(p_Observacion, ''), IDUsuarioCierre = p_IDUsuario
        WHERE IDTransaccion = p_IDTransaccion;
       SET v_Saldo = (SELECT SaldoCaja FROM VCaja WHERE IDTransaccion = p_IDTransaccion);
-      SET v_Procesado = 1, v_Mensaje = CONCAT('Caja cerrada! Saldo: ', FORMAT(v_Saldo, 0), ' - Rendicion: ',
-          FORMAT(IFNULL(p_Rendicion, 0), 0), ' - Diferencia: ', FORMAT(IFNULL(p_Rendicion, 0) - v_Saldo, 0));
+      SET v_Procesado = 1, v_Mensaje = CONCAT('Caja cerrada! Saldo: ', FORMAT(v_Saldo, 0, 'es_PY'), ' - Rendicion: ',
+          FORMAT(IFNULL(p_Rendicion, 0), 0, 'es_PY'), ' - Diferencia: ', FORMAT(IFNULL(p_Rendicion, 0) - v_Saldo, 0, 'es_PY'));
     ELSE
       SET v_Mensaje = 'Operacion no valida!';
     END IF;

@@ -186,7 +186,7 @@ Public Class CajaTests
         Esperar(Function() frm.IsDisposed)
         Assert.True(frm.IsDisposed)
         Assert.Single(Application.OpenForms.OfType(Of frmPrincipal))
-        Assert.Contains("Cierre: Caja cerrada! Saldo: 69,000 - Rendicion: 69,000 - Diferencia: 0", Avisos())
+        Assert.Contains("Cierre: Caja cerrada! Saldo: 69.000 - Rendicion: 69.000 - Diferencia: 0", Avisos())
         Assert.True(CBool(Valor("Select Cerrado From VCaja Where IDTransaccion=" & Caja)))
         Dim Otra As New frmCierreCaja With {.IDTransaccionCaja = Caja}
         Otra.Show()
@@ -237,6 +237,7 @@ Public Class CajaTests
                                  End Sub)
         Pulsar(frm.btnBotones, "Cerrar Caja")
         Assert.True(CBool(Valor("Select Cerrado From VCaja Where IDTransaccion=" & Caja)))
+        Assert.Contains("Cierre: Caja cerrada! Saldo: 50.000 - Rendicion: 50.000 - Diferencia: 0", Avisos())
         frm.dgv.FocusedRowHandle = BuscarFila(frm.dgv, "IDTransaccion", Caja)
         Assert.True(CBool(frm.dgv.GetRowCellValue(frm.dgv.FocusedRowHandle, "Cerrado")))
         Pulsar(frm.btnBotones, "Cerrar Caja")
