@@ -16,7 +16,7 @@ VALUES (0, 'FACTURA A4', 'FACTURA A4', 1, NOW(), CAST('RPT PLACEHOLDER' AS BINAR
 UPDATE PuntoExpedicion SET Formato = 'FACTURA A4' WHERE IDEntidad = 1 AND ID = 1;
 
 -- A purchase of 24 colas and 10 rice on credit, and the electricity bill (10% tax).
-CALL SpCompra(1, NULL, NULL, NOW(), NOW(), 7, '001-001-0004567', 'Compra demo', 0, 0, 0, 1, 1, 1, 1, '15000001', CURDATE() + INTERVAL 6 MONTH,
+CALL SpCompra(1, NULL, NULL, CURDATE(), CURDATE(), 7, '001-001-0004567', 'Compra demo', 0, 0, 0, 1, 1, 1, 1, '15000001', CURDATE() + INTERVAL 6 MONTH,
               'INS', 6, 1, 1, 1, 1);
 SET @compra = (SELECT MAX(IDTransaccion) FROM Compra WHERE IDEntidad = 1);
 CALL SpDetalleCompra(1, @compra, 1, NULL, 1, NULL, 24, 4000, NULL, NULL, NULL, 'INS', NULL, NULL, 0);

@@ -353,11 +353,12 @@ Public Class ReporteTests
     <Fact>
     Public Sub ComprasDeUnProveedor()
         Dim ocx = Abrir(Of ocxReporteCompra)()
-        ' Las compras llevan la fecha del documento (un dia, como las guarda frmCompra): se pide hasta mañana.
+        ' Las compras llevan la fecha del documento (un dia, como las guarda frmCompra): del dia al mismo dia.
         ocx.txtDesde.EditValue = Dia
-        ocx.txtHasta.EditValue = Today.AddDays(1)
+        ocx.txtHasta.EditValue = Dia
         ocx.cbxProveedor.EditValue = 1
-        Assert.Equal(EnPeriodo("Select Count(*) From VDetalleCompra Where IDEntidad=1 And IDProveedor=1 And Fecha >= @D And Fecha < @H"), ocx.dgv.RowCount)
+        Assert.Equal(CInt(Valor("Select Count(*) From VDetalleCompra Where IDEntidad=1 And IDProveedor=1 And Fecha >= @D And Fecha < @H", New SqlParameter("@D", Dia), New SqlParameter("@H", Dia.AddDays(1)))), ocx.dgv.RowCount)
+        Assert.Contains(Enumerable.Range(0, ocx.dgv.RowCount), Function(i) ocx.dgv.GetRowCellValue(i, "Grupo").ToString.Contains("001-001-0004567"))
     End Sub
 
     'REP-22
