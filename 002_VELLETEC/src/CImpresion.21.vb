@@ -48,6 +48,9 @@ Partial Public Class CImpresion
 
 #Region "Declaracion"
 
+    ' The layout's hundredths of an inch in the page's units: 0.72 points on the printer.
+    Dim Escala As Single = 1
+
 #End Region
 
 #Region "Sub y Funciones Generales"
@@ -396,11 +399,11 @@ Partial Public Class CImpresion
 
                 X = 10
 
-                e.Graphics.DrawString(Y.ToString, myfontGrande, Brushes.Gray, X, Y)
+                e.Graphics.DrawString(Y.ToString, myfontGrande, Brushes.Gray, X * Escala, Y * Escala)
 
                 For Yg = 0 To 800
                     X = X + 2
-                    e.Graphics.DrawString(".", myfont, Brushes.Gray, X, Y)
+                    e.Graphics.DrawString(".", myfont, Brushes.Gray, X * Escala, Y * Escala)
                 Next
 
                 Y = Y + 30
@@ -417,11 +420,11 @@ Partial Public Class CImpresion
 
                 Y = 10
 
-                e.Graphics.DrawString(X.ToString, myfontGrande, Brushes.Gray, X, Y)
+                e.Graphics.DrawString(X.ToString, myfontGrande, Brushes.Gray, X * Escala, Y * Escala)
 
                 For Yg = 0 To 800
                     Y = Y + 2
-                    e.Graphics.DrawString(".", myfont, Brushes.Gray, X, Y)
+                    e.Graphics.DrawString(".", myfont, Brushes.Gray, X * Escala, Y * Escala)
 
                 Next
 
@@ -456,6 +459,14 @@ Partial Public Class CImpresion
 #Region "Imprimir"
 
     Private Sub PrintDocument_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument.PrintPage
+
+        ' Drawn in hundredths of an inch on the preview and in points on the printer, where Mono's
+        ' printing places text by points, as CDE.DibujarPagina does.
+        Escala = 1
+        If CType(sender, PrintDocument).PrintController.IsPreview = False Then
+            e.Graphics.PageUnit = GraphicsUnit.Point
+            Escala = 0.72F
+        End If
 
         'Cuadricula.
         If DibujarCuadricula = True Then
@@ -619,7 +630,7 @@ Partial Public Class CImpresion
     Private Sub Imprimir(ByVal e As System.Drawing.Printing.PrintPageEventArgs, ByVal valor As String, ByVal Estilo As Font, ByVal Tipo As Brush, ByVal PosicionX As Integer, ByVal PosicionY As Integer, ByVal Formato As StringFormat, ByVal CampoRow As DataRow)
 
         'Imprimimos.
-        e.Graphics.DrawString(valor, Estilo, Tipo, PosicionX, PosicionY, Formato)
+        e.Graphics.DrawString(valor, Estilo, Tipo, PosicionX * Escala, PosicionY * Escala, Formato)
 
         'Agregamos debug
         Debug.Print("[Campo, valor:] " & CampoRow("Campo") & ", " & valor)
@@ -644,7 +655,7 @@ Partial Public Class CImpresion
             PosicionY = BackupPosicionY + CopiaRow("PosicionY")
 
             'Imprimimos.
-            e.Graphics.DrawString(valor, Estilo, Tipo, PosicionX, PosicionY, Formato)
+            e.Graphics.DrawString(valor, Estilo, Tipo, PosicionX * Escala, PosicionY * Escala, Formato)
 
         Next
 

@@ -81,11 +81,13 @@ Public Class ImpresionTests
         Try
             Dim frm As New frmTicketFactura With {.IDTransaccion = 5}
             frm.Show()
-            ' Los campos del formulario 1 que caben en la hoja: Mono imprime en puntos, no en centesimas de
-            ' pulgada, y los de la columna derecha (X 600 a 780) quedan fuera de la hoja A4.
-            Dim Texto = Impreso(Sub() Pulsar(frm.btnOpciones, "Imprimir"), "(?m)^\s*JUAN PEREZ\s*$")
+            ' Los campos del formulario 1 caen en la hoja A4, tambien los de la columna derecha (X 600 a 780).
+            Dim Texto = Impreso(Sub() Pulsar(frm.btnOpciones, "Imprimir"), "(?m)^\s*JUAN PEREZ\s+1234567-9\s*$")
             Assert.Contains("Calle Palma 456", Texto)
-            Assert.Matches("1\s+ARROZ 1 KG", Texto)
+            Assert.Matches("(?m)^\s*001-001-0000001\s*$", Texto)
+            Assert.Matches("(?m)^\s*\d\d/\d\d/\d{4}\s*$", Texto)
+            Assert.Matches("1\s+ARROZ 1 KG\s+9\.500\s+9\.500", Texto)
+            Assert.Matches("(?m)^\s*29\.500\s*$", Texto)
         Finally
             vgIDFormularioImpresionFacura = Nothing
             vgImpresoraFactura = Nothing
