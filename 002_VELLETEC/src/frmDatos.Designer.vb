@@ -58,6 +58,11 @@ Partial Class frmDatos
         Dim TileItemElement45 As DevExpress.XtraEditors.TileItemElement = New DevExpress.XtraEditors.TileItemElement()
         Dim TileItemElement36 As DevExpress.XtraEditors.TileItemElement = New DevExpress.XtraEditors.TileItemElement()
         Dim TileItemElement37 As DevExpress.XtraEditors.TileItemElement = New DevExpress.XtraEditors.TileItemElement()
+        Dim TileItemElement38 As DevExpress.XtraEditors.TileItemElement = New DevExpress.XtraEditors.TileItemElement()
+        Dim TileItemElement39 As DevExpress.XtraEditors.TileItemElement = New DevExpress.XtraEditors.TileItemElement()
+        Dim TileItemElement40 As DevExpress.XtraEditors.TileItemElement = New DevExpress.XtraEditors.TileItemElement()
+        Dim TileItemElement41 As DevExpress.XtraEditors.TileItemElement = New DevExpress.XtraEditors.TileItemElement()
+        Dim TileItemElement42 As DevExpress.XtraEditors.TileItemElement = New DevExpress.XtraEditors.TileItemElement()
         Me.TileItem2 = New DevExpress.XtraEditors.TileItem()
         Me.TileItem3 = New DevExpress.XtraEditors.TileItem()
         Me.FlowLayoutPanel1 = New System.Windows.Forms.FlowLayoutPanel()
@@ -95,6 +100,11 @@ Partial Class frmDatos
         Me.btnMovimientoStock = New DevExpress.XtraEditors.TileItem()
         Me.TileItem1 = New DevExpress.XtraEditors.TileItem()
         Me.TileItem4 = New DevExpress.XtraEditors.TileItem()
+        Me.btnNotaCreditoProveedor = New DevExpress.XtraEditors.TileItem()
+        Me.btnPago = New DevExpress.XtraEditors.TileItem()
+        Me.btnGasto = New DevExpress.XtraEditors.TileItem()
+        Me.btnBanco = New DevExpress.XtraEditors.TileItem()
+        Me.btnCuentaBancaria = New DevExpress.XtraEditors.TileItem()
         Me.TileGroup6 = New DevExpress.XtraEditors.TileGroup()
         Me.btnUsuario = New DevExpress.XtraEditors.TileItem()
         Me.btnAccesoPerfil = New DevExpress.XtraEditors.TileItem()
@@ -213,7 +223,7 @@ Partial Class frmDatos
         Me.TileControl1.Groups.Add(Me.TileGroup7)
         Me.TileControl1.Groups.Add(Me.TileGroup8)
         Me.TileControl1.Location = New System.Drawing.Point(3, 60)
-        Me.TileControl1.MaxId = 49
+        Me.TileControl1.MaxId = 54
         Me.TileControl1.Name = "TileControl1"
         Me.TileControl1.Position = 1110
         Me.TileControl1.ShowGroupText = True
@@ -606,6 +616,11 @@ Partial Class frmDatos
         Me.TileGroup5.Items.Add(Me.btnMovimientoStock)
         Me.TileGroup5.Items.Add(Me.TileItem1)
         Me.TileGroup5.Items.Add(Me.TileItem4)
+        Me.TileGroup5.Items.Add(Me.btnNotaCreditoProveedor)
+        Me.TileGroup5.Items.Add(Me.btnPago)
+        Me.TileGroup5.Items.Add(Me.btnGasto)
+        Me.TileGroup5.Items.Add(Me.btnBanco)
+        Me.TileGroup5.Items.Add(Me.btnCuentaBancaria)
         Me.TileGroup5.Name = "TileGroup5"
         Me.TileGroup5.Text = "Stock / Proveedores"
         '
@@ -678,6 +693,71 @@ Partial Class frmDatos
         Me.TileItem4.Id = 46
         Me.TileItem4.ItemSize = DevExpress.XtraEditors.TileItemSize.Medium
         Me.TileItem4.Name = "TileItem4"
+        '
+        'btnNotaCreditoProveedor
+        '
+        Me.btnNotaCreditoProveedor.AppearanceItem.Normal.BackColor = System.Drawing.Color.Olive
+        Me.btnNotaCreditoProveedor.AppearanceItem.Normal.Font = New System.Drawing.Font("Tahoma", 10.25!, System.Drawing.FontStyle.Bold)
+        Me.btnNotaCreditoProveedor.AppearanceItem.Normal.Options.UseBackColor = True
+        Me.btnNotaCreditoProveedor.AppearanceItem.Normal.Options.UseFont = True
+        TileItemElement38.Text = "Nota de Credito Proveedor"
+        TileItemElement38.TextAlignment = DevExpress.XtraEditors.TileItemContentAlignment.BottomLeft
+        Me.btnNotaCreditoProveedor.Elements.Add(TileItemElement38)
+        Me.btnNotaCreditoProveedor.Id = 49
+        Me.btnNotaCreditoProveedor.ItemSize = DevExpress.XtraEditors.TileItemSize.Medium
+        Me.btnNotaCreditoProveedor.Name = "btnNotaCreditoProveedor"
+        '
+        'btnPago
+        '
+        Me.btnPago.AppearanceItem.Normal.BackColor = System.Drawing.Color.DarkGoldenrod
+        Me.btnPago.AppearanceItem.Normal.Font = New System.Drawing.Font("Tahoma", 10.25!, System.Drawing.FontStyle.Bold)
+        Me.btnPago.AppearanceItem.Normal.Options.UseBackColor = True
+        Me.btnPago.AppearanceItem.Normal.Options.UseFont = True
+        TileItemElement39.Text = "Pago"
+        TileItemElement39.TextAlignment = DevExpress.XtraEditors.TileItemContentAlignment.BottomLeft
+        Me.btnPago.Elements.Add(TileItemElement39)
+        Me.btnPago.Id = 50
+        Me.btnPago.ItemSize = DevExpress.XtraEditors.TileItemSize.Medium
+        Me.btnPago.Name = "btnPago"
+        '
+        'btnGasto
+        '
+        Me.btnGasto.AppearanceItem.Normal.BackColor = System.Drawing.Color.Olive
+        Me.btnGasto.AppearanceItem.Normal.Font = New System.Drawing.Font("Tahoma", 10.25!, System.Drawing.FontStyle.Bold)
+        Me.btnGasto.AppearanceItem.Normal.Options.UseBackColor = True
+        Me.btnGasto.AppearanceItem.Normal.Options.UseFont = True
+        TileItemElement40.Text = "Gasto"
+        TileItemElement40.TextAlignment = DevExpress.XtraEditors.TileItemContentAlignment.BottomLeft
+        Me.btnGasto.Elements.Add(TileItemElement40)
+        Me.btnGasto.Id = 51
+        Me.btnGasto.ItemSize = DevExpress.XtraEditors.TileItemSize.Medium
+        Me.btnGasto.Name = "btnGasto"
+        '
+        'btnBanco
+        '
+        Me.btnBanco.AppearanceItem.Normal.BackColor = System.Drawing.Color.DarkGoldenrod
+        Me.btnBanco.AppearanceItem.Normal.Font = New System.Drawing.Font("Tahoma", 10.25!, System.Drawing.FontStyle.Bold)
+        Me.btnBanco.AppearanceItem.Normal.Options.UseBackColor = True
+        Me.btnBanco.AppearanceItem.Normal.Options.UseFont = True
+        TileItemElement41.Text = "Bancos"
+        TileItemElement41.TextAlignment = DevExpress.XtraEditors.TileItemContentAlignment.BottomLeft
+        Me.btnBanco.Elements.Add(TileItemElement41)
+        Me.btnBanco.Id = 52
+        Me.btnBanco.ItemSize = DevExpress.XtraEditors.TileItemSize.Medium
+        Me.btnBanco.Name = "btnBanco"
+        '
+        'btnCuentaBancaria
+        '
+        Me.btnCuentaBancaria.AppearanceItem.Normal.BackColor = System.Drawing.Color.DarkGoldenrod
+        Me.btnCuentaBancaria.AppearanceItem.Normal.Font = New System.Drawing.Font("Tahoma", 10.25!, System.Drawing.FontStyle.Bold)
+        Me.btnCuentaBancaria.AppearanceItem.Normal.Options.UseBackColor = True
+        Me.btnCuentaBancaria.AppearanceItem.Normal.Options.UseFont = True
+        TileItemElement42.Text = "Cuentas Bancarias"
+        TileItemElement42.TextAlignment = DevExpress.XtraEditors.TileItemContentAlignment.BottomLeft
+        Me.btnCuentaBancaria.Elements.Add(TileItemElement42)
+        Me.btnCuentaBancaria.Id = 53
+        Me.btnCuentaBancaria.ItemSize = DevExpress.XtraEditors.TileItemSize.Medium
+        Me.btnCuentaBancaria.Name = "btnCuentaBancaria"
         '
         'TileGroup6
         '
@@ -888,4 +968,9 @@ Partial Class frmDatos
     Friend WithEvents btnNotaCredito As DevExpress.XtraEditors.TileItem
     Friend WithEvents TileItem4 As DevExpress.XtraEditors.TileItem
     Friend WithEvents TileItem7 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents btnNotaCreditoProveedor As DevExpress.XtraEditors.TileItem
+    Friend WithEvents btnPago As DevExpress.XtraEditors.TileItem
+    Friend WithEvents btnGasto As DevExpress.XtraEditors.TileItem
+    Friend WithEvents btnBanco As DevExpress.XtraEditors.TileItem
+    Friend WithEvents btnCuentaBancaria As DevExpress.XtraEditors.TileItem
 End Class

@@ -47,6 +47,8 @@ Partial Class frmPrincipal
         Me.SimpleButton1 = New DevExpress.XtraEditors.SimpleButton()
         Me.TableLayoutPanel3 = New System.Windows.Forms.TableLayoutPanel()
         Me.btnConfiguracion = New DevExpress.XtraEditors.SimpleButton()
+        Me.btnPedido = New DevExpress.XtraEditors.SimpleButton()
+        Me.btnNotificaciones = New DevExpress.XtraEditors.SimpleButton()
         Me.FlowLayoutPanel1.SuspendLayout()
         CType(Me.PictureEdit2.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureEdit3.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -382,6 +384,8 @@ Partial Class frmPrincipal
         Me.FlowLayoutPanel2.Controls.Add(Me.SimpleButton1)
         Me.FlowLayoutPanel2.Controls.Add(Me.btnCerrarSesion)
         Me.FlowLayoutPanel2.Controls.Add(Me.btnCambiarContraseña)
+        Me.FlowLayoutPanel2.Controls.Add(Me.btnPedido)
+        Me.FlowLayoutPanel2.Controls.Add(Me.btnNotificaciones)
         Me.FlowLayoutPanel2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.FlowLayoutPanel2.FlowDirection = System.Windows.Forms.FlowDirection.RightToLeft
         Me.FlowLayoutPanel2.Location = New System.Drawing.Point(0, 260)
@@ -409,6 +413,46 @@ Partial Class frmPrincipal
         Me.SimpleButton1.Size = New System.Drawing.Size(136, 56)
         Me.SimpleButton1.TabIndex = 3
         Me.SimpleButton1.Text = "MINIMIZAR"
+        '
+        'btnPedido
+        '
+        Me.btnPedido.AllowGlyphSkinning = DevExpress.Utils.DefaultBoolean.[True]
+        Me.btnPedido.Appearance.BackColor = System.Drawing.Color.Transparent
+        Me.btnPedido.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnPedido.Appearance.ForeColor = System.Drawing.Color.WhiteSmoke
+        Me.btnPedido.Appearance.Options.UseBackColor = True
+        Me.btnPedido.Appearance.Options.UseFont = True
+        Me.btnPedido.Appearance.Options.UseForeColor = True
+        Me.btnPedido.Image = CType(resources.GetObject("btnPedido.Image"), System.Drawing.Image)
+        Me.btnPedido.ImageLocation = DevExpress.XtraEditors.ImageLocation.MiddleRight
+        Me.btnPedido.Location = New System.Drawing.Point(204, 3)
+        Me.btnPedido.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
+        Me.btnPedido.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.btnPedido.Margin = New System.Windows.Forms.Padding(20, 3, 3, 3)
+        Me.btnPedido.Name = "btnPedido"
+        Me.btnPedido.Size = New System.Drawing.Size(136, 56)
+        Me.btnPedido.TabIndex = 5
+        Me.btnPedido.Text = "PEDIDO"
+        '
+        'btnNotificaciones
+        '
+        Me.btnNotificaciones.AllowGlyphSkinning = DevExpress.Utils.DefaultBoolean.[True]
+        Me.btnNotificaciones.Appearance.BackColor = System.Drawing.Color.Transparent
+        Me.btnNotificaciones.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnNotificaciones.Appearance.ForeColor = System.Drawing.Color.WhiteSmoke
+        Me.btnNotificaciones.Appearance.Options.UseBackColor = True
+        Me.btnNotificaciones.Appearance.Options.UseFont = True
+        Me.btnNotificaciones.Appearance.Options.UseForeColor = True
+        Me.btnNotificaciones.Image = CType(resources.GetObject("btnNotificaciones.Image"), System.Drawing.Image)
+        Me.btnNotificaciones.ImageLocation = DevExpress.XtraEditors.ImageLocation.MiddleRight
+        Me.btnNotificaciones.Location = New System.Drawing.Point(45, 3)
+        Me.btnNotificaciones.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
+        Me.btnNotificaciones.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.btnNotificaciones.Margin = New System.Windows.Forms.Padding(20, 3, 3, 3)
+        Me.btnNotificaciones.Name = "btnNotificaciones"
+        Me.btnNotificaciones.Size = New System.Drawing.Size(136, 56)
+        Me.btnNotificaciones.TabIndex = 6
+        Me.btnNotificaciones.Text = "NOTIFICACIONES"
         '
         'TableLayoutPanel3
         '
@@ -503,4 +547,6 @@ Partial Class frmPrincipal
     Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents btnConfiguracion As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents SimpleButton1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnPedido As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnNotificaciones As DevExpress.XtraEditors.SimpleButton
 End Class

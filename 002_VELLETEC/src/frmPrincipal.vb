@@ -159,8 +159,10 @@ Public Class frmPrincipal
         Administracion()
     End Sub
 
-    Private Sub btnPedido_Click(sender As Object, e As EventArgs)
-
+    Private Sub btnPedido_Click(sender As Object, e As EventArgs) Handles btnPedido.Click
+        ' With Ctrl held, btnPedido_Click_1 opens the kitchen monitor instead.
+        If My.Computer.Keyboard.CtrlKeyDown = True Then Exit Sub
+        Pedido()
     End Sub
     
     Private Sub btnSalir_Click(sender As System.Object, e As System.EventArgs) Handles btnSalir.Click
@@ -173,7 +175,7 @@ Public Class frmPrincipal
         CambiarContraseña()
     End Sub
     
-    Private Sub btnNotificaciones_Click(sender As Object, e As EventArgs)
+    Private Sub btnNotificaciones_Click(sender As Object, e As EventArgs) Handles btnNotificaciones.Click
         AbrirNotificaciones()
     End Sub
     
@@ -218,7 +220,7 @@ Public Class frmPrincipal
         Opciones()
     End Sub
 
-    Private Sub btnPedido_Click_1(sender As System.Object, e As System.EventArgs) 
+    Private Sub btnPedido_Click_1(sender As System.Object, e As System.EventArgs) Handles btnPedido.Click
         ' The monitor opens only while Ctrl is held.
         If My.Computer.Keyboard.CtrlKeyDown = False Then Exit Sub
         frmComandaMonitor.FormBorderStyle = Windows.Forms.FormBorderStyle.None

@@ -38,6 +38,20 @@ Public Class CompraTests
         Return Valor("Select " & Campo & " From VCompra Where IDEntidad=1 And Comprobante=@C", New SqlParameter("@C", Comprobante))
     End Function
 
+    ''' <summary>La pantalla del mosaico de ese titulo, abierta como el usuario (Administracion en el menu principal
+    ''' y el mosaico), donde se hace lo dado antes de cerrarla.</summary>
+    Private Sub Administracion(Of Pantalla As Form)(Titulo As String, Hacer As Action(Of Pantalla))
+        AlAbrir(GetType(Pantalla).Name, Sub(f)
+                                            Hacer(f)
+                                            f.Close()
+                                        End Sub)
+        AlAbrir("frmDatos", Sub(f)
+                                Tocar(DirectCast(f, frmDatos).TileControl1, Titulo)
+                                f.Close()
+                            End Sub)
+        Application.OpenForms.OfType(Of frmPrincipal).Single.btnAdministracion.PerformClick()
+    End Sub
+
     ''' <summary>Una compra del producto 4 en frmCompra, como la carga el usuario.</summary>
     Private Function Comprar(Cantidad As Decimal, Optional Credito As Boolean = False) As frmCompra
         Dim frm As New frmCompra
@@ -157,9 +171,7 @@ Public Class CompraTests
     End Sub
 
     ''' <summary>Nota de credito de devolucion de 2 unidades de la compra a credito del comprobante.</summary>
-    Private Function NotaCredito() As frmNotaCreditoProveedor
-        Dim frm As New frmNotaCreditoProveedor
-        frm.Show()
+    Private Sub NotaCredito(frm As frmNotaCreditoProveedor)
         frm.Nuevo()
         frm.cbxProveedor.EditValue = 1
         frm.cbxComprobante.EditValue = Comprobante
@@ -169,15 +181,14 @@ Public Class CompraTests
         frm.txtCantidad.EditValue = 2D
         frm.CargarProducto()
         frm.Guardar(CSistema.NUMOperacionesRegistro.INS)
-        Return frm
-    End Function
+    End Sub
 
     'COM-05
     <Fact>
     Public Sub NotaDeCreditoDeDevolucionBajaLaExistenciaYElSaldo()
         Comprar(5, True)
         Dim Antes = Existencia()
-        NotaCredito()
+        Administracion("Nota de Credito Proveedor", Sub(frm As frmNotaCreditoProveedor) NotaCredito(frm))
         Assert.Equal(Antes - 2, Existencia())
         Assert.Equal(18000D, CDec(Compra("Saldo")))
         Assert.Equal(12000D, CDec(Valor("Select Total From VNotaCreditoProveedor Where IDEntidad=1 And Comprobante=@C And Anulado=0", New SqlParameter("@C", Comprobante & "-NC"))))
@@ -187,15 +198,17 @@ Public Class CompraTests
     Public Sub AnularLaNotaDeCreditoDevuelveExistenciaYSaldo()
         Comprar(5, True)
         Dim Antes = Existencia()
-        Dim frm = NotaCredito()
-        Respuesta = DialogResult.Yes
-        frm.Guardar(CSistema.NUMOperacionesRegistro.DEL)
+        Administracion("Nota de Credito Proveedor", Sub(frm As frmNotaCreditoProveedor)
+                                                        NotaCredito(frm)
+                                                        Respuesta = DialogResult.Yes
+                                                        frm.Guardar(CSistema.NUMOperacionesRegistro.DEL)
+                                                    End Sub)
         Assert.Equal(Antes, Existencia())
         Assert.Equal(30000D, CDec(Compra("Saldo")))
     End Sub
 
     ''' <summary>Orden de pago de la compra del comprobante por el importe dado en frmOrdenPagoAgregarComprobante.</summary>
-    Private Function Pagar(Importe As Decimal) As frmOrdenPago
+    Private Sub Pagar(frm As frmOrdenPago, Importe As Decimal)
         Dim IDTransaccion As Integer = Compra("IDTransaccion")
         Dialogos.Add("frmOrdenPagoAgregarComprobante", Sub(f)
                                                             Dim Agregar = DirectCast(f, frmOrdenPagoAgregarComprobante)
@@ -203,24 +216,26 @@ Public Class CompraTests
                                                             Agregar.txtImporte.Value = Importe
                                                             Agregar.btnAceptar.PerformClick()
                                                         End Sub)
-        Dim frm As New frmOrdenPago
-        frm.Show()
         frm.Nuevo()
         frm.cbxProveedor.EditValue = 1
         frm.CargarComprobante()
         frm.Guardar(CSistema.NUMOperacionesRegistro.INS)
-        Return frm
-    End Function
+    End Sub
 
     'COM-06
     <Fact>
     Public Sub OrdenDePagoSaldaLaCompraYAnuladaDevuelveElSaldo()
         Comprar(5, True)
-        Dim frm = Pagar(10000)
-        Assert.Equal(20000D, CDec(Compra("Saldo")))
-        Assert.Equal("PROCESADO", Valor("Select Estado From VOrdenPago Where IDEntidad=1 And IDTransaccion=@ID", New SqlParameter("@ID", frm.IDTransaccion)))
-        Respuesta = DialogResult.Yes
-        frm.Guardar(CSistema.NUMOperacionesRegistro.DEL)
+        Dim Saldo As Decimal, Estado As String = ""
+        Administracion("Pago", Sub(frm As frmOrdenPago)
+                                   Pagar(frm, 10000)
+                                   Saldo = Compra("Saldo")
+                                   Estado = Valor("Select Estado From VOrdenPago Where IDEntidad=1 And IDTransaccion=@ID", New SqlParameter("@ID", frm.IDTransaccion))
+                                   Respuesta = DialogResult.Yes
+                                   frm.Guardar(CSistema.NUMOperacionesRegistro.DEL)
+                               End Sub)
+        Assert.Equal(20000D, Saldo)
+        Assert.Equal("PROCESADO", Estado)
         Assert.Equal(30000D, CDec(Compra("Saldo")))
     End Sub
 
@@ -238,33 +253,32 @@ Public Class CompraTests
     End Sub
 
     ''' <summary>Gasto de ANDE con el importe dado en la fila del IVA 10%.</summary>
-    Private Function Gasto(Total As Decimal) As frmGasto
-        Dim frm As New frmGasto
-        frm.Show()
+    Private Sub Gasto(frm As frmGasto, Total As Decimal)
         frm.Nuevo()
         frm.cbxProveedor.EditValue = 1
         frm.cbxConcepto.EditValue = 2
         frm.txtComprobante.EditValue = Comprobante
         frm.dgvTotales.SetRowCellValue(BuscarFila(frm.dgvTotales, "ID", 1), "Total", Total)
         frm.Guardar(CSistema.NUMOperacionesRegistro.INS)
-        Return frm
-    End Function
+    End Sub
 
     'COM-07
     <Fact>
     Public Sub GastoSeGuardaConSuImpuesto()
-        Dim frm = Gasto(110000)
-        Assert.Empty(Mensajes)
-        Assert.Equal(110000D, CDec(Valor("Select Total From VGasto Where IDEntidad=1 And IDTransaccion=@ID", New SqlParameter("@ID", frm.IDTransaccion))))
-        Assert.Equal(10000D, CDec(Valor("Select TotalImpuesto From VDetalleImpuesto Where IDEntidad=1 And IDTransaccion=@ID And IDImpuesto=1", New SqlParameter("@ID", frm.IDTransaccion))))
-        Respuesta = DialogResult.Yes
-        frm.Guardar(CSistema.NUMOperacionesRegistro.DEL)
+        Dim ID As Integer
+        Administracion("Gasto", Sub(frm As frmGasto)
+                                    Gasto(frm, 110000)
+                                    ID = frm.IDTransaccion
+                                End Sub)
+        Assert.Empty(Avisos())
+        Assert.Equal(110000D, CDec(Valor("Select Total From VGasto Where IDEntidad=1 And IDTransaccion=@ID", New SqlParameter("@ID", ID))))
+        Assert.Equal(10000D, CDec(Valor("Select TotalImpuesto From VDetalleImpuesto Where IDEntidad=1 And IDTransaccion=@ID And IDImpuesto=1", New SqlParameter("@ID", ID))))
     End Sub
 
     <Fact>
     Public Sub GastoSinImporteRecibeElMensajeDelProcedimiento()
-        Gasto(0)
-        Assert.Equal({"Error: El total debe ser mayor a cero!"}, Mensajes)
+        Administracion("Gasto", Sub(frm As frmGasto) Gasto(frm, 0))
+        Assert.Equal({"Error: El total debe ser mayor a cero!"}, Avisos())
         Assert.Equal(0, Valor("Select Count(*) From VGasto Where IDEntidad=1 And Comprobante=@C", New SqlParameter("@C", Comprobante)))
     End Sub
 
@@ -290,22 +304,25 @@ Public Class CompraTests
     <Fact>
     Public Sub BancoYSuCuentaSeGuardanYElBancoConCuentasNoSeElimina()
         Try
-            Dim Banco As New frmBanco
-            Banco.Show()
-            Pulsar(Banco.btnBotones, "Nuevo")
-            Dim IDBanco As Integer = Banco.txtID.EditValue
-            Banco.txtDescripcion.EditValue = "BANCO " & Comprobante
-            Pulsar(Banco.btnBotones, "Guardar")
-            Dim Cuenta As New frmCuentaBancaria
-            Cuenta.Show()
-            Pulsar(Cuenta.btnBotones, "Nuevo")
-            Cuenta.cbxBanco.EditValue = IDBanco
-            Cuenta.txtNumero.EditValue = Comprobante
-            Pulsar(Cuenta.btnBotones, "Guardar")
+            Dim IDBanco As Integer
+            Administracion("Bancos", Sub(Banco As frmBanco)
+                                         Pulsar(Banco.btnBotones, "Nuevo")
+                                         IDBanco = Banco.txtID.EditValue
+                                         Banco.txtDescripcion.EditValue = "BANCO " & Comprobante
+                                         Pulsar(Banco.btnBotones, "Guardar")
+                                     End Sub)
+            Administracion("Cuentas Bancarias", Sub(Cuenta As frmCuentaBancaria)
+                                                    Pulsar(Cuenta.btnBotones, "Nuevo")
+                                                    Cuenta.cbxBanco.EditValue = IDBanco
+                                                    Cuenta.txtNumero.EditValue = Comprobante
+                                                    Pulsar(Cuenta.btnBotones, "Guardar")
+                                                End Sub)
             Assert.Equal("BANCO " & Comprobante & " - " & Comprobante, Valor("Select Descripcion From VCuentaBancaria Where IDEntidad=1 And IDBanco=@B", New SqlParameter("@B", IDBanco)))
-            Banco.dgv.FocusedRowHandle = BuscarFila(Banco.dgv, "ID", IDBanco)
-            Respuesta = DialogResult.Yes
-            Pulsar(Banco.btnBotones, "Eliminar")
+            Administracion("Bancos", Sub(Banco As frmBanco)
+                                         Banco.dgv.FocusedRowHandle = BuscarFila(Banco.dgv, "ID", IDBanco)
+                                         Respuesta = DialogResult.Yes
+                                         Pulsar(Banco.btnBotones, "Eliminar")
+                                     End Sub)
             Assert.Contains("Atencion: El banco tiene cuentas bancarias, no se puede eliminar!", Mensajes)
             Assert.Equal(1, Valor("Select Count(*) From VBanco Where IDEntidad=1 And ID=@B", New SqlParameter("@B", IDBanco)))
         Finally

@@ -102,6 +102,14 @@ Public Module Entorno
                End Sub
     End Function
 
+    ''' <summary>Deja la tecla (Keys.ControlKey, ShiftKey o Menu) pulsada o suelta para Control.ModifierKeys: el estado
+    ''' del teclado de X11 en Mono, el que ponen las teclas que llegan del servidor X.</summary>
+    Public Sub Tecla(Tecla As Keys, Pulsada As Boolean)
+        Const Flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static Or Reflection.BindingFlags.Instance
+        Dim Teclado = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUIX11").GetField("Keyboard", Flags).GetValue(Nothing)
+        DirectCast(Teclado.GetType.GetField("key_state_table", Flags).GetValue(Teclado), Byte())(Tecla) = If(Pulsada, &H80, 0)
+    End Sub
+
     Public Sub CerrarFormularios()
         For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList
             frm.Close()
@@ -109,13 +117,18 @@ Public Module Entorno
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Su Load termino (mientras muestra un mensaje, el dialogo ya es modal pero aun no esta cargado).</summary>
+    Private Function Cargado(frm As Form) As Boolean
+        Return GetType(Form).GetField("is_loaded", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm)
+    End Function
+
     Private Sub CerrarMensajes(sender As Object, e As EventArgs)
         For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList
             If frm.GetType.Name = "MessageBoxForm" Then
                 Dim Texto = frm.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 Mensajes.Add(frm.Text & ": " & CStr(Texto?.GetValue(frm)))
                 If Respuesta = DialogResult.None Then frm.Close() Else frm.DialogResult = Respuesta
-            ElseIf frm.Modal AndAlso Dialogos.ContainsKey(frm.GetType.Name) AndAlso Not Atendidos.Contains(frm) Then
+            ElseIf frm.Modal AndAlso Dialogos.ContainsKey(frm.GetType.Name) AndAlso Not Atendidos.Contains(frm) AndAlso Cargado(frm) Then
                 Atendidos.Add(frm)
                 Mensajes.Add("Abierto: " & frm.GetType.Name)
                 ' Fuera del Tick, para que los mensajes que abra la accion tambien se cierren.

@@ -19,7 +19,7 @@ Public Class HerramientasTests
         Loop
     End Sub
 
-    'TOL-01 (sin camino en la interfaz): los productos sin existencia se notifican
+    'TOL-01: los productos sin existencia se notifican (NOTIFICACIONES del menu principal)
     <Fact>
     Public Sub NotificacionesListanLosProductosSinExistencia()
         Dim ID As Integer = Valor("Select Max(ID)+1 From Producto Where IDEntidad=1")
@@ -27,10 +27,14 @@ Public Class HerramientasTests
         Ejecutar("Insert Into Producto(IDEntidad, ID, Referencia, Descripcion, ControlarExistencia) Values(1, @ID, @ID, @D, 1)", New SqlParameter("@ID", ID), New SqlParameter("@D", Descripcion))
         Ejecutar("Insert Into ExistenciaDeposito(IDEntidad, IDDeposito, IDProducto, Existencia) Values(1, 1, @ID, 0)", New SqlParameter("@ID", ID))
         Try
-            Dim frm As New frmNotificaciones
-            frm.Show()
-            Dim Fila = BuscarFila(frm.dgv, "Producto", Descripcion)
-            Assert.Equal("SIN EXISTENCIA", frm.dgv.GetRowCellValue(Fila, "Notificacion"))
+            Dim Notificacion As Object = Nothing
+            AlAbrir("frmNotificaciones", Sub(f)
+                                             Dim frm = DirectCast(f, frmNotificaciones)
+                                             Notificacion = frm.dgv.GetRowCellValue(BuscarFila(frm.dgv, "Producto", Descripcion), "Notificacion")
+                                             frm.btnCerrar.PerformClick()
+                                         End Sub)
+            IniciarSesion().btnNotificaciones.PerformClick()
+            Assert.Equal("SIN EXISTENCIA", Notificacion)
         Finally
             Ejecutar("Delete From ExistenciaDeposito Where IDEntidad=1 And IDProducto=@ID", New SqlParameter("@ID", ID))
             Ejecutar("Delete From Producto Where IDEntidad=1 And ID=@ID", New SqlParameter("@ID", ID))

@@ -80,16 +80,20 @@ Public Class RestauranteTests
         vgConfiguracionesTPV("KDSActivado") = True
         Dim Funciones As New ocxTicketFunciones With {.IDTransaccion = ID}
         Funciones.ImprimirComanda()
-        ' Lo que lista el monitor de cocina (frmComandaMonitor.Inicializar), sin el hilo que relee las comandas
-        ' cada 5 segundos y le pondria a la tarjeta el estado que leyo antes de atenderla.
-        Using Comandas As New ocxComandas
-            Comandas.Inicializar()
-            Comandas.Cargar()
-            Dim Comanda = Comandas.flpComandas.Controls.OfType(Of ocxComanda).Single(Function(c) c.Comanda("IDTransaccion") = ID)
-            Comanda.Operacion()
-            Assert.Equal(ocxComanda.ENUMEstado.ESPERA, Comanda.Estado)
-            Comanda.CalcularTiempoEspera() ' el reloj de cada segundo de la tarjeta: la hora de entrada como TimeSpan
-        End Using
+        ' El monitor de cocina: PEDIDO del menu principal con Ctrl pulsado, sin abrir tambien los pedidos.
+        Dialogos.Add("frmPedido", Nothing)
+        Tecla(Keys.ControlKey, True)
+        Try
+            Application.OpenForms.OfType(Of frmPrincipal).Single.btnPedido.PerformClick()
+        Finally
+            Tecla(Keys.ControlKey, False)
+        End Try
+        Assert.DoesNotContain("Abierto: frmPedido", Mensajes)
+        Dim Monitor = Application.OpenForms.OfType(Of frmComandaMonitor).Single
+        Dim Comanda = Monitor.OcxComandas1.flpComandas.Controls.OfType(Of ocxComanda).Single(Function(c) c.Comanda("IDTransaccion") = ID)
+        Comanda.btnOperacion.PerformClick()
+        Comanda.CalcularTiempoEspera() ' el reloj de cada segundo de la tarjeta: la hora de entrada como TimeSpan
+        Monitor.btnSalir.PerformClick()
         Assert.Equal(2, Valor("Select KDSEstado From Ticket Where IDTransaccion=@ID", New SqlParameter("@ID", ID)))
     End Sub
 

@@ -491,6 +491,21 @@ Public Class VentaTests
         Assert.True(IO.File.Exists(IO.Path.Combine(vgCarpetaTemporal, "Ticket.XML")))
     End Sub
 
+    'VEN-19
+    <Fact>
+    Public Sub PedidoDelMenuPrincipalAbreLosPedidosEnLugarDelMenu()
+        Dim Principal = IniciarSesion()
+        Dim MenuVisible = True
+        AlAbrir("frmPedido", Sub(f)
+                                 MenuVisible = Principal.Visible
+                                 DirectCast(f, frmPedido).btnSalir.PerformClick()
+                             End Sub)
+        Principal.btnPedido.PerformClick()
+        Assert.Contains("Abierto: frmPedido", Mensajes)
+        Assert.False(MenuVisible)
+        Assert.Empty(Application.OpenForms.OfType(Of frmComandaMonitor))
+    End Sub
+
     'VEN-20
     <Fact>
     Public Sub MascotasDelClienteSeMuestranConLicenciaDeSpa()
