@@ -607,7 +607,7 @@ BEGIN
   ELSE
     CALL SpExistenciaMover(p_IDEntidad, NULL, p_IDDeposito, p_IDProducto, p_Cantidad, 'CARGA AUTOMATICA', '',
       (SELECT CostoPromedio FROM Producto WHERE IDEntidad = p_IDEntidad AND ID = p_IDProducto), NULL, NOW());
-    SET v_Procesado = 1, v_Mensaje = CONCAT('Stock: ', FORMAT(FExistenciaProducto(p_IDEntidad, p_IDProducto, p_IDDeposito), 2));
+    SET v_Procesado = 1, v_Mensaje = CONCAT('Stock: ', FORMAT(FExistenciaProducto(p_IDEntidad, p_IDProducto, p_IDDeposito), 2, 'es_PY'));
   END IF;
   SELECT v_Procesado AS Procesado, v_Mensaje AS Mensaje;
 END $$

@@ -713,7 +713,7 @@ BEGIN
     IF v_Op IN ('INS', 'AGRUPAR', 'MAS', 'CANTIDAD') AND v_Nueva > IFNULL(v_Actual, 0) THEN
       SET v_Disponible = FTicketStockDisponible(p_IDTransaccion, p_IDProducto, p_ID);
       IF v_Disponible IS NOT NULL AND v_Nueva > v_Disponible THEN
-        SET v_Mensaje = CONCAT('Stock insuficiente! Existencia disponible: ', FORMAT(GREATEST(v_Disponible, 0), 2)); LEAVE body;
+        SET v_Mensaje = CONCAT('Stock insuficiente! Existencia disponible: ', FORMAT(GREATEST(v_Disponible, 0), 2, 'es_PY')); LEAVE body;
       END IF;
     END IF;
     IF v_Op = 'INS' THEN
@@ -818,7 +818,7 @@ BEGIN
   ELSEIF IFNULL(p_Cantidad, 0) <= 0 THEN
     SET v_Mensaje = 'Cantidad no valida!';
   ELSEIF v_Devuelto + p_Cantidad > v_Vendido THEN
-    SET v_Mensaje = CONCAT('La cantidad a devolver supera la vendida! Vendido: ', FORMAT(v_Vendido, 2), ', devuelto: ', FORMAT(v_Devuelto, 2));
+    SET v_Mensaje = CONCAT('La cantidad a devolver supera la vendida! Vendido: ', FORMAT(v_Vendido, 2, 'es_PY'), ', devuelto: ', FORMAT(v_Devuelto, 2, 'es_PY'));
   ELSE
     INSERT INTO TicketDevolucion (IDEntidad, IDTransaccionTicket, IDTransaccionTicketDevolucion, IDProducto, Cantidad, IDUsuario)
     VALUES (p_IDEntidad, p_IDTransaccionTicket, p_IDTransaccionTicketDevolucion, p_IDProducto, p_Cantidad, p_IDUsuario);

@@ -285,7 +285,7 @@ BEGIN
   ELSEIF v_Saldo IS NULL THEN
     SET v_Mensaje = 'El ticket no es un ticket a credito!';
   ELSEIF IFNULL(p_Importe, 0) <= 0 OR p_Importe > v_Saldo THEN
-    SET v_Mensaje = CONCAT('El importe debe ser mayor a cero y no superar el saldo (', FORMAT(v_Saldo, 0), ')!');
+    SET v_Mensaje = CONCAT('El importe debe ser mayor a cero y no superar el saldo (', FORMAT(v_Saldo, 0, 'es_PY'), ')!');
   ELSE
     INSERT INTO ReciboTicket (IDEntidad, IDTransaccionRecibo, IDTransaccionTicket, Importe)
     VALUES (p_IDEntidad, p_IDTransaccionRecibo, p_IDTransaccionTicket, p_Importe)

@@ -72,7 +72,7 @@ CREATE PROCEDURE SpViewInventario(p_IDEntidad INT, p_Desde DATETIME, p_Hasta DAT
 -- frmProducto: a line about the product's stock in the depot and its last purchase and sale, and
 -- whether its opening stock may still change (no ledger rows but 'STOCK INICIAL').
 CREATE PROCEDURE SpViewProductoInformacion(p_IDEntidad INT, p_IDProducto INT, p_IDDeposito INT)
-  SELECT CONCAT('Existencia: ', FORMAT(FExistenciaProducto(P.IDEntidad, P.ID, p_IDDeposito), IF(P.Kilo = 1, 3, 0)),
+  SELECT CONCAT('Existencia: ', FORMAT(FExistenciaProducto(P.IDEntidad, P.ID, p_IDDeposito), IF(P.Kilo = 1, 3, 0), 'es_PY'),
                 '  |  Ult. compra: ', IFNULL((SELECT DATE_FORMAT(MAX(M.Fecha), '%d/%m/%Y') FROM MovimientoExistencia M
                                              WHERE M.IDEntidad = P.IDEntidad AND M.IDProducto = P.ID AND M.Operacion = 'COMPRA'), '---'),
                 '  |  Ult. venta: ', IFNULL((SELECT DATE_FORMAT(MAX(M.Fecha), '%d/%m/%Y') FROM MovimientoExistencia M

@@ -152,7 +152,7 @@ BEGIN
     ELSE
       SET v_Archivo = CONCAT(SUBSTRING_INDEX((SELECT RUC FROM Entidad WHERE IDEntidad = p_IDEntidad), '-', 1), '_REG_',
                              LPAD(p_Mes, 2, '0'), p_Año, '_', LEFT(v_Libro, 1), LPAD(p_Numero, 4, '0'), '.txt'),
-          v_Observacion = CONCAT(v_Cantidad, ' comprobantes de ', LOWER(v_Libro), ', total ', FORMAT(v_Total, 0));
+          v_Observacion = CONCAT(v_Cantidad, ' comprobantes de ', LOWER(v_Libro), ', total ', FORMAT(v_Total, 0, 'es_PY'));
       INSERT INTO RG90 (IDEntidad, Numero, `Año`, Mes, Compra, Venta, IRE, Cantidad, Total, Archivo, Observacion, IDUsuario)
       VALUES (p_IDEntidad, p_Numero, p_Año, p_Mes, v_Libro = 'COMPRA', v_Libro = 'VENTA', IFNULL(p_IRE, 0), v_Cantidad, v_Total,
               v_Archivo, v_Observacion, p_IDUsuario);

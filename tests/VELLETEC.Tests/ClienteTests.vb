@@ -77,8 +77,8 @@ Public Class ClienteTests
         AlAbrir("frmNuevoCliente", Sub(f) Pulsar(DirectCast(f, frmNuevoCliente).btnOpciones, "GUARDAR"))
         AlAbrir("frmBuscarClienteRapido", Sub(f)
                                              Dim c = DirectCast(f, frmBuscarClienteRapido).OcxCliente1
-                                             For Each Tecla In "4444444-3"
-                                                 c.txtRUC.Text &= Tecla
+                                             For Each Caracter In "4444444-3"
+                                                 c.txtRUC.Text &= Caracter
                                              Next
                                              GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c.txtRUC, {New KeyEventArgs(Keys.Enter)})
                                          End Sub)

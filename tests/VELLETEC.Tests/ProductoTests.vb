@@ -237,7 +237,7 @@ Public Class ProductoTests
         frm.Agregar()
         frm.Guardar()
         Assert.Equal(10D, CDec(Valor("Select Existencia From VExistenciaDeposito Where IDEntidad=1 And IDDeposito=1 And IDProducto=@ID", New SqlParameter("@ID", ID))))
-        Assert.Equal("Stock: 10.00", frm.dgv.GetRowCellValue(0, "Estado"))
+        Assert.Equal("Stock: 10,00", frm.dgv.GetRowCellValue(0, "Estado"))
     End Sub
 
     'PRD-08

@@ -420,7 +420,7 @@ Public Class VentaTests
         Devolver = 2
         frm.OcxTicketFunciones1.btnDevolucion.PerformClick()
         Assert.Equal({"ARROZ 1 KG x-1 = -9500 Devolucion de Mercaderias"}, Lineas(frm))
-        Assert.Contains("Atencion: La cantidad a devolver supera la vendida! Vendido: 2.00, devuelto: 1.00", Avisos())
+        Assert.Contains("Atencion: La cantidad a devolver supera la vendida! Vendido: 2,00, devuelto: 1,00", Avisos())
     End Sub
 
     'VEN-16
