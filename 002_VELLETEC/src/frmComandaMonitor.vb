@@ -74,6 +74,11 @@ Public Class frmComandaMonitor
 
     End Sub
 
+    Private Sub frmComandaMonitor_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        ' Ends the loop that rereads the comandas.
+        OcxComandas1.Parar()
+    End Sub
+
     Private Sub btnActualizar_Click(sender As System.Object, e As System.EventArgs) Handles btnActualizar.Click
 
         ' Refresh reruns the whole initialisation rather than a separate reload.
