@@ -57,6 +57,7 @@ Module Module1
                 MyPrinterSettings.PrinterName = Impresora
                 MyPrinterSettings.Copies = 1
                 ' Direct printing requests one copy of page 1 only.
+                MyPrinterSettings.PrintRange = System.Drawing.Printing.PrintRange.SomePages
                 MyPrinterSettings.FromPage = 1
                 MyPrinterSettings.ToPage = 1
 
