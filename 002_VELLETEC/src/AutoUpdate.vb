@@ -59,15 +59,9 @@ Public Class AutoUpdate
             sr.Close()
             If sResponse <> "" Then
                 Dim ArregloData As String()
-                Dim VersionParaActualizar As Integer
-                Dim sVersion As String
-                Dim VersionActual As Integer
                 ArregloData = Split(sResponse, "|")
-                VersionParaActualizar = CInt(ArregloData(0).Replace(".", ""))                 'version actualizacion
-                sVersion = VersionRevision.Replace(".", "")                         ' version actual
-                VersionActual = CInt(sVersion)
 
-                If VersionParaActualizar > VersionActual Then
+                If CompararVersiones(ArregloData(0), VersionRevision) > 0 Then
                     If MessageBox.Show("Una nueva versión de " & Application.ProductName & " (" & ArregloData(0).ToString & ") esta disponible." & ControlChars.CrLf & "¿Desea descargarlo? Si acepta la aplicación se reiniciará. ", "Actualización", MessageBoxButtons.YesNo, _
                                          MessageBoxIcon.Information, MessageBoxDefaultButton.Button1,
                                         _
@@ -122,13 +116,15 @@ Public Class AutoUpdate
     Password As String)
         Dim request As FtpWebRequest = Nothing
         Dim responseStream As Stream = Nothing
+        Dim net As FileStream = Nothing
+        Dim response As FtpWebResponse = Nothing
         Try
-            Dim net As New FileStream(String.Format("{0}\{1}", filePath, fileName), FileMode.Create)
+            net = New FileStream(String.Format("{0}\{1}", filePath, fileName), FileMode.Create)
             request = DirectCast(WebRequest.Create(New Uri(RemotePath & fileName)), FtpWebRequest)
             request.Method = WebRequestMethods.Ftp.DownloadFile
             request.UseBinary = True
             request.Credentials = New System.Net.NetworkCredential(User, Password)
-            Dim response As FtpWebResponse = DirectCast(request.GetResponse(), FtpWebResponse)
+            response = DirectCast(request.GetResponse(), FtpWebResponse)
             responseStream = response.GetResponseStream()
             Dim size As Long = response.ContentLength
             Dim buffer As Byte() = New Byte(2047) {}
@@ -147,8 +143,21 @@ Public Class AutoUpdate
                 responseStream.Close()
                 responseStream.Dispose()
             End If
+            If net IsNot Nothing Then net.Close()
+            If response IsNot Nothing Then response.Close()
             Throw New Exception(ex.Message)
         End Try
     End Sub
+
+    Private Shared Function CompararVersiones(a As String, b As String) As Integer
+        Dim pa As String() = a.Trim().Split("."c)
+        Dim pb As String() = b.Trim().Split("."c)
+        For i As Integer = 0 To Math.Max(pa.Length, pb.Length) - 1
+            Dim va As Integer = If(i < pa.Length, CInt(pa(i)), 0)
+            Dim vb As Integer = If(i < pb.Length, CInt(pb(i)), 0)
+            If va <> vb Then Return va.CompareTo(vb)
+        Next
+        Return 0
+    End Function
 
 End Class

@@ -66,6 +66,12 @@ Public Class HerramientasTests
             Threading.Tasks.Task.Run(Atender)
             Assert.False(AutoUpdate.esActualizar(Linea, "http://127.0.0.1:" & Puerto, "", "", "1.0.0.0", True, True))
             Assert.Contains("nueva versión", Mensajes(1))
+
+            ' 1.2 es mayor que 1.1.10 aunque sin los puntos (120 contra 1110) no lo parezca
+            Publicada = "1.2.0"
+            Threading.Tasks.Task.Run(Atender)
+            Assert.False(AutoUpdate.esActualizar(Linea, "http://127.0.0.1:" & Puerto, "", "", "1.1.10", True, True))
+            Assert.Contains("nueva versión", Mensajes(2))
         Finally
             Servidor.Stop()
         End Try
