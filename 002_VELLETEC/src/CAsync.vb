@@ -103,7 +103,7 @@ Public Class CAsync
 
             _worker.ReportProgress(40)
             If DE.EnviarDE(False) = False Then
-                Exit Sub
+                Throw New Exception("No se pudo enviar el documento electronico")
             End If
 
             _worker.ReportProgress(80)

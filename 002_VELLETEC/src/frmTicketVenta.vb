@@ -500,6 +500,12 @@ Public Class frmTicketVenta
         Me.Close()
     End Sub
 
+    ' The sale is already saved when the document fails to go out: say so, then finish as when it goes.
+    Private Sub asyncExecutor_DEError(_Mensaje As String) Handles asyncExecutor.DEError
+        MessageBox.Show(_Mensaje, "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        asyncExecutor_DECompletado()
+    End Sub
+
     Private Sub frmTicketVenta_Load(sender As Object, e As EventArgs) Handles Me.Load
         Inicializar()
     End Sub

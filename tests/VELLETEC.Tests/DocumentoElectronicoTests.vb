@@ -88,6 +88,8 @@ Public Class DocumentoElectronicoTests
         Finally
             vgConfiguracionesTPV("DEToken") = Token
         End Try
+        Assert.Contains("Atencion: Error: No se pudo enviar el documento electronico", Avisos())
+        Assert.DoesNotContain("Sin cerrar: frmTicketVenta", Avisos())
         Assert.Equal("GENERADO", Documento(Venta)("Estado"))
         Dim c = Consola(Venta)
         Assert.Equal("Acceso denegado: token invalido", c.dgvRespuesta.GetRowCellValue(0, "Mensaje"))
