@@ -208,8 +208,8 @@ Public Class CCodigoBarra
     End Sub
 
     ''' <summary>
-    ''' dtDatos must have the columns Cantidad, CodigoBarra, Producto and Precio, because the call
-    ''' below reads them by these names. An IDConfiguracion of 0 falls back to the INI file.
+    ''' dtDatos must have a Cantidad column, read by that name; the other columns are named by the
+    ''' parameters. An IDConfiguracion of 0 falls back to the INI file.
     ''' </summary>
     Public Sub ImprimirCodigo(ByVal dtDatos As DataTable,
                               ByVal ColumCodigoBarra As String,
@@ -228,10 +228,10 @@ Public Class CCodigoBarra
             End If
 
             If ColumPrecio <> "" Then
-                Producto = row(ColumPrecio).ToString
+                Precio = row(ColumPrecio).ToString
             End If
 
-            ImprimirCodigo(row("Cantidad"), row("CodigoBarra").ToString, row("Producto").ToString, row("Precio").ToString, IDConfiguracion, "TODOS")
+            ImprimirCodigo(row("Cantidad"), CodigoBarra, Producto, Precio, IDConfiguracion, "TODOS")
 
         Next
 
