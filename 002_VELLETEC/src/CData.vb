@@ -108,12 +108,12 @@ Public Class CData
                 If Filtro = "" = True Then
                     dt = CreateTable(Tabla, "Select * From " & Tabla, 10)
                 Else
-                    dt = CreateTable(Tabla, "Select * From " & Tabla & " Where " & Filtro, 10)
+                    dt = CSistema.ExecuteToDataTable("Select * From " & Tabla & " Where " & Filtro, "", 10, True, True, True)
                 End If
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
         Return dt
@@ -137,6 +137,7 @@ Public Class CData
                 RetornoDt = vgData.Tables(Tabla).Clone
 
             Catch e As Exception
+                MessageBox.Show(e.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
 
@@ -205,7 +206,7 @@ Public Class CData
 
         Dim row As DataRow
         Try
-            Dim oRow As DataRow = CSistema.ExecuteToDataTable("Select * From " & Tabla & " Where ID = " & ID, "", 10, True, True, True)(0)
+            Dim oRow As DataRow = CSistema.ExecuteToDataTable("Select * From " & Tabla & " Where ID = " & ID, "", 10, True, True, True).Rows(0)
             If oRow Is Nothing = True Then Exit Sub
 
             row = vgData.Tables(Tabla).NewRow
@@ -227,6 +228,7 @@ Public Class CData
     Public Sub InsertarFiltro(ByVal Condicion As String, ByVal Tabla As String)
 
         Dim row As DataRow
+        Dim Agregadas As New System.Collections.Generic.List(Of DataRow)
         Try
 
             For Each oRow As DataRow In CSistema.ExecuteToDataTable("Select * From " & Tabla & " Where " & Condicion, "", 30, True, True, True).Rows
@@ -240,12 +242,16 @@ Public Class CData
                 Next
 
                 vgData.Tables(Tabla).Rows.Add(row)
+                Agregadas.Add(row)
 
             Next
 
 
         Catch ex As Exception
-
+            For Each r As DataRow In Agregadas
+                vgData.Tables(Tabla).Rows.Remove(r)
+            Next
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -289,7 +295,7 @@ Public Class CData
 
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -310,7 +316,7 @@ Public Class CData
 
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -350,7 +356,7 @@ Public Class CData
             RetornoDt = Nothing
         Else
             Try
-                Dim vw As DataView = dt.DefaultView
+                Dim vw As DataView = New DataView(dt)
                 vw.RowFilter = Where
                 RetornoDt = vw.ToTable
                 Return RetornoDt
@@ -386,7 +392,8 @@ Public Class CData
             Next
 
         Catch ex As Exception
-
+            oDataRow = Nothing
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
         Return oDataRow
