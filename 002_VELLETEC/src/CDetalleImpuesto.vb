@@ -235,10 +235,10 @@ Public Class CDetalleImpuesto
 
             CSistema.SetSQLParameter(dttemp, "IDTransaccion", IDTransaccion)
             CSistema.SetSQLParameter(dttemp, "IDImpuesto", oRow("IDImpuesto").ToString)
-            CSistema.SetSQLParameter(dttemp, "Total", CSistema.FormatoMonedaBaseDatos(oRow("Total").ToString, False))
-            CSistema.SetSQLParameter(dttemp, "TotalImpuesto", CSistema.FormatoMonedaBaseDatos(oRow("TotalImpuesto").ToString, False))
-            CSistema.SetSQLParameter(dttemp, "TotalDiscriminado", CSistema.FormatoMonedaBaseDatos(oRow("TotalDiscriminado").ToString, False))
-            CSistema.SetSQLParameter(dttemp, "TotalDescuento", CSistema.FormatoMonedaBaseDatos(oRow("TotalDescuento").ToString, False))
+            CSistema.SetSQLParameter(dttemp, "Total", CSistema.FormatoMonedaBaseDatos(oRow("Total").ToString, Decimales))
+            CSistema.SetSQLParameter(dttemp, "TotalImpuesto", CSistema.FormatoMonedaBaseDatos(oRow("TotalImpuesto").ToString, Decimales))
+            CSistema.SetSQLParameter(dttemp, "TotalDiscriminado", CSistema.FormatoMonedaBaseDatos(oRow("TotalDiscriminado").ToString, Decimales))
+            CSistema.SetSQLParameter(dttemp, "TotalDescuento", CSistema.FormatoMonedaBaseDatos(oRow("TotalDescuento").ToString, Decimales))
 
             SQL = CSistema.InsertSQL(dttemp, "DetalleImpuesto")
             Insert = Insert & SQL
