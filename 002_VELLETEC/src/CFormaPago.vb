@@ -55,9 +55,8 @@ Public Class CFormaPago
                     Dim vTotalImpuesto As Decimal
                     Dim vTotalDiscriminado As Decimal
 
-                    ' Only accumulated totals are rounded to whole units. Math.Round rounds halves
-                    ' to even, so 2.5 gives 2 and 3.5 gives 4.
-                    vTotal = System.Math.Round(CDec(oRow("Total").ToString), 0)
+                    ' Accumulated totals are added as they come, without rounding.
+                    vTotal = CDec(oRow("Total").ToString)
                     vTotalImpuesto = oRow("TotalImpuesto").ToString
                     vTotalDiscriminado = oRow("TotalDiscriminado").ToString
 
