@@ -124,7 +124,7 @@ Partial Public Class CImpresion
             Linea = Linea + 1
         Next
         ' Takes back the gap after the last payment, so the separator follows it directly.
-        Linea = Linea - 1
+        If dtFormaPago.Rows.Count > 0 Then Linea = Linea - 1
 
 
         'CLIENTE

@@ -150,7 +150,7 @@ Partial Public Class CImpresion2
 
         ' Each payment row adds one extra line at the end of the loop. This takes back the last
         ' one, so the delimiter follows the final payment without a gap.
-        i = i - 1
+        If dtFormaPago.Rows.Count > 0 Then i = i - 1
         'Delimitador
         ImprimirTexto(e, CaracteresLinea, i, 5, True, "Arial", 8)
 
