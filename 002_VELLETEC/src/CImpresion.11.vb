@@ -119,7 +119,7 @@ Partial Public Class CImpresion
         ImprimirImporteTicketing58(e, CSistema.FormatoNumero(liq10, False, 2), y, 190, True, New Decimal(7), FontStyle.Regular)
 
         ImprimirTextoTicketing58(e, "Exento", y, 0, False, New Decimal(7), FontStyle.Regular)
-        ImprimirTextoTicketing58(e, CSistema.FormatoNumero(liq5, False, 2), y, 130, False, New Decimal(7), FontStyle.Regular)
+        ImprimirImporteTicketing58(e, CSistema.FormatoNumero(liq5, False, 2), y, 130, False, New Decimal(7), FontStyle.Regular)
         ' Exempt sales carry no tax, so this column is fixed at zero.
         ImprimirImporteTicketing58(e, "0", y, 190, True, New Decimal(7), FontStyle.Regular)
 
