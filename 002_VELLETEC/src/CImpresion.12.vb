@@ -297,9 +297,9 @@ Partial Public Class CImpresion
             Filas = Filas + 1
         Next
 
-        ' Takes back one row advance from the payment loop. With no payment rows, it moves Filas
-        ' one row above the tax block instead.
-        Filas = Filas - 1
+        ' Takes back one row advance from the payment loop. With no payment rows, Filas is left
+        ' as it is.
+        If dtFormaPago.Rows.Count > 0 Then Filas = Filas - 1
 
         ImprimirTexto(e, Linea, Filas, 5, True, "Arial", 8, 17)
         ImprimirTexto(e, "Cliente: " & oFilaVent("Cliente"), Filas, 5, True, "Arial", 8, 17)
