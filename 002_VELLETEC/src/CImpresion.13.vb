@@ -96,13 +96,13 @@ Partial Public Class CImpresion
                 vImpuesto = "Gravado 10%: "
                 vTotal = CSistema.FormatoMoneda(dri("TotalSinImpuestoRedondeado"), False)
                 ImprimirTexto3NSTAR80(e, vImpuesto, vLinea, 5, False, "Arial", 8, FontStyle.Regular, 17)
-                ImprimirImporte3NSTAR80(e, vTotal, vLinea, 240, False, "Arial", 8, FontStyle.Regular, 17)
+                ImprimirImporte3NSTAR80(e, vTotal, vLinea, 240, True, "Arial", 8, FontStyle.Regular, 17)
             End If
             If dri("Impuesto").ToString.Contains("5") = True Then
                 vImpuesto = "Gravado 5%: "
                 vTotal = CSistema.FormatoMoneda(dri("TotalSinImpuestoRedondeado"), False)
                 ImprimirTexto3NSTAR80(e, vImpuesto, vLinea, 5, False, "Arial", 8, FontStyle.Regular, 17)
-                ImprimirImporte3NSTAR80(e, vTotal, vLinea, 140, False, "Arial", 8, FontStyle.Regular, 17)
+                ImprimirImporte3NSTAR80(e, vTotal, vLinea, 240, True, "Arial", 8, FontStyle.Regular, 17)
             End If
 
         Next
