@@ -190,9 +190,8 @@ Partial Public Class CImpresion
 
         ' Names over 24 characters are split on spaces. The first word always stays on the first
         ' line. A later word is appended there while the current length plus the word is at most
-        ' 24; the joining space isn't counted, so the line can reach 25. Words that don't fit go
-        ' to the second line, but each later word is still tried on the first. The second line is
-        ' not wrapped again.
+        ' 24; the joining space isn't counted, so the line can reach 25. From the first word that
+        ' doesn't fit on, words go to the second line, which is not wrapped again.
         If Texto.Length > 24 Then
             Dim clientes As String() = Texto.Split(New [Char]() {" "c})
             For I As Integer = 0 To clientes.Length - 1
@@ -200,7 +199,7 @@ Partial Public Class CImpresion
                 If I = 0 Then
                     Texto2 = clientes(I)
                 Else
-                    If (Texto2.Length + clientes(I).ToString.Length) <= 24 Then
+                    If Texto3 = "" AndAlso (Texto2.Length + clientes(I).ToString.Length) <= 24 Then
                         Texto2 = Texto2 & " " & clientes(I)
                     Else
                         Texto3 = Texto3 & " " & clientes(I)
@@ -216,7 +215,7 @@ Partial Public Class CImpresion
             ImprimirTextoTicketing58(e, "CLIENTE: " & drTicket("Cliente"), Fila, 0, True, 7, FontStyle.Regular)
         End If
 
-        If drTicket("Observacion").ToString Is Nothing = True Then
+        If String.IsNullOrEmpty(drTicket("Observacion").ToString) = True Then
         Else
             ImprimirTextoTicketing58(e, "OBS.: " & drTicket("Observacion"), Fila, 0, True, 6, FontStyle.Regular)
         End If
