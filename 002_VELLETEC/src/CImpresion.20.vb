@@ -207,8 +207,8 @@ Partial Public Class CImpresion
     End Sub
 
     ''' <summary>
-    ''' Stock movement slip drawn with Arial 8 at 17 units per row. Both the header and the detail
-    ''' need at least one row.
+    ''' Stock movement slip drawn with Arial 8 at 17 units per row. The header needs at least one
+    ''' row.
     ''' </summary>
     Private Sub MovimientoStockFormato1(ByVal sender As Object, ByVal e As PrintPageEventArgs)
 
@@ -248,7 +248,7 @@ Partial Public Class CImpresion
 
         ImprimirTexto(e, Valor7, Linea, 5, True, "Arial", 8, 17)
 
-        drDet = dtDetalleTicket.Rows(0)
+        If dtDetalleTicket.Rows.Count > 0 Then drDet = dtDetalleTicket.Rows(0)
 
         ImprimirTexto(e, "Descripcion", Linea, 5, False, "Arial", 8, 17)
         ImprimirTexto(e, "Cod. Barra", Linea, 220, False, "Arial", 8, 17)
@@ -348,7 +348,7 @@ Partial Public Class CImpresion
 
         ImprimirTexto3NSTAR80(e, Valor7, Linea, 0, True, "Arial", 7, FontStyle.Regular, 17)
 
-        drDet = dtDetalleTicket.Rows(0)
+        If dtDetalleTicket.Rows.Count > 0 Then drDet = dtDetalleTicket.Rows(0)
 
         ImprimirTexto3NSTAR80(e, "Descripcion", Linea, 90, False, "Arial", 7, FontStyle.Regular, 17)
         ImprimirTexto3NSTAR80(e, "Cod. Barra", Linea, 0, False, "Arial", 7, FontStyle.Regular, 17)
@@ -419,6 +419,8 @@ Partial Public Class CImpresion
         Dim Fuente As New System.Drawing.Font(vFont.Name, vTamaño, vEstilo)
 
         e.Graphics.DrawString(Valor, Fuente, Brushes.Black, X, vY * Linea)
+        Fuente.Dispose()
+        vFont.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -439,6 +441,8 @@ Partial Public Class CImpresion
         Dim Fuente As New System.Drawing.Font(vFont.Name, CSng(vTamaño), vEstilo)
 
         e.Graphics.DrawString(Valor, Fuente, Brushes.Black, X, vY * Linea)
+        Fuente.Dispose()
+        vFont.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -457,6 +461,8 @@ Partial Public Class CImpresion
         Dim Fuente As New System.Drawing.Font(vFont.Name, vTamaño, vEstilo)
 
         e.Graphics.DrawString(Valor, Fuente, Brushes.Black, X, vY * Linea)
+        Fuente.Dispose()
+        vFont.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -481,6 +487,9 @@ Partial Public Class CImpresion
         stringFormat.Alignment = System.Drawing.StringAlignment.Far
 
         e.Graphics.DrawString(Valor, Letra, Brushes.Black, X, Y * Linea, stringFormat)
+        stringFormat.Dispose()
+        Letra.Dispose()
+        Font.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -499,6 +508,8 @@ Partial Public Class CImpresion
         Dim Fuente As New System.Drawing.Font(vFont.Name, vTamaño, vEstilo)
 
         e.Graphics.DrawString(Valor, Fuente, Brushes.Black, X, vY * Linea)
+        Fuente.Dispose()
+        vFont.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -522,6 +533,9 @@ Partial Public Class CImpresion
         stringFormat.Alignment = System.Drawing.StringAlignment.Far
 
         e.Graphics.DrawString(Valor, Letra, Brushes.Black, X, Y * Linea, stringFormat)
+        stringFormat.Dispose()
+        Letra.Dispose()
+        Font.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1

@@ -76,6 +76,9 @@ Partial Public Class CImpresion
         End If
 
         e.Graphics.DrawString(Valor, myfont, Brushes.Black, 115, myinterlineado * Linea, sf)
+        sf.Dispose()
+        myfont.Dispose()
+        myfontfamily.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -100,6 +103,9 @@ Partial Public Class CImpresion
         End If
 
         e.Graphics.DrawString(Valor, myfont, Brushes.Black, 115, myinterlineado * Linea, sf)
+        sf.Dispose()
+        myfont.Dispose()
+        myfontfamily.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -118,6 +124,9 @@ Partial Public Class CImpresion
         sf.Alignment = StringAlignment.Far
 
         e.Graphics.DrawString(Valor, myfont, Brushes.Black, X, myinterlineado * Linea, sf)
+        sf.Dispose()
+        myfont.Dispose()
+        myfontfamily.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -142,6 +151,9 @@ Partial Public Class CImpresion
         End If
 
         e.Graphics.DrawString(Valor, myfont, Brushes.Black, 90, myinterlineado * Linea, sf)
+        sf.Dispose()
+        myfont.Dispose()
+        myfontfamily.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -157,6 +169,8 @@ Partial Public Class CImpresion
         myfont = New Font(myfontfamily.Name, vTamaño, myEstilo)
 
         e.Graphics.DrawString(Valor, myfont, Brushes.Black, X, myinterlineado * Linea)
+        myfont.Dispose()
+        myfontfamily.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -175,6 +189,9 @@ Partial Public Class CImpresion
         sf.Alignment = StringAlignment.Far
 
         e.Graphics.DrawString(Valor, myfont, Brushes.Black, X, myinterlineado * Linea, sf)
+        sf.Dispose()
+        myfont.Dispose()
+        myfontfamily.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -199,6 +216,9 @@ Partial Public Class CImpresion
         End If
 
         e.Graphics.DrawString(Valor, myfont, Brushes.Black, 90, myinterlineado * Linea, sf)
+        sf.Dispose()
+        myfont.Dispose()
+        myfontfamily.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -213,6 +233,8 @@ Partial Public Class CImpresion
         Dim myEstilo As Drawing.FontStyle = FontStyle.Bold
         myfont = New Font(myfontfamily.Name, 9, myEstilo)
         e.Graphics.DrawString(Valor, myfont, Brushes.Black, X, myinterlineado * Linea)
+        myfont.Dispose()
+        myfontfamily.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -234,6 +256,9 @@ Partial Public Class CImpresion
         sf.Alignment = StringAlignment.Far
 
         e.Graphics.DrawString(Valor, myfont, Brushes.Black, X, myinterlineado * Linea, sf)
+        sf.Dispose()
+        myfont.Dispose()
+        myfontfamily.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -258,6 +283,9 @@ Partial Public Class CImpresion
         End If
 
         e.Graphics.DrawString(Valor, myfont, Brushes.Black, 115, myinterlineado * Linea, sf)
+        sf.Dispose()
+        myfont.Dispose()
+        myfontfamily.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
