@@ -210,6 +210,11 @@ Partial Public Class CImpresion
         e.Graphics.DrawString(New String("="c, CaracterPorLinea), FontConsolas10Regular, FontBrush, 0, RowLinea)
         RowLinea += 20
 
+        FontConsolas10Regular.Dispose()
+        FontConsolas7Regular.Dispose()
+        FontConsolas10Bold.Dispose()
+        FontBrush.Dispose()
+
 
     End Sub
 
