@@ -165,7 +165,7 @@ Partial Public Class CImpresion
             Next
 
             ImprimirTexto3NSTAR80(e, "Cantidad: " & totalV & " - Total: ", startY, 80, False, "Arial", 7, FontStyle.Regular, 17)
-            ImprimirImporte3NSTAR80(e, CSistema.FormatoMoneda(CStr(totalGrl), False), startY, Importe, True, "Arial", 7, FontStyle.Regular, 17)
+            ImprimirImporte3NSTAR80(e, CSistema.FormatoMoneda(CStr(cantidadOP), False), startY, Importe, True, "Arial", 7, FontStyle.Regular, 17)
             ImprimirTexto3NSTAR80(e, Texto, startY, 0, True, "Arial", 7, FontStyle.Regular, 17)
             ImprimirTexto3NSTAR80(e, " ", startY, 0, True, "Arial", 7, FontStyle.Regular, 17)
 
