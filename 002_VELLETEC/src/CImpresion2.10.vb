@@ -322,8 +322,8 @@ Partial Public Class CImpresion2
         Next
 
         ' This steps back the one row added after the last payment, so the separator follows it
-        ' directly. With no payment rows, it moves one row above the tax block instead.
-        Y = Y - 1
+        ' directly. With no payment rows there is no added row, so nothing is stepped back.
+        If dtFP.Rows.Count > 0 Then Y = Y - 1
         ImprimirTexto(e, linea, Y, 5, True, "Arial", 8, 17)
         ImprimirTexto(e, "Cliente: " & rowVenta("Cliente"), Y, 5, True, "Arial", 8, 17)
         ImprimirTexto(e, "RUC: " & rowVenta("RUC"), Y, 5, True, "Arial", 8, 17)
