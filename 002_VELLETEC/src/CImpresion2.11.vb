@@ -87,7 +87,7 @@ Partial Public Class CImpresion2
                 Imp1 = "Gravado 10%: "
                 Imp2 = CSistema.FormatoMoneda(dr("TotalSinImpuestoRedondeado"), False)
                 ImprimirTexto3NSTAR80(e, Imp1, x, 5, False, "Arial", 8, FontStyle.Regular, 17)
-                ImprimirImporte3NSTAR80(e, Imp2, x, 240, False, "Arial", 8, FontStyle.Regular, 17)
+                ImprimirImporte3NSTAR80(e, Imp2, x, 240, True, "Arial", 8, FontStyle.Regular, 17)
 
             End If
 
@@ -95,7 +95,7 @@ Partial Public Class CImpresion2
                 Imp1 = "Gravado 5%: "
                 Imp2 = CSistema.FormatoMoneda(dr("TotalSinImpuestoRedondeado"), False)
                 ImprimirTexto3NSTAR80(e, Imp1, x, 5, False, "Arial", 8, FontStyle.Regular, 17)
-                ImprimirImporte3NSTAR80(e, Imp2, x, 140, False, "Arial", 8, FontStyle.Regular, 17)
+                ImprimirImporte3NSTAR80(e, Imp2, x, 240, True, "Arial", 8, FontStyle.Regular, 17)
 
             End If
 
@@ -143,8 +143,8 @@ Partial Public Class CImpresion2
     End Sub
 
     ''' <summary>
-    ''' Prints the non-fiscal ticket layout. A ticket row and at least one detail row are required,
-    ''' since both are read through Rows(0).
+    ''' Prints the non-fiscal ticket layout. A ticket row is required, since it is read through
+    ''' Rows(0).
     ''' </summary>
     Private Sub TicketVentaEpsonTMU(ByVal e As PrintPageEventArgs)
 
@@ -206,7 +206,7 @@ Partial Public Class CImpresion2
 
         ImprimirTexto3NSTAR80(e, Espacios, x, 0, True, "Arial", 7, FontStyle.Regular, 17)
 
-        Dim R As DataRow = dt.Rows(0)
+        Dim R As DataRow = If(dt.Rows.Count > 0, dt.Rows(0), Nothing)
         ImprimirTexto3NSTAR80(e, "Descripcion", x, 0, True, "Arial", 8, FontStyle.Regular, 17)
         ImprimirTexto3NSTAR80(e, "Cod. Barra    Cant.      Pr.Unit.    Desc.       Total", x, 0, True, "Arial", 8, FontStyle.Regular, 17)
         ImprimirTexto3NSTAR80(e, Espacios, x, 0, True, "Arial", 7, FontStyle.Regular, 17)
@@ -241,8 +241,6 @@ Partial Public Class CImpresion2
         'Condiciones de Pago
         Dim FP1 As String
         Dim FP2 As String
-        ' The separator and the observation sit inside this loop. They print once per payment row,
-        ' so a ticket with no payment rows shows neither of them.
         For Each FP As DataRow In dtFormaPago.Rows
 
             FP1 = FP("FormaPago").ToString & ": "
@@ -251,14 +249,13 @@ Partial Public Class CImpresion2
             ImprimirTexto3NSTAR80(e, FP1, x, 5, False, "Arial", 8, FontStyle.Regular, 17)
             ImprimirImporte3NSTAR80(e, FP2, x, 245, False, "Arial", 8, FontStyle.Regular, 17)
             x = x + 1
-            ImprimirTexto3NSTAR80(e, Espacios, x, 0, True, "Arial", 7, FontStyle.Regular, 17)
-            If Row("Observacion").ToString Is Nothing Then
-            Else
-                ImprimirTexto3NSTAR80(e, "Observación: " & Row("Observacion"), x, 0, True, "Arial", 8, FontStyle.Regular, 17)
-            End If
-
         Next
 
+        ImprimirTexto3NSTAR80(e, Espacios, x, 0, True, "Arial", 7, FontStyle.Regular, 17)
+        If Row("Observacion").ToString = "" Then
+        Else
+            ImprimirTexto3NSTAR80(e, "Observación: " & Row("Observacion"), x, 0, True, "Arial", 8, FontStyle.Regular, 17)
+        End If
 
         ImprimirTexto3NSTAR80(e, Espacios, x, 0, True, "Arial", 7, FontStyle.Regular, 17)
         ' This ticket carries no stamp or tax breakdown, hence the notice that it is not valid for
