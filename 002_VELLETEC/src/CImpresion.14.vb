@@ -116,7 +116,7 @@ Partial Public Class CImpresion
             Y = Y + 1
             ImprimirTexto3NSTAR80(e, L1, Y, 0, True, Letra, 7, FontStyle.Regular, 17)
 
-            If RowTicket("Observacion").ToString Is Nothing Then
+            If String.IsNullOrEmpty(RowTicket("Observacion").ToString) Then
             Else
                 ImprimirTexto3NSTAR80(e, "Observación: " & RowTicket("Observacion"), Y, 0, True, Letra, 8, FontStyle.Regular, 17)
             End If
@@ -229,7 +229,7 @@ Partial Public Class CImpresion
             Y = Y + 1
             ImprimirTexto3NSTAR80(e, L1, Y, 0, True, Letra, 7, FontStyle.Regular, 17)
 
-            If RowTicket("Observacion").ToString Is Nothing Then
+            If String.IsNullOrEmpty(RowTicket("Observacion").ToString) Then
             Else
                 ImprimirTexto3NSTAR80(e, "Observación: " & RowTicket("Observacion"), Y, 0, True, Letra, 8, FontStyle.Regular, 17)
             End If

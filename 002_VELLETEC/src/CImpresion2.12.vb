@@ -57,7 +57,7 @@ Partial Public Class CImpresion2
 
         ' The sale needs at least one item row, or this line throws before the column headings
         ' print.
-        Dim oRegistroItem As DataRow = Detalles.Rows(0)
+        Dim oRegistroItem As DataRow = If(Detalles.Rows.Count > 0, Detalles.Rows(0), Nothing)
 
         ImprimirTexto3NSTAR80(e, "Descripcion", quiebre, 0, True, "Arial", 8, FontStyle.Regular, 17)
         ' The spacing in this heading is meant to sit over the item columns at x offsets 0, 90,
@@ -110,16 +110,13 @@ Partial Public Class CImpresion2
             ImprimirTexto3NSTAR80(e, Concepto, quiebre, 5, False, "Arial", 8, FontStyle.Regular, 17)
             ImprimirImporte3NSTAR80(e, importe, quiebre, 245, False, "Arial", 8, FontStyle.Regular, 17)
             quiebre += 1
-            ImprimirTexto3NSTAR80(e, mGuion, quiebre, 0, True, "Arial", 7, FontStyle.Regular, 17)
-
-            ' This check sits inside the payment loop. The observation therefore prints once after
-            ' each payment method, and not at all when the sale has no payment rows.
-            If oRegistro("Observacion").ToString Is Nothing Then
-            Else
-                ImprimirTexto3NSTAR80(e, "Observación: " & oRegistro("Observacion"), quiebre, 0, True, "Arial", 8, FontStyle.Regular, 17)
-
-            End If
         Next
+
+        ImprimirTexto3NSTAR80(e, mGuion, quiebre, 0, True, "Arial", 7, FontStyle.Regular, 17)
+        If String.IsNullOrEmpty(oRegistro("Observacion").ToString) Then
+        Else
+            ImprimirTexto3NSTAR80(e, "Observación: " & oRegistro("Observacion"), quiebre, 0, True, "Arial", 8, FontStyle.Regular, 17)
+        End If
 
         ImprimirTexto3NSTAR80(e, mGuion, quiebre, 0, True, "Arial", 7, FontStyle.Regular, 17)
 
@@ -191,7 +188,7 @@ Partial Public Class CImpresion2
 
         ImprimirTexto3NSTAR80(e, mGuion, quiebre, 0, True, "Arial", 7, FontStyle.Regular, 17)
 
-        Dim oRegistroItem As DataRow = Detalles.Rows(0)
+        Dim oRegistroItem As DataRow = If(Detalles.Rows.Count > 0, Detalles.Rows(0), Nothing)
 
         ImprimirTexto3NSTAR80(e, "Descripcion", quiebre, 0, True, "Arial", 8, FontStyle.Regular, 17)
         ' The Desc. heading is replaced by blanks so that Total stays above offset 245.
@@ -227,14 +224,13 @@ Partial Public Class CImpresion2
             ImprimirTexto3NSTAR80(e, Concepto, quiebre, 5, False, "Arial", 8, FontStyle.Regular, 17)
             ImprimirImporte3NSTAR80(e, importe, quiebre, 245, False, "Arial", 8, FontStyle.Regular, 17)
             quiebre += 1
-            ImprimirTexto3NSTAR80(e, mGuion, quiebre, 0, True, "Arial", 7, FontStyle.Regular, 17)
-
-            If oRegistro("Observacion").ToString Is Nothing Then
-            Else
-                ImprimirTexto3NSTAR80(e, "Observación: " & oRegistro("Observacion"), quiebre, 0, True, "Arial", 8, FontStyle.Regular, 17)
-
-            End If
         Next
+
+        ImprimirTexto3NSTAR80(e, mGuion, quiebre, 0, True, "Arial", 7, FontStyle.Regular, 17)
+        If String.IsNullOrEmpty(oRegistro("Observacion").ToString) Then
+        Else
+            ImprimirTexto3NSTAR80(e, "Observación: " & oRegistro("Observacion"), quiebre, 0, True, "Arial", 8, FontStyle.Regular, 17)
+        End If
 
         ImprimirTexto3NSTAR80(e, mGuion, quiebre, 0, True, "Arial", 7, FontStyle.Regular, 17)
 
