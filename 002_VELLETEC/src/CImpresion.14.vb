@@ -114,14 +114,13 @@ Partial Public Class CImpresion
             ImprimirImporte3NSTAR80(e, Importe, Y, 245, False, Letra, 8, FontStyle.Regular, 17)
 
             Y = Y + 1
-            ImprimirTexto3NSTAR80(e, L1, Y, 0, True, Letra, 7, FontStyle.Regular, 17)
-
-            If String.IsNullOrEmpty(RowTicket("Observacion").ToString) Then
-            Else
-                ImprimirTexto3NSTAR80(e, "Observación: " & RowTicket("Observacion"), Y, 0, True, Letra, 8, FontStyle.Regular, 17)
-            End If
-
         Next
+
+        ImprimirTexto3NSTAR80(e, L1, Y, 0, True, Letra, 7, FontStyle.Regular, 17)
+        If String.IsNullOrEmpty(RowTicket("Observacion").ToString) Then
+        Else
+            ImprimirTexto3NSTAR80(e, "Observación: " & RowTicket("Observacion"), Y, 0, True, Letra, 8, FontStyle.Regular, 17)
+        End If
 
         ImprimirTexto3NSTAR80(e, L1, Y, 0, True, Letra, 7, FontStyle.Regular, 17)
 
@@ -227,14 +226,13 @@ Partial Public Class CImpresion
             ImprimirImporte3NSTAR80(e, Importe, Y, 245, False, Letra, 8, FontStyle.Regular, 17)
 
             Y = Y + 1
-            ImprimirTexto3NSTAR80(e, L1, Y, 0, True, Letra, 7, FontStyle.Regular, 17)
-
-            If String.IsNullOrEmpty(RowTicket("Observacion").ToString) Then
-            Else
-                ImprimirTexto3NSTAR80(e, "Observación: " & RowTicket("Observacion"), Y, 0, True, Letra, 8, FontStyle.Regular, 17)
-            End If
-
         Next
+
+        ImprimirTexto3NSTAR80(e, L1, Y, 0, True, Letra, 7, FontStyle.Regular, 17)
+        If String.IsNullOrEmpty(RowTicket("Observacion").ToString) Then
+        Else
+            ImprimirTexto3NSTAR80(e, "Observación: " & RowTicket("Observacion"), Y, 0, True, Letra, 8, FontStyle.Regular, 17)
+        End If
 
         ImprimirTexto3NSTAR80(e, L1, Y, 0, True, Letra, 7, FontStyle.Regular, 17)
 

@@ -86,7 +86,7 @@ Partial Public Class CImpresion2
         ImprimirTexto3NSTAR80(e, BorderesTabla, Fila, 0, True, "Arial", 7, System.Drawing.FontStyle.Regular, 17)
 
         'Detalle
-        PrimerDetalle = dtDetalle.Rows(0)
+        If dtDetalle.Rows.Count > 0 Then PrimerDetalle = dtDetalle.Rows(0)
         ImprimirTexto3NSTAR80(e, "Descripcion", Fila, 0, True, "Arial", 8, System.Drawing.FontStyle.Regular, 17)
         ImprimirTexto3NSTAR80(e, "Cod. Barra    Cant.      Pr.Unit.    Desc.       Total", Fila, 0, True, "Arial", 8, System.Drawing.FontStyle.Regular, 17)
 
@@ -138,14 +138,13 @@ Partial Public Class CImpresion2
             ImprimirTexto3NSTAR80(e, TextoFormaPago, Fila, 5, False, "Arial", 8, System.Drawing.FontStyle.Regular, 17)
             ImprimirImporte3NSTAR80(e, ValorFormaPago, Fila, 245, False, "Arial", 8, System.Drawing.FontStyle.Regular, 17)
             Fila = Fila + 1
-
-            ImprimirTexto3NSTAR80(e, BorderesTabla, Fila, 0, True, "Arial", 7, System.Drawing.FontStyle.Regular, 17)
-            If MiDR("Observacion").ToString = "" Then
-            Else
-                ImprimirTexto3NSTAR80(e, "Observación: " & MiDR("Observacion"), Fila, 0, True, "Arial", 8, System.Drawing.FontStyle.Regular, 17)
-            End If
-
         Next
+
+        ImprimirTexto3NSTAR80(e, BorderesTabla, Fila, 0, True, "Arial", 7, System.Drawing.FontStyle.Regular, 17)
+        If MiDR("Observacion").ToString = "" Then
+        Else
+            ImprimirTexto3NSTAR80(e, "Observación: " & MiDR("Observacion"), Fila, 0, True, "Arial", 8, System.Drawing.FontStyle.Regular, 17)
+        End If
 
         'Borderes Tabla
         ImprimirTexto3NSTAR80(e, BorderesTabla, Fila, 0, True, "Arial", 7, System.Drawing.FontStyle.Regular, 17)
