@@ -116,8 +116,8 @@ Partial Public Class CImpresion
     End Sub
 
     ''' <summary>
-    ''' Fixed-position layout. Header, totals and footer use literal row numbers, and only the item
-    ''' rows depend on NumeroDeFilas.
+    ''' Fixed-position layout. The header uses literal row numbers; the totals and footer start at
+    ''' row 20 and move down when items or payments need more rows.
     ''' </summary>
     Private Sub TicketFormatoFijo(ByVal e As System.Drawing.Printing.PrintPageEventArgs)
 
@@ -158,8 +158,8 @@ Partial Public Class CImpresion
 
         For Each oRowDetalle As DataRow In tableDetalle.Rows
 
-            ' Item k uses rows 7+2k and 8+2k: item 1 on rows 9–10, item 2 on rows 11–12. Rows 9 to
-            ' 19 lie above the separator at row 20, which leaves room for five items.
+            ' Item k uses rows 7+2k and 8+2k: item 1 on rows 9–10, item 2 on rows 11–12. Five items
+            ' fit above the separator at row 20; each further item moves the rows below down by two.
             ImprimirTexto(e, oRowDetalle("DescripcionTPV"), NumeroDeFilas + 8, 5, True, "Arial", 6, 17)
             NumeroDeFilas = NumeroDeFilas + 1
             ImprimirTexto(e, oRowDetalle("CodigoBarra"), NumeroDeFilas + 8, 5, False, "Arial", 6, 17)
@@ -170,13 +170,17 @@ Partial Public Class CImpresion
 
         Next
 
-        ' From here on, rows are absolute and do not move with the number of items.
-        ImprimirTexto(e, Punto, 20, 5, True, "Arial", 8, 17)
-        ImprimirCentrado(e, "TOTAL: ", 21, 5, True, "Arial", 8)
+        Dim Desp As Integer = Math.Max(0, NumeroDeFilas - 11)
+        Dim DespPago As Integer = Desp + Math.Max(0, tableFP.Rows.Count - 1)
 
-        ImprimirImporte(e, CSistema.FormatoMoneda(oRowTicket("Total"), False), 21, 290, True, "Arial", 8, 17)
+        ImprimirTexto(e, Punto, 20 + Desp, 5, True, "Arial", 8, 17)
+        ImprimirCentrado(e, "TOTAL: ", 21 + Desp, 5, True, "Arial", 8)
 
-        ImprimirTexto(e, Punto, 23, 5, True, "Arial", 8, 17)
+        ImprimirImporte(e, CSistema.FormatoMoneda(oRowTicket("Total"), False), 21 + Desp, 290, True, "Arial", 8, 17)
+
+        ImprimirTexto(e, Punto, 23 + DespPago, 5, True, "Arial", 8, 17)
+
+        NumeroDeFilas = 22 + Desp
 
         For Each oRowFP As DataRow In tableFP.Rows
 
@@ -184,17 +188,17 @@ Partial Public Class CImpresion
             FormaPago = oRowFP("FormaPago").ToString + ": "
             Importe = CSistema.FormatoMoneda(oRowFP("Importe"), False)
 
-            ImprimirCentrado(e, FormaPago, 22, 5, True, "Arial", 8)
-            ImprimirImporte(e, Importe, 22, 289, False, "Arial", 8, 17)
+            ImprimirCentrado(e, FormaPago, NumeroDeFilas, 5, False, "Arial", 8)
+            ImprimirImporte(e, Importe, NumeroDeFilas, 289, False, "Arial", 8, 17)
             NumeroDeFilas = NumeroDeFilas + 1
 
         Next
 
         'Iva incluido
-        ImprimirTexto(e, "Comprobante no valido para el IVA", 24, 45, True, "Arial", 8, 17)
-        ImprimirTexto(e, "### GRACIAS POR SU PREFERENCIA ###", 25, 30, True, "Arial", 8, 17)
+        ImprimirTexto(e, "Comprobante no valido para el IVA", 24 + DespPago, 45, True, "Arial", 8, 17)
+        ImprimirTexto(e, "### GRACIAS POR SU PREFERENCIA ###", 25 + DespPago, 30, True, "Arial", 8, 17)
 
-        ImprimirTexto(e, Punto, 26, 5, True, "Arial", 8, 17)
+        ImprimirTexto(e, Punto, 26 + DespPago, 5, True, "Arial", 8, 17)
 
     End Sub
 

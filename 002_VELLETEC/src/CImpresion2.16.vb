@@ -32,8 +32,7 @@ Partial Public Class CImpresion2
             ImprimirTexto(e, line, fila, 5, True, "Arial", 8, 17)
         End If
 
-        ' Both dt.Rows(0) here and dtDetalle.Rows(0) below throw if the transaction has no ticket
-        ' row or no item lines.
+        ' dt.Rows(0) throws if the transaction has no ticket row.
         Dim oRow As DataRow = dt.Rows(0)
 
         ImprimirTexto(e, "TICKET NRO: " & CSistema.FormatSeisDigito(oRow("Numero")), fila, 5, True, "Arial", 8, 17)
@@ -44,7 +43,7 @@ Partial Public Class CImpresion2
         ImprimirTexto(e, line, fila, 5, True, "Arial", 8, 17)
 
         'DETALLE ANTERIOR
-        Dim oRowDetalle As DataRow = dtDetalle.Rows(0)
+        Dim oRowDetalle As DataRow = If(dtDetalle.Rows.Count > 0, dtDetalle.Rows(0), Nothing)
         ImprimirTexto(e, "Descripcion", fila, 5, True, "Arial", 8, 17)
         ImprimirTexto(e, "Cod. Bar.      Cant. Pr.Unit. SubTotal", fila, 5, True, "Arial", 8, 17)
         ImprimirTexto(e, line, fila, 5, True, "Arial", 8, 17)
@@ -167,7 +166,7 @@ Partial Public Class CImpresion2
         ImprimirTexto(e, line, fila, 5, True, "Arial", 8, 17)
 
         'DETALLE ANTERIOR
-        Dim oRowDetalle As DataRow = dtDetalle.Rows(0)
+        Dim oRowDetalle As DataRow = If(dtDetalle.Rows.Count > 0, dtDetalle.Rows(0), Nothing)
         ImprimirTexto(e, "Descripcion", fila, 5, True, "Arial", 8, 17)
         ImprimirTexto(e, "Cod. Bar.      Cant. Pr.Unit.   SubTotal", fila, 5, True, "Arial", 8, 17)
         ImprimirTexto(e, line, fila, 5, True, "Arial", 8, 17)
@@ -218,7 +217,7 @@ Partial Public Class CImpresion2
 
     ''' <summary>
     ''' Layout with fixed row numbers instead of a running row counter. Items start at row 9, and
-    ''' the total, payments and notes sit at rows 20 to 26 however many items there are.
+    ''' the total, payments and notes start at row 20, moving down when items or payments need more rows.
     ''' </summary>
     Private Sub TicketFormatoFijo(ByVal e As PrintPageEventArgs)
 
@@ -245,15 +244,15 @@ Partial Public Class CImpresion2
         ImprimirTexto(e, Line, 5, 5, True, "Arial", 8, 17)
 
         'DETALLE ANTERIOR
-        Dim oRowDetalle As DataRow = dtDetalle.Rows(0)
+        Dim oRowDetalle As DataRow = If(dtDetalle.Rows.Count > 0, dtDetalle.Rows(0), Nothing)
         ImprimirTexto(e, "Descripcion", 6, 5, True, "Arial", 8, 17)
         ImprimirTexto(e, "Cod. Bar.            Cant.              Pr.Unit.              SubTotal", 7, 5, True, "Arial", 8, 17)
 
         ImprimirTexto(e, Line, 8, 5, True, "Arial", 8, 17)
 
         ' Each item takes two rows, with the description first and then code and amounts, starting
-        ' at Fila + 8 = 9. Five items fill rows 9 to 18, and a sixth puts its amounts on row 20,
-        ' the separator row.
+        ' at Fila + 8 = 9. Five items fill rows 9 to 18, and each further item moves the rows
+        ' that follow down by two.
         For Each oRowDetalle In dtDetalle.Rows
 
             ImprimirTexto(e, oRowDetalle("DescripcionTPV"), Fila + 8, 5, True, "Arial", 6, 17)
@@ -269,11 +268,16 @@ Partial Public Class CImpresion2
 
         Next
 
-        ImprimirTexto(e, Line, 20, 5, True, "Arial", 8, 17)
-        ImprimirCentrado(e, "TOTAL: ", 21, 5, True, "Arial", 8)
-        ImprimirImporte(e, CSistema.FormatoMoneda(oRow("Total"), False), 21, 290, True, "Arial", 8, 17)
+        Dim Desp As Integer = Math.Max(0, Fila - 11)
+        Dim DespPago As Integer = Desp + Math.Max(0, dtFormaPago.Rows.Count - 1)
 
-        ImprimirTexto(e, Line, 23, 5, True, "Arial", 8, 17)
+        ImprimirTexto(e, Line, 20 + Desp, 5, True, "Arial", 8, 17)
+        ImprimirCentrado(e, "TOTAL: ", 21 + Desp, 5, True, "Arial", 8)
+        ImprimirImporte(e, CSistema.FormatoMoneda(oRow("Total"), False), 21 + Desp, 290, True, "Arial", 8, 17)
+
+        ImprimirTexto(e, Line, 23 + DespPago, 5, True, "Arial", 8, 17)
+
+        Fila = 22 + Desp
 
         ' oRow stops holding the ticket row from here on, the same as in the second layout.
         For Each oRow In dtFormaPago.Rows
@@ -282,17 +286,17 @@ Partial Public Class CImpresion2
             Dim ValorFormaPago As String = CSistema.FormatoMoneda(oRow("Importe"), False)
 
 
-            ImprimirCentrado(e, Texto, 22, 5, True, "Arial", 8)
-            ImprimirImporte(e, ValorFormaPago, 22, 289, False, "Arial", 8, 17)
+            ImprimirCentrado(e, Texto, Fila, 5, False, "Arial", 8)
+            ImprimirImporte(e, ValorFormaPago, Fila, 289, False, "Arial", 8, 17)
 
             Fila = Fila + 1
 
         Next
 
-        ImprimirTexto(e, "Comprobante no valido para el IVA", 24, 45, True, "Arial", 8, 17)
-        ImprimirTexto(e, "### GRACIAS POR SU PREFERENCIA ###", 25, 30, True, "Arial", 8, 17)
+        ImprimirTexto(e, "Comprobante no valido para el IVA", 24 + DespPago, 45, True, "Arial", 8, 17)
+        ImprimirTexto(e, "### GRACIAS POR SU PREFERENCIA ###", 25 + DespPago, 30, True, "Arial", 8, 17)
 
-        ImprimirTexto(e, Line, 26, 5, True, "Arial", 8, 17)
+        ImprimirTexto(e, Line, 26 + DespPago, 5, True, "Arial", 8, 17)
 
     End Sub
 
