@@ -66,8 +66,8 @@ Partial Public Class CImpresion2
 
         ImprimirTexto3NSTAR80(e, Linea, NroIDXX, 0, True, "Arial", 7, FontStyle.Regular, 17)
 
-        ' Rows(0) also throws on a ticket with no item lines, and nothing below it gets drawn.
-        Dim rowDetalleVenta As DataRow = dtDetalleVenta.Rows(0)
+        ' On a ticket with no item lines this stays Nothing, and the rest is still drawn.
+        Dim rowDetalleVenta As DataRow = If(dtDetalleVenta.Rows.Count > 0, dtDetalleVenta.Rows(0), Nothing)
 
         ImprimirTexto3NSTAR80(e, "Descripcion", NroIDXX, 0, True, "Arial", 8, FontStyle.Regular, 17)
         ' The column titles are spaced by hand to sit over the item x offsets 105, 165, 215 and
@@ -188,7 +188,7 @@ Partial Public Class CImpresion2
 
         ImprimirTexto3NSTAR80(e, Linea, NroIDXX, 0, True, "Arial", 7, FontStyle.Regular, 17)
 
-        Dim rowDetalleVenta As DataRow = dtDetalleVenta.Rows(0)
+        Dim rowDetalleVenta As DataRow = If(dtDetalleVenta.Rows.Count > 0, dtDetalleVenta.Rows(0), Nothing)
 
         ImprimirTexto3NSTAR80(e, "Descripcion", NroIDXX, 0, True, "Arial", 8, FontStyle.Regular, 17)
         ' The titles here match this layout's narrower offsets 105, 150, 195 and 245, not those of
