@@ -64,7 +64,7 @@ Partial Public Class CImpresion2
                 If x = 0 Then
                     p1 = TA(x)
                 Else
-                    If (p1.Length + TA(x).ToString.Length) <= 24 Then
+                    If p2 = "" AndAlso (p1.Length + TA(x).ToString.Length) <= 24 Then
                         p1 = p1 & " " & TA(x)
                     Else
                         p2 = p2 & " " & TA(x)
@@ -81,7 +81,7 @@ Partial Public Class CImpresion2
 
 
         'Observacion
-        If dRow("Observacion").ToString() Is Nothing Then
+        If dRow("Observacion").ToString() = "" Then
 
         Else
             Me.ImprimirTextoTicketing58(e, "OBS.: " & dRow("Observacion"), i, 0, True, 6, FontStyle.Regular)
@@ -96,9 +96,8 @@ Partial Public Class CImpresion2
 
         'Detalle
         Me.ImprimirTextoTicketing58(e, linea, i, 0, True, 7, FontStyle.Regular)
-        ' Rows(0) throws on an empty detail table, so a ticket needs at least one item. The value
-        ' itself is replaced by the loop.
-        Dim dRowDetalle As DataRow = dtDetalle.Rows(0)
+        ' Nothing on an empty detail table. The value itself is replaced by the loop.
+        Dim dRowDetalle As DataRow = If(dtDetalle.Rows.Count > 0, dtDetalle.Rows(0), Nothing)
         Me.ImprimirTextoTicketing58(e, "DESCRIPCION", i, 0, True, 7, FontStyle.Bold)
         Me.ImprimirTextoTicketing58(e, "COD. BAR.   CANT.   PR.UNIT.    SUBTOTAL", i, 0, True, 7, FontStyle.Bold)
         Me.ImprimirTextoTicketing58(e, linea, i, 0, True, 7, FontStyle.Regular)
@@ -201,7 +200,7 @@ Partial Public Class CImpresion2
                 If x = 0 Then
                     p1 = TA(x)
                 Else
-                    If (p1.Length + TA(x).ToString.Length) <= 24 Then
+                    If p2 = "" AndAlso (p1.Length + TA(x).ToString.Length) <= 24 Then
                         p1 = p1 & " " & TA(x)
                     Else
                         p2 = p2 & " " & TA(x)
@@ -217,14 +216,14 @@ Partial Public Class CImpresion2
         Me.ImprimirTexto58(e, linea, i, 0, True, 6.5, System.Drawing.FontStyle.Bold)
 
         'Observacion
-        If dRow("Observacion").ToString() Is Nothing Then
+        If dRow("Observacion").ToString() = "" Then
 
         Else
             Me.ImprimirTexto58(e, "OBS.: " & dRow("Observacion"), i, 0, True, 6.5, System.Drawing.FontStyle.Bold)
         End If
 
         'Detalle
-        Dim dRowDetalle As DataRow = dtDetalle.Rows(0)
+        Dim dRowDetalle As DataRow = If(dtDetalle.Rows.Count > 0, dtDetalle.Rows(0), Nothing)
         Me.ImprimirTexto58(e, "DESCRIPCION", i, 0, True, 6.5, System.Drawing.FontStyle.Bold)
         Me.ImprimirTexto58(e, "COD. BAR. CANT. PR.UNIT. SUBTOTAL", i, 0, True, 6.5, System.Drawing.FontStyle.Bold)
         Me.ImprimirTexto58(e, linea, i, 0, True, 6.5, System.Drawing.FontStyle.Bold)
@@ -313,7 +312,7 @@ Partial Public Class CImpresion2
         Me.ImprimirTexto(e, linea, i, 5, True, "Arial", 8, 17)
 
         'Cabecera del Detalle
-        dRow = dtDetalle.Rows(0)
+        If dtDetalle.Rows.Count > 0 Then dRow = dtDetalle.Rows(0)
         Me.ImprimirTexto(e, "Descripcion", i, 5, False, "Arial", 8, 17)
         Me.ImprimirTexto(e, "Cod. Barra", i, 220, False, "Arial", 8, 17)
         Me.ImprimirTexto(e, "Cant.", i, 360, True, "Arial", 8, 17)
