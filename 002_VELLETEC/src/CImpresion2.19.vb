@@ -34,9 +34,8 @@ Partial Public Class CImpresion2
         ImprimirTexto3NSTAR80(e, Separador, Linea, 0, True, "Arial", 7, FontStyle.Regular, 17)
 
 
-        ' This also throws when the movement has no detail rows, before any column headers are
-        ' drawn.
-        Dim dRowMovimientoDetalle As DataRow = dtDescripcion.Rows(0)
+        ' This is Nothing when the movement has no detail rows.
+        Dim dRowMovimientoDetalle As DataRow = If(dtDescripcion.Rows.Count > 0, dtDescripcion.Rows(0), Nothing)
 
         ImprimirTexto3NSTAR80(e, "Descripcion", Linea, 90, False, "Arial", 7, FontStyle.Regular, 17)
         ImprimirTexto3NSTAR80(e, "Cod. Barra", Linea, 0, False, "Arial", 7, FontStyle.Regular, 17)
@@ -104,6 +103,8 @@ Partial Public Class CImpresion2
         Dim Font As New Font(FontFamily.Name, vTamaño, FontStyle)
 
         e.Graphics.DrawString(Valor, Font, Brushes.Black, X, vAltoLinea * Linea)
+        Font.Dispose()
+        FontFamily.Dispose()
         If NuevaLinea = True Then
             Linea = Linea + 1
         End If
@@ -124,6 +125,8 @@ Partial Public Class CImpresion2
         Dim Font As New Font(FontFamily.Name, vTamaño, FontStyle)
 
         e.Graphics.DrawString(Valor, Font, Brushes.Black, X, vInterLineado * Linea)
+        Font.Dispose()
+        FontFamily.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -140,12 +143,14 @@ Partial Public Class CImpresion2
     ''' </summary>
     Private Sub ImprimirTexto3NSTAR80(e As System.Drawing.Printing.PrintPageEventArgs, Valor As String, ByRef Linea As Integer, Optional X As Integer = 0, Optional NuevaLinea As Boolean = True, Optional vFuente As String = "Arial", Optional vTamaño As Integer = 7, Optional vEstilo As FontStyle = FontStyle.Regular, Optional ByVal vInterlineado As Integer = 17)
 
-        Dim FontFamily As New FontFamily(vFuente)
-        Dim vAltoLinea As Integer = vInterlineado
-        Dim FontStyle As FontStyle = vEstilo
-        Dim Font As New Font(FontFamily.Name, vTamaño, FontStyle)
+        Using FontFamily As New FontFamily(vFuente)
+            Dim vAltoLinea As Integer = vInterlineado
+            Dim FontStyle As FontStyle = vEstilo
+            Using Font As New Font(FontFamily.Name, vTamaño, FontStyle)
 
-        e.Graphics.DrawString(Valor, Font, Brushes.Black, X, vAltoLinea * Linea)
+                e.Graphics.DrawString(Valor, Font, Brushes.Black, X, vAltoLinea * Linea)
+            End Using
+        End Using
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -169,6 +174,9 @@ Partial Public Class CImpresion2
         StringFormat.Alignment = StringAlignment.Far
 
         e.Graphics.DrawString(Valor, Font, Brushes.Black, X, vAltoLinea * Linea, StringFormat)
+        StringFormat.Dispose()
+        Font.Dispose()
+        FontFamily.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -186,6 +194,8 @@ Partial Public Class CImpresion2
         Dim Font As New Font(FontFamily.Name, vTamaño, FontStyle)
 
         e.Graphics.DrawString(Valor, Font, Brushes.Black, X, vAltoLinea * Linea)
+        Font.Dispose()
+        FontFamily.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -204,6 +214,9 @@ Partial Public Class CImpresion2
         StringFormat.Alignment = StringAlignment.Far
 
         e.Graphics.DrawString(Valor, Font, Brushes.Black, X, vAltoLinea * Linea, StringFormat)
+        StringFormat.Dispose()
+        Font.Dispose()
+        FontFamily.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -230,6 +243,9 @@ Partial Public Class CImpresion2
         End If
 
         e.Graphics.DrawString(Valor, Font, Brushes.Black, 115, vAltoLinea * Linea, StringFormat)
+        StringFormat.Dispose()
+        Font.Dispose()
+        FontFamily.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -255,6 +271,9 @@ Partial Public Class CImpresion2
         End If
 
         e.Graphics.DrawString(Valor, Font, Brushes.Black, 115, vAltoLinea * Linea, StringFormat)
+        StringFormat.Dispose()
+        Font.Dispose()
+        FontFamily.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -277,6 +296,9 @@ Partial Public Class CImpresion2
         StringFormat.Alignment = StringAlignment.Far
 
         e.Graphics.DrawString(Valor, Font, Brushes.Black, X, vInterLineado * Linea, StringFormat)
+        StringFormat.Dispose()
+        Font.Dispose()
+        FontFamily.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -305,6 +327,9 @@ Partial Public Class CImpresion2
         End If
 
         e.Graphics.DrawString(Valor, Font, Brushes.Black, 90, vInterLineado * Linea, StringFormat)
+        StringFormat.Dispose()
+        Font.Dispose()
+        FontFamily.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -321,6 +346,8 @@ Partial Public Class CImpresion2
         Dim Font As New Font(FontFamily.Name, vTamaño, FontStyle)
 
         e.Graphics.DrawString(Valor, Font, Brushes.Black, X, vInterLineado * Linea)
+        Font.Dispose()
+        FontFamily.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -343,6 +370,9 @@ Partial Public Class CImpresion2
         StringFormat.Alignment = StringAlignment.Far
 
         e.Graphics.DrawString(Valor, Font, Brushes.Black, X, vInterLineado * Linea, StringFormat)
+        StringFormat.Dispose()
+        Font.Dispose()
+        FontFamily.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -373,6 +403,9 @@ Partial Public Class CImpresion2
         End If
 
         e.Graphics.DrawString(Valor, Font, Brushes.Black, 90, vInterLineado * Linea, StringFormat)
+        StringFormat.Dispose()
+        Font.Dispose()
+        FontFamily.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -393,6 +426,8 @@ Partial Public Class CImpresion2
         Dim Font As New Font(vAriaL.Name, 9, FontStyle)
 
         e.Graphics.DrawString(Valor, Font, Brushes.Black, X, vInterLineado * Linea)
+        Font.Dispose()
+        vAriaL.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -410,6 +445,9 @@ Partial Public Class CImpresion2
         StringFormat.Alignment = StringAlignment.Far
 
         e.Graphics.DrawString(Valor, Font, Brushes.Black, X, vAltoLinea * Linea, StringFormat)
+        StringFormat.Dispose()
+        Font.Dispose()
+        FontFamily.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -435,6 +473,9 @@ Partial Public Class CImpresion2
         End If
 
         e.Graphics.DrawString(Valor, Font, Brushes.Black, 115, vInterLineado * Linea, StringFormat)
+        StringFormat.Dispose()
+        Font.Dispose()
+        FontFamily.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
