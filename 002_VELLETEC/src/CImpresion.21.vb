@@ -522,7 +522,7 @@ Partial Public Class CImpresion
             Dim Fila As Integer = 0
             Dim InterlineadoFila As Integer = 0
             Dim Interlineado As Integer = 0
-            Dim LineasImpresas As Integer = 1
+            Dim LineasImpresas As Integer = 0
 
             For Each DetalleRow As DataRow In dtDetalle.Rows
 
@@ -541,11 +541,11 @@ Partial Public Class CImpresion
                     Debug.Print("[Interlineado]: " & InterlineadoFila)
 
                     ' Only fields that wrapped onto more than one line widen the row, by 15 for
-                    ' each extra line, and the last such field in the row sets the value. For
+                    ' each extra line, and the field with the most lines sets the value. For
                     ' example, a field printed on 3 lines gives InterlineadoFila = 30, so the next
                     ' row starts 30 + 15 = 45 below this one.
                     If LineasImpresas > 1 Then
-                        InterlineadoFila = (15 * (LineasImpresas - 1))
+                        InterlineadoFila = Math.Max(InterlineadoFila, 15 * (LineasImpresas - 1))
                     End If
 
                     ' Reset so the next field's count starts from zero; ImprimirCampo only
@@ -593,8 +593,9 @@ Partial Public Class CImpresion
             End If
         End If
 
+        Using FuenteCampo As Font = EstablecerFormato(Camporow)
         If Camporow("PuedeCrecer") = False Then
-            Imprimir(e, EstablecerValor(Camporow, Detalle, Indice), EstablecerFormato(Camporow), Brushes.Black, PosicionX, PosicionY, Formato, Camporow)
+            Imprimir(e, EstablecerValor(Camporow, Detalle, Indice), FuenteCampo, Brushes.Black, PosicionX, PosicionY, Formato, Camporow)
         Else
             Dim Valor As String = EstablecerValor(Camporow, Detalle, Indice)
             Dim Tokens As String() = Valor.Split(" "c)
@@ -640,9 +641,9 @@ Partial Public Class CImpresion
                 ' and the token starts block 1.
                 If Bloques(i).Length > 0 Then
                     If (i = 0 And Camporow("MargenPrimeraLinea") > 0) Then
-                        Imprimir(e, Bloques(i), EstablecerFormato(Camporow), Brushes.Black, PosicionX + Camporow("MargenPrimeraLinea"), PosicionY, Formato, Camporow)
+                        Imprimir(e, Bloques(i), FuenteCampo, Brushes.Black, PosicionX + Camporow("MargenPrimeraLinea"), PosicionY, Formato, Camporow)
                     Else
-                        Imprimir(e, Bloques(i), EstablecerFormato(Camporow), Brushes.Black, PosicionX, PosicionY, Formato, Camporow)
+                        Imprimir(e, Bloques(i), FuenteCampo, Brushes.Black, PosicionX, PosicionY, Formato, Camporow)
                     End If
 
                     PosicionY = PosicionY + Camporow("Interlineado")
@@ -652,6 +653,7 @@ Partial Public Class CImpresion
             Next
 
         End If
+        End Using
 
     End Sub
 
@@ -709,7 +711,9 @@ Partial Public Class CImpresion
                 Estilo = FontStyle.Italic
             End If
 
-            Return New Font(CampoRow("TipoLetra").ToString, CSng(CampoRow("TamañoLetra")), Estilo)
+            Dim Fuente As New Font(CampoRow("TipoLetra").ToString, CSng(CampoRow("TamañoLetra")), Estilo)
+            EstablecerFormato.Dispose()
+            Return Fuente
 
         Catch ex As Exception
 

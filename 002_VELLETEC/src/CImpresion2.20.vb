@@ -76,7 +76,7 @@ Partial Public Class CImpresion2
             Fila = 0
             Interlineado = 0
             LineasImpresas = 0
-            Dim NroLinea As Integer = 1
+            Dim NroLinea As Integer = 0
             For Each filadettemp As Data.DataRow In dtDetalle.Rows
                 Interlineado = 0
                 Debug.Print("")
@@ -89,14 +89,13 @@ Partial Public Class CImpresion2
                     Debug.Print("[Interlineado Origen]: " & LineasImpresas)
                     Debug.Print("[Interlineado]: " & Interlineado)
                     If NroLinea > 1 Then ' Si se trata de una linea de continuación, agregamos su interlineado correspondiente.
-                        ' Only the last field in the row with two or more lines sets the extra
+                        ' The field in the row with the most lines sets the extra
                         ' spacing, and the row advance assumes 15 units per line, not the field's
                         ' own Interlineado column. For example, a field that printed 3 lines gives
                         ' 30, so the next row starts 45 lower.
-                        Interlineado = (15 * (NroLinea - 1))
+                        Interlineado = Math.Max(Interlineado, 15 * (NroLinea - 1))
                     End If
-                    ' Reset so the next field counts only its own lines. Only the first field of
-                    ' the first row starts from 1.
+                    ' Reset so the next field counts only its own lines.
                     NroLinea = 0
                 Next
                 LineasImpresas += Interlineado + 15
@@ -137,8 +136,9 @@ Partial Public Class CImpresion2
 
         ' A field that cannot grow prints on a single line, already cut to Largo by
         ' EstablecerValor.
+        Using FuenteCampo As Drawing.Font = EstablecerFormato(Camporow)
         If Camporow("PuedeCrecer") = False Then
-            Imprimir(e, Me.EstablecerValor(Camporow, Detalle, Indice), EstablecerFormato(Camporow), Brushes.Black, PosicionX, PosicionY, mStringFormat, Camporow)
+            Imprimir(e, Me.EstablecerValor(Camporow, Detalle, Indice), FuenteCampo, Brushes.Black, PosicionX, PosicionY, mStringFormat, Camporow)
 
         Else
             ' caso especial
@@ -169,9 +169,9 @@ Partial Public Class CImpresion2
                 ' skipped without moving down, so the first-line margin is lost.
                 If list(i).Length > 0 Then
                     If i = 0 And Camporow("MargenPrimeraLinea") > 0 Then
-                        Imprimir(e, list(i), EstablecerFormato(Camporow), Brushes.Black, PosicionX + Camporow("MargenPrimeraLinea"), PosicionY, mStringFormat, Camporow)
+                        Imprimir(e, list(i), FuenteCampo, Brushes.Black, PosicionX + Camporow("MargenPrimeraLinea"), PosicionY, mStringFormat, Camporow)
                     Else
-                        Imprimir(e, list(i), EstablecerFormato(Camporow), Brushes.Black, PosicionX, PosicionY, mStringFormat, Camporow)
+                        Imprimir(e, list(i), FuenteCampo, Brushes.Black, PosicionX, PosicionY, mStringFormat, Camporow)
                     End If
                     PosicionY = PosicionY + Camporow("Interlineado")
                     LineasImpresas += 1
@@ -179,6 +179,7 @@ Partial Public Class CImpresion2
             Next
 
         End If
+        End Using
 
 
     End Sub
@@ -228,6 +229,7 @@ Partial Public Class CImpresion2
             ' Arial 8 default is used.
             Dim FuenteNew As New Drawing.Font(CampoRow("TipoLetra").ToString, CampoRow("TamañoLetra"), FuenteEstilo)
 
+            Fuente.Dispose()
             Fuente = FuenteNew
 
         Catch ex As Exception
