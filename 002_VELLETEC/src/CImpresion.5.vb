@@ -132,7 +132,7 @@ Partial Public Class CImpresion
             End If
 
             ImprimirTexto58(e, Concepto, x, 5, False, 6.5D, FontStyle.Regular)
-            ImprimirImporte58(e, CSistema.FormatoMoneda(Importe, False), x, 350, False, 6.5D, FontStyle.Regular)
+            ImprimirImporte58(e, CSistema.FormatoMoneda(Importe, False), x, 190, False, 6.5D, FontStyle.Regular)
             x = x + 1
         Next
 

@@ -166,7 +166,7 @@ Partial Public Class CImpresion2
                 Observacion = Observacion.Substring(0, 40)
             End If
             ImprimirTexto58(e, Observacion, renglones, 5, False, 6.5D, FontStyle.Regular)
-            ImprimirImporte58(e, CSistema.FormatoMoneda(Total2, False), renglones, 350, False, 6.5D, FontStyle.Regular)
+            ImprimirImporte58(e, CSistema.FormatoMoneda(Total2, False), renglones, 190, False, 6.5D, FontStyle.Regular)
 
             'RENGLON++
             renglones = renglones + 1
