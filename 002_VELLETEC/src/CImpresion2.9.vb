@@ -118,7 +118,7 @@ Partial Public Class CImpresion2
                 Imp5 = o("TotalImpuesto")
             End If
             If o("Impuesto").ToString.Contains("Exento") = True Then
-                ImpExento = o("Descripcion")
+                ImpExento = o("TotalImpuesto")
             End If
         Next
         'Descripcion del Impuesto
