@@ -84,8 +84,8 @@ Partial Public Class CImpresion
         If CSistema.ExecuteScalar("Select Top(1) IDProducto from VDetalleVenta where IDEntidad=" & vgIDEntidad & " And  IDtransaccion = " & IDTransaccion, "", 10, True, True) = IDProductoVarios Then
             TicketTimbradoVariosFormato1(e)
         Else
-            ' Formats with no Case here, such as STAR_SJ_3n or EPSON_TMT, draw nothing on the
-            ' stamped ticket page.
+            ' Formats with no Case of their own, such as STAR_SJ_3n or EPSON_TMT, use
+            ' TicketTimbradoFormato1.
             Select Case vgImpresoraTicketFormato
                 Case ENUM_IMPRESORA_TICKET_FORMATO.EPSON_CONTINUO1
                     TicketTimbradoFormato1(e)
@@ -101,6 +101,8 @@ Partial Public Class CImpresion
                     TicketTimbradoEpsonTMU(e)
                 Case ENUM_IMPRESORA_TICKET_FORMATO.BEMATECH_MP1
                     TicketTimbradoBematechMP(e)
+                Case Else
+                    TicketTimbradoFormato1(e)
             End Select
         End If
 

@@ -358,6 +358,8 @@ Partial Public Class CImpresion2
                 TicketTimbradoEpsonTMU(e)
             Case 8
                 TicketTimbradoBematechMP(e)
+            Case Else
+                TicketTimbradoFormato1(e)
         End Select
 
     End Sub
