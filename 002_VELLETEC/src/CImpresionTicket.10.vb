@@ -193,7 +193,7 @@ Partial Public Class CImpresionTicket
             ImprimirTextoPOS80(e, Raya, Y, 5, True, "Ticketing", 8, 13, FontStyle.Regular)
 
             ImprimirTextoPOS80(e, "CANTIDAD: " & CantidadProducto & " - TOTAL: ", Y, 80, False, "Ticketing", 8, 13, FontStyle.Bold)
-            ImprimirImportePOS80(e, CSistema.FormatoMoneda(TotalFormaPago, False), Y, LineaImporteTotal, True, "Ticketing", 8, FontStyle.Bold, 13)
+            ImprimirImportePOS80(e, CSistema.FormatoMoneda(TotalProducto, False), Y, LineaImporteTotal, True, "Ticketing", 8, FontStyle.Bold, 13)
             ImprimirTextoPOS80(e, Raya, Y, 5, True, "Ticketing", 8, 13, FontStyle.Regular)
 
             ImprimirTextoPOS80(e, " ", Y, 5, True, "Ticketing", 8, 13, FontStyle.Regular)

@@ -178,6 +178,16 @@ Public Class ImpresionTests
         End Try
     End Sub
 
+    'PRN-08
+    <Fact>
+    Public Sub CierreDeCajaTotalizaLosProductosVendidos()
+        ' La caja 3 de la demostracion: se responde que si a imprimir los productos vendidos.
+        Respuesta = DialogResult.Yes
+        Dim Total = New CSistema().ExecuteToDataTable("Exec SpViewTicketCajaProducto @IDEntidad=1, @IDTransaccionCaja=3").Rows.Cast(Of DataRow).Sum(Function(r) CDec(r("Total")))
+        Dim Texto = Impreso(AddressOf New CImpresionTicket With {.IDTransaccion = 3}.ImprimirCaja, "PRODUCTOS VENDIDOS")
+        Assert.Matches("CANTIDAD: \d+ - TOTAL:\s+" & Text.RegularExpressions.Regex.Escape(Total.ToString("N0")), Texto)
+    End Sub
+
     'PRN-07
     <Fact>
     Public Sub ReposicionSugeridaSeImprime()
