@@ -240,7 +240,7 @@ Partial Public Class CImpresionTicket
         'Total
         Linea = CInt(PosY / 17)
         ' Field(Of Decimal) throws if "Costo Uni." is DBNull or is not a Decimal column.
-        Total = dtDetalle.AsEnumerable().Sum(Function(x) x.Field(Of Decimal)("Costo Uni."))
+        Total = dtDetalle.AsEnumerable().Sum(Function(x) CDec(x("Sugerido")) * x.Field(Of Decimal)("Costo Uni."))
         e.Graphics.DrawString("TOTAL: ", FuenteTituloNegrita, Pelota, 0, PosY)
         ImprimirImporteMatricial80(e, Total.ToString("N0"), Linea, 290, False, "Arial", 8, FontStyle.Bold, 17)
         PosY = PosY + 20
@@ -262,6 +262,11 @@ Partial Public Class CImpresionTicket
         e.Graphics.DrawString(New String("="c, TamañoSeparador), FuenteTexto, Pelota, 0, PosY)
         PosY = PosY + 20
 
+        FuenteTexto.Dispose()
+        FuenteTextoSmall.Dispose()
+        FuenteTituloNegrita.Dispose()
+        Pelota.Dispose()
+
     End Sub
 
     ''' <summary>
@@ -279,6 +284,9 @@ Partial Public Class CImpresionTicket
         Dim Alienacion As New StringFormat()
         Alienacion.Alignment = StringAlignment.Far
         e.Graphics.DrawString(Valor, FuenteTexto, Brushes.Black, X, (tm * Linea), Alienacion)
+        Alienacion.Dispose()
+        FuenteTexto.Dispose()
+        Fuente.Dispose()
 
 
         ' Linea is ByRef; passing False lets the caller put more fields on the same row.
@@ -305,6 +313,9 @@ Partial Public Class CImpresionTicket
         End If
 
         e.Graphics.DrawString(Valor, FuenteTextoCentrado, Brushes.Black, 90, (tm * Linea), Alienacion)
+        Alienacion.Dispose()
+        FuenteTextoCentrado.Dispose()
+        Fuente.Dispose()
         If NuevaLinea = True Then
             Linea = Linea + 1
         End If
@@ -318,6 +329,8 @@ Partial Public Class CImpresionTicket
         Dim FuenteTexto As New Font(Fuente.Name, System.Convert.ToSingle(vTamaño), Estilo)
 
         e.Graphics.DrawString(Valor, FuenteTexto, Brushes.Black, X, (tm * Linea))
+        FuenteTexto.Dispose()
+        Fuente.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -396,7 +409,7 @@ Partial Public Class CImpresionTicket
             ImprimirTextoPOS58(e, "CLIENTE: " & regTicket("Cliente"), Linea, , True, 7, FontStyle.Regular)
         End If
 
-        If regTicket("Observacion").ToString Is Nothing Then
+        If regTicket("Observacion").ToString = "" Then
 
         Else
             ImprimirTextoPOS58(e, "OBS.: " & regTicket("Observacion"), Linea, , , 6, FontStyle.Regular)
@@ -411,7 +424,7 @@ Partial Public Class CImpresionTicket
 
         ImprimirTextoPOS58(e, Separador, Linea, , , 7, FontStyle.Regular)
 
-        Dim regTicket2 As DataRow = dtDetalle.Rows(0)
+        Dim regTicket2 As DataRow = If(dtDetalle.Rows.Count > 0, dtDetalle.Rows(0), Nothing)
 
         ImprimirTextoPOS58(e, "DESCRIPCION", Linea, , , 7, FontStyle.Bold)
         ImprimirTextoPOS58(e, "COD. BAR.   CANT.   PR.UNIT.    SUBTOTAL", Linea, , , 7, FontStyle.Bold)

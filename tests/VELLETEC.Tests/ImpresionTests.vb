@@ -203,6 +203,9 @@ Public Class ImpresionTests
             Assert.Contains(Enumerable.Range(0, ocx.dgv.RowCount), Function(i) ocx.dgv.GetRowCellValue(i, "Producto") = "QUESO PARAGUAY POR KG")
             Dim Texto = Impreso(AddressOf ocx.btnImprimir.PerformClick, "REPOSICION", "QUESO PARA")
             Assert.Contains("USUARIO: admin", Texto)
+            ' El total es lo que cuesta reponer lo sugerido: la suma de la columna Total Costo.
+            Dim Total = Enumerable.Range(0, ocx.dgv.RowCount).Sum(Function(i) CDec(ocx.dgv.GetRowCellValue(i, "Total Costo")))
+            Assert.Matches("TOTAL:\s+" & Text.RegularExpressions.Regex.Escape(Total.ToString("N0")), Texto)
         Finally
             Ejecutar("Exec SpExistenciaRevertir @IDEntidad=1, @IDTransaccion=@T", New SqlParameter("@T", Transaccion))
         End Try
