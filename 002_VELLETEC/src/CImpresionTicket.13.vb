@@ -119,7 +119,7 @@ Partial Public Class CImpresionTicket
                 Observacion = Observacion.Substring(0, 40)
             End If
             ImprimirTextoPOS58(e, Observacion, x, , False)
-            ImprimirImportePOS58(e, CSistema.FormatoMoneda(importe, False), x, 350, False)
+            ImprimirImportePOS58(e, CSistema.FormatoMoneda(importe, False), x, 190, False)
 
             x = x + 1
         Next
