@@ -248,6 +248,8 @@ Partial Public Class CImpresionTicket
         Dim vFont1 As New Font(vFont.Name, vTamaño, vEstilo)
 
         e.Graphics.DrawString(Valor, vFont1, Brushes.Black, X, vInterlinea * Linea)
+        vFont1.Dispose()
+        vFont.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -273,6 +275,9 @@ Partial Public Class CImpresionTicket
             Valor = Valor.Substring(0, 35)
         End If
         e.Graphics.DrawString(Valor, vFont1, Brushes.Black, 115, vInterlinea * Linea, drawFormat)
+        drawFormat.Dispose()
+        vFont1.Dispose()
+        vFont.Dispose()
         If NuevaLinea = True Then
             Linea = Linea + 1
         End If
@@ -296,6 +301,9 @@ Partial Public Class CImpresionTicket
         drawFormat.Alignment = StringAlignment.Far
 
         e.Graphics.DrawString(Valor, vFont1, Brushes.Black, X, vInterlinea * Linea, drawFormat)
+        drawFormat.Dispose()
+        vFont1.Dispose()
+        vFont.Dispose()
         If NuevaLinea = True Then
             Linea = Linea + 1
         End If
@@ -314,6 +322,8 @@ Partial Public Class CImpresionTicket
         Dim vFont1 As New Font(vFont.Name, vTamaño, vEstil)
 
         e.Graphics.DrawString(Valor, vFont1, Brushes.Black, X, vInterlinea * Linea)
+        vFont1.Dispose()
+        vFont.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
