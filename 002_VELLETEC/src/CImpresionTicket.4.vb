@@ -91,7 +91,7 @@ Partial Public Class CImpresionTicket
             tcantidad = rd("Cantidad")
             ttotal = rd("Total")
             ImprimirTextoMatricial80(e, tformapago, vNumeroLinea, 5, False, "Arial", 8, 17, FontStyle.Regular)
-            ImprimirTextoMatricial80(e, CSistema.FormatoMoneda(tcantidad, False), vNumeroLinea, 250, False, "Arial", 8, 17, FontStyle.Regular)
+            ImprimirTextoMatricial80(e, CSistema.FormatoMoneda(tcantidad, False), vNumeroLinea, 180, False, "Arial", 8, 17, FontStyle.Regular)
             ImprimirImporteMatricial80(e, CSistema.FormatoMoneda(ttotal, False), vNumeroLinea, 250, False, "Arial", 8, FontStyle.Regular, 17)
             ' The total is summed from the printed rows, not taken from VCaja, so it always
             ' matches the lines above it.
@@ -232,7 +232,7 @@ Partial Public Class CImpresionTicket
         ImprimirTextoMatricial80(e, "FECHA OPERACION: " & rMovimiento("FechaTransaccion"), vNumeroLinea, 5, True, "Arial", 8, 17, FontStyle.Regular)
         ImprimirTextoMatricial80(e, "ESTADO: " & rMovimiento("Estado"), vNumeroLinea, 5, True, "Arial", 8, 17, FontStyle.Regular)
 
-        Dim r As DataRow = dtDetalle.Rows(0)
+        Dim r As DataRow = If(dtDetalle.Rows.Count > 0, dtDetalle.Rows(0), Nothing)
 
 
         ImprimirTextoMatricial80(e, LineaDetalle, vNumeroLinea, 5, True, "Arial", 8, 17, FontStyle.Regular)
