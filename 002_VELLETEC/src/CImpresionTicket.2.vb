@@ -30,6 +30,9 @@ Partial Public Class CImpresionTicket
         End If
         ' The row index sets the vertical position: Linea 3 with spacing 17 draws at y = 51.
         e.Graphics.DrawString(Valor, font, Brushes.Black, 115, Interlineado * Linea, sFormat)
+        sFormat.Dispose()
+        font.Dispose()
+        fuente_letra.Dispose()
         ' Passing False keeps Linea, so the next call draws on the same row.
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -60,6 +63,9 @@ Partial Public Class CImpresionTicket
         Dim sFormat As New StringFormat()
         sFormat.Alignment = StringAlignment.Far
         e.Graphics.DrawString(Valor, font, Brushes.Black, X, Interlineado * Linea, sFormat)
+        sFormat.Dispose()
+        font.Dispose()
+        fuente_letra.Dispose()
         If NuevaLinea = True Then
             Linea = Linea + 1
         End If

@@ -269,9 +269,9 @@ Partial Public Class CImpresionTicket
         e.Graphics.DrawString(New String("-"c, Ancho), Fuente8, brush, 0, Alto)
         Alto += 20
         vLinea = CInt(Alto / 17)
-        ' The total adds the "Costo Uni." column as stored. Field(Of Decimal) throws on DBNull or
-        ' a non-Decimal column, while the row loop above reads the same column through CDbl.
-        Dim VentaTotal As Decimal = dtDetalle.AsEnumerable().Sum(Function(row2) row2.Field(Of Decimal)("Costo Uni."))
+        ' The total adds each row's unit cost times its suggested quantity, converting the
+        ' "Costo Uni." column as the row loop above does rather than reading it as stored.
+        Dim VentaTotal As Decimal = dtDetalle.AsEnumerable().Sum(Function(row2) CDec(row2("Sugerido")) * CDec(row2("Costo Uni.")))
         e.Graphics.DrawString("TOTAL: ", Fuente10, brush, 0, Alto)
         ImprimirImporteMatricial80(e, VentaTotal.ToString("N0"), vLinea, 290, False, , 8, FontStyle.Bold, 17)
         Alto += 20
@@ -287,6 +287,10 @@ Partial Public Class CImpresionTicket
         vLinea = vLinea + 1
         e.Graphics.DrawString(New String("="c, Ancho), Fuente8, brush, 0, Alto)
         Alto += 20
+        Fuente8.Dispose()
+        Fuente7.Dispose()
+        Fuente10.Dispose()
+        brush.Dispose()
     End Sub
 
     ''' <summary>
@@ -309,6 +313,8 @@ Partial Public Class CImpresionTicket
         miFuenteEstilo = FontStyle.Regular
         Dim miFuente As New Font(miFuenteFamilia.Name, vTamaño, miFuenteEstilo)
         e.Graphics.DrawString(Valor, miFuente, Brushes.Black, X, miMedidaVertical * Linea)
+        miFuente.Dispose()
+        miFuenteFamilia.Dispose()
         If NuevaLinea = True Then
             Linea = Linea + 1
         End If
@@ -336,6 +342,9 @@ Partial Public Class CImpresionTicket
         Dim format As New System.Drawing.StringFormat
         format.Alignment = System.Drawing.StringAlignment.Far
         e.Graphics.DrawString(Valor, miFuente, Brushes.Black, X, miMedidaVertical * Linea, format)
+        format.Dispose()
+        miFuente.Dispose()
+        miFuenteFamilia.Dispose()
         If NuevaLinea = True Then
             Linea = Linea + 1
         End If
@@ -369,6 +378,9 @@ Partial Public Class CImpresionTicket
         End If
 
         e.Graphics.DrawString(Valor, miFuente, Brushes.Black, 115, miMedidaVertical * Linea, _format)
+        _format.Dispose()
+        miFuente.Dispose()
+        miFuenteFamilia.Dispose()
         If NuevaLinea = True Then
             Linea = Linea + 1
         End If

@@ -458,6 +458,8 @@ Partial Public Class CImpresionTicket
         ' Linea is ByRef, so the caller's counter moves down one row after each call unless
         ' NuevaLinea is False.
         e.Graphics.DrawString(Valor, MiFont, Brushes.Black, X, Dimension * Linea)
+        MiFont.Dispose()
+        fama.Dispose()
         If NuevaLinea = True Then
             Linea = Linea + 1
         End If
