@@ -250,9 +250,9 @@ Partial Public Class CImpresionTicket
             vLinea = vLinea + 1
         Next
 
-        ' This undoes the increment from the last payment row. With no payment rows it still steps
-        ' back one row.
-        vLinea = vLinea - 1
+        ' This undoes the increment from the last payment row. With no payment rows there is
+        ' nothing to undo.
+        If dtFormaPago.Rows.Count > 0 Then vLinea = vLinea - 1
 
         ImprimirTextoGeneric(e, vBorde, vLinea, 5, True, "Arial", 8, 17)
 
