@@ -423,6 +423,8 @@ Partial Public Class CImpresionTicket
         Dim myFont As Font = New Font(myFontfamRaleway.Name, vTamaño, vEstilo)
 
         e.Graphics.DrawString(Valor, myFont, Brushes.Black, X, Interlineado * Linea)
+        myFont.Dispose()
+        myFontfamRaleway.Dispose()
         '
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -451,6 +453,8 @@ Partial Public Class CImpresionTicket
         Dim drawRect As New RectangleF(X, vInterlineado * Linea, Width, vInterlineado)
 
         e.Graphics.DrawString(Valor, myFont, Brushes.Black, drawRect, sf)
+        sf.Dispose()
+        myFont.Dispose()
         '
         If NuevaLinea = True Then
             Linea = Linea + 1
