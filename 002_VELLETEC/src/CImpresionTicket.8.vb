@@ -26,6 +26,9 @@ Partial Public Class CImpresionTicket
         ' 270, while text columns start at their X.
         MyStringFormat.Alignment = StringAlignment.Far
         e.Graphics.DrawString(Valor, MyFont, Brushes.Black, X, MInterlineado * Linea, MyStringFormat)
+        MyStringFormat.Dispose()
+        MyFont.Dispose()
+        MFuente.Dispose()
         If NuevaLinea = True Then
             Linea = Linea + 1
         End If
