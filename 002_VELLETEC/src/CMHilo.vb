@@ -21,7 +21,7 @@ Public Class CMHilo
     Private Delegate Sub LabelTextCallBack(ByVal form As Form, ByVal lbl As Windows.Forms.Label, ByVal value As String)
     Private Delegate Sub PanelBackColorCallBack(ByVal form As Form, ByVal pnl As Windows.Forms.Panel, ByVal value As Color)
     Private Delegate Sub ProgressBarValueCallBack(ByVal form As Form, ByVal pb As Windows.Forms.ProgressBar, ByVal value As Integer)
-    Private Delegate Sub ProgressPanelVisibleCallBack(ByVal form As DevExpress.XtraEditors.XtraForm, ByVal pb As DevExpress.XtraWaitForm.ProgressPanel, ByVal value As Boolean)
+    Private Delegate Sub ProgressPanelVisibleCallBack(ByVal form As Form, ByVal pb As DevExpress.XtraWaitForm.ProgressPanel, ByVal value As Boolean)
     Private Delegate Sub TableLayoutPanelResizeRowCallBack(ByVal form As Form, ByVal tlp As Windows.Forms.TableLayoutPanel, ByVal index As Integer, ByVal value As Integer)
     Private Delegate Sub TableLayoutPanelRowStyleCallBack(ByVal form As Form, ByVal tlp As Windows.Forms.TableLayoutPanel, ByVal index As Integer, ByVal value As Windows.Forms.SizeType)
 
@@ -253,8 +253,7 @@ Public Class CMHilo
                 Dim cb As New ProgressPanelVisibleCallBack(AddressOf ProgressPanelVisible)
                 form.Invoke(cb, New Object() {form, pb, value})
             Else
-                ' The callback's first parameter is an XtraForm. The form object passed to Invoke
-                ' must be an XtraForm to match it.
+                ' The callback's first parameter is a Form, matching this method's form parameter.
                 pb.Visible = value
             End If
         Catch ex As Exception
@@ -310,10 +309,16 @@ Public Class CMHilo
             Else
                 ' Only the call that runs on the window's thread reads and closes the stream. The
                 ' background caller must not touch fs after passing it in.
-                pic.Image = System.Drawing.Image.FromStream(fs)
-                ' This line is reached only if the image loaded. If FromStream throws, the stream
-                ' is left open.
-                fs.Close()
+                Dim img As System.Drawing.Image = Nothing
+                Try
+                    img = System.Drawing.Image.FromStream(fs)
+                    pic.Image = New System.Drawing.Bitmap(img)
+                Finally
+                    ' The shown image is a copy, so the stream and the loaded image can be released
+                    ' whether or not the image loaded.
+                    If img IsNot Nothing Then img.Dispose()
+                    fs.Close()
+                End Try
             End If
         Catch ex As Exception
 
