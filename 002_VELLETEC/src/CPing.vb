@@ -45,10 +45,8 @@ Public Class CPing
 
             Console.WriteLine("Error: " & e.Error.Message)
 
-            If (Not e.Error.InnerException Is Nothing) Then
-                RoundtripTime = -1
-                RaiseEvent PingCompleted()
-            End If
+            RoundtripTime = -1
+            RaiseEvent PingCompleted()
 
         Else
             RoundtripTime = e.Reply.RoundtripTime.ToString
