@@ -63,9 +63,9 @@ Public Class CReporte
                     SQL &= vbCrLf & "," & Columnas(I)
                 Else
                     If I = 0 Then
-                        ' A first column needs no leading comma only when nothing but "Select" has
+                        ' A first column needs no leading comma only when no grouped column has
                         ' been written.
-                        If SQL.ToUpper().Trim = "SELECT" Then
+                        If ColumnasAgrupado Is Nothing Then
                             SQL &= vbCrLf & Columnas(I)
                         ElseIf Not SQL.Contains(",") Then
                             SQL &= vbCrLf & "," & Columnas(I)
@@ -83,7 +83,8 @@ Public Class CReporte
             For I As Integer = 0 To ColumnasSuma.Count() - 1
                 ' Each summed column keeps its own name as alias. For example, Total gives
                 ' ,'Total'=SUM(Total).
-                SQL &= vbCrLf & ",'" & ColumnasSuma(I) & "'" & "=SUM(" & ColumnasSuma(I) & ")"
+                Dim Separador = If(I = 0 AndAlso ColumnasAgrupado Is Nothing AndAlso Columnas Is Nothing, "", ",")
+                SQL &= vbCrLf & Separador & "'" & ColumnasSuma(I) & "'" & "=SUM(" & ColumnasSuma(I) & ")"
             Next
         End If
 
@@ -124,12 +125,10 @@ Public Class CReporte
             If Not OrderBy Is Nothing Then
                 For I As Integer = 0 To OrderBy.Count() - 1
                     ' ColumnasSuma must be set whenever Agrupado and OrderBy are both set, since
-                    ' its Count is read here.
-                    For X As Integer = 0 To ColumnasSuma.Count() - 1
-                        If ColumnasSuma(X) <> OrderBy(I) Then
-                            SQL &= vbCrLf & "," & OrderBy(I)
-                        End If
-                    Next
+                    ' it is searched here.
+                    If Array.IndexOf(ColumnasSuma, OrderBy(I)) < 0 Then
+                        SQL &= vbCrLf & "," & OrderBy(I)
+                    End If
                 Next
             End If
 
@@ -182,8 +181,10 @@ Public Class CReporte
                 Return Convert.ToString(valor, Globalization.CultureInfo.InvariantCulture)
             Case TypeCode.Boolean
                 Return If(CBool(valor), "1", "0")
+            Case TypeCode.DateTime
+                Return "'" & CDate(valor).ToString("yyyy-MM-dd'T'HH:mm:ss.fff", Globalization.CultureInfo.InvariantCulture) & "'"
             Case Else
-                ' Everything else, dates included, is quoted as a Unicode literal with single
+                ' Everything else is quoted as a Unicode literal with single
                 ' quotes doubled, so O'Brien becomes N'O''Brien'.
                 Return "N'" & Convert.ToString(valor).Replace("'", "''") & "'"
         End Select
@@ -220,14 +221,14 @@ Public Class CReporte
         Dim obj As Object = dgv
 
         'Iniciar la variable del cuadro de diálgo de usuario
-        Dim Guardar As New SaveFileDialog
+        Using Guardar As New SaveFileDialog
 
         'Validar si es un objeto tipo gridcontrol 
         If obj.GetType.Name <> "GridControl" Then
             Return
         End If
 
-        Dim Opciones As New frmExportarGrid
+        Using Opciones As New frmExportarGrid
         FGMostrarFormulario(frmReporte, Opciones, "Exportar", FormBorderStyle.FixedToolWindow, FormStartPosition.CenterScreen, True, False, False, True)
 
         'Validar si fue seleccionado
@@ -302,6 +303,9 @@ Public Class CReporte
 
         ' This is reached only when no dialog was cancelled.
         MessageBox.Show("Listado Exportado!")
+
+        End Using
+        End Using
 
     End Sub
 
