@@ -23,15 +23,14 @@ Partial Public Class CSistema
         Dim dr As SqlClient.SqlParameter = Nothing
 
         ' This returns Nothing when EditValue is Nothing, so callers must check before adding the
-        ' result. A DBNull passes this test and becomes "".
+        ' result. A DBNull passes this test and is sent as a null value.
         If cbx.EditValue Is Nothing Then Exit Function
 
-        Dim Valor As String = cbx.EditValue.ToString()
         dr = New SqlClient.SqlParameter
         dr.ParameterName = NombreParametro
-        ' The value is always stored as text, whatever TipoDato says. Size is set only when Tamaño
-        ' is positive.
-        dr.Value = Valor
+        ' The editor value is stored as it is, so TipoDato governs its conversion. Size is set only
+        ' when Tamaño is positive.
+        dr.Value = cbx.EditValue
         dr.Direction = Tipo
         dr.SqlDbType = TipoDato
         If Tamaño > 0 Then dr.Size = Tamaño
@@ -58,10 +57,9 @@ Partial Public Class CSistema
         ' is Nothing.
         If cbx.EditValue Is Nothing Then Exit Function
 
-        Dim Valor As String = cbx.EditValue.ToString
         dr = New SqlClient.SqlParameter
         dr.ParameterName = NombreParametro
-        dr.Value = Valor
+        dr.Value = cbx.EditValue
         dr.Direction = Tipo
         dr.SqlDbType = TipoDato
         If Tamaño > 0 Then dr.Size = Tamaño
@@ -168,9 +166,9 @@ Partial Public Class CSistema
 
         Dim dr As New SqlClient.SqlParameter
         dr.ParameterName = NombreParametro
-        ' Valor must not be Nothing, because Trim runs before the check. A blank string is sent as
+        ' A Nothing Valor leaves the Value unset. A blank string is sent as
         ' "", not as null.
-        Valor = Valor.Trim
+        If Not IsNothing(Valor) Then Valor = Valor.Trim
         If Not IsNothing(Valor) Then
             dr.Value = Valor
         End If
