@@ -324,21 +324,26 @@ Inicio:
 
             Dim x As Integer = 0
             For x = 0 To ctrl.GetLength(0) - 1
-                Select Case ctrl(x).GetType.Name
-                    ' Exact type-name matching means DevExpress editors derived from TextEdit,
-                    ' such as SpinEdit and DateEdit, need their own cases. Any editor not listed
-                    ' falls to Case Else and is disabled instead of made read-only.
-                    Case Is = "TextEdit"
-                        CType(ctrl(x), DevExpress.XtraEditors.TextEdit).Properties.ReadOnly = Not Modificacion
-                    Case Is = "SpinEdit"
-                        CType(ctrl(x), DevExpress.XtraEditors.SpinEdit).Properties.ReadOnly = Not Modificacion
-                    Case Is = "DateEdit"
-                        CType(ctrl(x), DevExpress.XtraEditors.DateEdit).Properties.ReadOnly = Not Modificacion
-                    Case Is = "LookUpEdit"
-                        CType(ctrl(x), DevExpress.XtraEditors.LookUpEdit).Properties.ReadOnly = Not Modificacion
-                    Case Else
-                        ctrl(x).Enabled = Modificacion
-                End Select
+                ' A control that fails is skipped, so the rest still get the new state.
+                Try
+                    Select Case ctrl(x).GetType.Name
+                        ' Exact type-name matching means DevExpress editors derived from TextEdit,
+                        ' such as SpinEdit and DateEdit, need their own cases. Any editor not listed
+                        ' falls to Case Else and is disabled instead of made read-only.
+                        Case Is = "TextEdit"
+                            CType(ctrl(x), DevExpress.XtraEditors.TextEdit).Properties.ReadOnly = Not Modificacion
+                        Case Is = "SpinEdit"
+                            CType(ctrl(x), DevExpress.XtraEditors.SpinEdit).Properties.ReadOnly = Not Modificacion
+                        Case Is = "DateEdit"
+                            CType(ctrl(x), DevExpress.XtraEditors.DateEdit).Properties.ReadOnly = Not Modificacion
+                        Case Is = "LookUpEdit"
+                            CType(ctrl(x), DevExpress.XtraEditors.LookUpEdit).Properties.ReadOnly = Not Modificacion
+                        Case Else
+                            ctrl(x).Enabled = Modificacion
+                    End Select
+                Catch ex As Exception
+
+                End Try
             Next
 
         Catch ex As Exception
@@ -408,7 +413,7 @@ Inicio:
                     c = fila
                     c.Text = ""
                 Case Is = "ComboBox"
-                    Dim c As DevExpress.XtraEditors.ComboBox
+                    Dim c As System.Windows.Forms.ComboBox
                     c = fila
                     c.Text = ""
                 Case Is = "ListView"
@@ -488,7 +493,7 @@ Inicio:
     Sub CargarRowEnControl(ByVal oRow As DataRow, ByVal index As String, ByRef ctr As DevExpress.XtraEditors.RadioGroup, ByVal SelectIndex As Integer)
         ' The selection is changed only when the column value is True. Any other value leaves the
         ' current SelectedIndex as it is.
-        If oRow(index) = True Then
+        If Not IsDBNull(oRow(index)) AndAlso oRow(index) = True Then
             ctr.SelectedIndex = SelectIndex
         End If
     End Sub
