@@ -124,7 +124,7 @@ Partial Public Class CSistema
                     valor = Format(CDec(valor), "0.##")
                 End If
             Else
-                valor = Format(CDec(valor), "###,###,###")
+                valor = Format(CDec(valor), "###,###,##0")
             End If
         Catch ex As Exception
         End Try
@@ -169,15 +169,15 @@ Partial Public Class CSistema
                     cDecimales = cDecimales & "#"
                 Next
 
-                ' In this range "###" writes no integer digit, hence the leading "0": 0.25 becomes
-                ' 0 plus ",25" or ".25", depending on the culture.
+                ' In this range "###" writes no integer digit, hence the "0" placeholder: 0.25
+                ' becomes "0,25" or "0.25", depending on the culture.
                 If CDec(valor) > -1 And CDec(valor) <= 1 Then
-                    valor = "0" + Format(CDec(valor), "###." & cDecimales)
+                    valor = Format(CDec(valor), "0." & cDecimales)
                 Else
                     valor = Format(CDec(valor), "###,###." & cDecimales)
                 End If
             Else
-                valor = Format(CDec(valor), "###,###")
+                valor = Format(CDec(valor), "###,##0")
             End If
         Catch ex As Exception
         End Try
@@ -209,7 +209,7 @@ Partial Public Class CSistema
                     valor = Format(CDec(valor), "0.##")
                 End If
             Else
-                valor = Format(CDec(valor), "###")
+                valor = Format(CDec(valor), "##0")
             End If
 
             ' These replacements only give a dot-decimal number when the current culture writes
@@ -248,7 +248,7 @@ Partial Public Class CSistema
                     valor = Format(CDec(valor), "0." & cDecimales)
                 End If
             Else
-                valor = Format(CDec(valor), "###")
+                valor = Format(CDec(valor), "##0")
             End If
 
             valor = valor.Replace(".", "")
@@ -261,7 +261,7 @@ Partial Public Class CSistema
 
     Function FormatoFechaBaseDatos(ByVal dtp As DateTimePicker, Optional ByVal Fecha As Boolean = True, Optional ByVal Hora As Boolean = False) As String
         Dim res As String = ""
-        res = FormatoFechaBaseDatos(dtp.Value, True, False)
+        res = FormatoFechaBaseDatos(dtp.Value, Fecha, Hora)
         Return res
     End Function
 
@@ -417,7 +417,7 @@ Partial Public Class CSistema
             Case NUMFechaPreestablecida.Semana
                 EstablecerFechaPredeterminada = CDate(EstablecerFechaPredeterminada.Day & "/" & EstablecerFechaPredeterminada.Month & "/" & EstablecerFechaPredeterminada.Year & " 00:00:00")
                 ' Monday gives Dif 0; Wednesday gives 2 and steps back to Monday.
-                Dim Dif As Integer = EstablecerFechaPredeterminada.DayOfWeek - 1
+                Dim Dif As Integer = (EstablecerFechaPredeterminada.DayOfWeek + 6) Mod 7
                 EstablecerFechaPredeterminada = EstablecerFechaPredeterminada.AddDays(-Dif)
             Case NUMFechaPreestablecida.Mes
                 EstablecerFechaPredeterminada = CDate("01/" & EstablecerFechaPredeterminada.Month & "/" & EstablecerFechaPredeterminada.Year & " 00:00:00")
