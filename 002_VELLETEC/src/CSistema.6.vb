@@ -7,7 +7,7 @@ Partial Public Class CSistema
                 If ColumnaDecimal = 0 Then
                     P.SubItems(lv.Columns(Columna).Index).Text = FormatoMoneda(P.SubItems(lv.Columns(Columna).Index).Text, False)
                 Else
-                    P.SubItems(lv.Columns(Columna).Index).Text = FormatoMoneda(P.SubItems(lv.Columns(Columna).Index).Text, P.SubItems(lv.Columns(Columna).Index).Text)
+                    P.SubItems(lv.Columns(Columna).Index).Text = FormatoMoneda(P.SubItems(lv.Columns(Columna).Index).Text, P.SubItems(ColumnaDecimal).Text)
                 End If
             Next
 
@@ -113,7 +113,7 @@ Partial Public Class CSistema
     Public Sub TotalesGrid(ByVal dg As DataGridView, ByVal txt As TextBox, ByVal Columna As Integer, Optional ByVal Moneda As Boolean = False)
         Dim total As Decimal = 0.0
         For i = 0 To dg.Rows.Count - 1
-            Dim cant As String = dg.Rows(i).Cells(Columna).Value.ToString
+            Dim cant As String = Convert.ToString(dg.Rows(i).Cells(Columna).Value)
             If IsNumeric(cant) = False Then cant = "0"
             total += CDec(cant)
         Next
@@ -188,9 +188,9 @@ Partial Public Class CSistema
 
     Public Function GetDateTimeString() As String
         Dim fechaHoraNombre As String
-        ' The parts are not zero-padded, so the length of the result varies with the date and
-        ' time.
-        fechaHoraNombre = DateTime.Now.Year.ToString & DateTime.Now.Month.ToString & DateTime.Now.Day.ToString & "_" & DateTime.Now.Hour.ToString & DateTime.Now.Minute.ToString & DateTime.Now.Second.ToString
+        ' The parts are zero-padded, so the length of the result is always the same.
+        Dim ahora As DateTime = DateTime.Now
+        fechaHoraNombre = ahora.ToString("yyyyMMdd_HHmmss", System.Globalization.CultureInfo.InvariantCulture)
 
         Return fechaHoraNombre
     End Function
@@ -329,9 +329,8 @@ Partial Public Class CSistema
         ' zero or more. The default of -1 means the caller did not ask for it. For example, a
         ' Monto of 1100 with a factor of 1.1 gives a TotalDiscriminado of 1000.
         If TotalDiscriminado >= 0 Then TotalDiscriminado = Decimal.Divide(Monto, FactorDisc)
-        ' This uses the TotalDiscriminado computed on the line above, so it must stay after that
-        ' line.
-        If TotalImpuesto >= 0 Then TotalImpuesto = Decimal.Subtract(Monto, TotalDiscriminado)
+        ' This computes the amount without tax itself, so it does not depend on the line above.
+        If TotalImpuesto >= 0 Then TotalImpuesto = Decimal.Subtract(Monto, Decimal.Divide(Monto, FactorDisc))
 
         ' Asking for no decimals always forces rounding, whatever Redondear says.
         If Decimales = False Then Redondear = True
@@ -360,9 +359,8 @@ Partial Public Class CSistema
 
         If Decimales = False Then Redondear = True
         If Redondear = True Then
-            ' Convert.ToInt32 throws an OverflowException when the rounded result is outside the
-            ' Int32 range, even though the return type is Decimal.
-            Total = Convert.ToInt32(Math.Round(Total, 0))
+            ' The rounded result stays a Decimal, so it is not limited to the Int32 range.
+            Total = Math.Round(Total, 0)
         End If
 
         Return Total
@@ -392,7 +390,7 @@ Partial Public Class CSistema
 
                 If Decimales = False Then Redondear = True
                 If Redondear = True Then
-                    Total = Convert.ToInt32(Math.Round(Total, 0))
+                    Total = Math.Round(Total, 0)
                 End If
             End If
         End If
@@ -546,11 +544,11 @@ Partial Public Class CSistema
                                 aporte += CDec(dgv.GetRowCellValue(i, column).ToString)
                             End If
                         Case "<"
-                            If dgv.GetRowCellValue(i, ColumnaCondicion).ToString < Valor Then
+                            If CDec(dgv.GetRowCellValue(i, ColumnaCondicion)) < CDec(Valor) Then
                                 aporte += CDec(dgv.GetRowCellValue(i, column).ToString)
                             End If
                         Case ">"
-                            If dgv.GetRowCellValue(i, ColumnaCondicion).ToString > Valor Then
+                            If CDec(dgv.GetRowCellValue(i, ColumnaCondicion)) > CDec(Valor) Then
                                 aporte += CDec(dgv.GetRowCellValue(i, column).ToString)
                             End If
                         Case "<>"
