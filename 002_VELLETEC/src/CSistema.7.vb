@@ -290,7 +290,7 @@ Partial Public Class CSistema
 
     Public Sub SelectNextControl(ByVal Control As Windows.Forms.Control)
 
-        Dim TipoControl As String = Control.GetType.ToString
+        Dim TipoControl As String = Control.GetType.Name
         Dim Objeto As Object = Nothing
 
         ' The listed controls keep focus. ocxTXTCliente moves on only when it is read-only, and
