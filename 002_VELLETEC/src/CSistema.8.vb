@@ -99,6 +99,7 @@ Partial Public Class CSistema
                         End Select
 
                     Case 2, 5, 8
+                        ModoFraccion = "N"
                         Select Case Mid(Entero, b, 1)
                             Case "1"
                                 If Mid(Entero, b + 1, 1) = "0" Then
@@ -251,7 +252,7 @@ Partial Public Class CSistema
                     If Len(Entero) = 4 And Mid(Entero, 1, 1) = "1" Then
                         ModoEntero = Mid(ModoEntero, 1, Len(ModoEntero) - 3)
                     End If
-                    If True Then
+                    If Len(Entero) < 7 OrElse Mid(Entero, Len(Entero) - 5, 3) <> "000" Then
                         ModoEntero = ModoEntero & "MIL "
                     End If
                 End If
@@ -470,7 +471,7 @@ Partial Public Class CSistema
             Return False
         End If
 
-        If Not IsNumeric(Partes(0)) Then
+        If Not IsNumeric(Partes(0)) OrElse Partes(0) Like "*[!0-9]*" Then
             MessageBox.Show("La referencia a la sucursal no es valida!", "Formato incorrecto", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return False
         End If
@@ -481,7 +482,7 @@ Partial Public Class CSistema
             Return False
         End If
 
-        If Not IsNumeric(Partes(1)) Then
+        If Not IsNumeric(Partes(1)) OrElse Partes(1) Like "*[!0-9]*" Then
             MessageBox.Show("La referencia al punto de expedicion no es valida!", "Formato incorrecto", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return False
         End If
