@@ -11,9 +11,9 @@ Partial Public Class CSistema : Inherits CError
         ' Nothing is rejected without a message, unlike the other two failures.
         If Timbrado Is Nothing Then Return False
 
-        ' IsNumeric accepts more than plain digits, so values such as "-1234567" or "12.34567"
-        ' pass both checks; the length test counts characters, not digits.
-        If Not IsNumeric(Timbrado) Then
+        ' Only the characters 0 to 9 are accepted, so signs, decimal points and spaces are
+        ' rejected; the length test then counts digits.
+        If Not Timbrado.All(Function(ch) ch >= "0"c AndAlso ch <= "9"c) Then
             MessageBox.Show("El timbrado tiene q ser solo numerico!", "Formato incorrecto", MessageBoxButtons.OK, MessageBoxIcon.Hand)
             Return False
         End If
@@ -301,12 +301,12 @@ Partial Public Class CSistema : Inherits CError
 
                 ' Each call adds another group summary item, so call it once per view or group
                 ' rows show the sum more than once.
-                DG.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, dgc.Name, DG.Columns(dgc.Name), "{0:N0}")
+                DG.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, dgc.FieldName, dgc, "{0:N0}")
 
-                DG.Columns(dgc.Name).SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
+                dgc.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
                 ' "N0" drops decimals in the footer total; 1234.6 shows as 1,235.
-                DG.Columns(dgc.Name).SummaryItem.DisplayFormat = "{0:N0}"
-                DG.Columns(dgc.Name).Summary.View.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+                dgc.SummaryItem.DisplayFormat = "{0:N0}"
+                dgc.Summary.View.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
 
             End If
 
@@ -619,17 +619,23 @@ Partial Public Class CSistema : Inherits CError
         Dim uniquefileName As String = System.IO.Path.GetTempFileName()
         ' GetTempFileName creates an empty file on disk, which the PNG is then written into and
         ' read back from.
-        Dim mstream As New FileStream(uniquefileName, FileMode.OpenOrCreate, FileAccess.ReadWrite)
-        img.Save(mstream, System.Drawing.Imaging.ImageFormat.Png)
-        ' The stream must be rewound after saving, or Read starts at the end and returns no data.
-        mstream.Position = 0
-        ' The cast limits the image to what fits in an Integer length.
-        Dim len As Integer = CType(mstream.Length, Integer)
-        Dim bytes As Byte() = New Byte(len - 1) {}
-        mstream.Read(bytes, 0, len)
-        mstream.Close()
+        Dim mstream As FileStream = Nothing
+        Try
+            mstream = New FileStream(uniquefileName, FileMode.OpenOrCreate, FileAccess.ReadWrite)
+            img.Save(mstream, System.Drawing.Imaging.ImageFormat.Png)
+            ' The stream must be rewound after saving, or Read starts at the end and returns no data.
+            mstream.Position = 0
+            ' The cast limits the image to what fits in an Integer length.
+            Dim len As Integer = CType(mstream.Length, Integer)
+            Dim bytes As Byte() = New Byte(len - 1) {}
+            mstream.Read(bytes, 0, len)
+            mstream.Close()
 
-        Return bytes
+            Return bytes
+        Finally
+            If mstream IsNot Nothing Then mstream.Close()
+            File.Delete(uniquefileName)
+        End Try
 
     End Function
 
