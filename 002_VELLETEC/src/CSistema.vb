@@ -57,7 +57,7 @@ Partial Public Class CSistema
                     If i = 0 Then
                         SQL = SQL & Parametros(i).ParameterName & "='" & Parametros(i).Value & "'" & vbCrLf
                     Else
-                        SQL = SQL & "," & Parametros(i).ParameterName & "='" & Parametros(i).Value.ToString & "'" & vbCrLf
+                        SQL = SQL & "," & Parametros(i).ParameterName & "='" & Convert.ToString(Parametros(i).Value) & "'" & vbCrLf
                     End If
 
                     If Parametros(i).ParameterName = "@IDEntidad" Then
@@ -72,7 +72,9 @@ Partial Public Class CSistema
                 cant = cmd.ExecuteNonQuery()
                 If cant > 0 Then
                     If MostrarMensaje = True Then
-                        MessageBox.Show(cmd.Parameters("@Mensaje").Value.ToString, "Informe", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        If cmd.Parameters.IndexOf("@Mensaje") >= 0 Then
+                            MessageBox.Show(cmd.Parameters("@Mensaje").Value.ToString, "Informe", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        End If
                     Else
                         If cmd.Parameters.IndexOf("@Mensaje") >= 0 Then
                             Mensaje = cmd.Parameters("@Mensaje").SqlValue.ToString
@@ -229,12 +231,14 @@ Partial Public Class CSistema
 
             Dim MiConexion As System.Data.OleDb.OleDbConnection = New System.Data.OleDb.OleDbConnection(cn)
             MiConexion.Open()
-
-            Dim da As System.Data.OleDb.OleDbDataAdapter = New System.Data.OleDb.OleDbDataAdapter(consulta, MiConexion)
-            Dim dt As New DataTable
-            da.Fill(dt)
-            MiConexion.Close()
-            RetVal = dt
+            Try
+                Dim da As System.Data.OleDb.OleDbDataAdapter = New System.Data.OleDb.OleDbDataAdapter(consulta, MiConexion)
+                Dim dt As New DataTable
+                da.Fill(dt)
+                RetVal = dt
+            Finally
+                MiConexion.Close()
+            End Try
         Catch ex As Exception
             CargarError(ex, "CSistema", "ExecuteToDataTable", "", consulta, True)
             RetVal = Nothing
@@ -258,9 +262,13 @@ Partial Public Class CSistema
             Dim bs As New System.Windows.Forms.BindingSource
             Dim cb As New System.Data.OleDb.OleDbCommandBuilder(da)
             MiConexion.Open()
-            da.Fill(ds)
+            Try
+                da.Fill(ds)
 
-            RetVal = ds.Tables(0)
+                RetVal = ds.Tables(0)
+            Finally
+                MiConexion.Close()
+            End Try
 
         Catch ex As Exception
             CargarError(ex, "CSistema", "ExecuteToDataTable", "", consulta, True)
@@ -283,29 +291,32 @@ Partial Public Class CSistema
             Dim delimitador As String = vbTab
             Dim EsCabecera As Boolean = True
 
-            Do
-                strline = reader.ReadLine()
-                If strline Is Nothing Then
-                    Exit Do
-                End If
-                Dim vec() As String = Split(strline, delimitador)
+            Try
+                Do
+                    strline = reader.ReadLine()
+                    If strline Is Nothing Then
+                        Exit Do
+                    End If
+                    Dim vec() As String = Split(strline, delimitador)
 
-                If EsCabecera = True Then
-                    For i As Integer = 0 To vec.GetLength(0) - 1
-                        dt.Columns.Add(vec(i).ToString)
-                    Next
-                    EsCabecera = False
-                Else
-                    Dim dr As DataRow = dt.NewRow
-                    For i As Integer = 0 To vec.GetLength(0) - 1
-                        dr(i) = vec(i).ToString
-                    Next
-                    dt.Rows.Add(dr)
-                End If
+                    If EsCabecera = True Then
+                        For i As Integer = 0 To vec.GetLength(0) - 1
+                            dt.Columns.Add(vec(i).ToString)
+                        Next
+                        EsCabecera = False
+                    Else
+                        Dim dr As DataRow = dt.NewRow
+                        For i As Integer = 0 To vec.GetLength(0) - 1
+                            dr(i) = vec(i).ToString
+                        Next
+                        dt.Rows.Add(dr)
+                    End If
 
 
-            Loop
-            reader.Close()
+                Loop
+            Finally
+                reader.Close()
+            End Try
             RetVal = dt
 
         Catch ex As Exception
