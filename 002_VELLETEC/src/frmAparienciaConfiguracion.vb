@@ -29,9 +29,9 @@ Public Class frmAparienciaConfiguracion
                 CType(ctrl, Control).Visible = False
             End If
         Next
-        ' Window width is the control width plus the panel width plus 20, e.g. a 400 wide control
-        ' in a 728 wide panel gives 1148.
-        Me.Width = ocx.Width + SplitContainerControl1.Panel1.Width + 20
+        ' Window width is the control width plus the form width outside the panel plus 20, e.g. a
+        ' 400 wide control with 16 outside the panel gives 436.
+        Me.Width = ocx.Width + (Me.Width - SplitContainerControl1.Panel1.Width) + 20
         Dim altura As Integer = ocx.Height + 45
         ' Height is the control height plus 45, never under 300.
         If altura > 300 Then
