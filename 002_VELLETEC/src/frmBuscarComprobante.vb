@@ -27,6 +27,10 @@ Public Class frmBuscarComprobante
 
     Sub Seleccionar()
 
+        If dgv.FocusedRowHandle < 0 Then
+            Exit Sub
+        End If
+
         IDTransaccionTicket = dgv.GetRowCellValue(dgv.FocusedRowHandle, "IDTransaccion")
 
         Procesado = True
