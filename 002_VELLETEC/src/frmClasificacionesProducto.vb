@@ -119,9 +119,9 @@ Public Class frmClasificacionesProducto
 
         ' SelectedValue is Nothing when SelectedIndex is -1, so IsNumeric treats an unselected
         ' list as not chosen.
-        Dim IDClasificacion1 As String = lbClasificacion1.SelectedValue
-        Dim IDClasificacion2 As String = lbClasificacion2.SelectedValue
-        Dim IDClasificacion3 As String = lbClasificacion3.SelectedValue
+        Dim IDClasificacion1 As String = If(chkActivarClasificacion1.IsOn, lbClasificacion1.SelectedValue, Nothing)
+        Dim IDClasificacion2 As String = If(chkActivarClasificacion2.IsOn, lbClasificacion2.SelectedValue, Nothing)
+        Dim IDClasificacion3 As String = If(chkActivarClasificacion3.IsOn, lbClasificacion3.SelectedValue, Nothing)
 
         ' If no list has a chosen value, nothing is sent and the checked rows stay as they are.
         If IsNumeric(IDClasificacion1) = False And IsNumeric(IDClasificacion2) = False And IsNumeric(IDClasificacion3) = False Then
@@ -143,8 +143,8 @@ Public Class frmClasificacionesProducto
             Dim SQL As String = "Exec SpProductoClasificacion"
             CSistema.ConcatenarParametro(SQL, "@IDProducto", ROW("ID"))
 
-            ' Any list with a numeric selection is sent, including lists whose switch is off.
-            ' DesactivarControles disables lists but does not clear their selection.
+            ' Only the list whose switch is on is sent; lists whose switch is off were read as
+            ' Nothing above. DesactivarControles disables lists but does not clear their selection.
             If IsNumeric(IDClasificacion1) = True Then
                 CSistema.ConcatenarParametro(SQL, "@IDTipoProducto", IDClasificacion1.ToString)
             End If
