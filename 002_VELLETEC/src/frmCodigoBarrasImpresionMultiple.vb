@@ -150,9 +150,9 @@ Public Class frmCodigoBarrasImpresionMultiple
             Exit Sub
         End If
 
-        ' Index is the row handle kept by the last RowClick, not the current grid selection.
-        Dim fila As Integer = Index
-        dt.Rows(fila).Delete()
+        ' The row is found in the table by the ID of the focused grid row.
+        Dim fila As DataRow = dt.Select("ID='" & dgv.GetFocusedRowCellValue("ID").ToString & "'")(0)
+        fila.Delete()
         Listar()
 
     End Sub
@@ -249,7 +249,8 @@ Public Class frmCodigoBarrasImpresionMultiple
     Private Sub frmCodigoBarrasImpresionMultiple_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
 
         ' The value is saved on every close, including Cancel.
-        CArchivoInicio.IniWrite(VGArchivoINI, "CODIGOBARRAS", "IDCODIGOBARRAS", cbxSeleccionEtiqueta.EditValue)
+        CArchivoInicio.IniWrite(VGArchivoINI, "CODIGOBARRAS", "IDCODIGOBARRAS", lueConfiguracion.EditValue)
+        CArchivoInicio.IniWrite(VGArchivoINI, "CODIGOBARRAS", "CODIGOBARRAS", lueConfiguracion.Text)
 
     End Sub
 

@@ -259,6 +259,21 @@ Public Class ProductoTests
         Assert.Contains("B20,60,0,E30,2,4,60,B,""7840001000042""", Etiqueta)
     End Sub
 
+    'PRD-08: en la impresion multiple se quita el producto elegido en la grilla, no el del ultimo clic
+    <Fact>
+    Public Sub ImpresionMultipleQuitaElProductoElegido()
+        Dim frm As New frmCodigoBarrasImpresionMultiple
+        frm.Show()
+        For Each Codigo In {"7840001000011", "7840001000028", "7840001000035"}
+            frm.txtProducto.txtCodigo.EditValue = Codigo
+            frm.txtProducto.Buscar()
+            frm.AgregarProducto()
+        Next
+        frm.dgv.FocusedRowHandle = 1
+        frm.QuitarProducto()
+        Assert.Equal({"7840001000011", "7840001000035"}, Enumerable.Range(0, frm.dgv.RowCount).Select(Function(i) frm.dgv.GetRowCellValue(i, "CodigoBarra").ToString))
+    End Sub
+
     'PRD-10
     <Fact>
     Public Sub HistoricoDelProductoIncluyeLosMovimientosDeHoy()
