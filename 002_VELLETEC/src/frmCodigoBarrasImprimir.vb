@@ -90,7 +90,11 @@ Public Class frmCodigoBarrasImprimir
         End If
 
 
-        ' Column counts outside 1 to 4 add no entries to the list.
+        If CantidadColumnas < 1 Then
+            CantidadColumnas = 1
+        End If
+
+        ' Column counts above 4 add no entries to the list.
         Select Case CantidadColumnas
             Case 1
                 cbxSeleccionEtiqueta.Properties.Items.Add("TODOS")
