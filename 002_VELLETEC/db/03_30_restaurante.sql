@@ -259,12 +259,20 @@ BEGIN
   SELECT v_Procesado AS Procesado, v_Mensaje AS Mensaje;
 END $$
 
--- frmComplemento: one more option of a complement.
-CREATE PROCEDURE SpDetalleComplemento(p_IDEntidad INT, p_Descripcion VARCHAR(100), p_IDComplemento INT, p_Operacion VARCHAR(50))
+-- frmComplemento: INS (one more option of a complement) and DEL (@ID, one option).
+CREATE PROCEDURE SpDetalleComplemento(p_IDEntidad INT, p_Descripcion VARCHAR(100), p_IDComplemento INT, p_Operacion VARCHAR(50),
+  p_ID INT)
 BEGIN
   DECLARE v_Procesado BIT(1) DEFAULT 0;
   DECLARE v_Mensaje VARCHAR(200);
-  IF UPPER(TRIM(IFNULL(p_Operacion, 'INS'))) <> 'INS' THEN
+  IF UPPER(TRIM(IFNULL(p_Operacion, 'INS'))) = 'DEL' THEN
+    IF NOT EXISTS (SELECT 1 FROM DetalleComplemento WHERE IDEntidad = p_IDEntidad AND IDComplemento = p_IDComplemento AND ID = p_ID) THEN
+      SET v_Mensaje = 'El registro no existe!';
+    ELSE
+      DELETE FROM DetalleComplemento WHERE IDEntidad = p_IDEntidad AND IDComplemento = p_IDComplemento AND ID = p_ID;
+      SET v_Procesado = 1, v_Mensaje = 'Registro eliminado!';
+    END IF;
+  ELSEIF UPPER(TRIM(IFNULL(p_Operacion, 'INS'))) <> 'INS' THEN
     SET v_Mensaje = 'Operacion no valida!';
   ELSEIF NOT EXISTS (SELECT 1 FROM Complemento WHERE IDEntidad = p_IDEntidad AND IDComplemento = p_IDComplemento) THEN
     SET v_Mensaje = 'Seleccione un complemento!';

@@ -181,11 +181,13 @@ Public Class frmComplemento
 
         'Obtener valor
         Dim IDComplemento As Integer = CSistema.DataGridGetCellValue(dgvDetalleComplemento, "IDComplemento")
+        Dim ID As Integer = CSistema.DataGridGetCellValue(dgvDetalleComplemento, "ID")
 
-        Dim SQL As String = "Exec SpComplemento"
+        Dim SQL As String = "Exec SpDetalleComplemento"
 
         CSistema.ConcatenarParametro(SQL, "@IDEntidad", vgIDEntidad, False)
         CSistema.ConcatenarParametro(SQL, "@IDComplemento", IDComplemento, False)
+        CSistema.ConcatenarParametro(SQL, "@ID", ID, False)
         CSistema.ConcatenarParametro(SQL, "@Operacion", "DEL", False)
 
         Dim dt As DataTable = CSistema.ExecuteToDataTable(SQL, "", 30, True, True, True)
@@ -243,6 +245,6 @@ Public Class frmComplemento
     End Sub
 
     Private Sub btnEliminarDetalleComplemento_Click(sender As Object, e As EventArgs) Handles btnEliminarDetalleComplemento.Click
-        EliminarComplemento()
+        EliminarDetalle()
     End Sub
 End Class

@@ -218,6 +218,13 @@ Public Class ProductoTests
         frm.txtDetalleComplemento.EditValue = "KETCHUP"
         frm.AgregarDetalle()
         Assert.Equal("KETCHUP", frm.dgvDetalleComplemento.GetRowCellValue(0, "Descripcion"))
+        frm.txtDetalleComplemento.EditValue = "MOSTAZA"
+        frm.AgregarDetalle()
+        frm.dgvDetalleComplemento.FocusedRowHandle = 0
+        Respuesta = DialogResult.Yes
+        frm.btnEliminarDetalleComplemento.PerformClick()
+        Assert.Equal("MOSTAZA", frm.dgvDetalleComplemento.GetRowCellValue(0, "Descripcion"))
+        Assert.Equal(1, Valor("Select Count(*) From VDetalleComplemento Where IDEntidad=1 And Complemento=@N", New SqlParameter("@N", Nombre)))
         Dim Guarnicion As New frmGuarnicion
         Guarnicion.Show()
         Guarnicion.txtGuarnicion.EditValue = Nombre
