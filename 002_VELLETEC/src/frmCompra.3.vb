@@ -23,10 +23,10 @@ Partial Public Class frmCompra
 
         For Each vRow As DataRow In dtDetalle.Rows
 
-            ' The row's tax and net amounts are multiplied by the quantity before sending, e.g.
-            ' TotalImpuesto 100 and Cantidad 3 send 300.
-            vTotalImpuesto = vRow("TotalImpuesto") * vRow("Cantidad")
-            vTotalDiscriminado = vRow("TotalDiscriminado") * vRow("Cantidad")
+            ' The row's tax and net amounts are already line totals and are sent as they are, e.g.
+            ' TotalImpuesto 300 and Cantidad 3 send 300.
+            vTotalImpuesto = vRow("TotalImpuesto")
+            vTotalDiscriminado = vRow("TotalDiscriminado")
 
             vMensaje = "Exec SpDetalleCompra "
             CSistema.ConcatenarParametro(vMensaje, "@IDTransaccion", IDTransaccion, False)
@@ -47,11 +47,23 @@ Partial Public Class frmCompra
             CSistema.ConcatenarParametro(vMensaje, "@Mensaje", "", False)
             CSistema.ConcatenarParametro(vMensaje, "@Procesado", "False", False)
 
-            CSistema.ExecuteToDataTable(Nothing, vMensaje, "", 30)
+            Dim vResultado As DataRow = Nothing
+            CSistema.ExecuteToDataTable(vResultado, vMensaje, "", 30)
+
+            If vResultado Is Nothing Then
+                MessageBox.Show("No se pudo cargar el registro! Intentelo nuevamente", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                vRetorno = False
+                Exit For
+            End If
+
+            If vResultado("Procesado") = False Then
+                MessageBox.Show(vResultado("Mensaje"), "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                vRetorno = False
+                Exit For
+            End If
 
         Next
 
-        ' vRetorno is never changed, so the function returns True whenever the loop finishes.
         Return vRetorno
 
     End Function
@@ -103,9 +115,7 @@ Partial Public Class frmCompra
             Exit Sub
         End If
 
-        ' Indexes dtDetalle by grid row handle, which holds only while grid order matches table
-        ' order.
-        dtDetalle.Rows(dgvProducto.FocusedRowHandle).Delete()
+        dgvProducto.GetDataRow(dgvProducto.FocusedRowHandle).Delete()
         Dim i As Integer = 0
 
         ' Renumbers ID as 0..n-1 so the IDs stay contiguous after a removal; deleting the second
@@ -137,9 +147,7 @@ Partial Public Class frmCompra
 
         If vOperacion = "MAS" Then
             Dim Fila = dtDetalle(dgvProducto.FocusedRowHandle)
-            Dim valor As Integer
-            ' valor is Integer, so a fractional quantity is rounded on conversion (banker's
-            ' rounding: 2.5 becomes 2, then 3 after the increment).
+            Dim valor As Decimal
             valor = Fila("Cantidad")
             valor = valor + 1
             Fila("Cantidad") = valor
@@ -147,9 +155,11 @@ Partial Public Class frmCompra
 
         If vOperacion = "MENOS" Then
             Dim Fila = dtDetalle(dgvProducto.FocusedRowHandle)
-            Dim valor As Integer
+            Dim valor As Decimal
             valor = Fila("Cantidad")
-            valor = valor - 1
+            If valor > 1 Then
+                valor = valor - 1
+            End If
             Fila("Cantidad") = valor
         End If
 
@@ -179,15 +189,15 @@ Partial Public Class frmCompra
 
         ' Reset first so that only a value returned by one of the queries below reaches
         ' CargarOperacion.
+        Dim vIDTransaccionActual As Integer = IDTransaccion
         IDTransaccion = 0
 
         Select Case IrA
 
-            ' Min falls back to 1 when the branch has no purchases, so CargarOperacion still runs
-            ' with 1.
+            ' Min falls back to 0 when the branch has no purchases, so nothing is loaded.
             Case ENUMNavegar.Primero
                 'Minimo
-                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Min(IDTransaccion), 1) From VCompra Where IDEntidad=" & vgIDEntidad & " And IDSucursal=" & cbxSucursal.EditValue & "", "", 10, True, True)
+                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Min(IDTransaccion), 0) From VCompra Where IDEntidad=" & vgIDEntidad & " And IDSucursal=" & cbxSucursal.EditValue & "", "", 10, True, True)
             ' Previous and next step by Numero, while first and last use Min and Max of
             ' IDTransaccion. Val turns non-numeric text into 0.
             Case ENUMNavegar.Anterior
@@ -198,11 +208,12 @@ Partial Public Class frmCompra
                 IDTransaccion = CSistema.ExecuteScalar("Select IsNull((Select Top(1) IDTransaccion From VCompra Where IDEntidad=" & vgIDEntidad & " And  Numero>" & Val(txtNro.Text) & "and IDSucursal = " & cbxSucursal.EditValue & " Order By Numero Asc), 0)", "", 10, True, True)
             Case ENUMNavegar.Ultimo
                 'Ultimo
-                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Max(IDTransaccion), 1) From VCompra Where IDEntidad=" & vgIDEntidad & " And IDSucursal=" & cbxSucursal.EditValue & "", "", 10, True, True)
+                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Max(IDTransaccion), 0) From VCompra Where IDEntidad=" & vgIDEntidad & " And IDSucursal=" & cbxSucursal.EditValue & "", "", 10, True, True)
         End Select
 
         ' A 0 here means no neighbouring purchase was found, so the current record stays loaded.
         If IDTransaccion = 0 Then
+            IDTransaccion = vIDTransaccionActual
             Exit Sub
         End If
 

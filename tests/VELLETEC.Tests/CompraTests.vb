@@ -53,7 +53,7 @@ Public Class CompraTests
     End Sub
 
     ''' <summary>Una compra del producto 4 en frmCompra, como la carga el usuario.</summary>
-    Private Function Comprar(Cantidad As Decimal, Optional Credito As Boolean = False) As frmCompra
+    Private Function Comprar(Cantidad As Decimal, Optional Credito As Boolean = False, Optional AntesDeGuardar As Action(Of frmCompra) = Nothing) As frmCompra
         Dim frm As New frmCompra
         frm.Show()
         frm.Nuevo()
@@ -65,6 +65,7 @@ Public Class CompraTests
         frm.txtCantidad.EditValue = Cantidad
         frm.txtCosto.EditValue = 6000D
         frm.CargarProducto()
+        If AntesDeGuardar IsNot Nothing Then AntesDeGuardar(frm)
         frm.Guardar(CSistema.NUMOperacionesRegistro.INS)
         Return frm
     End Function
@@ -77,6 +78,14 @@ Public Class CompraTests
         Assert.Equal(Antes + 5, Existencia())
         Assert.Equal(30000D, CDec(Compra("Total")))
         Assert.Empty(Mensajes)
+    End Sub
+
+    <Fact>
+    Public Sub MenosEnUnaLineaDeUnaUnidadNoLaDejaEnCero()
+        Dim Antes = Existencia()
+        Comprar(1, AntesDeGuardar:=Sub(frm) frm.MasMenos("MENOS"))
+        Assert.Equal(Antes + 1, Existencia())
+        Assert.Equal(6000D, CDec(Compra("Total")))
     End Sub
 
     <Fact>
