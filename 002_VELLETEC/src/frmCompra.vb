@@ -210,7 +210,7 @@ Partial Public Class frmCompra
         'Detalle
         txtCantidad.Enabled = True
         txtCosto.Enabled = True
-        txtFecha.EditValue = Now
+        txtFecha.EditValue = If(vgConfiguracionesTPV IsNot Nothing AndAlso vgConfiguracionesTPV("MovimientoBloquearFecha").ToString = True, vgFechaHoraSistema, Now)
         txtFechaDocumento.EditValue = Now
 
         cbxCondicion.SelectedIndex = 0

@@ -57,7 +57,7 @@ Partial Public Class frmCompra2
         txtCantidad.Enabled = True
         txtCosto.Enabled = True
 
-        txtFecha.EditValue = Now
+        txtFecha.EditValue = If(vgConfiguracionesTPV IsNot Nothing AndAlso vgConfiguracionesTPV("MovimientoBloquearFecha").ToString = True, vgFechaHoraSistema, Now)
         txtFechaDocumento.EditValue = Now
         cbxCondicion.SelectedIndex = 0
 
