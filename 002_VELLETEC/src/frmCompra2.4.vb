@@ -96,8 +96,8 @@ Partial Public Class frmCompra2
 
         For Each rw As DataRow In dtDetalle.Rows
 
-            Dim TotalImpuesto As Decimal = rw("TotalImpuesto") * rw("Cantidad")
-            Dim TotalDiscriminado As Decimal = rw("TotalDiscriminado") * rw("Cantidad")
+            Dim TotalImpuesto As Decimal = rw("TotalImpuesto")
+            Dim TotalDiscriminado As Decimal = rw("TotalDiscriminado")
 
             Dim sql As String = "Exec SpDetalleCompra "
 
@@ -128,6 +128,18 @@ Partial Public Class frmCompra2
             'Info
             Dim rDetalle As DataRow = Nothing
             Me.CSistema.ExecuteToDataTable(rDetalle, sql, "", 30)
+
+            If rDetalle Is Nothing Then
+                MessageBox.Show("No se pudo cargar el registro! Intentelo nuevamente", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Procesado = False
+                Exit For
+            End If
+
+            If rDetalle("Procesado") = False Then
+                MessageBox.Show(rDetalle("Mensaje"), "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Procesado = False
+                Exit For
+            End If
 
         Next
 
@@ -189,7 +201,7 @@ Partial Public Class frmCompra2
         End If
 
         'Eliminar
-        dtDetalle.Rows(dgvProducto.FocusedRowHandle).Delete()
+        dgvProducto.GetDataRow(dgvProducto.FocusedRowHandle).Delete()
 
         'Volver a realizar la numeracion
         Dim vID As Integer = 0
@@ -218,7 +230,7 @@ Partial Public Class frmCompra2
 
         If vOperacion = "MAS" Then
             Dim row As DataRow = dtDetalle(dgvProducto.FocusedRowHandle)
-            Dim vCant As Integer = row("Cantidad")
+            Dim vCant As Decimal = row("Cantidad")
             vCant = vCant + 1
             row("Cantidad") = vCant
 
@@ -226,8 +238,10 @@ Partial Public Class frmCompra2
 
         If vOperacion = "MENOS" Then
             Dim row As DataRow = dtDetalle(dgvProducto.FocusedRowHandle)
-            Dim vCant As Integer = row("Cantidad")
-            vCant = vCant - 1
+            Dim vCant As Decimal = row("Cantidad")
+            If vCant > 1 Then
+                vCant = vCant - 1
+            End If
             row("Cantidad") = vCant
 
         End If
@@ -252,6 +266,7 @@ Partial Public Class frmCompra2
     End Sub
     Sub Navegar(ByVal IrA As ENUMNavegar)
 
+        Dim vIDTransaccionActual As Integer = IDTransaccion
         IDTransaccion = 0
 
         If IsNumeric(cbxSucursal.EditValue) = False Then
@@ -260,16 +275,17 @@ Partial Public Class frmCompra2
 
         Select Case IrA
             Case ENUMNavegar.Primero
-                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Min(IDTransaccion), 1) From VCompra Where IDEntidad=" & vgIDEntidad & " And IDSucursalOperacion=" & cbxSucursal.EditValue & " ", "", 10, True, True)
+                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Min(IDTransaccion), 0) From VCompra Where IDEntidad=" & vgIDEntidad & " And IDSucursalOperacion=" & cbxSucursal.EditValue & " ", "", 10, True, True)
             Case ENUMNavegar.Anterior
                 IDTransaccion = CSistema.ExecuteScalar("Select IsNull((Select Top(1) IDTransaccion From VCompra Where IDEntidad=" & vgIDEntidad & " And IDSucursalOperacion=" & cbxSucursal.EditValue & " And Numero<" & Val(txtNro.EditValue) & " Order By Numero Desc), 0)", "", 10, True, True)
             Case ENUMNavegar.Siguiente
                 IDTransaccion = CSistema.ExecuteScalar("Select IsNull((Select Top(1) IDTransaccion From VCompra Where IDEntidad=" & vgIDEntidad & " And IDSucursalOperacion=" & cbxSucursal.EditValue & " And Numero>" & Val(txtNro.EditValue) & " Order By Numero Asc), 0)", "", 10, True, True)
             Case ENUMNavegar.Ultimo
-                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Max(IDTransaccion), 1) From VCompra Where IDEntidad=" & vgIDEntidad & " And IDSucursalOperacion=" & cbxSucursal.EditValue & " ", "", 10, True, True)
+                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Max(IDTransaccion), 0) From VCompra Where IDEntidad=" & vgIDEntidad & " And IDSucursalOperacion=" & cbxSucursal.EditValue & " ", "", 10, True, True)
         End Select
 
         If IDTransaccion = 0 Then
+            IDTransaccion = vIDTransaccionActual
             Exit Sub
         End If
 
