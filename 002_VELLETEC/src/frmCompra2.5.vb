@@ -59,9 +59,8 @@ Partial Public Class frmCompra2
             'Costo Promedio
             Dim Costo As Decimal = txtSubTotal.EditValue / CantidadAux
 
-            ' Setting txtCosto raises txtCosto_EditValueChanged, which runs the other direction
-            ' and sets txtSubTotal in turn. Any change to these handlers must keep the two values
-            ' agreeing.
+            ' Setting txtCosto raises txtCosto_EditValueChanged, which leaves txtSubTotal alone
+            ' while the user is typing in it.
             txtCosto.EditValue = Costo
 
         Else
@@ -438,11 +437,15 @@ Partial Public Class frmCompra2
 
     End Sub
     Private Sub txtCosto_EditValueChanged(sender As System.Object, e As System.EventArgs) Handles txtCosto.EditValueChanged
-        CalcularImporte(False)
+        If txtSubTotal.Focused = False Then
+            CalcularImporte(False)
+        End If
         CalcularUtilidad()
     End Sub
     Private Sub txtSubTotal_EditValueChanged(sender As System.Object, e As System.EventArgs) Handles txtSubTotal.EditValueChanged
-        CalcularImporte(True)
+        If txtSubTotal.Focused = True Then
+            CalcularImporte(True)
+        End If
     End Sub
     Private Sub txtPrecioVenta_EditValueChanged(sender As System.Object, e As System.EventArgs) Handles txtPrecioVenta.EditValueChanged
         CalcularUtilidad()
