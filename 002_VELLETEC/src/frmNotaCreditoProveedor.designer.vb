@@ -805,7 +805,7 @@ Partial Class frmNotaCreditoProveedor
         Me.TableLayoutPanel4.Controls.Add(Me.txtTotalIVA, 5, 1)
         Me.TableLayoutPanel4.Controls.Add(Me.LabelControl13, 4, 2)
         Me.TableLayoutPanel4.Controls.Add(Me.LabelControl12, 4, 1)
-        Me.TableLayoutPanel4.Controls.Add(Me.txtTotal, 6, 0)
+        Me.TableLayoutPanel4.Controls.Add(Me.txtTotal, 5, 0)
         Me.TableLayoutPanel4.Controls.Add(Me.txtCantidadTotal, 2, 0)
         Me.TableLayoutPanel4.Controls.Add(Me.LabelControl11, 4, 0)
         Me.TableLayoutPanel4.Controls.Add(Me.LabelControl2, 1, 0)
