@@ -46,6 +46,7 @@ Partial Public Class frmCompra
 
         'RECUPERAMOS EL IDTRANSACCION PARA CONTROLAR EL DOBLE CLIC
         IDTransaccion = oRow("IDTransaccion")
+        Me.IDTransaccion = IDTransaccion
 
         'CABECERA
         CSistema.CargarRowEnControl(oRow, "IDSucursal", Me.cbxSucursal, False)
@@ -215,9 +216,7 @@ Partial Public Class frmCompra
         txtTotalIVA.Text = CSistema.FormatoMoneda(Iva, False)
 
         For i = 0 To dgvProducto.Columns.Count - 1
-            ' Sorting uses the formatted text, so numeric columns order as strings, e.g. "10"
-            ' before "9".
-            dgvProducto.Columns(i).SortMode = DevExpress.XtraGrid.ColumnSortMode.DisplayText
+            dgvProducto.Columns(i).SortMode = DevExpress.XtraGrid.ColumnSortMode.Value
         Next
 
         ' The header stays editable only while entering a new purchase.

@@ -111,6 +111,7 @@ Partial Public Class frmCompra2
 
                     If Respuesta = True Then
                         txtCosto.EditValue = oRow("PrecioUnitario")
+                        CalcularImporte(False)
                     End If
                 End If
                 oRow("FactorDiscriminado") = OcxCodigoBarra1.FactorDiscriminado
@@ -207,9 +208,10 @@ ProductoActualizado:
 
         row = Registro.Rows(0)
 
-        ' This sets the parameter, which hides the property of the same name, so the detail query
-        ' below also runs when the purchase was found by number.
+        ' The parameter hides the property of the same name, so both are set from the found
+        ' purchase, and the detail query below also runs when it was found by number.
         IDTransaccion = row("IDTransaccion")
+        Me.IDTransaccion = IDTransaccion
 
         'SUCURSAL
         Call CSistema.CargarRowEnControl(row, "IDSucursalOperacion", cbxSucursal)
@@ -400,8 +402,7 @@ ProductoActualizado:
 
         'SORT
         For i = 0 To dgvProducto.Columns.Count - 1
-            ' Sorting uses the displayed, formatted text of each cell.
-            dgvProducto.Columns(i).SortMode = DevExpress.XtraGrid.ColumnSortMode.DisplayText
+            dgvProducto.Columns(i).SortMode = DevExpress.XtraGrid.ColumnSortMode.Value
         Next
 
         ' A new purchase keeps its header editable after each detail change.

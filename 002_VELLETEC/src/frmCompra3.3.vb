@@ -32,8 +32,9 @@ Partial Public Class frmCompra3
 
         txtCantidad.Enabled = True
         txtCosto.Enabled = True
-        ' Replaces the Today value set above with the current date and time.
-        txtFecha.EditValue = Now
+        ' Replaces the Today value set above with the current date and time, or the system date
+        ' when dates are locked.
+        txtFecha.EditValue = If(vgConfiguracionesTPV IsNot Nothing AndAlso vgConfiguracionesTPV("MovimientoBloquearFecha").ToString = True, vgFechaHoraSistema, Now)
         txtFechaDocumento.EditValue = Now
 
 
@@ -135,6 +136,7 @@ Partial Public Class frmCompra3
                         ' Answering No keeps the cost already on the line. Yes applies the new
                         ' cost to the whole merged line.
                         txtCosto.EditValue = oRow("PrecioUnitario")
+                        CalcularImporte(False)
                     End If
                 End If
 
@@ -218,9 +220,10 @@ Partial Public Class frmCompra3
 
         odtCabecera = dtCabecera.Rows(0)
 
-        ' This assigns the parameter, which hides the form field of the same name, so loading an
-        ' invoice leaves the form's IDTransaccion unchanged.
+        ' The parameter hides the form field of the same name, so both are set from the loaded
+        ' invoice.
         IDTransaccion = odtCabecera("IDTransaccion")
+        Me.IDTransaccion = IDTransaccion
 
         'Cabecera
         CSistema.CargarRowEnControl(odtCabecera, "IDSucursalOperacion", cbxSucursal)
@@ -392,8 +395,8 @@ Partial Public Class frmCompra3
 
         For i = 0 To dgvProducto.Columns.Count - 1
 
-            ' Sorting compares the formatted text rather than the underlying values.
-            dgvProducto.Columns(i).SortMode = DevExpress.XtraGrid.ColumnSortMode.DisplayText
+            ' Sorting compares the underlying values rather than the formatted text.
+            dgvProducto.Columns(i).SortMode = DevExpress.XtraGrid.ColumnSortMode.Value
 
         Next
         ' A new invoice keeps its header editable after each listing.
