@@ -206,10 +206,12 @@ Partial Public Class frmCompra3
 
             Dim res As DataTable = CSistema.ExecuteToDataTable(SQL, , 30)
 
-            If res Is Nothing Then
+            If res Is Nothing OrElse res.Rows.Count = 0 Then
+                MessageBox.Show("No se pudo guardar el detalle del producto " & oRow("IdProducto").ToString & "!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Continue For
             End If
-            If res.Rows.Count = 0 Then
+            If res.Columns.Contains("Procesado") AndAlso res.Rows(0)("Procesado") = False Then
+                MessageBox.Show("No se pudo guardar el detalle del producto " & oRow("IdProducto").ToString & "!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Continue For
             End If
 
@@ -271,7 +273,7 @@ Partial Public Class frmCompra3
         End If
 
         '' Anular el Producto
-        dtDetalle.Rows(dgvProducto.FocusedRowHandle).Delete()
+        dgvProducto.GetDataRow(dgvProducto.FocusedRowHandle).Delete()
 
         Dim Contador As Integer = 0
         For Each oRow As DataRow In dtDetalle.Rows
@@ -303,8 +305,8 @@ Partial Public Class frmCompra3
         If vOperacion = "MAS" Then
             Dim Cant As DataRow = dtDetalle(dgvProducto.FocusedRowHandle)
             'Traer el Precio y guardar
-            Dim vCantidad As Integer
-            vCantidad = CInt(Cant("Cantidad"))
+            Dim vCantidad As Decimal
+            vCantidad = CDec(Cant("Cantidad"))
             vCantidad = vCantidad + 1
             Cant("Cantidad") = vCantidad
         End If
@@ -312,8 +314,11 @@ Partial Public Class frmCompra3
         If vOperacion = "MENOS" Then
             Dim Cant As DataRow = dtDetalle(dgvProducto.FocusedRowHandle)
             'Traer el Precio y guardar
-            Dim vCantidad As Integer
-            vCantidad = CInt(Cant("Cantidad"))
+            Dim vCantidad As Decimal
+            vCantidad = CDec(Cant("Cantidad"))
+            If vCantidad <= 1 Then
+                Return
+            End If
             vCantidad = vCantidad - 1
             Cant("Cantidad") = vCantidad
         End If
@@ -338,6 +343,7 @@ Partial Public Class frmCompra3
     Sub Navegar(ByVal IrA As ENUMNavegar)
 
 
+        Dim IDTransaccionAnterior = IDTransaccion
         IDTransaccion = 0
 
         If IsNumeric(cbxSucursal.EditValue) = False Then
@@ -347,7 +353,7 @@ Partial Public Class frmCompra3
         Select Case IrA
 
             Case ENUMNavegar.Primero
-                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Min(IDTransaccion), 1) From VCompra Where IDEntidad=" & vgIDEntidad & " And IDSucursalOperacion=" & cbxSucursal.EditValue & " ")
+                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Min(IDTransaccion), 0) From VCompra Where IDEntidad=" & vgIDEntidad & " And IDSucursalOperacion=" & cbxSucursal.EditValue & " ")
 
             Case ENUMNavegar.Anterior
                 IDTransaccion = CSistema.ExecuteScalar("Select IsNull((Select Top(1) IDTransaccion From VCompra Where IDEntidad=" & vgIDEntidad & " And IDSucursalOperacion=" & cbxSucursal.EditValue & " And Numero<" & CLng(Val(txtNro.EditValue)) & " Order By Numero Desc), 0)")
@@ -356,11 +362,12 @@ Partial Public Class frmCompra3
                 IDTransaccion = CSistema.ExecuteScalar("Select IsNull((Select Top(1) IDTransaccion From VCompra Where IDEntidad=" & vgIDEntidad & " And IDSucursalOperacion=" & cbxSucursal.EditValue & " And Numero>" & CLng(Val(txtNro.EditValue)) & " Order By Numero Asc), 0)")
 
             Case ENUMNavegar.Ultimo
-                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Max(IDTransaccion), 1) From VCompra Where IDEntidad=" & vgIDEntidad & " And IDSucursalOperacion=" & cbxSucursal.EditValue & " ")
+                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Max(IDTransaccion), 0) From VCompra Where IDEntidad=" & vgIDEntidad & " And IDSucursalOperacion=" & cbxSucursal.EditValue & " ")
 
         End Select
 
         If IDTransaccion = 0 Then
+            IDTransaccion = IDTransaccionAnterior
             Exit Sub
         End If
 
