@@ -129,8 +129,8 @@ Partial Public Class frmCompra3
         If PorTotal = True Then
             ' For example, subtotal 100 with quantity 4 gives a unit cost of 25.
             Dim pu As Decimal = txtSubTotal.EditValue / Cantidad
-            ' Setting the cost raises txtCosto_EditValueChanged, which recalculates the subtotal
-            ' from this new cost.
+            ' Setting the cost raises txtCosto_EditValueChanged, which leaves the subtotal alone
+            ' while the user is typing in it.
             txtCosto.EditValue = pu
             Exit Sub
         End If
@@ -609,7 +609,9 @@ Partial Public Class frmCompra3
 #Region " OPCIONES PARA LOS DETALLES"
 
     Private Sub txtCosto_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCosto.EditValueChanged
-        CalcularImporte(False)
+        If txtSubTotal.Focused = False Then
+            CalcularImporte(False)
+        End If
         CalcularUtilidad()
     End Sub
 
