@@ -137,12 +137,17 @@ Public Class frmConsultaCompra
 
         'Listamos
         Try
-            ' Any failure here is reported as a bad date range, since the date conditions are the
-            ' usual cause.
+            ' Any failure here is reported with its own message and the listing stops.
             CSistema.SqlToDataGrid(dgvOperacion, SQL & " " & Where & " Order By Numero", "", 30, True)
         Catch ex As Exception
-            MessageBox.Show("Cargue un rango de fechas valido!", "Atención", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            MessageBox.Show(ex.Message, "Atención", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
         End Try
+
+        ' A failed query has already shown its error and left the grid without data or columns.
+        If GridOperacion.DataSource Is Nothing Then
+            Exit Sub
+        End If
 
         'Ocultamos la columna
         dgvOperacion.Columns("IDTransaccion").Visible = False
@@ -344,7 +349,8 @@ Public Class frmConsultaCompra
 
     Private Sub txtNumero_KeyUp(sender As Object, e As KeyEventArgs) Handles txtNumero.KeyUp
         If e.KeyCode = Keys.Enter Then
-            Dim Numero As Integer = txtNumero.EditValue
+            Dim Numero As Integer = 0
+            If Not Integer.TryParse(txtNumero.Text, Numero) AndAlso txtNumero.Text.Trim <> "" Then Exit Sub
             ListarOperaciones(Numero, "")
             txtNumero.Focus()
         End If
@@ -423,7 +429,7 @@ Public Class frmConsultaCompra
     End Sub
 
     Private Sub cbxProveedor_EditValueChanged(sender As Object, e As EventArgs) Handles cbxProveedor.EditValueChanged
-        If cbxProveedor.Focused Then
+        If cbxProveedor.Focused AndAlso IsNumeric(cbxProveedor.EditValue) Then
             ListarOperaciones(0, " And IDProveedor=" & cbxProveedor.EditValue & " ")
         End If
     End Sub
