@@ -612,7 +612,7 @@ Partial Class frmConsultaGasto
         Me.TableLayoutPanel4.ColumnCount = 2
         Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 87.43961!))
         Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 12.56039!))
-        Me.TableLayoutPanel4.Controls.Add(Me.btnFiltroTipoComprobanteNull, 0, 0)
+        Me.TableLayoutPanel4.Controls.Add(Me.btnFiltroTipoComprobanteNull, 1, 0)
         Me.TableLayoutPanel4.Controls.Add(Me.cbxComprobante, 0, 0)
         Me.TableLayoutPanel4.Location = New System.Drawing.Point(3, 398)
         Me.TableLayoutPanel4.Name = "TableLayoutPanel4"
