@@ -121,12 +121,18 @@ Public Class frmConsultaGasto
 
         'Listar
         GridOperacion.DataSource = Nothing
-        ' Any query failure is reported to the user as an invalid date range.
+        ' Any query failure is reported to the user and the listing stops.
         Try
             CSistema.SqlToDataGrid(dgvOperacion, SQL & " " & Where & " Order By Numero", "", 30, True)
         Catch ex As Exception
-            MessageBox.Show("Cargue un rango de fechas valido!", "Atención", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            MessageBox.Show(ex.Message, "Atención", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
         End Try
+
+        ' A failed query has already shown its error and left the grid without data or columns.
+        If GridOperacion.DataSource Is Nothing Then
+            Exit Sub
+        End If
 
         ' IDTransaccion is hidden but must stay in the select list, because ListarDetalle and
         ' SeleccionarRegistro read it from the grid.
@@ -166,7 +172,7 @@ Public Class frmConsultaGasto
         DControl = CSistema.DataGridGetCellValue(dgvOperacion, "Proveedor", dgvOperacion.FocusedRowHandle)
         ' The supplier ID is found by exact RazonSocial match, with single quotes doubled, so it
         ' depends on supplier names being unique.
-        cbxProveedor.EditValue = CSistema.ExecuteScalar("Select id from proveedor where razonsocial = '" & Replace(DControl, "'", "''") & "' ", "", 10, True, True)
+        cbxProveedor.EditValue = CSistema.ExecuteScalar("Select id from proveedor where IDEntidad=" & vgIDEntidad & " And razonsocial = '" & Replace(DControl, "'", "''") & "' ", "", 10, True, True)
 
     End Sub
 
@@ -358,11 +364,11 @@ Public Class frmConsultaGasto
 
         'Numero
         If e.KeyCode = Keys.Enter Then
-            Dim Numero As Integer
+            Dim Numero As Integer = 0
 
             ' An empty or zero number lists all rows matching the side filters, with no date
             ' condition.
-            Numero = txtNumero.EditValue
+            If Not Integer.TryParse(txtNumero.Text, Numero) AndAlso txtNumero.Text.Trim <> "" Then Exit Sub
             'Listamos
             ListarOperaciones(Numero)
             txtNumero.Focus()
@@ -413,7 +419,7 @@ Public Class frmConsultaGasto
 
         ' Only user edits relist here. ListarDetalle sets this value on every focused-row change,
         ' and without the focus check that would rebuild the grid from inside its own row change.
-        If cbxProveedor.Focused = True Then
+        If cbxProveedor.Focused = True AndAlso cbxProveedor.EditValue IsNot Nothing AndAlso cbxProveedor.EditValue.ToString <> "" Then
             ListarOperaciones(, " And IDProveedor=" & cbxProveedor.EditValue & " ")
         End If
 
