@@ -100,6 +100,16 @@ Public Class frmCuentaBancaria
         'Ajustar Grilla
         CSistema.DataGridColumnasBestFill(dgv, {"Banco"})
 
+        'Posicionamos el registro
+        If ID > 0 Then
+            For i As Integer = 0 To dgv.RowCount - 1
+                If CInt(dgv.GetRowCellValue(i, "ID")) = ID Then
+                    dgv.FocusedRowHandle = i
+                    Exit For
+                End If
+            Next
+        End If
+
     End Sub
 
     Public Sub InicializarControles()
@@ -131,6 +141,11 @@ Public Class frmCuentaBancaria
         'Validar
         If txtNumero.EditValue.Trim.Length = 0 Then
             MessageBox.Show("Debe ingresar una descripcion valida!", "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End If
+
+        If cbxBanco.EditValue Is Nothing Then
+            MessageBox.Show("Seleccione un banco!", "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If
 
