@@ -86,12 +86,14 @@ Public Class frmDelivery
         CSistema.DataGridColumnasVisibles(dgv, {"ID", "Nombres", "NroDocumento", "Celular"})
         dgv.Columns("ID").Width = 30
 
-        'Seleccionamos el primer registro de la grilla
+        'Seleccionamos el registro indicado, o el primero de la grilla
+        Dim vFila As Integer = 0
+        If ID > 0 Then vFila = Math.Max(dgv.LocateByValue("ID", ID), 0)
 
-        dgv.FocusedRowHandle = 1
-        ' Jumping to row 1 first makes the move to row 0 a real focus change, so FocusedRowChanged
-        ' fires and the first record is reloaded even when row 0 was already focused.
-        dgv.FocusedRowHandle = 0
+        dgv.FocusedRowHandle = If(vFila = 1, 0, 1)
+        ' Jumping to another row first makes the move to the target row a real focus change, so
+        ' FocusedRowChanged fires and the record is reloaded even when it was already focused.
+        dgv.FocusedRowHandle = vFila
 
     End Sub
 

@@ -39,6 +39,7 @@ Public Class DeliveryTests
         frm.txtNombres.EditValue = Nombre
         Pulsar(frm.btnBotones, "Guardar")
         Dim ID As Integer = Valor("Select ID From VDelivery Where IDEntidad=1 And Nombres=@N", New SqlParameter("@N", Nombre))
+        Assert.Equal(ID, CInt(frm.dgv.GetFocusedRowCellValue("ID")))
         frm.dgv.FocusedRowHandle = BuscarFila(frm.dgv, "ID", ID)
         Respuesta = DialogResult.Yes
         Pulsar(frm.btnBotones, "Eliminar")
