@@ -72,6 +72,10 @@ Public Class frmDeliveryTicket
         Dim dt As New DataTable
         dt = CSistema.ExecuteToDataTable("Select * From VTicketDelivery Where IDEntidad=" & vgIDEntidad & " And  IDTransaccion=" & IDTransaccionTicket, "", 30, True, True, True)
 
+        If dt Is Nothing Then
+            Exit Sub
+        End If
+
         If dt.Rows.Count = 0 Then
             Exit Sub
         End If
