@@ -94,6 +94,16 @@ Public Class frmDeposito
         CSistema.DataGridColumnasVisibles(dgv, {"ID", "Codigo", "Deposito", "Sucursal"})
         CSistema.DataGridColumnasBestFill(dgv, {"Deposito"})
 
+        'Posicionamos el registro
+        If ID > 0 Then
+            For i As Integer = 0 To dgv.RowCount - 1
+                If CInt(dgv.GetRowCellValue(i, "ID")) = ID Then
+                    dgv.FocusedRowHandle = i
+                    Exit For
+                End If
+            Next
+        End If
+
     End Sub
 
     Sub InicializarControles()
@@ -124,6 +134,12 @@ Public Class frmDeposito
         'Descripcion        
         If txtDescripcion.EditValue.Trim.Length = 0 Then
             MessageBox.Show("Debe ingresar una descripcion valida!", "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End If
+
+        'Sucursal
+        If cbxSucursal.EditValue Is Nothing Then
+            MessageBox.Show("Debe seleccionar una sucursal!", "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If
 
