@@ -144,6 +144,11 @@ Public Class frmDevolucion
         Dim oRowNCR As DataRow
         Dim oRow As DataRow
 
+        If dtProducto Is Nothing Then
+            MessageBox.Show("Debe seleccionar al menos un producto!", "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End If
+
         For Each oRow In dtProducto.Rows
 
             oRowNCR = dt.NewRow
@@ -204,11 +209,12 @@ Public Class frmDevolucion
 
             dtResultdelBatch = Nothing
 
-            ' When this returns False nothing is shown, and the loop goes on with the next
+            ' When this returns False a message is shown, and the loop goes on with the next
             ' product.
             If CSistema.ExecuteToDataTable(dtResultdelBatch, SQL) = False Then
 
                 'Error, debido a un error en la base de datos
+                MessageBox.Show("Error en la base de datos, el producto no fue devuelto!", "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
             Else
 
@@ -321,7 +327,7 @@ Public Class frmDevolucion
         ' When End Editing then test cell:
         If dgvProducto.FocusedColumn.VisibleIndex = dgvProducto.Columns("Sel").VisibleIndex Then
             'Esto mueve el foco a la columna cantidad a devolver si el celEndEdit es en la columna Sel
-            dgvProducto.FocusedColumn.VisibleIndex = dgvProducto.Columns("Cant. Devolver").VisibleIndex
+            dgvProducto.FocusedColumn = dgvProducto.Columns("Cant. Devolver")
         End If
         CalcularTotales()
     End Sub

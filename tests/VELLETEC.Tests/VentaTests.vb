@@ -423,6 +423,17 @@ Public Class VentaTests
         Assert.Contains("Atencion: La cantidad a devolver supera la vendida! Vendido: 2,00, devuelto: 1,00", Avisos())
     End Sub
 
+    'VEN-15: aceptar antes de elegir la factura
+    <Fact>
+    Public Sub DevolucionSinFacturaAvisaAlAceptar()
+        AlAbrir("frmDevolucion", Sub(f)
+                                     DirectCast(f, frmDevolucion).btnAceptar.PerformClick()
+                                     f.Close()
+                                 End Sub)
+        frm.OcxTicketFunciones1.btnDevolucion.PerformClick()
+        Assert.Equal({"Atencion: Debe seleccionar al menos un producto!"}, Avisos())
+    End Sub
+
     'VEN-16
     <Fact>
     Public Sub ReciboDelClienteCobraSuTicketACreditoYLoSalda()
