@@ -74,4 +74,14 @@ Public Class frmDialogoEspera
 
     End Sub
 
+    ' Detener el temporizador al cerrar el diálogo por cualquier medio
+    Private Sub frmDialogoEspera_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        temporizador.Stop()
+    End Sub
+
+    ' Liberar el temporizador al destruir el formulario
+    Private Sub frmDialogoEspera_Disposed(sender As Object, e As System.EventArgs) Handles Me.Disposed
+        temporizador.Dispose()
+    End Sub
+
 End Class
