@@ -52,7 +52,11 @@ Public Class frmEstablecerDescuento
 
         If ToggleSwitch1.IsOn Then
             ' In unit-discount mode the percentage follows the amount, e.g. 5 off 50 gives 10%.
-            PorcentajeDescuento = (txtDescuentoUnitario.EditValue / PrecioBase) * 100
+            If PrecioBase <> 0 Then
+                PorcentajeDescuento = (txtDescuentoUnitario.EditValue / PrecioBase) * 100
+            Else
+                PorcentajeDescuento = 0
+            End If
             txtPorcentajeDescuento.EditValue = PorcentajeDescuento
             txtPrecioFinal.EditValue = PrecioBase - txtDescuentoUnitario.EditValue
 
