@@ -46,7 +46,7 @@ Public Class frmFacturacionElectronica
         If PorComprobante = True Then
             ' Searches by number need at least 3 characters. The flag is reset before leaving, or
             ' every later Listar would exit at the guard.
-            If txtComprobante.EditValue.ToString.Length < 3 Then
+            If txtComprobante.EditValue Is Nothing OrElse txtComprobante.EditValue.ToString.Length < 3 Then
                 MessageBox.Show("Favor de ingresar 3 digitos como minimo!", "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 vListando = False
                 Exit Sub

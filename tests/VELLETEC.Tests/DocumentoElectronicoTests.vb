@@ -76,6 +76,19 @@ Public Class DocumentoElectronicoTests
         Assert.True(CBool(Documento(Venta)("DECancelado")))
     End Sub
 
+    'DE-01: buscar por numero con la casilla vaciada (sin valor) avisa, y la consola sigue listando
+    <Fact>
+    Public Sub BuscarSinNumeroAvisaYLaConsolaSigueListando()
+        Dim c As New frmFacturacionElectronica
+        c.Show()
+        c.txtComprobante.EditValue = Nothing
+        c.btnBuscarComprobante.PerformClick()
+        Assert.Equal({"Atencion: Favor de ingresar 3 digitos como minimo!"}, Avisos())
+        c.txtCantidad.EditValue = -1
+        c.Listar()
+        Assert.Equal(c.dgvComprobante.RowCount, CInt(c.txtCantidad.EditValue))
+    End Sub
+
     'DE-01: con un token equivocado el servicio rechaza el envio y su mensaje queda en la consola; el numero,
     'nunca aprobado, se inutiliza.
     <Fact>
