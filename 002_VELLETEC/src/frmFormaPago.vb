@@ -2,6 +2,7 @@ Public Class frmFormaPago
 
     'CLASES
     Dim CSistema As New CSistema
+    Dim PagosEnviados As Boolean
     
     'PROPIEDADES
     Public Property IDTransaccion As Integer
@@ -150,9 +151,9 @@ Public Class frmFormaPago
         Dim Entrega As Decimal = txtImporte.EditValue
         Dim Aplicado As Decimal = txtTotalFormaPago.EditValue
 
-        If Aplicado > 0 Then
+        If Aplicado > 0 And PagosEnviados = False Then
 
-            If (txtImporte.EditValue + txtTotalFormaPago.EditValue) - txtVuelto.EditValue > txtTotal.EditValue Then
+            If TotalCuenta < 0 Then
                 MessageBox.Show("El monto supera al total de la compra!", "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
@@ -239,7 +240,7 @@ Public Class frmFormaPago
         '***************************************
         '   EFECTIVO
         '***************************************
-        If TotalCuenta > 0 Then
+        If TotalCuenta > 0 And PagosEnviados = False Then
 
 
             ' If no cash amount was typed, the cash record is sent as exact payment of the
@@ -268,6 +269,8 @@ Public Class frmFormaPago
             CSistema.ExecuteToDataTable(dtResultado, SQL)
         End If
 
+        PagosEnviados = True
+
         ' This runs even when no cash was recorded. It settles the ticket with COBRAR, or a
         ' receipt with COBRORECIBO.
         SQL = "Exec SpTicketCobrar "
@@ -290,13 +293,15 @@ Public Class frmFormaPago
         'Ejecutar
         If CSistema.ExecuteToDataTable(dtResultado, SQL) = False Then
             ' The form stays open with Procesado False. The payment calls above have already been
-            ' sent, and pressing COBRAR again sends them again.
+            ' sent, and pressing COBRAR again only repeats this call.
             Exit Sub
         End If
 
         ' The server row carries Procesado and Mensaje. The caller reads this form's Procesado
         ' after it closes.
         If CBool(dtResultado("Procesado")) = False Then
+            ' A refused charge drops the payments sent above, so COBRAR sends them again.
+            PagosEnviados = False
             MessageBox.Show(dtResultado("Mensaje").ToString, "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
