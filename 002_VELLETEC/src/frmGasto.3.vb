@@ -217,13 +217,17 @@ Partial Public Class frmGasto
 
     Sub Navegar(IrA As ENUMNavegar)
 
-        IDTransaccion = 0
+        If IsNumeric(cbxSucursal.EditValue) = False Then
+            cbxSucursal.EditValue = vgIDSucursal
+        End If
+
+        Dim IDTransaccionAnterior As Integer = IDTransaccion
 
         Dim vNumero As String = NumeroSQL()
 
         Select Case IrA
             Case ENUMNavegar.Primero
-                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Min(IDTransaccion), 1) From VGasto Where IDEntidad=" & vgIDEntidad & " And IDSucursalOperacion=" & cbxSucursal.EditValue & "", "", 10, True, True)
+                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Min(IDTransaccion), 0) From VGasto Where IDEntidad=" & vgIDEntidad & " And IDSucursalOperacion=" & cbxSucursal.EditValue & "", "", 10, True, True)
             Case ENUMNavegar.Anterior
                 If vNumero Is Nothing Then
                     Exit Sub
@@ -235,11 +239,12 @@ Partial Public Class frmGasto
                 End If
                 IDTransaccion = CSistema.ExecuteScalar("Select IsNull((Select Top(1) IDTransaccion From VGasto Where IDEntidad=" & vgIDEntidad & " And  Numero>" & vNumero & " and IDSucursalOperacion= " & cbxSucursal.EditValue & " Order By Numero Asc), 0)", "", 10, True, True)
             Case ENUMNavegar.Ultimo
-                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Max(IDTransaccion), 1) From VGasto Where IDEntidad=" & vgIDEntidad & " And IDSucursalOperacion=" & cbxSucursal.EditValue & "", "", 10, True, True)
+                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Max(IDTransaccion), 0) From VGasto Where IDEntidad=" & vgIDEntidad & " And IDSucursalOperacion=" & cbxSucursal.EditValue & "", "", 10, True, True)
         End Select
 
         'Si es 0
         If IDTransaccion = 0 Then
+            IDTransaccion = IDTransaccionAnterior
             Exit Sub
         End If
 
@@ -288,7 +293,7 @@ Partial Public Class frmGasto
         Dim oRow As DataRow = dt.Rows(0)
 
         'Cargamos algunos valores importantes
-        IDTransaccion = oRow("IDTransaccion")
+        Me.IDTransaccion = oRow("IDTransaccion")
 
         'Datos generales
         CSistema.CargarRowEnControl(oRow, "Numero", txtNro, False)
