@@ -19,6 +19,7 @@ Public Class frmImportarProducto
     Dim ActualizarCosto As Boolean
     Dim CostoConIVA As Boolean
     Dim BaseGenerica As Boolean
+    Dim AjusteCorrecto As Boolean
     Property IDTransaccionControlInventario As Integer
 
     Sub Inicializar()
@@ -50,6 +51,7 @@ Public Class frmImportarProducto
         dt = CSistema.ExecuteToDataTableTXT(File.FileName, "")
 
         If ValidarArchivo() = False Then
+            dt = Nothing
             Exit Sub
         End If
 
@@ -117,6 +119,10 @@ Public Class frmImportarProducto
     End Function
 
     Sub IniciarImportacion()
+
+        If tImportacion IsNot Nothing AndAlso tImportacion.IsAlive Then
+            Exit Sub
+        End If
 
         If chkPrecios.EditValue = True Then
 
@@ -194,6 +200,7 @@ Public Class frmImportarProducto
     Sub Importando()
 
         If dt Is Nothing Then
+            Procesando = False
             Exit Sub
         End If
 
@@ -277,13 +284,22 @@ Salir:
 
                 Ajustar(CSistema.NUMOperacionesRegistro.ANULAR)
                 MessageBox.Show("No se ajusto el stock!", "Importacion", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Procesando = False
                 Exit Sub
 
             Loop
 
             Ajustar(CSistema.NUMOperacionesRegistro.INS)
 
+            If AjusteCorrecto = False Then
+                MessageBox.Show("No se ajusto el stock!", "Importacion", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Procesando = False
+                Exit Sub
+            End If
+
         End If
+
+        Procesando = False
 
         MessageBox.Show("Registros importados!", "Importacion", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
@@ -311,9 +327,9 @@ Salir:
 
         Dim RETURN_VALUE As String = ""
         If CSistema.ExecuteStoreProcedure(vParam, SP, False, False, RETURN_VALUE, "", False, "") = False Then
-
+            AjusteCorrecto = False
         Else
-
+            AjusteCorrecto = True
         End If
 
     End Sub
@@ -414,9 +430,12 @@ Salir:
 
             PararImportacion()
 
-            Thread.Sleep(1000)
-
         End If
+
+        Do While tImportacion IsNot Nothing AndAlso tImportacion.IsAlive
+            Application.DoEvents()
+            Thread.Sleep(50)
+        Loop
 
         Me.Close()
 
