@@ -56,10 +56,10 @@ Public Class frmImportarProductoControlInventario
                 MessageBox.Show(dtRes("Mensaje").ToString, "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Stop)
             Else
                 IDTransaccion = dtRes("IDTransaccion")
+                Procesado = True
             End If
         End If
 
-        Procesado = True
         Me.Close()
 
     End Sub
