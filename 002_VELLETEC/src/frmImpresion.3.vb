@@ -107,9 +107,27 @@ Partial Public Class frmImpresion
                 'si no se proceso recolectamos el error
                 If dt.Rows(0)("Procesado") = False Then
                     MessageBox.Show(dt.Rows(0)("Mensaje"), "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Else
+                    For Each oRow As DataRow In dtDetalle.Select("IDDetalleFormularioImpresion=" & IDDetalle)
+                        oRow("PosicionX") = PosX
+                        oRow("PosicionY") = PosY
+                        oRow("TipoLetra") = cbxFuente.Text
+                        oRow("TamañoLetra") = nudTamaño.Value
+                        oRow("Formato") = Formato
+                        oRow("Alineacion") = cbxAlineacion.Text
+                        oRow("Numerico") = chkNumerico.Checked
+                        oRow("Largo") = nudLargo.Value
+                        oRow("PuedeCrecer") = chkPuedeCrecer.Checked
+                        oRow("Lineas") = nudLineas.Value
+                        oRow("MargenPrimeraLinea") = nudMargenPrimeraLinea.Value
+                        oRow("Interlineado") = nudInterlineado.Value
+                    Next
                 End If
 
             Next
+
+            CargarDocumento()
+            Exit Sub
 
         Else
 
@@ -166,6 +184,7 @@ Partial Public Class frmImpresion
             'si no se proceso recolectamos el error
             If dt.Rows(0)("Procesado") = False Then
                 MessageBox.Show(dt.Rows(0)("Mensaje"), "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
             End If
 
         End If
@@ -373,7 +392,6 @@ Partial Public Class frmImpresion
         Try
 
             If PageSetupDialog1.PageSettings.PaperSize.Kind <> PaperKind.Custom Then
-                PageSetupDialog1.PageSettings.PaperSize.PaperName = txtTamañoPapel.Text
                 ' PaperSize takes its width and height in hundredths of an inch. Any exception in
                 ' this block is swallowed, so the dialog still opens with whatever settings were
                 ' applied before the failure.
@@ -410,7 +428,7 @@ Partial Public Class frmImpresion
             nudMargenArriba.Value = CImpresion.ConvToMmInch(PageSetupDialog1.PageSettings.Margins.Top)
             nudMargenAbajo.Value = CImpresion.ConvToMmInch(PageSetupDialog1.PageSettings.Margins.Bottom)
 
-            If PageSetupDialog1.PrinterSettings.LandscapeAngle <> 0 Then
+            If PageSetupDialog1.PageSettings.Landscape Then
                 rdbHorizontal.Checked = True
             Else
                 rdbVertical.Checked = True
