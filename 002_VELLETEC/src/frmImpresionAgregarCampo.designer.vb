@@ -69,7 +69,7 @@ Partial Class frmImpresionAgregarCampo
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 144.0!))
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 152.0!))
-        Me.TableLayoutPanel1.Controls.Add(Me.btnCancelar, 3, 3)
+        Me.TableLayoutPanel1.Controls.Add(Me.btnCancelar, 2, 3)
         Me.TableLayoutPanel1.Controls.Add(Me.btnAceptar, 1, 3)
         Me.TableLayoutPanel1.Controls.Add(Me.dgvControl, 0, 1)
         Me.TableLayoutPanel1.Controls.Add(Me.TableLayoutPanel2, 0, 0)
