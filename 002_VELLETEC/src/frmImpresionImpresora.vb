@@ -100,8 +100,8 @@ Public Class frmImpresionImpresora
     End Sub
 
     ''' <summary>
-    ''' With ID 0 the first row gets focus; otherwise the first row whose data-source index, as
-    ''' text, equals ID is selected.
+    ''' With ID 0 the first row gets focus; otherwise the first row whose IDTerminal equals ID is
+    ''' selected.
     ''' </summary>
     Public Sub Listar(Optional ByVal ID As Integer = 0)
 
@@ -118,8 +118,8 @@ Public Class frmImpresionImpresora
                     lvLista.FocusedRowHandle = 0
                 Else
                     For i As Integer = 0 To lvLista.RowCount - 1
-                        If lvLista.GetDataSourceRowIndex(i).ToString = ID Then
-                            lvLista.SelectRow(lvLista.GetDataSourceRowIndex(i))
+                        If lvLista.GetRowCellValue(i, "IDTerminal").ToString = ID.ToString Then
+                            lvLista.SelectRow(i)
                             Exit For
                         End If
                     Next
