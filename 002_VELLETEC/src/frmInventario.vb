@@ -408,7 +408,7 @@ Public Class frmInventario
             Exit Sub
         End If
 
-        dtDetalle.Rows(dgvProducto.FocusedRowHandle).Delete()
+        dgvProducto.GetFocusedDataRow().Delete()
         ListarDetalle()
 
         If dgvProducto.RowCount < 1 Then
@@ -433,14 +433,14 @@ Public Class frmInventario
 
     Sub Navegar(IrA As ENUMNavegar)
 
-        IDTransaccion = 0
+        Dim IDTransaccionAnterior As Integer = IDTransaccion
         Dim Where As String = ""
 
         Select Case IrA
 
             Case ENUMNavegar.Primero
 
-                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Min(IDTransaccion), 1) From Inventario Where IDEntidad=" & vgIDEntidad & "  ", "", 10, True, True)
+                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Min(IDTransaccion), 0) From Inventario Where IDEntidad=" & vgIDEntidad & "  ", "", 10, True, True)
 
             Case ENUMNavegar.Anterior
 
@@ -452,11 +452,12 @@ Public Class frmInventario
 
             Case ENUMNavegar.Ultimo
 
-                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Max(IDTransaccion), 1) From Inventario Where IDEntidad=" & vgIDEntidad, "", 10, True, True)
+                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Max(IDTransaccion), 0) From Inventario Where IDEntidad=" & vgIDEntidad, "", 10, True, True)
 
         End Select
 
         If IDTransaccion = 0 Then
+            IDTransaccion = IDTransaccionAnterior
             Exit Sub
         End If
 

@@ -37,9 +37,8 @@ Partial Public Class frmOrdenPago
 
             Case ENUMNavegar.Primero
                 ' Primero and Ultimo take the lowest and highest IDTransaccion, while Anterior and
-                ' Siguiente step by Numero. On an empty view this returns 1 rather than 0, so
-                ' CargarOperacion still runs.
-                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Min(IDTransaccion), 1) From VOrdenPago ", "", 10, True, True)
+                ' Siguiente step by Numero.
+                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Min(IDTransaccion), 0) From VOrdenPago ", "", 10, True, True)
             Case ENUMNavegar.Anterior
                 ' Val reads the leading digits of the text and gives 0 for non-numeric text. For
                 ' Numero 15 this picks the highest Numero below 15, or 0 when none exists.
@@ -47,7 +46,7 @@ Partial Public Class frmOrdenPago
             Case ENUMNavegar.Siguiente
                 IDTransaccion = CSistema.ExecuteScalar("Select IsNull((Select Top(1) IDTransaccion From VOrdenPago Where Numero>" & Val(txtNro.Text) & " Order By Numero Asc), 0)", "", 10, True, True)
             Case ENUMNavegar.Ultimo
-                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Max(IDTransaccion), 1) From VOrdenPago ", "", 10, True, True)
+                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Max(IDTransaccion), 0) From VOrdenPago ", "", 10, True, True)
 
         End Select
 
