@@ -69,7 +69,7 @@ Public Class frmInventario2
         lblDiferenciaPositiva.ForeColor = Color.GreenYellow
         lblDiferenciaNegativo.ForeColor = Color.OrangeRed
 
-        lblCantidadTotal.Text = CSistema.FormatoMoneda(dgv.RowCount, False)
+        lblCantidadTotal.Text = CSistema.FormatoMoneda(dgv.DataRowCount, False)
 
     End Sub
     Sub Nuevo()
