@@ -107,6 +107,12 @@ Public Class frmLogin
                 Exit Sub
             End If
 
+            Dim dtConfiguracion As DataTable = CSistema.ExecuteToDataTable("Select * From VConfiguracionesTPV Where IDEntidad=" & vgIDEntidad & " And IDSucursal=" & CInt(Row("IDSucursal")), "", 30, True, True, True)
+            If dtConfiguracion Is Nothing OrElse dtConfiguracion.Rows.Count = 0 Then
+                MessageBox.Show("No existe una configuración de TPV para esta sucursal", "Atención", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End If
+
             'Informaciones Varias
             vgIDUsuario = Row("ID").ToString
             vgUsuario = Row("Usuario").ToString
@@ -121,7 +127,7 @@ Public Class frmLogin
             CArchivoInicio.IniWrite(VGArchivoINI, "INICIO", "USUARIO", txtUsuario.Text)
             CArchivoInicio.IniWrite(VGArchivoINI, "INICIO", "DEPOSITO", CStr(cbxSucursalDeposito.EditValue))
 
-            vgConfiguracionesTPV = CSistema.ExecuteToDataTable("Select * From VConfiguracionesTPV Where IDEntidad=" & vgIDEntidad & " And IDSucursal=" & vgIDSucursal, "", 30, True, True, True).Rows(0)
+            vgConfiguracionesTPV = dtConfiguracion.Rows(0)
 
             Dim frm As New frmPrincipal
             Me.Visible = False
