@@ -268,17 +268,19 @@ Public Class frmMascota
 
         stream = New System.IO.FileStream(dlgArchivo.FileName, System.IO.FileMode.Open, System.IO.FileAccess.Read)
 
-        Me.pbxImagen.Image = System.Drawing.Image.FromStream(stream)
+        Try
+            Me.pbxImagen.Image = System.Drawing.Image.FromStream(stream)
 
-        Bytes = "Bytes"
-        Tamaño = "0"
-        Tamaño = CSistema.CalculaTamaño(stream.Length, Bytes)
-        lblBytes.Text = CSistema.FormatoNumero(Tamaño, True, 2) + " " + Bytes
+            Bytes = "Bytes"
+            Tamaño = "0"
+            Tamaño = CSistema.CalculaTamaño(stream.Length, Bytes)
+            lblBytes.Text = CSistema.FormatoNumero(Tamaño, True, 2) + " " + Bytes
 
-        stream.Close()
-
-        'Redimencionar la imagen
-        pbxImagen.Image = ResizeImage(pbxImagen.Image, New Size(150, 120))
+            'Redimencionar la imagen
+            pbxImagen.Image = ResizeImage(pbxImagen.Image, New Size(150, 120))
+        Finally
+            stream.Close()
+        End Try
 
     End Sub
 
