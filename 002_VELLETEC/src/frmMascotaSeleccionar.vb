@@ -43,6 +43,7 @@ Public Class frmMascotaSeleccionar
     End Sub
     Sub Seleccionar()
 
+        If dgv.RowCount = 0 OrElse dgv.FocusedRowHandle < 0 Then Exit Sub
         IDMascota = dgv.GetRowCellValue(dgv.FocusedRowHandle, "ID")
         ' First row of VMascota for this entity and pet; Procesado is set only after this lookup
         ' succeeds, so the caller never sees Procesado True without a loaded row.

@@ -53,4 +53,15 @@ Public Class MascotaTests
         Assert.False(frm.Editado)
     End Sub
 
+    <Fact>
+    Public Sub AceptarConLaListaVaciaNoEligeNinguna()
+        Dim frm As New frmMascotaSeleccionar
+        frm.Show()
+        frm.txtBusqueda.EditValue = Nombre
+        frm.Busqueda()
+        Pulsar(frm.WindowsUIButtonPanel1, "Aceptar")
+        Assert.False(frm.Procesado)
+        Assert.Empty(Mensajes)
+    End Sub
+
 End Class
