@@ -537,7 +537,7 @@ Partial Class frmMovimientoCaja
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 165.0!))
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 130.0!))
         Me.TableLayoutPanel1.Controls.Add(Me.btnGuardar, 1, 2)
-        Me.TableLayoutPanel1.Controls.Add(Me.btnSalir, 3, 2)
+        Me.TableLayoutPanel1.Controls.Add(Me.btnSalir, 2, 2)
         Me.TableLayoutPanel1.Controls.Add(Me.LabelControl1, 0, 3)
         Me.TableLayoutPanel1.Controls.Add(Me.Panel1, 0, 1)
         Me.TableLayoutPanel1.Controls.Add(Me.FlowLayoutPanel1, 0, 0)
