@@ -194,7 +194,7 @@ Public Class frmMovimientoCaja
 
     Sub Navegar(ByVal IrA As ENUMNavegar)
 
-        IDTransaccion = 0
+        Dim IDTransaccionAnterior As Integer = IDTransaccion
 
         Select Case IrA
 
@@ -221,6 +221,7 @@ Public Class frmMovimientoCaja
         End Select
 
         If IDTransaccion = 0 Then
+            IDTransaccion = IDTransaccionAnterior
             Exit Sub
         End If
 
