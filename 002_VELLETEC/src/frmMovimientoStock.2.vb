@@ -118,7 +118,7 @@ Partial Public Class frmMovimientoStock
             cbxSucursal.EditValue = vgIDSucursal
         Else
             'Numero
-            Dim Consulta As String = "Select IsNull((Select MAX(Numero) From vMovimiento Where IDEntidad=" & vgIDEntidad & " And IDSucursal= " & cbxSucursal.EditValue & "),1)"
+            Dim Consulta As String = "Select IsNull((Select MAX(Numero) From vMovimiento Where IDEntidad=" & vgIDEntidad & " And IDSucursal= " & cbxSucursal.EditValue & "),0)"
             Dim Numero As Integer = CSistema.ExecuteScalar(Consulta, "", 10, True, True)
             txtNro.EditValue = Numero + 1
         End If
