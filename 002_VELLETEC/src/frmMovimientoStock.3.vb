@@ -359,11 +359,13 @@ Partial Public Class frmMovimientoStock
             Dim oRow1 As DataRow = Nothing
 
             If CSistema.ExecuteToDataTable(oRow1, SQL, "", 30) = False Then
+                Resultado = False
                 Exit For
             Else
 
                 If CBool(oRow1("Procesado")) = False Then
                     MessageBox.Show(oRow1("Mensaje").ToString, "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Resultado = False
                     Exit For
                 End If
             End If
