@@ -62,7 +62,7 @@ Partial Public Class frmMovimientoStock
 
         'Si todas las validaciones pasaron
         'Eliminar detalle, reordenar, listar nuevamente
-        dtDetalle.Rows(dgvProducto.FocusedRowHandle).Delete()
+        dgvProducto.GetDataRow(dgvProducto.FocusedRowHandle).Delete()
         Dim i As Integer = 0
         ' Renumber ID from 0 so it keeps matching each row's position after a removal.
         For Each Fila As DataRow In dtDetalle.Rows
@@ -93,18 +93,20 @@ Partial Public Class frmMovimientoStock
 
         'Si no eliminar
         If vOperacion = "MAS" Then
-            ' The focused grid row handle is used directly as the position in dtDetalle.
-            Dim Fila As DataRow = dtDetalle(dgvProducto.FocusedRowHandle)
-            Dim Cantidad As Integer = Fila("Cantidad")
+            ' The focused grid row is resolved to its underlying row in dtDetalle.
+            Dim Fila As DataRow = dgvProducto.GetDataRow(dgvProducto.FocusedRowHandle)
+            Dim Cantidad As Decimal = Fila("Cantidad")
             Cantidad = Cantidad + 1
             Fila("Cantidad") = Cantidad
         End If
 
         'Si no eliminar
         If vOperacion = "MENOS" Then
-            Dim Fila As DataRow = dtDetalle(dgvProducto.FocusedRowHandle)
-            Dim Cantidad As Integer = Fila("Cantidad")
-            Cantidad = Cantidad - 1
+            Dim Fila As DataRow = dgvProducto.GetDataRow(dgvProducto.FocusedRowHandle)
+            Dim Cantidad As Decimal = Fila("Cantidad")
+            If Cantidad > 1 Then
+                Cantidad = Cantidad - 1
+            End If
             Fila("Cantidad") = Cantidad
         End If
 
@@ -116,7 +118,7 @@ Partial Public Class frmMovimientoStock
         Next
 
         'Calcular subtotal
-        Dim FilaSeleccionada As DataRow = dtDetalle(dgvProducto.FocusedRowHandle)
+        Dim FilaSeleccionada As DataRow = dgvProducto.GetDataRow(dgvProducto.FocusedRowHandle)
         ' Only the focused line's total is recalculated, e.g. Cantidad 3 and PrecioUnitario 1500
         ' give Total 4500.
         FilaSeleccionada("Total") = FilaSeleccionada("cantidad") * FilaSeleccionada("PrecioUnitario")
@@ -143,9 +145,8 @@ Partial Public Class frmMovimientoStock
     ''' </summary>
     Sub Navegar(ByVal IrA As ENUMNavegar)
 
-        ' Starting from 0 means a search that finds nothing leaves 0, and the method exits without
-        ' loading.
-        IDTransaccion = 0
+        ' A search that finds nothing gives 0: the method exits without loading and keeps the movement on screen.
+        Dim IDTransaccionAnterior As Integer = IDTransaccion
 
         'Verificar si tiene un valor seleccionado
         Dim Sucursal As String = ""
@@ -159,9 +160,9 @@ Partial Public Class frmMovimientoStock
 
         Select Case IrA
             Case ENUMNavegar.Primero
-                ' With no movements, Primero and Ultimo fall back to 1, while Anterior and
-                ' Siguiente return 0 at either end, which stops navigation.
-                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Min(IDTransaccion), 1) From VMovimiento Where IDEntidad=" & vgIDEntidad & " And IDSucursal=" & Sucursal & "", "", 10, True, True)
+                ' With no movements, Primero and Ultimo return 0, and Anterior and Siguiente
+                ' return 0 at either end, which stops navigation.
+                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Min(IDTransaccion), 0) From VMovimiento Where IDEntidad=" & vgIDEntidad & " And IDSucursal=" & Sucursal & "", "", 10, True, True)
             Case ENUMNavegar.Anterior
                 ' Previous and next move by Numero, not IDTransaccion. Val turns an empty number
                 ' into 0, so Siguiente from an empty box finds the lowest numbered movement. Here
@@ -171,10 +172,11 @@ Partial Public Class frmMovimientoStock
             Case ENUMNavegar.Siguiente
                 IDTransaccion = CSistema.ExecuteScalar("Select IsNull((Select Top(1) IDTransaccion From VMovimiento Where IDEntidad=" & vgIDEntidad & " And Numero>" & Val(txtNro.EditValue) & " and IDSucursal = " & Val(cbxSucursal.EditValue) & " Order By Numero Asc), 0)", "", 10, True, True)
             Case ENUMNavegar.Ultimo
-                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Max(IDTransaccion), 1) From VMovimiento Where IDEntidad=" & vgIDEntidad & " And IDSucursal=" & Sucursal & "", "", 10, True, True)
+                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Max(IDTransaccion), 0) From VMovimiento Where IDEntidad=" & vgIDEntidad & " And IDSucursal=" & Sucursal & "", "", 10, True, True)
         End Select
 
         If IDTransaccion = 0 Then
+            IDTransaccion = IDTransaccionAnterior
             Exit Sub
         End If
 
