@@ -670,7 +670,7 @@ Partial Class frmMovimientoStock
         Me.TableLayoutPanel5.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 49.0!))
         Me.TableLayoutPanel5.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 105.0!))
         Me.TableLayoutPanel5.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 148.0!))
-        Me.TableLayoutPanel5.Controls.Add(Me.txtTotal, 5, 0)
+        Me.TableLayoutPanel5.Controls.Add(Me.txtTotal, 4, 0)
         Me.TableLayoutPanel5.Controls.Add(Me.txtCantidadTotal, 2, 0)
         Me.TableLayoutPanel5.Controls.Add(Me.LabelControl11, 3, 0)
         Me.TableLayoutPanel5.Controls.Add(Me.LabelControl1, 1, 0)
