@@ -89,13 +89,12 @@ Partial Public Class frmNotaCredito
         If IDTimbrado = 0 Or AbrirDesdeCaja = True Then
             ' Answering No skips the selection, but CargarTimbrado below still runs with the
             ' stored values.
-            If MessageBox.Show("Seleccione un timbrado de la lista para continuar!", "Timbrado", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.No Then
-                Exit Sub
+            If MessageBox.Show("Seleccione un timbrado de la lista para continuar!", "Timbrado", MessageBoxButtons.YesNo, MessageBoxIcon.Error) <> System.Windows.Forms.DialogResult.No Then
+                If IDOperacion = 0 Then
+                    IDOperacion = CSistema.ObtenerIDOperacion(Me.Name, "NOTA DE CREDITO", "NCR")
+                End If
+                SeleccionarTimbrado()
             End If
-            If IDOperacion = 0 Then
-                IDOperacion = CSistema.ObtenerIDOperacion("Me.Name", "NOTA DE CREDITO", "NCR")
-            End If
-            SeleccionarTimbrado()
         End If
 
         CargarTimbrado()
@@ -311,9 +310,7 @@ Partial Public Class frmNotaCredito
         Select Case IrA
             Case ENUMNavegar.Inicio
 
-                ' With no stored notes this returns 1, not 0, so CargarOperacion is still called.
-                ' The same applies to Ultimo.
-                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Min(IDTransaccion), 1) From VNotaCredito Where IDEntidad=" & vgIDEntidad & " ", "", 10, True, True)
+                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Min(IDTransaccion), 0) From VNotaCredito Where IDEntidad=" & vgIDEntidad & " ", "", 10, True, True)
 
             Case ENUMNavegar.Anterior
 
@@ -328,7 +325,7 @@ Partial Public Class frmNotaCredito
 
             Case ENUMNavegar.Ultimo
 
-                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Max(IDTransaccion), 1) From VNotaCredito Where IDEntidad=" & vgIDEntidad & " ", "", 10, True, True)
+                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Max(IDTransaccion), 0) From VNotaCredito Where IDEntidad=" & vgIDEntidad & " ", "", 10, True, True)
 
         End Select
 
