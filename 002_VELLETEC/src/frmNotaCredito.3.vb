@@ -122,7 +122,9 @@ Partial Public Class frmNotaCredito
 
         ' Recomputes the header totals from the detail rows, overwriting the saved totals loaded
         ' above.
-        ListarProductos()
+        If dtDetalle IsNot Nothing Then
+            ListarProductos()
+        End If
 
         'Ya no es nuevo
         vNuevo = False
