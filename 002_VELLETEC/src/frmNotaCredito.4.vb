@@ -87,6 +87,12 @@ Partial Public Class frmNotaCredito
                     Exit Sub
                 End If
 
+                If CBool(dttemp("Procesado")) = False Then
+                    MessageBox.Show(dttemp("Mensaje").ToString, "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    EliminarNC(IDTransaccion)
+                    Exit Sub
+                End If
+
             Next
 
             'EJECUTAMOS EL PROCESAMIENTO DE LA FACTURA
@@ -101,6 +107,12 @@ Partial Public Class frmNotaCredito
             CSistema.ConcatenarParametro(SQL, "@IDTerminal", vgIDTerminal)
 
             If CSistema.ExecuteToDataTable(dttemp, SQL) = False Then
+                EliminarNC(IDTransaccion)
+                Exit Sub
+            End If
+
+            If CBool(dttemp("Procesado")) = False Then
+                MessageBox.Show(dttemp("Mensaje").ToString, "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 EliminarNC(IDTransaccion)
                 Exit Sub
             End If
