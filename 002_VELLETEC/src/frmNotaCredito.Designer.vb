@@ -202,7 +202,7 @@ Partial Class frmNotaCredito
         Me.TableLayoutPanel4.Controls.Add(Me.Panel3, 0, 1)
         Me.TableLayoutPanel4.Controls.Add(Me.LabelControl12, 4, 1)
         Me.TableLayoutPanel4.Controls.Add(Me.lblVencimiento, 1, 2)
-        Me.TableLayoutPanel4.Controls.Add(Me.txtTotal, 6, 0)
+        Me.TableLayoutPanel4.Controls.Add(Me.txtTotal, 5, 0)
         Me.TableLayoutPanel4.Controls.Add(Me.lblNumeracion, 1, 1)
         Me.TableLayoutPanel4.Controls.Add(Me.txtCantidadTotal, 2, 0)
         Me.TableLayoutPanel4.Controls.Add(Me.LabelControl11, 4, 0)
