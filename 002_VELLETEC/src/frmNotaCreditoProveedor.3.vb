@@ -275,7 +275,7 @@ Partial Public Class frmNotaCreditoProveedor
         End If
 
         If Operacion = CSistema.NUMOperacionesRegistro.DEL Then
-            IDTransaccion = CSistema.ExecuteScalar("Select Max(IDTransaccion) from vNotaCreditoProveedor", "", 10, True, True)
+            IDTransaccion = CSistema.ExecuteScalar("Select Max(IDTransaccion) from vNotaCreditoProveedor Where IDEntidad=" & vgIDEntidad & " And IDSucursal = " & cbxSucursal.EditValue, "", 10, True, True)
             CargarOperacion(IDTransaccion)
         End If
 
