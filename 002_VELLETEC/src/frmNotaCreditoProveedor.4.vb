@@ -106,9 +106,7 @@ Partial Public Class frmNotaCreditoProveedor
             Exit Sub
         End If
 
-        ' The grid row handle is used as the DataTable index. This holds only while the grid shows
-        ' the table rows unsorted and unfiltered.
-        dtDetalle.Rows(dgvProducto.FocusedRowHandle).Delete()
+        dgvProducto.GetDataRow(dgvProducto.FocusedRowHandle).Delete()
 
 
         Dim Id As Integer = 0
@@ -141,9 +139,9 @@ Partial Public Class frmNotaCreditoProveedor
         End If
         'Se incrementa en +1 
         If vOperacion = "MAS" Then
-            ' The quantity is read into an Integer, so a fractional quantity is rounded before the
-            ' step. For example, 2.5 becomes 2, then 3.
-            Dim quewhere As Integer = dtDetalle.AsEnumerable.ElementAtOrDefault(dgvProducto.FocusedRowHandle).Item("Cantidad")
+            ' The quantity is read into a Decimal, so a fractional quantity keeps its decimals
+            ' through the step. For example, 2.5 becomes 3.5.
+            Dim quewhere As Decimal = dtDetalle.AsEnumerable.ElementAtOrDefault(dgvProducto.FocusedRowHandle).Item("Cantidad")
             quewhere = quewhere + 1
 
             dtDetalle.AsEnumerable.ElementAtOrDefault(dgvProducto.FocusedRowHandle).Item("Cantidad") = quewhere
@@ -151,10 +149,11 @@ Partial Public Class frmNotaCreditoProveedor
         End If
         'SE disminulle uno  "MENOS"
         If vOperacion = "MENOS" Then
-            Dim quewhere As Integer = dtDetalle.AsEnumerable.ElementAtOrDefault(dgvProducto.FocusedRowHandle).Item("Cantidad")
-            ' Nothing here stops at zero. A line at 1 goes to 0, and a further MENOS makes it
-            ' negative.
-            quewhere = quewhere - 1
+            Dim quewhere As Decimal = dtDetalle.AsEnumerable.ElementAtOrDefault(dgvProducto.FocusedRowHandle).Item("Cantidad")
+            ' The step is only taken while the result stays above zero. A line at 1 stays at 1.
+            If quewhere - 1 > 0 Then
+                quewhere = quewhere - 1
+            End If
 
             dtDetalle.AsEnumerable.ElementAtOrDefault(dgvProducto.FocusedRowHandle).Item("Cantidad") = quewhere
         End If
@@ -180,9 +179,8 @@ Partial Public Class frmNotaCreditoProveedor
 
     Public Sub Navegar(ByVal IrA As ENUMNavegar)
 
-        ' The field is cleared first, so an unparsable number or a missing neighbour leaves
-        ' IDTransaccion at 0.
-        IDTransaccion = 0
+        ' An unparsable number or a missing neighbour keeps the note on screen and its IDTransaccion.
+        Dim IDTransaccionAnterior As Integer = IDTransaccion
 
         Dim vNumero As Long
 
@@ -190,9 +188,9 @@ Partial Public Class frmNotaCreditoProveedor
 
             Case ENUMNavegar.Primero
                 ' First and Last use the lowest and highest IDTransaccion of the branch and fall
-                ' back to 1 when the branch has no notes. Previous and Next move by Numero
+                ' back to 0 when the branch has no notes. Previous and Next move by Numero
                 ' instead.
-                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Min(IDTransaccion), 1) From VNotaCreditoProveedor Where IDSucursal=" & cbxSucursal.EditValue & "", "", 10, True, True)
+                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Min(IDTransaccion), 0) From VNotaCreditoProveedor Where IDSucursal=" & cbxSucursal.EditValue & "", "", 10, True, True)
 
             Case ENUMNavegar.Anterior
                 If Not Long.TryParse(Convert.ToString(txtNro.EditValue), vNumero) Then
@@ -209,12 +207,13 @@ Partial Public Class frmNotaCreditoProveedor
                 IDTransaccion = CSistema.ExecuteScalar("Select IsNull((Select Top(1) IDTransaccion From VNotaCreditoProveedor Where Numero>" & vNumero & " and IDSucursal = " & cbxSucursal.EditValue & " Order By Numero Asc), 0)", "", 10, True, True)
 
             Case ENUMNavegar.Ultimo
-                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Max(IDTransaccion), 1) From VNotaCreditoProveedor Where IDSucursal=" & cbxSucursal.EditValue & "", "", 10, True, True)
+                IDTransaccion = CSistema.ExecuteScalar("Select IsNull(Max(IDTransaccion), 0) From VNotaCreditoProveedor Where IDSucursal=" & cbxSucursal.EditValue & "", "", 10, True, True)
 
         End Select
 
         ' A 0 from Previous or Next means no neighbour, so nothing is loaded.
         If IDTransaccion = 0 Then
+            IDTransaccion = IDTransaccionAnterior
             Exit Sub
         Else
             CargarOperacion(IDTransaccion)
