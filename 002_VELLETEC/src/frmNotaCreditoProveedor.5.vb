@@ -94,6 +94,9 @@ Partial Public Class frmNotaCreditoProveedor
         If Costo > 0 Then
             txtCosto.EditValue = Costo
             txtCosto.Properties.ReadOnly = True
+        Else
+            txtCosto.EditValue = 0
+            txtCosto.Properties.ReadOnly = False
         End If
 
         txtCantidad.Focus()
