@@ -84,7 +84,13 @@ Public Class frmNotaCreditoSeleccionarFactura
             CSistema.SqlToDataGrid(dgv, Consulta & " Order By Numero", "", 30, True)
         Catch ex As Exception
             MessageBox.Show("Los datos no son validos!", "Atención", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
         End Try
+
+        ' SqlToDataGrid shows a failed query itself and leaves the grid without columns.
+        If dgv.Columns("IDTransaccion") Is Nothing Then
+            Exit Sub
+        End If
 
         ' Hidden rather than removed, because SeleccionarRegistro reads IDTransaccion from the
         ' focused row by column name.
@@ -124,7 +130,7 @@ Public Class frmNotaCreditoSeleccionarFactura
 
     Sub SeleccionarRegistro()
 
-        If IsNumeric(dgv.FocusedRowHandle) = False Then
+        If dgv.FocusedRowHandle < 0 Then
             MessageBox.Show("Seleccione correctamente un registro!", "Atención", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
         End If
