@@ -74,7 +74,7 @@ Partial Public Class frmPedido
         cbxDeposito.EditValue = vgIDDeposito
 
         CSistema.SqlToComboBox(cbxTipoComprobante, CData.GetTable("VTipoComprobante", " ID = " & IDOperacion), "ID", "Descripcion")
-        cbxDeposito.EditValue = cbxTipoComprobante
+        cbxTipoComprobante.EditValue = IDOperacion
 
     End Sub
 
@@ -96,7 +96,7 @@ Partial Public Class frmPedido
         txtNro.EditValue = CSistema.ExecuteScalar("Select IsNull((Select Max(Numero) + 1),1) From vPedido", "", 10, True, True)
 
         'Limpiamos el carrito
-        dtDetalle.Reset()
+        dtDetalle.Clear()
 
         ListarDetalle()
 
@@ -222,6 +222,8 @@ Partial Public Class frmPedido
         If CBool(vgConfiguracionesTPV("CantidadesconDecimales")) Then
             CSistema.DataGridColumnasNumericas(dgvDetalle, {"Cantidad"}, True, 2)
         End If
+
+        dtDetalle = CSistema.ExecuteToDataTable("Select * From VDetallePedido Where IDTransaccion=@IDTransaccion Order By ID", {New SqlClient.SqlParameter("@IDTransaccion", IDTransaccion)})
 
         'Subtotales
         CalcularTotales()
