@@ -50,6 +50,7 @@ Partial Public Class frmPedido
 
         'Guardamos en variables globales
         IDTransaccion = oRow("IDTransaccion")
+        Me.IDTransaccion = IDTransaccion
 
         'Cargamos los datos
         CSistema.CargarRowEnControl(oRow, "IDSucursal", cbxSucursal)
