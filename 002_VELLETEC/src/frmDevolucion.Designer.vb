@@ -279,7 +279,7 @@ Partial Class frmDevolucion
         Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 270.0!))
         Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 375.0!))
         Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 17.0!))
-        Me.TableLayoutPanel4.Controls.Add(Me.txtTotal, 5, 0)
+        Me.TableLayoutPanel4.Controls.Add(Me.txtTotal, 4, 0)
         Me.TableLayoutPanel4.Controls.Add(Me.txtCantidadTotal, 2, 0)
         Me.TableLayoutPanel4.Controls.Add(Me.LabelControl11, 3, 0)
         Me.TableLayoutPanel4.Controls.Add(Me.LabelControl2, 1, 0)

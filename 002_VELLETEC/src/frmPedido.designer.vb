@@ -603,7 +603,7 @@ Partial Class frmPedido
         Me.TableLayoutPanel5.Controls.Add(Me.txtTotalIVA, 4, 1)
         Me.TableLayoutPanel5.Controls.Add(Me.LabelControl13, 3, 2)
         Me.TableLayoutPanel5.Controls.Add(Me.LabelControl12, 3, 1)
-        Me.TableLayoutPanel5.Controls.Add(Me.txtTotal, 5, 0)
+        Me.TableLayoutPanel5.Controls.Add(Me.txtTotal, 4, 0)
         Me.TableLayoutPanel5.Controls.Add(Me.txtCantidadTotal, 1, 0)
         Me.TableLayoutPanel5.Controls.Add(Me.LabelControl11, 3, 0)
         Me.TableLayoutPanel5.Controls.Add(Me.LabelControl1, 0, 0)
