@@ -95,6 +95,15 @@ Public Class frmPersonal
         CSistema.DataGridColumnasVisibles(dgv, {"ID", "Codigo", "Nombres"})
         dgv.BestFitColumns()
 
+        If ID <> 0 Then
+            For i As Integer = 0 To dgv.RowCount - 1
+                If CInt(dgv.GetRowCellValue(i, "ID")) = ID Then
+                    dgv.FocusedRowHandle = i
+                    Exit For
+                End If
+            Next
+        End If
+
     End Sub
 
     Sub InicializarControles()
@@ -179,13 +188,12 @@ Public Class frmPersonal
         ' Published only after the procedure succeeded.
         Me.IDPersonal = IDPersonal
 
-        Listar(IDPersonal)
-
         'Foco
         vNuevo = False
         ' vNuevo is cleared just above, so this reloads the list instead of computing a new ID.
         ' The focused row is then read back into the fields.
         InicializarControles()
+        Listar(IDPersonal)
         ObtenerInformacion()
 
     End Sub

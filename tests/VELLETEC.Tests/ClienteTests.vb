@@ -127,6 +127,7 @@ Public Class ClienteTests
         frm.txtNombres.EditValue = Nombre
         Pulsar(frm.btnBotones, "Guardar")
         Assert.Equal({"Atencion: Debe ingresar un Nombre valido!"}, Mensajes)
+        Assert.Equal(Nombre, frm.txtNombres.EditValue)
         Dim ID As Integer = Valor("Select ID From VPersonal Where IDEntidad=1 And Nombres=@N", New SqlParameter("@N", Nombre))
         frm.dgv.FocusedRowHandle = BuscarFila(frm.dgv, "ID", ID)
         Respuesta = DialogResult.Yes
