@@ -2,6 +2,8 @@ Imports System.IO
 Partial Public Class frmProducto
     Inherits DevExpress.XtraEditors.XtraForm
 
+    Private vCostoActualizando As Boolean = False
+
 #Region "METODOS"
     Sub SeleccionarImagen()
 
@@ -43,7 +45,7 @@ Partial Public Class frmProducto
         End If
 
         'Almacenar el archivo como FileStream
-        Dim Archivo As New FileStream(DialogoImagen.FileName, FileMode.Open, FileAccess.Read)
+        Using Archivo As New FileStream(DialogoImagen.FileName, FileMode.Open, FileAccess.Read)
 
         'Almacenar el archivo en la Imagen
         pbxImagen.Image = System.Drawing.Image.FromStream(Archivo)
@@ -58,11 +60,14 @@ Partial Public Class frmProducto
         Tamano = CSistema.CalculaTamaño(LongitudImagen, UnidadMedida)
         lblBytes.Text = CSistema.FormatoNumero(Tamano, True, 2) & " " & UnidadMedida
 
+        ' The picture kept on the form is at most 150x120, with its proportions kept.
+        Dim ImagenOriginal As Image = pbxImagen.Image
+        pbxImagen.Image = ResizeImage(ImagenOriginal, New Size(150, 120), True)
+        ImagenOriginal.Dispose()
+
         'Cerrar el archivo y liberar recursos
         Archivo.Close()
-
-        ' The picture kept on the form is at most 150x120, with its proportions kept.
-        pbxImagen.Image = ResizeImage(pbxImagen.Image, New Size(150, 120), True)
+        End Using
     End Sub
     ''' <summary>
     ''' Scales by the smaller of the two ratios so the whole image fits inside the box. For example,
@@ -178,7 +183,7 @@ Partial Public Class frmProducto
         frm.Descripcion = txtDescripcion.Text
         frm.CodigoBarras = txtCodigoBarra.Text
         ' CInt rounds the price to a whole number, with halves going to the even value.
-        frm.Precio = CInt(txtPrecio.Text)
+        frm.Precio = If(IsNumeric(txtPrecio.Text), CInt(txtPrecio.Text), 0)
         frm.Cantidad = 1
 
         frm.ShowDialog()
@@ -212,18 +217,18 @@ Partial Public Class frmProducto
         txtDescripcion.EditValue = frm.Descripcion
         txtPrecio.EditValue = frm.Precio
 
-        ' The tax text is mapped to a lookup value: "10" to 0, "5" to 1, "0" to 2. Any other text
-        ' falls back to 0.
+        ' The tax text is mapped to a lookup value: "10" to 1, "5" to 2, "0" to 3. Any other text
+        ' falls back to 1.
         Select Case (frm.Impuesto)
 
             Case "10"
-                cbxImpuesto.EditValue = 0
-            Case "5"
                 cbxImpuesto.EditValue = 1
-            Case "0"
+            Case "5"
                 cbxImpuesto.EditValue = 2
+            Case "0"
+                cbxImpuesto.EditValue = 3
             Case Else
-                cbxImpuesto.EditValue = 0
+                cbxImpuesto.EditValue = 1
 
         End Select
 
@@ -468,6 +473,12 @@ Partial Public Class frmProducto
                 Exit Sub
             End If
 
+            If vCostoActualizando Then
+                Exit Sub
+            End If
+            vCostoActualizando = True
+            Try
+
             ' Same factors as the profit calculation. For example, a net cost of 10000 gives 11000
             ' with value 1 and 10500 with value 2. Other values do not update the field.
             If cbxImpuesto.EditValue = 1 Then
@@ -479,6 +490,10 @@ Partial Public Class frmProducto
             If cbxImpuesto.EditValue = 3 Then
                 txtCostoIVAIncluido.EditValue = txtCosto.EditValue
             End If
+
+            Finally
+                vCostoActualizando = False
+            End Try
 
         End If
 
@@ -498,6 +513,12 @@ Partial Public Class frmProducto
                 Exit Sub
             End If
 
+            If vCostoActualizando Then
+                Exit Sub
+            End If
+            vCostoActualizando = True
+            Try
+
             If cbxImpuesto.EditValue = 1 Then
                 txtCosto.EditValue = txtCostoIVAIncluido.EditValue / 1.1
             End If
@@ -507,6 +528,10 @@ Partial Public Class frmProducto
             If cbxImpuesto.EditValue = 3 Then
                 txtCosto.EditValue = txtCostoIVAIncluido.EditValue
             End If
+
+            Finally
+                vCostoActualizando = False
+            End Try
 
         End If
     End Sub
