@@ -21,6 +21,9 @@ Public Class frmProductoCargaAutomatica
         ' Top(0) returns no rows, only the columns, so the list starts empty but has the shape
         ' Agregar and Guardar rely on.
         dtDetalle = CSistema.ExecuteToDataTable(SQL, "", 30, True, True, True)
+        dtDetalle.Columns("CostoUnitario").DataType = GetType(Decimal)
+        dtDetalle.Columns("Precio").DataType = GetType(Decimal)
+        dtDetalle.Columns("Cantidad").DataType = GetType(Decimal)
         Listar()
 
         'Formato
@@ -110,7 +113,7 @@ Public Class frmProductoCargaAutomatica
                 CSistema.ConcatenarParametro(SQL, "@IDEntidad", CStr(vgIDEntidad), False)
                 CSistema.ConcatenarParametro(SQL, "@IDProducto", CStr(oRow("ID")), False)
                 CSistema.ConcatenarParametro(SQL, "@IDDeposito", CStr(vgIDDeposito), False)
-                CSistema.ConcatenarParametro(SQL, "@Cantidad", CSistema.FormatoNumeroBaseDatos(CStr(oRow("Cantidad")), False, 2), False)
+                CSistema.ConcatenarParametro(SQL, "@Cantidad", CSistema.FormatoNumeroBaseDatos(CStr(oRow("Cantidad")), True, 2), False)
 
                 'Ejecutamos y obtenemos el resultado
                 Dim dtResultado As DataTable = CSistema.ExecuteToDataTable(SQL, "", 30, True, True, True)
@@ -126,7 +129,7 @@ Public Class frmProductoCargaAutomatica
                 oRow("Estado") = oRowResultado("Mensaje")
 
             Catch ex As Exception
-
+                MessageBox.Show(oRow("Producto").ToString & ": " & ex.Message, "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
         Next

@@ -242,9 +242,15 @@ Public Class ProductoTests
         frm.txtProducto.Buscar()
         frm.txtCantidad.EditValue = 3D
         frm.Agregar()
+        Dim ID2 = Producto("B")
+        frm.txtProducto.txtCodigo.EditValue = Valor("Select CodigoBarra From Producto Where IDEntidad=1 And ID=@ID", New SqlParameter("@ID", ID2))
+        frm.txtProducto.Buscar()
+        frm.txtCantidad.EditValue = 2.5D
+        frm.Agregar()
         frm.Guardar()
         Assert.Equal(10D, CDec(Valor("Select Existencia From VExistenciaDeposito Where IDEntidad=1 And IDDeposito=1 And IDProducto=@ID", New SqlParameter("@ID", ID))))
         Assert.Equal("Stock: 10,00", frm.dgv.GetRowCellValue(0, "Estado"))
+        Assert.Equal(9.5D, CDec(Valor("Select Existencia From VExistenciaDeposito Where IDEntidad=1 And IDDeposito=1 And IDProducto=@ID", New SqlParameter("@ID", ID2))))
     End Sub
 
     'PRD-08
