@@ -16,10 +16,11 @@ Public Class frmProductoListaPrecio
     'VARIABLES
     Dim vControles() As Control
     ''' <summary>
-    ''' Set by any tracked cell edit and cleared only after Procesar sends every row in dt. Salir
+    ''' Set by any tracked cell edit and cleared after Procesar sends every row in dt or on Cancelar. Salir
     ''' asks for confirmation only while it is True.
     ''' </summary>
     Dim Editado As Boolean
+    Dim vFuenteNegrita As Font
 
     'TABLAS
     Dim dt As DataTable
@@ -175,12 +176,12 @@ Public Class frmProductoListaPrecio
         Dim IDListaPrecio As Integer = 0
 
         'Este if sirve para que no se carguen duplicados en la tabla que va al servidor
-        If dt.Select(" IDProducto=" & dgv.GetRowCellValue(row, "IDProducto") & " And ListaPrecio= '" & dgv.GetRowCellValue(row, column) & "'").Count = 0 Then
+        If dt.Select(" IDProducto=" & dgv.GetRowCellValue(row, "IDProducto") & " And ListaPrecio= '" & Replace(column, "'", "''") & "'").Count = 0 Then
 
             Dim newRow As DataRow = dt.NewRow()
 
             'Tomamos el ID de la lista del diccionario grabado en la base de datos
-            IDListaPrecio = CSistema.ExecuteScalar("Select ID from ListaPrecio where Descripcion = '" & Replace(column, "'", "''") & "'", "", 10, True, True)
+            IDListaPrecio = CSistema.ExecuteScalar("Select ID from ListaPrecio where IDEntidad=" & vgIDEntidad & " And Descripcion = '" & Replace(column, "'", "''") & "'", "", 10, True, True)
 
             newRow("IDProducto") = dgv.GetRowCellValue(row, "IDProducto")
             newRow("Referencia") = dgv.GetRowCellValue(row, "Referencia")
@@ -204,7 +205,9 @@ Public Class frmProductoListaPrecio
         Else
 
             'Del registro actual, obtenemos solo el row actual a matchear
-            Dim rowActual As DataRow = dt.Select(" IDProducto=" & dgv.GetRowCellValue(row, "IDProducto") & " And ListaPrecio= '" & dgv.GetRowCellValue(row, column) & "'")(0)
+            Dim rowActual As DataRow = dt.Select(" IDProducto=" & dgv.GetRowCellValue(row, "IDProducto") & " And ListaPrecio= '" & Replace(column, "'", "''") & "'")(0)
+
+            IDListaPrecio = rowActual("IDListaPrecio")
 
             'Actualizamos el registro con los campos que estamos editando
             rowActual("Precio") = dgv.GetRowCellValue(row, IDListaPrecio)
@@ -377,8 +380,8 @@ Public Class frmProductoListaPrecio
     End Sub
 
     ''' <summary>
-    ''' One procedure call per pending product. No result stops the loop or shows a message, and
-    ''' dtMayorista is emptied only by the Inicializar that follows in Guardar.
+    ''' One procedure call per pending product. A failed call shows its message (ExecuteToDataTable
+    ''' shows its own error) and the loop goes on, and dtMayorista is emptied only by the Inicializar that follows in Guardar.
     ''' </summary>
     Sub ProcesarMayorista()
 
@@ -403,12 +406,14 @@ Public Class frmProductoListaPrecio
             End If
 
             If dtTemp.Rows.Count = 0 Then
+                MessageBox.Show("No se pudo guardar el precio mayorista del producto " & IDProducto, "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 GoTo siguiente
             End If
 
             Dim Row As DataRow = dtTemp.Rows(0)
 
             If Row("Procesado") = False Then
+                MessageBox.Show(Row("Mensaje").ToString, "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 GoTo siguiente
             End If
 
@@ -443,12 +448,14 @@ siguiente:
             End If
 
             If dtTemp.Rows.Count = 0 Then
+                MessageBox.Show("No se pudo guardar el costo del producto " & IDProducto, "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 GoTo siguiente
             End If
 
             Dim Row As DataRow = dtTemp.Rows(0)
 
             If Row("Procesado") = False Then
+                MessageBox.Show(Row("Mensaje").ToString, "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 GoTo siguiente
             End If
 
@@ -518,7 +525,9 @@ siguiente:
                 If IsNumeric(dgv.FocusedRowHandle) = True And dgv.FocusedColumn.ToString <> "" Then
                     Editado = True
                     dgv.CloseEditor()
-                    Editar(dgv.FocusedRowHandle, dgv.FocusedColumn.ToString)
+                    If IsNumeric(dgv.FocusedColumn.FieldName) = True Then
+                        Editar(dgv.FocusedRowHandle, dgv.FocusedColumn.ToString)
+                    End If
                 End If
 
                 ' The wholesale and cost saves run even if Procesar stopped on a failure.
@@ -539,8 +548,11 @@ siguiente:
                     Exit Sub
                 End If
 
-                ' The pending tables are not emptied here. Queued rows remain until the next
-                ' Guardar or Inicializar.
+                ' The pending tables are emptied here, so queued rows are discarded.
+                dt.Clear()
+                dtMayorista.Clear()
+                dtCosto.Clear()
+                Editado = False
                 EstablecerBotones(CSistema.NUMOperacionesABM.DEL)
 
                 'Inicializamos los controles
@@ -568,6 +580,26 @@ siguiente:
         Inicializar()
 
     End Sub
+
+    Private Sub frm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+
+        If vFuenteNegrita IsNot Nothing Then
+            vFuenteNegrita.Dispose()
+            vFuenteNegrita = Nothing
+        End If
+
+    End Sub
+
+    Private Function FuenteNegrita(ByVal Base As Font) As Font
+
+        If vFuenteNegrita Is Nothing OrElse vFuenteNegrita.Name <> Base.Name OrElse vFuenteNegrita.Size <> Base.Size OrElse vFuenteNegrita.Unit <> Base.Unit Then
+            If vFuenteNegrita IsNot Nothing Then vFuenteNegrita.Dispose()
+            vFuenteNegrita = New Font(Base, FontStyle.Bold)
+        End If
+
+        Return vFuenteNegrita
+
+    End Function
 
     Private Sub txtBusqueda_KeyUp(sender As Object, e As KeyEventArgs)
 
@@ -658,7 +690,7 @@ siguiente:
 
         ' Only price-list columns have numeric names, because Listar names them with the list ID.
         If IsNumeric(e.Column.Name) = True Then
-            e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Bold)
+            e.Appearance.Font = FuenteNegrita(e.Appearance.Font)
             e.Appearance.ForeColor = Color.Blue
         End If
 
@@ -669,15 +701,15 @@ siguiente:
 
             Case "Costo"
                 e.Appearance.ForeColor = Color.OrangeRed
-                e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Bold)
+                e.Appearance.Font = FuenteNegrita(e.Appearance.Font)
 
             Case "Margen"
                 e.Appearance.ForeColor = Color.DarkMagenta
-                e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Bold)
+                e.Appearance.Font = FuenteNegrita(e.Appearance.Font)
 
             Case "Utilidad"
                 e.Appearance.ForeColor = Color.Chocolate
-                e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Bold)
+                e.Appearance.Font = FuenteNegrita(e.Appearance.Font)
 
         End Select
 

@@ -180,6 +180,22 @@ Public Class ProductoTests
         Assert.Equal(5800D, CDec(Dato("Precio", ID)))
     End Sub
 
+    <Fact>
+    Public Sub PrecioCanceladoEnLaGrillaDePreciosNoSeGuarda()
+        Dim ID = Producto()
+        Dim frm As New frmProductoListaPrecio
+        frm.Show()
+        Dim Fila = BuscarFila(frm.dgv, "IDProducto", ID)
+        frm.dgv.FocusedRowHandle = Fila
+        frm.dgv.FocusedColumn = frm.dgv.Columns("1")
+        frm.dgv.SetRowCellValue(Fila, "1", 5800D)
+        Respuesta = DialogResult.Yes
+        Pulsar(frm.btnBotones, "Cancelar")
+        frm.dgv.FocusedColumn = frm.dgv.Columns("Producto")
+        Pulsar(frm.btnBotones, "Guardar")
+        Assert.Equal(5000D, CDec(Dato("Precio", ID)))
+    End Sub
+
     'PRD-04
     <Fact>
     Public Sub ListaDePrecioNuevaSeGuardaYSeElimina()
