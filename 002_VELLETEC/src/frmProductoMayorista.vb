@@ -16,8 +16,7 @@ Public Class frmProductoMayorista
     'FUNCIONES
     Sub Inicializar()
 
-        ' Runs before PrecioUnitario is replaced from PrecioLista below, so it uses whatever list
-        ' price the caller set.
+        ' Runs first with the list price the caller set, and again once PrecioLista is loaded below.
         Call CalcularDecuento()
 
         Dim SQL As String = "Select * From VProductoPrecioMayorista Where IDEntidad=" & vgIDEntidad & " And IDProducto=" & IDProducto
@@ -45,6 +44,8 @@ Public Class frmProductoMayorista
             CSistema.CargarRowEnControl(oRow, "Cantidad", txtCantidad, False)
             CSistema.CargarRowEnControl(oRow, "PrecioUnitario", txtPrecioUnitario, False)
         End If
+
+        Call CalcularDecuento()
 
     End Sub
 
