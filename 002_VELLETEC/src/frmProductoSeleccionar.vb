@@ -125,11 +125,6 @@ Public Class frmProductoSeleccionar
             SQL = "Exec SpProductoListar @IDEntidad=" & vgIDEntidad & ", @IDDepositoEntrada=" & IDDepositoEntrada & ", @IDDepositoSalida=" & IDDepositoSalida & ", @Busqueda='" & TextoSQL(txtBusqueda.EditValue) & "', @IDListaPrecio=" & IDListaPrecio & ", @Tipo='MOVIMIENTOSTOCK' "
             CSistema.SqlToDataGrid(dgv, SQL, "", 30, True)
 
-            'Cantidades
-            If CBool(vgConfiguracionesTPV("CantidadesconDecimales")) = True Then
-                CSistema.DataGridColumnasNumericas(dgv, {"StockDepositoEntrada", "StockDepositoSalida"}, True, 3)
-            End If
-
             ' These lines index both stock columns by name, so the transfer result must carry both
             ' even when one deposit is 0. Only the side that is set stays visible.
             If IDDepositoEntrada <= 0 Then
@@ -145,6 +140,11 @@ Public Class frmProductoSeleccionar
 
             'cambiar titulo
             CSistema.DataGridColumnasNumericas(dgv, {"Costo", "Precio", "StockDepositoEntrada", "StockDepositoSalida"}, False, 2)
+
+            'Cantidades
+            If CBool(vgConfiguracionesTPV("CantidadesconDecimales")) = True Then
+                CSistema.DataGridColumnasNumericas(dgv, {"StockDepositoEntrada", "StockDepositoSalida"}, True, 3)
+            End If
             CSistema.DataGridColumnasBestFill(dgv, {"Descripcion"})
 
         Else
@@ -319,7 +319,7 @@ Public Class frmProductoSeleccionar
         FGMostrarFormulario(Me, frm, "Producto", Windows.Forms.FormBorderStyle.None, FormStartPosition.CenterScreen, True, False, False, True)
 
         Inicializar()
-        txtBusqueda.EditValue = frm.dgv.GetRowCellValue(dgv.FocusedRowHandle, "Producto")
+        txtBusqueda.EditValue = frm.dgv.GetRowCellValue(frm.dgv.FocusedRowHandle, "Producto")
         Busqueda()
         dgv.Focus()
 
@@ -370,7 +370,9 @@ Public Class frmProductoSeleccionar
     End Sub
 
     Private Sub IncluirAFavoritosToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles IncluirAFavoritosToolStripMenuItem.Click
-        Dim SQL As String = "Update Producto Set IncluirFavorito=1 Where ID=" & dgv.GetDataRow(dgv.FocusedRowHandle)("ID")
+        Dim Fila As DataRow = dgv.GetDataRow(dgv.FocusedRowHandle)
+        If Fila Is Nothing Then Exit Sub
+        Dim SQL As String = "Update Producto Set IncluirFavorito=1 Where ID=" & Fila("ID")
         CSistema.ExecuteNonQuery(SQL, "", 10, True)
     End Sub
 
