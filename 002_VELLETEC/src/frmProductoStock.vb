@@ -29,10 +29,12 @@ Public Class frmProductoStock
         CSistema.DataGridFormat(Me.dgv, CSistema.NUMFormatoGrilla.ABM)
 
         'Datos
-        Dim oRow As DataRow = dt.Rows(0)
+        If dt.Rows.Count > 0 Then
+            Dim oRow As DataRow = dt.Rows(0)
 
-        ' Every row repeats the same product description, so the first row supplies the title.
-        lblTitulo.Text = oRow("Producto")
+            ' Every row repeats the same product description, so the first row supplies the title.
+            lblTitulo.Text = oRow("Producto")
+        End If
 
         'Columnas
         dgv.Columns("Producto").Visible = False
