@@ -127,7 +127,7 @@ Partial Class frmClienteSeleccionar
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 94.0!))
         Me.TableLayoutPanel1.Controls.Add(Me.txtBusqueda, 1, 1)
         Me.TableLayoutPanel1.Controls.Add(Me.btnBuscar, 2, 1)
-        Me.TableLayoutPanel1.Controls.Add(Me.GridControl1, 3, 1)
+        Me.TableLayoutPanel1.Controls.Add(Me.GridControl1, 0, 2)
         Me.TableLayoutPanel1.Controls.Add(Me.LabelControl1, 0, 1)
         Me.TableLayoutPanel1.Controls.Add(Me.LabelControl2, 0, 0)
         Me.TableLayoutPanel1.Controls.Add(Me.PanelControl1, 2, 1)

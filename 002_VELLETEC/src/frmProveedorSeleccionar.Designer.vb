@@ -53,7 +53,7 @@ Partial Class frmProveedorSeleccionar
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
         Me.TableLayoutPanel1.Controls.Add(Me.txtBusqueda, 1, 1)
         Me.TableLayoutPanel1.Controls.Add(Me.btnBuscar, 3, 1)
-        Me.TableLayoutPanel1.Controls.Add(Me.GridControl1, 3, 1)
+        Me.TableLayoutPanel1.Controls.Add(Me.GridControl1, 0, 2)
         Me.TableLayoutPanel1.Controls.Add(Me.LabelControl1, 0, 1)
         Me.TableLayoutPanel1.Controls.Add(Me.LabelControl2, 0, 0)
         Me.TableLayoutPanel1.Controls.Add(Me.Panel1, 3, 2)
