@@ -40,7 +40,9 @@ Public Class frmClienteSeleccionar
     End Sub
     Sub Seleccionar()
 
-
+        If Not dgv.IsDataRow(dgv.FocusedRowHandle) Then
+            Exit Sub
+        End If
         IDCliente = dgv.GetRowCellValue(dgv.FocusedRowHandle, "ID")
         ' Indexing (0) requires the query to return a row for this ID; an empty result throws
         ' here.

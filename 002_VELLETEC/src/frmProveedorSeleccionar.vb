@@ -44,6 +44,9 @@ Public Class frmProveedorSeleccionar
     Sub Seleccionar()
 
         'Recuperamos el registro seleccionado
+        If Not dgv.IsDataRow(dgv.FocusedRowHandle) Then
+            Exit Sub
+        End If
         IDProveedor = dgv.GetRowCellValue(dgv.FocusedRowHandle, "ID")
         ' Takes the first row of the result. If no row matches IDEntidad and ID, the index fails
         ' and Procesado keeps its previous value.
