@@ -324,8 +324,8 @@ Public Class frmPuntoExpedicion
     CSistema.SetSQLParameter(param, "@InicioVigencia", CSistema.FormatoFechaBaseDatos(txtInicioVigencia.EditValue, ), ParameterDirection.Input)
     CSistema.SetSQLParameter(param, "@IDSucursal", cbxSucursal.EditValue, ParameterDirection.Input)
     CSistema.SetSQLParameter(param, "@Referencia", txtReferencia.EditValue, ParameterDirection.Input)
-    CSistema.SetSQLParameter(param, "@NumeracionDesde", CSistema.FormatoNumeroBaseDatos(txtDesde.EditValue.ToString, False, 2), ParameterDirection.Input, 0, SqlDbType.VarChar)
-    CSistema.SetSQLParameter(param, "@NumeracionHasta", CSistema.FormatoNumeroBaseDatos(txtHasta.EditValue.ToString, False, 2), ParameterDirection.Input, 0, SqlDbType.VarChar)
+    CSistema.SetSQLParameter(param, "@NumeracionDesde", CSistema.FormatoNumeroBaseDatos(Convert.ToString(txtDesde.EditValue), False, 2), ParameterDirection.Input, 0, SqlDbType.VarChar)
+    CSistema.SetSQLParameter(param, "@NumeracionHasta", CSistema.FormatoNumeroBaseDatos(Convert.ToString(txtHasta.EditValue), False, 2), ParameterDirection.Input, 0, SqlDbType.VarChar)
     CSistema.SetSQLParameter(param, "@Descripcion", txtDescripcion.EditValue, ParameterDirection.Input)
     CSistema.SetSQLParameter(param, "@Estado", chkEstado.IsOn, ParameterDirection.Input, 0, SqlDbType.VarChar)
     CSistema.SetSQLParameter(param, "@Operacion", Operacion.ToString, ParameterDirection.Input, 0, SqlDbType.VarChar)
@@ -435,6 +435,7 @@ Public Class frmPuntoExpedicion
 
       If chk IsNot chkElectronico Then
         chkElectronico.Checked = False
+        HyperLinkEdit1.Enabled = (chk Is chkAutoImpresor)
       End If
     End If
 
