@@ -210,7 +210,7 @@ Public Class frmRegistro
         ' code.
         For i As Integer = 0 To numeroCaracteres
             generador.GetBytes(bytes)
-            numero = CInt(BitConverter.ToUInt32(bytes, 0) Mod CUInt(caracteres.Length - 1))
+            numero = CInt(BitConverter.ToUInt32(bytes, 0) Mod CUInt(caracteres.Length))
             cadena += caracteres(numero)
         Next
         Return cadena
@@ -302,7 +302,8 @@ Public Class frmRegistro
         End If
 
         'Cuando se cambia el contenido, se pierde la informacion del cliente por lo tanto debemos limpiar objetos
-        Limpiar()
+        txtRazonSocial.ResetText()
+        RaiseEvent ClienteLimpiar()
 
     End Sub
 
