@@ -58,12 +58,6 @@ Public Class frmSeleccionarClasificacion2
 
     Sub Reestablecer()
 
-        'Validar
-        'Control
-        If dgv.SelectedRowsCount = 0 Then
-            Exit Sub
-        End If
-
         ' ID 0 with "---" means no line, yet Seleccionado is True so the caller applies it.
         Me.IDClasificacion = 0
         Me.Clasificacion = "---"

@@ -60,12 +60,6 @@ Public Class frmSeleccionarClasificacion3
 
     Sub Reestablecer()
 
-        ' Reset only acts when the grid has a selected row, so with an empty list this button
-        ' leaves the form open.
-        If dgv.SelectedRowsCount = 0 Then
-            Exit Sub
-        End If
-
         IDClasificacion = 0
         Clasificacion = "---"
         Seleccionado = True
