@@ -75,6 +75,16 @@ Public Class frmConcepto
         CSistema.DataGridColumnasVisibles(dgv, {"ID", "Codigo", "Descripcion"})
         CSistema.DataGridColumnasBestFill(dgv, {"Descripcion"})
 
+        'Posicionamos el registro
+        If ID > 0 Then
+            For i As Integer = 0 To dgv.RowCount - 1
+                If CInt(dgv.GetRowCellValue(i, "ID")) = ID Then
+                    dgv.FocusedRowHandle = i
+                    Exit For
+                End If
+            Next
+        End If
+
     End Sub
 
     Sub InicializarControles()

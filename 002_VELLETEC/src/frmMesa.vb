@@ -96,6 +96,16 @@ Public Class frmMesa
         CSistema.DataGridColumnasVisibles(dgv, {"ID", "Numero", "Salon", "Sillas"})
         CSistema.DataGridColumnasBestFill(dgv, {"Descripcion"})
 
+        'Posicionamos el registro
+        If ID > 0 Then
+            For i As Integer = 0 To dgv.RowCount - 1
+                If CInt(dgv.GetRowCellValue(i, "ID")) = ID Then
+                    dgv.FocusedRowHandle = i
+                    Exit For
+                End If
+            Next
+        End If
+
     End Sub
 
     Public Sub InicializarControles()
