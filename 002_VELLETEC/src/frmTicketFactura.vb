@@ -61,8 +61,6 @@ Public Class frmTicketFactura
             Exit Sub
         End If
 
-        Dim IDCliente As Integer = dt.Rows(0)("IDCliente")
-
         If dt Is Nothing Then
             MessageBox.Show("No se encontro la factura solicitada!", "Factura", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Salir()
@@ -71,7 +69,10 @@ Public Class frmTicketFactura
         If dt.Rows.Count = 0 Then
             MessageBox.Show("No se encontro la factura solicitada!", "Factura", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Salir()
+            Exit Sub
         End If
+
+        Dim IDCliente As Integer = dt.Rows(0)("IDCliente")
 
         Dim row As DataRow = dt.Rows(0)
 
