@@ -125,6 +125,10 @@ Public Class frmTicketPresupuesto
 
     Sub Seleccionar()
 
+        If dgvPresupuesto.SelectedRowsCount = 0 Then
+            Exit Sub
+        End If
+
         If MessageBox.Show("Desea generar el Presupuesto en nuevo Ticket?", "Atencion", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> Windows.Forms.DialogResult.Yes Then
             Exit Sub
         End If
@@ -173,7 +177,7 @@ Public Class frmTicketPresupuesto
         Dim dRow As DataRow = dt.Rows(0)
 
         If dRow("Procesado") = False Then
-            MessageBox.Show(dRow("Procesado"), "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show(dRow("Mensaje").ToString, "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
 
@@ -206,7 +210,11 @@ Public Class frmTicketPresupuesto
             Exit Sub
         End If
 
-        If txtComprobante.EditValue.ToString.Length < 3 Then
+        If txtComprobante.EditValue Is Nothing OrElse txtComprobante.EditValue.ToString.Length < 3 Then
+            Exit Sub
+        End If
+
+        If IsNumeric(txtComprobante.EditValue) = False Then
             Exit Sub
         End If
 
@@ -224,7 +232,11 @@ Public Class frmTicketPresupuesto
 
     Private Sub btnBuscarComprobante_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBuscarComprobante.Click
 
-        If txtComprobante.EditValue.ToString.Length < 3 Then
+        If txtComprobante.EditValue Is Nothing OrElse txtComprobante.EditValue.ToString.Length < 3 Then
+            Exit Sub
+        End If
+
+        If IsNumeric(txtComprobante.EditValue) = False Then
             Exit Sub
         End If
 
