@@ -48,10 +48,10 @@ Public Class frmTicketProductoCantidad
             End If
         End If
 
-        ' Any fractional quantity on a non-weight product is rejected here, even when the
+        ' Any fractional quantity on a non-weight product is rejected here unless the
         ' CantidadesconDecimales setting allows decimals.
         If Not Kilo Then
-            If Not txtCantidad.Value = Int(txtCantidad.Value) Then
+            If Not txtCantidad.Value = Int(txtCantidad.Value) And vgConfiguracionesTPV("CantidadesconDecimales") = False Then
                 MessageBox.Show("El producto seleccionado solo se puede vender por unidad!", "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Exit Sub
             End If
