@@ -295,7 +295,14 @@ Public Class frmTicketRecibo
             CSistema.ConcatenarParametro(param, "@IDDeposito", vgIDDeposito)
             CSistema.ConcatenarParametro(param, "@IDTerminal", vgIDTerminal)
 
-            CSistema.ExecuteToDataTable(dRow1, param)
+            If CSistema.ExecuteToDataTable(dRow1, param) = False Then
+                Exit Sub
+            End If
+
+            If CBool(dRow1("Procesado")) = False Then
+                MessageBox.Show(dRow1("Mensaje").ToString, "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End If
 
         Next
 
@@ -364,9 +371,9 @@ Public Class frmTicketRecibo
     End Sub
 
     Private Sub dgw_RowCountChanged(sender As Object, e As EventArgs) Handles dgw.RowCountChanged
-        ' The client fields become read-only once the grid holds two or more tickets, and editable
-        ' again at one or none.
-        If dgw.RowCount > 1 Then
+        ' The client fields become read-only once the grid holds one or more tickets, and editable
+        ' again at none.
+        If dgw.RowCount > 0 Then
             OcxCliente1.txtRUC.Properties.ReadOnly = True
             OcxCliente1.txtRazonSocial.Properties.ReadOnly = True
         Else

@@ -469,6 +469,38 @@ Public Class VentaTests
         Assert.True(CBool(Valor("Select R.Cobrado From VRecibo R Join VReciboTicket T On T.IDEntidad=R.IDEntidad And T.IDTransaccionRecibo=R.IDTransaccion Where R.IDEntidad=1 And T.IDTransaccionTicket=" & ID)))
     End Sub
 
+    'VEN-16: el mismo ticket dos veces por todo su saldo; la segunda linea se rechaza y no se pasa al cobro
+    <Fact>
+    Public Sub ReciboConUnaLineaRechazadaNoAbreElCobro()
+        Escanear(frm, "7840001000042", 2)
+        Dim ID = IDTicket(frm)
+        Ejecutar("Exec SpTicketCliente @IDEntidad=1, @IDTransaccion=@ID, @IDCliente=2, @IDTransaccionCaja=0, @IDOperacion=0, @IDUsuario=1, @IDSucursal=1, @IDDeposito=1, @IDTerminal=1", New SqlParameter("@ID", ID))
+        AlAbrir("frmFormaPago", Sub(f) DirectCast(f, frmFormaPago).btnCredito.PerformClick())
+        frm.OcxTicketFunciones1.btnCobrar.PerformClick()
+        Mensajes.Clear()
+        AlAbrir("frmReciboRegistrado", Sub(f)
+                                           DirectCast(f, frmReciboRegistrado).btnAgregar.PerformClick()
+                                           f.Close()
+                                       End Sub)
+        AlAbrir("frmTicketRecibo", Sub(f)
+                                       Dim r = DirectCast(f, frmTicketRecibo)
+                                       r.OcxCliente1.Seleccionar(2)
+                                       Pulsar(r.btnOpcionesDetalles, "AGREGAR")
+                                       Pulsar(r.btnOpcionesDetalles, "AGREGAR")
+                                       r.btnAceptar.PerformClick()
+                                       If f.Visible Then f.Close()
+                                   End Sub)
+        AlAbrir("frmTicketCredito", Sub(f)
+                                        Dim c = DirectCast(f, frmTicketCredito)
+                                        c.dgv.SetRowCellValue(BuscarFila(c.dgv, "IDTransaccion", ID), "Sel", True)
+                                        c.btnAceptar.PerformClick()
+                                    End Sub)
+        AlAbrir("frmFormaPago", Nothing)
+        frm.OcxTicketFunciones1.btnRecibo.PerformClick()
+        Assert.Contains("Atencion: El importe debe ser mayor a cero y no superar el saldo (0)!", Avisos())
+        Assert.DoesNotContain("Abierto: frmFormaPago", Mensajes)
+    End Sub
+
     'VEN-17
     <Fact>
     Public Sub BuscarComprobanteAbreLaFacturaDelTicketFacturado()
