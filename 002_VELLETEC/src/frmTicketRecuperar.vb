@@ -93,6 +93,9 @@ Public Class frmTicketRecuperar
         ' Hiding the panel while it is cleared and refilled avoids a visible redraw for each added
         ' card.
         FlowLayoutPanel1.Visible = False
+        Do While FlowLayoutPanel1.Controls.Count > 0
+            FlowLayoutPanel1.Controls(0).Dispose()
+        Loop
         FlowLayoutPanel1.Controls.Clear()
 
         Dim vConsulta As String = "Select *, 'Venta'=ComprobanteVenta From VTicket "
@@ -116,7 +119,7 @@ Public Class frmTicketRecuperar
             Case "Pendientes"
                 ' Credit tickets are excluded here and listed under Cancelados instead. This
                 ' matches the mapping of CREDITO to the Cancelado card state below.
-                vWhere = vWhere & " And (Cancelado=0 Or Cerrado=0) And Facturado=0 And Anulado=0 And Credito=0"
+                vWhere = vWhere & " And (Cancelado=0 And Cerrado=0) And Facturado=0 And Anulado=0 And Credito=0"
 
             Case "Cancelados"
                 vWhere = vWhere & " And (Cancelado=1 Or Cerrado=1 Or Credito=1) And Anulado=0 and Facturado=0 "
