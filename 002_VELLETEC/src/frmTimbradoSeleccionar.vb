@@ -39,6 +39,10 @@ Public Class frmTimbradoSeleccionar
 
     Sub Seleccionar()
 
+        If dgv.RowCount = 0 OrElse dgv.FocusedRowHandle < 0 Then
+            Exit Sub
+        End If
+
         ' Relies on the ID and Timbrado columns in the query above.
         IDPuntoExpedicion = dgv.GetRowCellValue(dgv.FocusedRowHandle, "ID")
         PuntoExpedicion = dgv.GetRowCellValue(dgv.FocusedRowHandle, "Timbrado")
