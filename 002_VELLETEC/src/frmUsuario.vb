@@ -88,6 +88,13 @@ Public Class frmUsuario
         CSistema.DataGridColumnasVisibles(dgv, {"ID", "Nombre", "Usuario", "Identificador", "Perfil"})
         CSistema.DataGridColumnasBestFill(dgv, {"Nombre"})
 
+        If ID > 0 Then
+            Dim vRowHandle As Integer = dgv.LocateByValue("ID", ID)
+            If vRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
+                dgv.FocusedRowHandle = vRowHandle
+            End If
+        End If
+
     End Sub
 
     Sub InicializarControles()
@@ -185,6 +192,10 @@ Public Class frmUsuario
 
         Listar(ID)
 
+        If Operacion = CSistema.NUMOperacionesABM.INS Then
+            MessageBox.Show("El usuario se ha creado correctamente", "Usuarios", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
+
     End Sub
 
 
@@ -267,7 +278,6 @@ Public Class frmUsuario
             Case "Guardar"
                 If vNuevo = True Then
                     Procesar(CSistema.NUMOperacionesABM.INS)
-                    MessageBox.Show("El usuario se ha creado correctamente", "Usuarios", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Else
                     Procesar(CSistema.NUMOperacionesABM.UPD)
                 End If
