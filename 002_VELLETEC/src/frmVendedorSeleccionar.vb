@@ -43,6 +43,7 @@ Public Class frmVendedorSeleccionar
 
     Sub Seleccionar()
         'Cargar Informacion
+        If Administrador = True OrElse Not dgv.IsDataRow(dgv.FocusedRowHandle) Then Exit Sub
         Me.IDVendedor = dgv.GetRowCellValue(dgv.FocusedRowHandle, "ID")
 
         ' Taking row (0) assumes the ID still exists for this IDEntidad; an empty result throws
