@@ -199,7 +199,7 @@ Public Class ocxCodigoBarra
                 txtReferencia.ResetText()
                 txtDescripcion.ResetText()
             Else
-                Buscar()
+                Buscar(Referencia)
             End If
 
             Exit Sub
@@ -331,8 +331,8 @@ Public Class ocxCodigoBarra
             Exit Sub
         End If
 
-        CSistema.CargarValorEnControl(frm.Producto("Referencia"), txtReferencia)
         CSistema.CargarValorEnControl(frm.Producto("CodigoBarra"), txtCodigo)
+        CSistema.CargarValorEnControl(frm.Producto("Referencia"), txtReferencia)
 
         ' Passing the reference makes the empty check pass and activates quantity entry.
         Buscar(frm.Producto("Referencia"))
@@ -352,7 +352,7 @@ Public Class ocxCodigoBarra
         End If
 
         Dim frm As New frmNuevoProducto
-        frm.CodigoBarra = txtCodigo.EditValue
+        frm.CodigoBarra = Convert.ToString(txtCodigo.EditValue).Replace("+", "").Replace("*", "")
         frm.IDListaPrecio = IDListaPrecio
 
         FGMostrarFormulario(Me.ParentForm, frm, "Nuevo producto", Windows.Forms.FormBorderStyle.None, FormStartPosition.CenterScreen, True, False, False, False)
