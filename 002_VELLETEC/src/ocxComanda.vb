@@ -147,31 +147,31 @@ Public Class ocxComanda
         Comanda("HoraEntrada") = Tabla("HoraEntrada")
 
         'Pendiente
-        Estado = ENUMEstado.PENDIENTE
-        ' Estado was just set to PENDIENTE, which repaints the card and starts a blink thread.
-        ' Each flag below that is true overrides the one before it, so the last true flag wins,
-        ' and a later stage clears the blink flag again.
+        Dim NuevoEstado As ENUMEstado = ENUMEstado.PENDIENTE
+        ' The new stage is collected first and assigned to Estado once, after the flags.
+        ' Each flag below that is true overrides the one before it, so the last true flag wins.
         Comanda("Estado") = ENUMEstado.PENDIENTE
         'Pendiente En Espera
         If CBool(Tabla("EnEspera")) Then
-            Estado = ENUMEstado.ESPERA
+            NuevoEstado = ENUMEstado.ESPERA
             Comanda("Estado") = ENUMEstado.ESPERA
         End If
         'Pendiente Preparando
         If CBool(Tabla("EnProceso")) Then
-            Estado = ENUMEstado.PROCESO
+            NuevoEstado = ENUMEstado.PROCESO
             Comanda("Estado") = ENUMEstado.PROCESO
         End If
         'Pendiente Terminado
         If CBool(Tabla("Terminado")) Then
-            Estado = ENUMEstado.TERMINADO
+            NuevoEstado = ENUMEstado.TERMINADO
             Comanda("Estado") = ENUMEstado.TERMINADO
         End If
         'Pendiente Entregado
         If CBool(Tabla("Entregado")) Then
-            Estado = ENUMEstado.ENTREGADO
+            NuevoEstado = ENUMEstado.ENTREGADO
             Comanda("Estado") = ENUMEstado.ENTREGADO
         End If
+        Estado = NuevoEstado
 
         'Evento
         RaiseEvent EstadoCambiado()
@@ -249,9 +249,11 @@ Public Class ocxComanda
 
     Public Sub IniciarComportamientoPendiente()
         vComportamientoPendiente = True
-        ' Each call starts a new thread, and all the loops share one flag, so setting it to False
-        ' stops every one of them.
+        ' A loop that is still running keeps blinking under the same flag, so no second thread
+        ' starts, and setting the flag to False stops it.
+        If Tarea IsNot Nothing AndAlso Tarea.IsAlive Then Exit Sub
         Tarea = New Threading.Thread(AddressOf ComportamientoPendiente)
+        Tarea.IsBackground = True
         Tarea.Start()
     End Sub
 
@@ -334,6 +336,10 @@ Public Class ocxComanda
 
     Private Sub tMinutosPreparacion_Tick(sender As System.Object, e As System.EventArgs) Handles tMinutosPreparacion.Tick
         CalcularTiempoPreparacion()
+    End Sub
+
+    Private Sub ocxComanda_Disposed(sender As Object, e As System.EventArgs) Handles Me.Disposed
+        vComportamientoPendiente = False
     End Sub
 
     Private Sub tPendiente_Tick(sender As System.Object, e As System.EventArgs) Handles tPendiente.Tick
