@@ -148,16 +148,21 @@ Public Class ocxComandas
 
                 ' Known orders only get their Estado refreshed; cards whose order is gone from dt
                 ' stay in place.
-                For Each eItem As Control In flpComandas.Controls
+                Try
+                    Me.Invoke(New MethodInvoker(Sub()
+                                                    For Each eItem As Control In flpComandas.Controls
 
-                    Dim oItem As ocxComanda = eItem
+                                                        Dim oItem As ocxComanda = eItem
 
-                    If oRow("IDTransaccion") = oItem.Comanda("IDTransaccion") Then
-                        Debug.Print("Encontrado")
-                        oItem.Estado = oRow("Estado")
-                        Encontrado = True
-                    End If
-                Next
+                                                        If oRow("IDTransaccion") = oItem.Comanda("IDTransaccion") Then
+                                                            Debug.Print("Encontrado")
+                                                            oItem.Estado = oRow("Estado")
+                                                            Encontrado = True
+                                                        End If
+                                                    Next
+                                                End Sub))
+                Catch ex As InvalidOperationException
+                End Try
 
 
                 If Encontrado = False Then
@@ -182,10 +187,14 @@ Public Class ocxComandas
     End Sub
 
     ''' <summary>
-    ''' Every call starts another polling thread, and all of them share Bandera.
+    ''' Starts the polling thread, or keeps the one still running; it shares Bandera.
     ''' </summary>
     Sub Iniciar()
         Bandera = True
+
+        If Tarea IsNot Nothing AndAlso Tarea.IsAlive Then
+            Exit Sub
+        End If
 
         Tarea = New Thread(AddressOf Listar2)
         Tarea.Start()
