@@ -13,13 +13,14 @@ Public Class ocxExportarGrid
     Event OpcionSeleccionada As OpcionSeleccionadaEventHandler
     Sub Exportar(ByVal LayoutControl As LayoutControl, ByVal opcion As ENUMOpcion)
         Dim ctrDataGrid As Object
-        ' The source is whichever control has focus inside the layout. The grid the menu was
-        ' opened on is not looked at.
-        ctrDataGrid = LayoutControl.ActiveControl
+        ' The source is the grid the menu was opened on when it lies inside the layout; otherwise
+        ' it is whichever control has focus inside the layout.
+        ctrDataGrid = ContextMenuStrip1.SourceControl
+        If Not LayoutControl.Contains(ContextMenuStrip1.SourceControl) Then ctrDataGrid = LayoutControl.ActiveControl
         ' ctrDataGrid is an Object, so the ExportTo calls bind late at run time. Only a control
         ' whose type is named exactly GridControl is exported. Anything else, including a grid of
         ' a derived class, does nothing and shows no message.
-        If ctrDataGrid.GetType.Name <> "GridControl" Then
+        If ctrDataGrid Is Nothing OrElse ctrDataGrid.GetType.Name <> "GridControl" Then
         Else
             Select Case opcion
                 Case ENUMOpcion.PDF
