@@ -23,7 +23,15 @@ Public Class ocxHabilitarPerfiles
         Bandera = False
 
         ' Removes rows from an earlier load, so calling this again does not stack duplicates.
+        Dim oAnteriores(FlowLayoutPanel1.Controls.Count - 1) As Control
+        FlowLayoutPanel1.Controls.CopyTo(oAnteriores, 0)
         FlowLayoutPanel1.Controls.Clear()
+        For Each oAnterior As Control In oAnteriores
+            If TypeOf oAnterior Is ocxPerfil Then
+                RemoveHandler CType(oAnterior, ocxPerfil).chkHabilitar.Toggled, AddressOf chkHabilitar_Toggled
+            End If
+            oAnterior.Dispose()
+        Next
 
         'Coleccion
         Dim dtControles As DataTable = CSistema.ExecuteToDataTable("Select * From VFormularioTPVControl where IDFormulario=" & IDFormulario & " ", "", 30, False, True, True)
