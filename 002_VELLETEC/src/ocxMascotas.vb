@@ -6,7 +6,11 @@ Public Class ocxMascotas
 
     Public Sub ListarMascota()
         ' Cleared first so a refresh does not duplicate tiles.
+        For i As Integer = flpMascotas.Controls.Count - 1 To 0 Step -1
+            flpMascotas.Controls(i).Dispose()
+        Next
         flpMascotas.Controls.Clear()
+        IDMascota = 0
         Dim Tabla As DataTable = CSistema.ExecuteToDataTable("Select M.IDMascota, M.Nombre, M.Edad, M.Raza, MFS.Imagen From VMascota M Left Outer Join MascotaFS_SinFS MFS On M.IDEntidad=MFS.IDEntidad And M.IDMascota=MFS.IDMascota Where M.IDEntidad=" & vgIDEntidad & " And M.IDCliente=" & IDCliente & " ", "", 30, True, True, True)
 
 

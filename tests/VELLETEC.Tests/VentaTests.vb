@@ -558,6 +558,11 @@ Public Class VentaTests
             Assert.Equal({"FIRULAIS"}, frm.OcxTicketProducto1.OcxMascotas1.flpMascotas.Controls.Cast(Of ocxMascota).Select(Function(m) m.Nombre))
             Escanear(frm, "7840001000042")
             Assert.Equal(1, CInt(Valor("Select IDMascota From VDetalleTicket Where IDEntidad=1 And IDTransaccion=" & IDTicket(frm))))
+            ' Otro cliente, sin mascotas: la mascota del anterior no pasa a su venta.
+            frm.OcxTicketProducto1.IDCliente = 3
+            frm.OcxTicketProducto1.ListarMascotas()
+            Escanear(frm, "7840001000011")
+            Assert.Equal(0, CInt(Valor("Select IfNull(Max(IDMascota), 0) From DetalleTicket Where IDEntidad=1 And IDProducto=1 And IDTransaccion=" & IDTicket(frm))))
         Finally
             vgLicenciaTipo = Tipo
         End Try
