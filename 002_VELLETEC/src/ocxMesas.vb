@@ -29,6 +29,9 @@ Public Class ocxMesas
     Sub ListarMesas()
 
         FlowLayoutPanel1.Visible = False
+        For i As Integer = FlowLayoutPanel1.Controls.Count - 1 To 0 Step -1
+            FlowLayoutPanel1.Controls(i).Dispose()
+        Next
         FlowLayoutPanel1.Controls.Clear()
 
         'Listar las mesas
@@ -63,7 +66,13 @@ Public Class ocxMesas
 
         Do While BMesas
 
-            ListarTicket()
+            If Me.IsHandleCreated Then
+                Try
+                    Me.Invoke(New MethodInvoker(AddressOf ListarTicket))
+                Catch ex As ObjectDisposedException
+                Catch ex As InvalidOperationException
+                End Try
+            End If
             ' BMesas is checked only after the sleep, so clearing it stops the loop up to ten
             ' seconds later.
             System.Threading.Thread.Sleep(10000)
