@@ -733,4 +733,12 @@ Partial Public Class CSistema : Inherits CError
 
     End Function
 
+    ' Focuses the row whose ID column holds ID; the focus stays where it is when no row does.
+    Sub DataGridPosicionar(ByVal dgv As DevExpress.XtraGrid.Views.Grid.GridView, ByVal ID As Integer)
+
+        Dim Fila As Integer = dgv.LocateByValue("ID", ID)
+        If Fila <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then dgv.FocusedRowHandle = Fila
+
+    End Sub
+
 End Class

@@ -95,14 +95,7 @@ Public Class frmDeposito
         CSistema.DataGridColumnasBestFill(dgv, {"Deposito"})
 
         'Posicionamos el registro
-        If ID > 0 Then
-            For i As Integer = 0 To dgv.RowCount - 1
-                If CInt(dgv.GetRowCellValue(i, "ID")) = ID Then
-                    dgv.FocusedRowHandle = i
-                    Exit For
-                End If
-            Next
-        End If
+        If ID > 0 Then CSistema.DataGridPosicionar(dgv, ID)
 
     End Sub
 

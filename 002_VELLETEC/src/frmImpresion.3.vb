@@ -108,20 +108,7 @@ Partial Public Class frmImpresion
                 If dt.Rows(0)("Procesado") = False Then
                     MessageBox.Show(dt.Rows(0)("Mensaje"), "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Else
-                    For Each oRow As DataRow In dtDetalle.Select("IDDetalleFormularioImpresion=" & IDDetalle)
-                        oRow("PosicionX") = PosX
-                        oRow("PosicionY") = PosY
-                        oRow("TipoLetra") = cbxFuente.Text
-                        oRow("TamañoLetra") = nudTamaño.Value
-                        oRow("Formato") = Formato
-                        oRow("Alineacion") = cbxAlineacion.Text
-                        oRow("Numerico") = chkNumerico.Checked
-                        oRow("Largo") = nudLargo.Value
-                        oRow("PuedeCrecer") = chkPuedeCrecer.Checked
-                        oRow("Lineas") = nudLineas.Value
-                        oRow("MargenPrimeraLinea") = nudMargenPrimeraLinea.Value
-                        oRow("Interlineado") = nudInterlineado.Value
-                    Next
+                    ActualizarDetalle(IDDetalle, PosX, PosY, Formato)
                 End If
 
             Next
@@ -189,9 +176,16 @@ Partial Public Class frmImpresion
 
         End If
 
-        ' This refreshes the in-memory copy of the edited field from the values just sent, so
-        ' CargarDocumento can redraw without querying the database again. It matches on the last
-        ' IDDetalle assigned above.
+        ActualizarDetalle(IDDetalle, PosX, PosY, Formato)
+
+        CargarDocumento()
+
+    End Sub
+
+    ' This refreshes the in-memory copy of the edited field from the values just sent, so
+    ' CargarDocumento can redraw without querying the database again.
+    Sub ActualizarDetalle(ByVal IDDetalle As Integer, ByVal PosX As String, ByVal PosY As String, ByVal Formato As String)
+
         For Each oRow As DataRow In dtDetalle.Select("IDDetalleFormularioImpresion=" & IDDetalle)
 
             oRow("PosicionX") = PosX
@@ -208,8 +202,6 @@ Partial Public Class frmImpresion
             oRow("Interlineado") = nudInterlineado.Value
 
         Next
-
-        CargarDocumento()
 
     End Sub
 

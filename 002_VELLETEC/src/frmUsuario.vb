@@ -88,12 +88,7 @@ Public Class frmUsuario
         CSistema.DataGridColumnasVisibles(dgv, {"ID", "Nombre", "Usuario", "Identificador", "Perfil"})
         CSistema.DataGridColumnasBestFill(dgv, {"Nombre"})
 
-        If ID > 0 Then
-            Dim vRowHandle As Integer = dgv.LocateByValue("ID", ID)
-            If vRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
-                dgv.FocusedRowHandle = vRowHandle
-            End If
-        End If
+        If ID > 0 Then CSistema.DataGridPosicionar(dgv, ID)
 
     End Sub
 
