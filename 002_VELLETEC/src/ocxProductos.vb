@@ -95,10 +95,22 @@ Public Class ocxProductos
 
     End Sub
 
+    ''' <summary>
+    ''' Stops every list kind, so only the list started next adds tiles to the panel.
+    ''' </summary>
+    Sub StopTodos()
+
+        StopFavoritos()
+        StopMasVendidos()
+        StopClasificacion1()
+        StopClasificacion2()
+        StopClasificacion3()
+
+    End Sub
+
     Sub CargarProductos(ByVal vdt As DataTable, ByVal Tipo As ENUMTipo)
 
         Dim Index As Integer = 0
-        LiberarControles()
 
         ' The toggle shows "DESC" when on, so on means descending.
         Dim Asc As Boolean = True
@@ -121,33 +133,39 @@ Public Class ocxProductos
                 CData.OrderDataTable(vdt, "Descripcion", Asc)
         End Select
 
-        ' Each list kind has a flag that its Stop routine clears. The flag is checked before every
-        ' tile, so a load that was stopped quits adding tiles partway through. The tiles already
-        ' added stay.
+        ' Each list kind has a flag that the Stop routines clear, and only the thread its Start
+        ' routine started last may load it. Both are checked before every tile, so a load that was
+        ' stopped or started again quits adding tiles partway through. The panel is emptied, on the
+        ' form's thread, only before the first tile, so a stopped load does not clear the tiles of
+        ' the load that replaced it.
         For Each Row As DataRow In vdt.Rows
 
             Select Case Tipo
                 Case ENUMTipo.Favoritos
-                    If BFavoritos = False Then
+                    If BFavoritos = False OrElse PFavoritos IsNot Thread.CurrentThread Then
                         Exit Sub
                     End If
                 Case ENUMTipo.MasVendidos
-                    If BMasVendido = False Then
+                    If BMasVendido = False OrElse PMasVendido IsNot Thread.CurrentThread Then
                         Exit Sub
                     End If
                 Case ENUMTipo.Clasificacion1
-                    If BClasificacion1 = False Then
+                    If BClasificacion1 = False OrElse PClasificacion1 IsNot Thread.CurrentThread Then
                         Exit Sub
                     End If
                 Case ENUMTipo.Clasificacion2
-                    If BClasificacion2 = False Then
+                    If BClasificacion2 = False OrElse PClasificacion2 IsNot Thread.CurrentThread Then
                         Exit Sub
                     End If
                 Case ENUMTipo.Clasificacion3
-                    If BClasificacion3 = False Then
+                    If BClasificacion3 = False OrElse PClasificacion3 IsNot Thread.CurrentThread Then
                         Exit Sub
                     End If
             End Select
+
+            If Index = 0 Then
+                Me.Invoke(New MethodInvoker(AddressOf LiberarControles))
+            End If
 
             Dim ctr As New ocxProducto
             ctr.Size = New Size(105, 120)
@@ -174,9 +192,9 @@ Public Class ocxProductos
     Dim BFavoritos As Boolean = False
 
     Sub StartFavoritos()
-        flpProductos.Controls.Clear()
+        LiberarControles()
 
-        StopFavoritos()
+        StopTodos()
 
         BFavoritos = True
         PFavoritos = New Thread(AddressOf Favoritos)
@@ -206,14 +224,15 @@ Public Class ocxProductos
 
             Dim Consulta As String = "Exec SpProductoListar @IDEntidad=" & vgIDEntidad & ", @IDDeposito=" & vgIDDeposito & ", @IDListaPrecio=" & IDListaPrecio & ", @Tipo='FAVORITOS' "
 
-            dt = CSistema.ExecuteToDataTable(Consulta, "", 30, True, True, True)
+            Dim vdt As DataTable = CSistema.ExecuteToDataTable(Consulta, "", 30, True, True, True)
+            dt = vdt
 
             ' With no table, no tiles are added, and the panel stays as the Start routine left it.
-            If dt Is Nothing = True Then
+            If vdt Is Nothing = True Then
                 Exit Sub
             End If
 
-            CargarProductos(dt, ENUMTipo.Favoritos)
+            CargarProductos(vdt, ENUMTipo.Favoritos)
 
         Catch ex As Exception
 
@@ -287,7 +306,9 @@ Public Class ocxProductos
 
         IDClasificacion1 = frm.IDClasificacion
 
-        StartClasificacion1()
+        If frm.IDClasificacion <> 0 Then
+            StartClasificacion1()
+        End If
 
     End Sub
 
@@ -296,10 +317,10 @@ Public Class ocxProductos
 
     Sub StartClasificacion1()
 
-        flpProductos.Controls.Clear()
-
         LiberarControles()
-        StopClasificacion1()
+
+        flpProductos.Controls.Clear()
+        StopTodos()
 
         BClasificacion1 = True
         PClasificacion1 = New Thread(AddressOf ListarClasificacion1)
@@ -323,13 +344,14 @@ Public Class ocxProductos
 
             Dim Consulta As String = "Exec SpProductoListar @IDEntidad=" & vgIDEntidad & ", @IDDeposito=" & vgIDDeposito & ", @IDListaPrecio=" & IDListaPrecio & ", @Tipo='CLASIFICACION1', @IDClasificacion1=" & IDClasificacion1 & " "
 
-            dt = CSistema.ExecuteToDataTable(Consulta, "", 30, True, True, True)
+            Dim vdt As DataTable = CSistema.ExecuteToDataTable(Consulta, "", 30, True, True, True)
+            dt = vdt
 
-            If dt Is Nothing = True Then
+            If vdt Is Nothing = True Then
                 Exit Sub
             End If
 
-            CargarProductos(dt, ENUMTipo.Clasificacion1)
+            CargarProductos(vdt, ENUMTipo.Clasificacion1)
 
         Catch ex As Exception
 
@@ -372,7 +394,9 @@ Public Class ocxProductos
         End If
 
         IDClasificacion2 = frm.IDClasificacion
-        StartClasificacion2()
+        If frm.IDClasificacion <> 0 Then
+            StartClasificacion2()
+        End If
 
     End Sub
 
@@ -381,10 +405,10 @@ Public Class ocxProductos
 
     Sub StartClasificacion2()
 
-        flpProductos.Controls.Clear()
-
         LiberarControles()
-        StopClasificacion2()
+
+        flpProductos.Controls.Clear()
+        StopTodos()
 
         BClasificacion2 = True
         PClasificacion2 = New Thread(AddressOf ListarClasificacion2)
@@ -408,13 +432,14 @@ Public Class ocxProductos
 
             Dim Consulta As String = "Exec SpProductoListar @IDEntidad=" & vgIDEntidad & ", @IDDeposito=" & vgIDDeposito & ", @IDListaPrecio=" & IDListaPrecio & ", @Tipo='CLASIFICACION2', @IDClasificacion1=" & IDClasificacion1 & ", @IDClasificacion2=" & IDClasificacion2 & " "
 
-            dt = CSistema.ExecuteToDataTable(Consulta, "", 30, True, True, True)
+            Dim vdt As DataTable = CSistema.ExecuteToDataTable(Consulta, "", 30, True, True, True)
+            dt = vdt
 
-            If dt Is Nothing = True Then
+            If vdt Is Nothing = True Then
                 Exit Sub
             End If
 
-            CargarProductos(dt, ENUMTipo.Clasificacion2)
+            CargarProductos(vdt, ENUMTipo.Clasificacion2)
 
         Catch ex As Exception
 
@@ -455,7 +480,9 @@ Public Class ocxProductos
         End If
 
         IDClasificacion3 = frm.IDClasificacion
-        StartClasificacion3()
+        If frm.IDClasificacion <> 0 Then
+            StartClasificacion3()
+        End If
 
     End Sub
 
@@ -463,10 +490,10 @@ Public Class ocxProductos
     Dim BClasificacion3 As Boolean = False
 
     Sub StartClasificacion3()
-        flpProductos.Controls.Clear()
-
         LiberarControles()
-        StopClasificacion3()
+
+        flpProductos.Controls.Clear()
+        StopTodos()
 
         BClasificacion3 = True
         PClasificacion3 = New Thread(AddressOf ListarClasificacion3)
@@ -490,13 +517,14 @@ Public Class ocxProductos
 
             Dim Consulta As String = "Exec SpProductoListar @IDEntidad=" & vgIDEntidad & ", @IDDeposito=" & vgIDDeposito & ", @IDListaPrecio=" & IDListaPrecio & ", @Tipo='CLASIFICACION3', @IDClasificacion1=" & IDClasificacion1 & ", @IDClasificacion2=" & IDClasificacion2 & ", @IDClasificacion3=" & IDClasificacion3 & " "
 
-            dt = CSistema.ExecuteToDataTable(Consulta, "", 30, True, True, True)
+            Dim vdt As DataTable = CSistema.ExecuteToDataTable(Consulta, "", 30, True, True, True)
+            dt = vdt
 
-            If dt Is Nothing = True Then
+            If vdt Is Nothing = True Then
                 Exit Sub
             End If
 
-            CargarProductos(dt, ENUMTipo.Clasificacion3)
+            CargarProductos(vdt, ENUMTipo.Clasificacion3)
 
         Catch ex As Exception
 
@@ -514,10 +542,10 @@ Public Class ocxProductos
     Dim BMasVendido As Boolean = False
 
     Sub StartMasVendidos()
-        flpProductos.Controls.Clear()
-
         LiberarControles()
-        StopMasVendidos()
+
+        flpProductos.Controls.Clear()
+        StopTodos()
 
         BMasVendido = True
         PMasVendido = New Thread(AddressOf MasVendidos)
@@ -541,13 +569,14 @@ Public Class ocxProductos
 
             Dim Consulta As String = "Exec SpProductoListar @IDEntidad=" & vgIDEntidad & ", @IDDeposito=" & vgIDDeposito & ", @IDListaPrecio=" & IDListaPrecio & ", @Tipo='MAS VENDIDOS', @IDTransaccionCaja=" & IDTransaccionCaja & " "
 
-            dt = CSistema.ExecuteToDataTable(Consulta, "", 30, True, True, True)
+            Dim vdt As DataTable = CSistema.ExecuteToDataTable(Consulta, "", 30, True, True, True)
+            dt = vdt
 
-            If dt Is Nothing = True Then
+            If vdt Is Nothing = True Then
                 Exit Sub
             End If
 
-            CargarProductos(dt, ENUMTipo.MasVendidos)
+            CargarProductos(vdt, ENUMTipo.MasVendidos)
 
         Catch ex As Exception
 

@@ -305,6 +305,22 @@ Public Class VentaTests
         Assert.Equal({"GASEOSA COLA 500 ML x1 = 7000", "ARROZ 1 KG x1 = 9500"}, Lineas(frm))
     End Sub
 
+    'VEN-10 (listas pulsadas seguidas)
+    <Fact>
+    Public Sub ListasPulsadasSeguidasMuestranSoloLaUltima()
+        frm.OcxTicketProducto1.XtraTabControl1.SelectedTabPage = frm.OcxTicketProducto1.XtraTabControl1.TabPages(1)
+        Dim Mosaicos = frm.OcxTicketProducto1.OcxProductos1
+        Esperar(Function() Mosaicos.flpProductos.Controls.Count = 3)
+        Mosaicos.btnFavoritos.PerformClick()
+        Mosaicos.btnMasVendidos.PerformClick()
+        Mosaicos.btnFavoritos.PerformClick()
+        ' Las tres cargas leen su lista antes de que la ventana muestre un mosaico.
+        Threading.Thread.Sleep(1000)
+        Dim Hasta = Now.AddSeconds(2)
+        Esperar(Function() Now > Hasta)
+        Assert.Equal({"AGUA 500", "COLA 500", "GALLETITAS"}, Mosaicos.flpProductos.Controls.Cast(Of ocxProducto).Select(Function(c) c.lblDescripcion.Text))
+    End Sub
+
     'VEN-11
     <Fact>
     Public Sub DescuentoYComplementoDelMenuDeProductoCambianLaLinea()
