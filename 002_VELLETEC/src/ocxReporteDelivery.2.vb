@@ -208,12 +208,19 @@ Partial Public Class ocxReporteDelivery
 
         Listando = True
 
+        Try
+
         dgv.Columns.Clear()
+        dgv.GroupSummary.Clear()
 
         Dim SQL As String = "Select * From VTicketDelivery"
         Dim Where As String =
                           " Where IDEntidad=" & vgIDEntidad &
                           " And Anulado = 0 and Fecha Between '" & CSistema.FormatoFechaDesdeHastaBaseDatos(txtDesde.EditValue, True, False) & "' And '" & CSistema.FormatoFechaDesdeHastaBaseDatos(txtHasta.EditValue, False, True) & "' "
+
+        Dim ColumnasFiltro As String() = {}
+        AplicarFiltro(SQL, cbxSucursal, "IDSucursal", ColumnasFiltro, Where)
+        AplicarFiltro(SQL, cbxDelivery, "IDDelivery", ColumnasFiltro, Where)
 
         ' Tickets come in ticket-number order, and that order is kept inside each courier group.
         Dim Orden As String = " Order By Numero"
@@ -251,8 +258,9 @@ Partial Public Class ocxReporteDelivery
         dgv.Columns("Delivery").Group()
         dgv.ExpandAllGroups()
 
-
-        Listando = False
+        Finally
+            Listando = False
+        End Try
 
     End Sub
 
@@ -285,9 +293,12 @@ Partial Public Class ocxReporteDelivery
     Private Sub btnSemana_Click(sender As Object, e As EventArgs) Handles btnSemana.Click
 
         ' DayOfWeek is 0 for Sunday and 1 for Monday. From Tuesday to Saturday the range goes back
-        ' to Monday: Thursday (4) gives AddDays(-3). On Monday and Sunday it starts today.
+        ' to Monday: Thursday (4) gives AddDays(-3). Sunday goes back 6 days to Monday, and on
+        ' Monday it starts today.
         If Now.DayOfWeek > 1 Then
             txtDesde.EditValue = DateTime.Now.AddDays(-(Now.DayOfWeek - 1))
+        ElseIf Now.DayOfWeek = DayOfWeek.Sunday Then
+            txtDesde.EditValue = DateTime.Now.AddDays(-6)
         Else
             txtDesde.EditValue = DateTime.Now
         End If
@@ -298,9 +309,9 @@ Partial Public Class ocxReporteDelivery
 
     Private Sub btnMes_Click(sender As Object, e As EventArgs) Handles btnMes.Click
 
-        ' The string puts the day first, so it only reads as the first of the month under a
-        ' day/month date culture.
-        txtDesde.EditValue = CDate("01/" & Now.Month & "/" & Now.Year)
+        ' The date is built from its parts, so it is the first of the month under any date
+        ' culture.
+        txtDesde.EditValue = New Date(Now.Year, Now.Month, 1)
         txtHasta.EditValue = Now
         Listar()
 

@@ -216,6 +216,8 @@ Public Class ReporteTests
             ocx.btnActualizar.PerformClick()
             Assert.Contains(Enumerable.Range(0, ocx.dgv.RowCount), Function(i) CInt(ocx.dgv.GetRowCellValue(i, "IDTransaccion")) = 6)
             Assert.Equal(EnPeriodo("Select Sum(Total) From VTicketDelivery Where IDEntidad=1 And IDDelivery=1 And Anulado=0 And Fecha >= @D And Fecha < @H"), Suma(ocx.dgv, "Total"))
+            ocx.cbxSucursal.EditValue = 99
+            Assert.Equal(0, ocx.dgv.RowCount)
         Finally
             Ejecutar("Update Ticket Set IDDelivery=Null Where IDTransaccion=6")
         End Try
