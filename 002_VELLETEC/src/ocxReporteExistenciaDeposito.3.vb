@@ -192,6 +192,11 @@ Partial Public Class ocxReporteExistenciaDeposito
         'Consultar
         CSistema.SqlToDataGrid(dgv, SQL, "", 30, True)
 
+        If dgv.Columns.Count = 0 Then
+            Listando = False
+            Exit Sub
+        End If
+
         ' These column names must match the result set of SpViewExistenciaDeposito exactly. "Ult.
         ' Inventario (Dias)" is also matched in RowCellStyle for the day colouring.
         dgv.Columns("Grupo").Group()
@@ -221,6 +226,7 @@ Partial Public Class ocxReporteExistenciaDeposito
         dgv.Columns("Existencia").SummaryItem.DisplayFormat = "{0:N0}"
         dgv.Columns("Existencia").Summary.View.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Default
 
+        Me.dgv.GroupSummary.Clear()
         Me.dgv.GroupSummary.Add(item)
 
         dgv.BestFitColumns()

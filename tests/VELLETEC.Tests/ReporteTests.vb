@@ -113,6 +113,9 @@ Public Class ReporteTests
         ocx.btnActualizar.PerformClick()
         Dim Fila = BuscarFila(ocx.dgv, "IDProducto", 4)
         Assert.Equal(CDec(Valor("Select Sum(Entrada - Salida) From MovimientoExistencia Where IDEntidad=1 And IDProducto=4 And IDDeposito=1")), CDec(ocx.dgv.GetRowCellValue(Fila, "Existencia")))
+        ' Actualizado de nuevo, cada grupo cuenta sus productos una sola vez.
+        ocx.btnActualizar.PerformClick()
+        Assert.Equal(1, ocx.dgv.GroupSummary.Count)
     End Sub
 
     'REP-06
