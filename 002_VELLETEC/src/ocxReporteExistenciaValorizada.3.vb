@@ -267,6 +267,7 @@ Partial Public Class ocxReporteExistenciaValorizada
 
         ' Each summed column gets both a per-group sum and a footer sum. "{0:N0}" shows no
         ' decimals, so 1234.56 displays as "1,235" under an en-US culture.
+        dgv.GroupSummary.Clear()
         For i As Int32 = 0 To vReporte.ColumnasSuma.Count - 1
             dgv.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, vReporte.ColumnasSuma(i), dgv.Columns(vReporte.ColumnasSuma(i)), "{0:N0}")
             dgv.Columns(vReporte.ColumnasSuma(i)).SummaryItem().SummaryType = DevExpress.Data.SummaryItemType.Sum
@@ -331,10 +332,14 @@ Partial Public Class ocxReporteExistenciaValorizada
 
                         vret = "CostoPromedio"
 
-                    ' This maps to the average-cost total whichever valuation mode is active.
+                    ' This maps to the total of the active valuation mode.
                     Case "Total Valorizado"
 
-                        vret = "TotalValorizadoCostoPromedio"
+                        If chkValorizarAPrecio.Checked = False Then
+                            vret = "TotalValorizadoCostoPromedio"
+                        Else
+                            vret = "TotalValorizadoVenta"
+                        End If
 
                     Case Else
 

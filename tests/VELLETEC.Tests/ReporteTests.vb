@@ -104,6 +104,13 @@ Public Class ReporteTests
         ocx.btnActualizar.PerformClick()
         Assert.Equal(CDec(Valor("Select Sum(Existencia) From VExistenciaDeposito Where IDEntidad=1 And IDDeposito=1")), Suma(ocx.dgv, "Existencia"))
         Assert.Equal(CDec(Valor("Select Sum(TotalValorizadoCostoPromedio) From VExistenciaDeposito Where IDEntidad=1 And IDDeposito=1")), Suma(ocx.dgv, "TotalValorizadoCostoPromedio"))
+
+        ' Valorizado a precio, por clasificacion y ordenado por su total: cada grupo suma una vez cada columna.
+        ocx.chkValorizarAPrecio.Checked = True
+        ocx.rdbClasificacion1.Checked = True
+        ocx.cbxOrdenado.SelectedItem = "Total Valorizado"
+        Assert.Equal(CDec(Valor("Select Sum(TotalValorizadoVenta) From VExistenciaDeposito Where IDEntidad=1 And IDDeposito=1")), Suma(ocx.dgv, "TotalValorizadoVenta"))
+        Assert.Equal(2, ocx.dgv.GroupSummary.Count)
     End Sub
 
     'REP-05
