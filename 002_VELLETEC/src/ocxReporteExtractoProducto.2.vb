@@ -95,6 +95,8 @@ Partial Public Class ocxReporteExtractoProducto
 
         Listando = True
 
+        Try
+
         If OcxCodigoBarra1.Seleccionado = False Then
             MessageBox.Show("Seleccione correctamente un producto!", "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             ' Every exit must clear the flag, otherwise all later listings would be skipped.
@@ -183,7 +185,8 @@ Partial Public Class ocxReporteExtractoProducto
         dt.Rows.InsertAt(dr, 0)
 
         'Calcular Saldos
-        Dim Saldo As Decimal = CSistema.RetornarValorInteger(dr("Saldo").ToString)
+        Dim Saldo As Decimal = 0
+        Decimal.TryParse(dr("Saldo").ToString, Saldo)
 
         ' The loop includes the inserted first row, so the rows must be in date order for the
         ' balance to run correctly. Example: opening 10, Entrada 5 gives 15, then Salida 3 gives
@@ -233,7 +236,9 @@ Partial Public Class ocxReporteExtractoProducto
         ' The count includes the opening-balance row.
         lblRegistros.Text = "Registros: " & CSistema.FormatoNumero(dgv.RowCount.ToString, True, 2)
 
-        Listando = False
+        Finally
+            Listando = False
+        End Try
 
     End Sub
 
@@ -293,10 +298,12 @@ Partial Public Class ocxReporteExtractoProducto
     Private Sub btnSemana_Click(sender As System.Object, e As System.EventArgs) Handles btnSemana.Click
 
         ' DayOfWeek is 0 for Sunday and 1 for Monday. Example: Wednesday (3) goes back 2 days to
-        ' Monday. Sunday and Monday start from today.
+        ' Monday. Sunday goes back 6 days to Monday, and Monday starts from today.
         If Now.DayOfWeek > 1 Then
             'ingresar fecha de inicio de la semana(lunes)
             txtDesde.EditValue = DateTime.Now.AddDays(-(Now.DayOfWeek - 1))
+        ElseIf Now.DayOfWeek = DayOfWeek.Sunday Then
+            txtDesde.EditValue = DateTime.Now.AddDays(-6)
         Else
             txtDesde.EditValue = DateTime.Now
         End If
@@ -308,9 +315,9 @@ Partial Public Class ocxReporteExtractoProducto
     End Sub
 
     Private Sub btnMes_Click(sender As System.Object, e As System.EventArgs) Handles btnMes.Click
-        ' The string is read with the current culture's date order, so it gives the first of the
-        ' month only where the day comes first.
-        txtDesde.EditValue = CDate("01/" & Now.Month & "/" & Now.Year)
+        ' The date is built from its parts, so it is the first of the month under any culture's
+        ' date order.
+        txtDesde.EditValue = New Date(Now.Year, Now.Month, 1)
         txtHasta.EditValue = Now
 
         Listar()

@@ -150,6 +150,25 @@ Public Class ReporteTests
         Assert.Equal(EnPeriodo("Select Sum(Total)" & Base), Suma(ocx.dgv, "Total"))
     End Sub
 
+    'REP-02: el saldo anterior de un producto por kilo lleva sus decimales
+    <Fact>
+    Public Sub ExtractoDeUnProductoPorKiloArrastraSuSaldoAnterior()
+        Dim Comprobante = "PRUEBA " & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Ejecutar("Insert Into MovimientoExistencia(IDEntidad, IDDeposito, IDProducto, Fecha, Operacion, Comprobante, Entrada) Values(1, 1, 5, @F, 'COMPRA', @C, 2.5)",
+                 New SqlParameter("@F", Dia.AddDays(-1)), New SqlParameter("@C", Comprobante))
+        Try
+            Dim ocx = Abrir(Of ocxReporteExtractoProducto)()
+            Periodo(ocx.txtDesde, ocx.txtHasta)
+            ocx.OcxCodigoBarra1.txtCodigo.EditValue = "2000050"
+            ocx.OcxCodigoBarra1.Buscar()
+            ocx.btnActualizar.PerformClick()
+            Assert.Equal(2.5D, CDec(ocx.dgv.GetRowCellValue(0, "Saldo")))
+            Assert.Equal(CDec(Valor("Select Sum(Entrada - Salida) From MovimientoExistencia Where IDEntidad=1 And IDProducto=5")), CDec(ocx.dgv.GetRowCellValue(ocx.dgv.RowCount - 1, "Saldo")))
+        Finally
+            Ejecutar("Delete From MovimientoExistencia Where IDEntidad=1 And Comprobante=@C", New SqlParameter("@C", Comprobante))
+        End Try
+    End Sub
+
     'REP-08
     <Fact>
     Public Sub ListaDePreciosDeUnaLista()
