@@ -264,6 +264,8 @@ Public Class ReporteTests
         ocx.cbxUsuario.EditValue = Nothing
         ocx.cbxTerminal.EditValue = 1
         Assert.Equal(EnPeriodo("Select Count(*) From VFormaPagoReporte Where IDEntidad=1 And IDTerminal=1 And Fecha >= @D And Fecha < @H"), ocx.dgv.RowCount)
+        ' Listado de nuevo, cada grupo suma el Importe una sola vez.
+        Assert.Equal(1, ocx.dgv.GroupSummary.Count)
     End Sub
 
     'REP-14: la vista previa de frmReporte imprime la grilla del reporte elegido (aqui exportada a Excel)
