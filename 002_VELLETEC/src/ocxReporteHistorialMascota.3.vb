@@ -4,9 +4,9 @@ Partial Public Class ocxReporteHistorialMascota
     Inherits DevExpress.XtraEditors.XtraUserControl
 
     Private Sub btnMes_Click(sender As Object, e As EventArgs) Handles btnMes.Click
-        ' CDate parses with the current culture, so this yields the first of the month only under
-        ' a day-first date format.
-        Me.txtDesde.EditValue = CDate("01/" & Now.Month & "/" & Now.Year)
+        ' The date is built from its parts, so this yields the first of the month under
+        ' any date format.
+        Me.txtDesde.EditValue = New Date(Now.Year, Now.Month, 1)
         Me.txtHasta.EditValue = Now
         Listar()
     End Sub
