@@ -24,6 +24,7 @@ Partial Public Class ocxReporteLibroCompra
 
         'Limpiar el Grid
         dgv.Columns.Clear()
+        dgv.GroupSummary.Clear()
 
         'Variables
         Dim CReporte As New CReporte
@@ -155,9 +156,11 @@ Partial Public Class ocxReporteLibroCompra
     Private Sub btnSemana_Click(sender As System.Object, e As System.EventArgs) Handles btnSemana.Click
 
         ' Weeks start on Monday. DayOfWeek counts Sunday as 0, so on Sunday this test fails and
-        ' the range starts today. On Thursday (4) it goes back 3 days to Monday.
+        ' the ElseIf goes back 6 days to Monday. On Thursday (4) it goes back 3 days to Monday.
         If Now.DayOfWeek > DayOfWeek.Monday Then
             txtDesde.EditValue = Date.Now.AddDays(0 - (Now.DayOfWeek - 1))
+        ElseIf Now.DayOfWeek = DayOfWeek.Sunday Then
+            txtDesde.EditValue = Date.Now.AddDays(-6)
         Else
             txtDesde.EditValue = Date.Now
         End If
@@ -168,9 +171,8 @@ Partial Public Class ocxReporteLibroCompra
 
     Private Sub btnMes_Click(sender As System.Object, e As System.EventArgs) Handles btnMes.Click
 
-        ' The string is parsed with the current culture, so it gives the 1st of the month only
-        ' where the day comes first.
-        txtDesde.EditValue = CDate("01/" & Now.Month & "/" & Now.Year)
+        ' The date is built from its parts, so it is the 1st of the month under any culture.
+        txtDesde.EditValue = New Date(Now.Year, Now.Month, 1)
         txtHasta.EditValue = Now
         Listar()
 

@@ -431,6 +431,8 @@ Public Class ReporteTests
             ocx.chkSoloAnulados.EditValue = True
             ocx.btnActualizar.PerformClick()
             Assert.Equal(EnPeriodo(Base & "1"), ocx.dgv.RowCount)
+            ' Listado de nuevo, cada grupo suma una vez cada importe y el TOTAL.
+            Assert.Equal(6, ocx.dgv.GroupSummary.Count)
         Finally
             Ejecutar("Update Compra Set Eliminado=0 Where IDTransaccion=@C", New SqlParameter("@C", Compra))
         End Try
