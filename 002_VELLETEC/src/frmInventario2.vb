@@ -50,6 +50,7 @@ Public Class frmInventario2
 
         CSistema.DataGridColumnasNumericas(dgv, {"Exis. Ante.", "Conteo", "Ajuste", "Costo Uni", "Total"}, False, 2)
         CSistema.DataGridColumnasCentradas(dgv, {"Hora", "Numero", "CodigoBarra"})
+        dgv.GroupSummary.Clear()
         CSistema.DataGridColumnasSumatoria(dgv, {"Ajuste", "Total"})
 
         ' The query result must include a Grupo column, or grouping cannot be applied.

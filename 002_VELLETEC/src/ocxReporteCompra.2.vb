@@ -69,6 +69,7 @@ Partial Public Class ocxReporteCompra
 
         'Limpiar el Grid
         dgv.Columns.Clear()
+        dgv.GroupSummary.Clear()
 
         'Consulta
         Dim sql As String

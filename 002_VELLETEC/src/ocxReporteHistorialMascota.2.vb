@@ -85,6 +85,7 @@ Partial Public Class ocxReporteHistorialMascota
 
         ' The old columns are dropped so a new result shape does not mix with the previous one.
         dgv.Columns.Clear()
+        dgv.GroupSummary.Clear()
 
         Dim SQL As String = "Exec SpViewMascota"
 

@@ -17,6 +17,7 @@ Partial Public Class ocxReporteLibroVenta
 
         Listando = True
         dgv.Columns.Clear()
+        dgv.GroupSummary.Clear()
 
 
         Dim oReporte As New CReporte
@@ -142,9 +143,11 @@ Partial Public Class ocxReporteLibroVenta
     Private Sub btnSemana_Click(sender As System.Object, e As System.EventArgs) Handles btnSemana.Click
 
         ' DayOfWeek is 0 on Sunday and 1 on Monday; on a Thursday (4) this goes back 3 days to
-        ' Monday, while Sunday and Monday start today.
+        ' Monday, Sunday goes back 6 days to Monday, and Monday starts today.
         If Now.DayOfWeek > 1 Then
             txtDesde.EditValue = System.DateTime.Now.AddDays(0 - (Now.DayOfWeek - 1))
+        ElseIf Now.DayOfWeek = DayOfWeek.Sunday Then
+            txtDesde.EditValue = System.DateTime.Now.AddDays(-6)
         Else
             txtDesde.EditValue = System.DateTime.Now
         End If
@@ -158,9 +161,8 @@ Partial Public Class ocxReporteLibroVenta
 
     Private Sub btnMes_Click(sender As System.Object, e As System.EventArgs) Handles btnMes.Click
 
-        ' The string is read day first, so 1 March gives "01/3/" plus the year; a month-first
-        ' culture would read it another way.
-        txtDesde.EditValue = CDate("01/" & Now.Month & "/" & Now.Year)
+        ' The date is built from its parts, so it is the 1st of the month under any culture.
+        txtDesde.EditValue = New Date(Now.Year, Now.Month, 1)
 
         txtHasta.EditValue = Now
 

@@ -87,6 +87,7 @@ Partial Public Class ocxReportePersonal
         ' Columns from the previous report kind are removed first, because each kind returns a
         ' different set of columns.
         dgv.Columns.Clear()
+        dgv.GroupSummary.Clear()
 
         ' The chart rows are reset here, so moving to a kind without a chart hides the previous
         ' chart.

@@ -35,6 +35,7 @@ Partial Public Class ocxReporteResumenCaja
         ' when the call is made.
         Dim SQLCtrn As String = "Exec SpViewResumenCaja @IDEntidad=" & vgIDEntidad & ", @Año=" & Me.txtAño.EditValue & ", @Mes=" & Mes
 
+        Me.dgv.GroupSummary.Clear()
         CSistema.SqlToDataGrid(Me.dgv, SQLCtrn, "", 30, True)
         ' Runs only after the grid has been filled from the query.
         Chart()

@@ -94,6 +94,7 @@ Partial Public Class ocxReporteVentaUsuario
         ' Columns are cleared so those from a previous report type don't stay behind when the
         ' result shape changes.
         dgv.Columns.Clear()
+        dgv.GroupSummary.Clear()
         ' The chart is hidden up front so types without a chart don't show the last chart drawn.
         TableLayoutPanel1.RowStyles.Item(RowChart).Height = 0
         TableLayoutPanel1.RowStyles.Item(RowChartOption).Height = 0

@@ -108,6 +108,7 @@ Partial Public Class ocxReporteVentaVendedor
 
         'Limpiamos las columnas
         Me.dgv.Columns.Clear()
+        Me.dgv.GroupSummary.Clear()
 
         ' Hides the chart before querying, so a report type that doesn't chart never shows a stale
         ' chart.
