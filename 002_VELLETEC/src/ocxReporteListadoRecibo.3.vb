@@ -16,6 +16,7 @@ Partial Public Class ocxReporteListadoRecibo
         Listando = True
 
         dgv.Columns.Clear()
+        dgv.GroupSummary.Clear()
 
         Dim Totales As New CReporte
 
@@ -119,9 +120,11 @@ Partial Public Class ocxReporteListadoRecibo
 
     Private Sub btnSemana_Click(sender As Object, e As EventArgs) Handles btnSemana.Click
         ' DayOfWeek counts Sunday as 0 and Monday as 1. Thursday (4) goes back 3 days to Monday,
-        ' while Sunday and Monday start from today.
+        ' Sunday goes back 6 days to Monday, and Monday starts from today.
         If Now.DayOfWeek > 1 Then
             Me.txtDesde.EditValue = DateTime.Now.AddDays(0 - (Now.DayOfWeek - 1))
+        ElseIf Now.DayOfWeek = DayOfWeek.Sunday Then
+            Me.txtDesde.EditValue = DateTime.Now.AddDays(-6)
         Else
             Me.txtDesde.EditValue = DateTime.Now
         End If
@@ -131,9 +134,8 @@ Partial Public Class ocxReporteListadoRecibo
     End Sub
 
     Private Sub btnMes_Click(sender As Object, e As EventArgs) Handles btnMes.Click
-        ' CDate parses this text with the current culture's date order, so the day is assumed to
-        ' come first.
-        Me.txtDesde.EditValue = CDate("01/" & Now.Month & "/" & Now.Year)
+        ' The date is built from its parts, so the culture's date order does not matter.
+        Me.txtDesde.EditValue = New Date(Now.Year, Now.Month, 1)
         Me.txtHasta.EditValue = Now
         Listar()
     End Sub
