@@ -16,6 +16,7 @@ Partial Public Class ocxReporteMovimientoStock
 
         Listando = True
 
+        Try
         ' Columns are removed so the grid takes its columns from the new result set.
         dgv.Columns.Clear()
 
@@ -40,6 +41,8 @@ Partial Public Class ocxReporteMovimientoStock
         'Resumir
         CSistema.DataGridColumnasNumericas(dgv, {"Cantidad", "Costo Uni.", "SubTotal"}, False, 2)
         CSistema.DataGridColumnasIzquierda(dgv, {"ID"})
+        ' DataGridColumnasSumatoria adds group sums, so those of the previous listing go first.
+        dgv.GroupSummary.Clear()
         CSistema.DataGridColumnasSumatoria(dgv, {"SubTotal", "Cantidad"})
         ' Grouping, best fit and expanding run after formatting so they apply to the columns just
         ' loaded.
@@ -47,7 +50,9 @@ Partial Public Class ocxReporteMovimientoStock
         dgv.BestFitColumns()
         dgv.ExpandAllGroups()
 
-        Listando = False
+        Finally
+            Listando = False
+        End Try
 
     End Sub
 
@@ -71,9 +76,11 @@ Partial Public Class ocxReporteMovimientoStock
     Private Sub btnSemana_Click(sender As System.Object, e As System.EventArgs) Handles btnSemana.Click
 
         ' DayOfWeek counts Sunday as 0 and Monday as 1; Thursday (4) goes back 3 days to Monday.
-        ' On Sunday and Monday the range starts today.
+        ' Sunday goes back 6 days to Monday; on Monday the range starts today.
         If Now.DayOfWeek > 1 Then
             txtDesde.EditValue = DateTime.Now.AddDays(0 - (Now.DayOfWeek - 1))
+        ElseIf Now.DayOfWeek = DayOfWeek.Sunday Then
+            txtDesde.EditValue = DateTime.Now.AddDays(-6)
         Else
             txtDesde.EditValue = DateTime.Now
         End If
@@ -84,8 +91,8 @@ Partial Public Class ocxReporteMovimientoStock
     End Sub
 
     Private Sub btnMes_Click(sender As System.Object, e As System.EventArgs) Handles btnMes.Click
-        ' The text is built as day/month/year and CDate reads it with the current culture.
-        txtDesde.EditValue = CDate("01" & "/" & Now.Month & "/" & Now.Year)
+        ' The date is built from its year, month and day parts, whatever the current culture.
+        txtDesde.EditValue = New Date(Now.Year, Now.Month, 1)
         txtHasta.EditValue = Now
         Listar()
     End Sub

@@ -369,6 +369,8 @@ Public Class ReporteTests
         Periodo(ocx.txtDesde, ocx.txtHasta)
         ocx.btnActualizar.PerformClick()
         Assert.Equal(EnPeriodo("Select Count(*) From VDetalleMovimiento Where IDEntidad=1 And Fecha >= @D And Fecha < @H"), ocx.dgv.RowCount)
+        ocx.btnActualizar.PerformClick()
+        Assert.Equal(2, ocx.dgv.GroupSummary.Count)
     End Sub
 
     'REP-20
