@@ -26,11 +26,13 @@ Partial Public Class ocxReportePersonal
 
     Private Sub btnSemana_Click(sender As System.Object, e As System.EventArgs) Handles btnSemana.Click
         ' DayOfWeek counts Sunday as 0 and Monday as 1, so Tuesday through Saturday step back to
-        ' Monday; Sunday and Monday start at today. Thursday (4) goes back 3 days.
+        ' Monday, and Sunday steps back 6 days; Monday starts at today. Thursday (4) goes back 3 days.
         If Now.DayOfWeek > 1 Then
             ' AddDays keeps the current time of day, so the start date also carries the clock time
             ' of Now.
             txtDesde.EditValue = Date.Now.AddDays(-(Now.DayOfWeek - 1))
+        ElseIf Now.DayOfWeek = DayOfWeek.Sunday Then
+            txtDesde.EditValue = Date.Now.AddDays(-6)
         Else
             txtDesde.EditValue = Date.Now
         End If
@@ -38,9 +40,9 @@ Partial Public Class ocxReportePersonal
         Listar()
     End Sub
     Private Sub btnMes_Click(sender As System.Object, e As System.EventArgs) Handles btnMes.Click
-        ' CDate reads this string in the current culture, so it is the first of the month only
-        ' where the day comes before the month.
-        txtDesde.EditValue = CDate("01/" & Now.Month & "/" & Date.Now.Year)
+        ' The first day of the current month, built from its parts so the culture does not
+        ' change it.
+        txtDesde.EditValue = New Date(Date.Now.Year, Now.Month, 1)
         txtHasta.EditValue = Now
         Listar()
     End Sub
@@ -83,6 +85,9 @@ Partial Public Class ocxReportePersonal
             Case rdbPersonal.Checked
                 TipoReporte = ENUMTipoReporte.Personal
                 Listar()
+                cbxOrdenado.Visible = True
+                cbxOrdenadoTipo.Visible = True
+                lblOrdenado.Visible = True
         End Select
     End Sub
     ''' <summary>

@@ -348,6 +348,9 @@ Public Class ReporteTests
         Assert.Empty(Mensajes)
         Assert.Equal(EnPeriodo("Select Count(Distinct Personal, Cliente) From VDetalleTicket Where IDEntidad=1 And Anulado=0 And FechaEmision >= @D And FechaEmision < @H"), ocx.dgv.RowCount)
         Assert.Equal(EnPeriodo("Select Sum(TotalDiscriminado) From VDetalleTicket Where IDEntidad=1 And Anulado=0 And FechaEmision >= @D And FechaEmision < @H"), Suma(ocx.dgv, "TotalDiscriminado"))
+        ocx.rdbProductoPersonal.Checked = True
+        ocx.rdbPersonal.Checked = True
+        Assert.True(ocx.cbxOrdenado.Visible)
     End Sub
 
     'REP-18
