@@ -140,7 +140,12 @@ Partial Public Class ocxReporteProducto
         Dim SQL As String = "Exec SpViewReporteProducto @IDEntidad=" & vgIDEntidad & ", @IDProducto=" & IDProducto & ", @Reporte='TARJETA'"
         Dim dt As DataTable = CSistema.ExecuteToDataTable(SQL, "", 30, True, True, True)
 
-        ' With no card data, the cards keep their previous values.
+        ' With no card data, the cards show zero and no amount, not the previous product's figures.
+        tarStock.Valor = 0
+        tarStock.Porcentaje = ""
+        tarVenta.Valor = 0
+        tarVenta.Porcentaje = ""
+
         If dt Is Nothing Then
             Exit Sub
         End If

@@ -452,6 +452,10 @@ Public Class ReporteTests
         ocx.OcxCodigoBarra1.Buscar()
         Assert.Equal(CInt(Valor("Select Count(*) From VDetalleCompra Where IDEntidad=1 And IDProducto=4 And Eliminado=0")), ocx.dgvCompra.RowCount)
         Assert.Equal(CDec(Valor("Select Sum(Entrada - Salida) From MovimientoExistencia Where IDEntidad=1 And IDProducto=4")), ocx.tarStock.Valor)
+        ' Un producto sin datos de tarjeta no se queda con las cifras del anterior.
+        ocx.ListarTarjeta(CInt(Valor("Select Max(ID) + 1 From Producto Where IDEntidad=1")))
+        Assert.Equal(0D, ocx.tarVenta.Valor)
+        Assert.Equal("", ocx.tarStock.Porcentaje)
     End Sub
 
     'REP-25
