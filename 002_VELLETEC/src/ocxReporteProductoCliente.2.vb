@@ -244,6 +244,7 @@ Partial Public Class ocxReporteProductoCliente
         End If
 
         'Sumas
+        dgv.GroupSummary.Clear()
         For i = 0 To oReporte.ColumnasSuma.Count - 1
 
             ' Group and footer sums use "{0:N0}", so they show no decimals even though the cells

@@ -94,6 +94,9 @@ Public Class ReporteTests
         ocx.btnActualizar.PerformClick()
         Assert.Equal(EnPeriodo("Select Count(Distinct Cliente) From VDetalleVenta Where IDEntidad=1 And Anulado=0 And FechaEmision >= @D And FechaEmision < @H"), ocx.dgv.RowCount)
         Assert.Equal(EnPeriodo("Select Sum(Total) From VVenta Where IDEntidad=1 And Anulado=0 And FechaEmision >= @D And FechaEmision < @H"), Suma(ocx.dgv, "TotalBruto"))
+        ' Agrupado por vendedor: una suma por columna en cada grupo; al volver al resumen se puede ordenar.
+        ocx.rdbClienteVendedor.Checked = True
+        Assert.Equal(7, ocx.dgv.GroupSummary.Count)
     End Sub
 
     'REP-04
