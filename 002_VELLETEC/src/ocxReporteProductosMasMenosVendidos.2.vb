@@ -194,7 +194,11 @@ Partial Public Class ocxReporteProductosMasMenosVendidos
         ' Filtros
         where = " Where IDEntidad=" & vgIDEntidad & " And Fecha Between '" & Me.CSistema.FormatoFechaDesdeHastaBaseDatos(Me.txtDesde.EditValue, True, False) & "' And '" & Me.CSistema.FormatoFechaDesdeHastaBaseDatos(Me.txtHasta.EditValue, False, True) & "' "
 
-        ' Lists products whose ID appears in no ticket line for the entity within the date range.
+        If Me.cbxSucursal.EditValue IsNot Nothing Then where = where & " And IDSucursal=" & Me.cbxSucursal.EditValue
+        If Me.cbxDeposito.EditValue IsNot Nothing Then where = where & " And IDDeposito=" & Me.cbxDeposito.EditValue
+
+        ' Lists products whose ID appears in no ticket line for the entity within the date range
+        ' and the selected branch or warehouse.
         SQL = "Select CodigoBarra, 'Producto' = Descripcion from VProducto Where IDEntidad=" & vgIDEntidad & " And ID not in (Select IDProducto from VDetalleTicket " & where & ")"
         oRep.AgregarFiltros(Me.cbxSucursal, "IDSucursal")
         oRep.AgregarFiltros(Me.cbxDeposito, "IDDeposito")
@@ -232,9 +236,11 @@ Partial Public Class ocxReporteProductosMasMenosVendidos
 
     Private Sub btnSemana_Click(sender As System.Object, e As System.EventArgs) Handles btnSemana.Click
         ' DayOfWeek is 0 for Sunday and 1 for Monday. On Thursday (4) this goes back 3 days to
-        ' Monday; on Sunday or Monday the week starts today.
+        ' Monday, on Sunday 6 days; on Monday the week starts today.
         If Now.DayOfWeek > 1 Then
             Me.txtDesde.EditValue = DateTime.Now.AddDays(0 - (Now.DayOfWeek - 1))
+        ElseIf Now.DayOfWeek = DayOfWeek.Sunday Then
+            Me.txtDesde.EditValue = DateTime.Now.AddDays(-6)
         Else
             Me.txtDesde.EditValue = DateTime.Now
         End If
@@ -244,9 +250,8 @@ Partial Public Class ocxReporteProductosMasMenosVendidos
     End Sub
 
     Private Sub btnMes_Click(sender As System.Object, e As System.EventArgs) Handles btnMes.Click
-        ' CDate reads this string in the current culture, so the first of the month is only
-        ' produced when the day comes first.
-        Me.txtDesde.EditValue = CDate("01/" & Now.Month & "/" & Now.Year)
+        ' Built from its parts, so it is the first of the month whatever the current culture.
+        Me.txtDesde.EditValue = New Date(Now.Year, Now.Month, 1)
         Me.txtHasta.EditValue = Now
         Me.Listar()
     End Sub

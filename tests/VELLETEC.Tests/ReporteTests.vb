@@ -485,4 +485,19 @@ Public Class ReporteTests
         Assert.Equal(EnPeriodo("Select Sum(TotalDiscriminado) From VDetalleTicket Where IDEntidad=1 And Anulado=0 And Usuario='admin' And FechaEmision >= @D And FechaEmision < @H"), Admin.Sum(Function(i) CDec(ocx.dgv.GetRowCellValue(i, "TotalDiscriminado"))))
     End Sub
 
+    'REP-06: sin venta en un deposito donde no se vendio nada son todos los productos
+    <Fact>
+    Public Sub ProductosSinVentaDeUnDeposito()
+        Ejecutar("Insert Into Deposito(IDEntidad, ID, IDSucursal, Descripcion) Values(1, 9901, 1, 'DEPOSITO SIN VENTA')")
+        Try
+            Dim ocx = Abrir(Of ocxReporteProductosMasMenosVendidos)()
+            Periodo(ocx.txtDesde, ocx.txtHasta)
+            ocx.btnSinVenta.Checked = True
+            ocx.cbxDeposito.EditValue = 9901
+            Assert.Equal(CInt(Valor("Select Count(*) From VProducto Where IDEntidad=1")), ocx.dgv.RowCount)
+        Finally
+            Ejecutar("Delete From Deposito Where IDEntidad=1 And ID=9901")
+        End Try
+    End Sub
+
 End Class
