@@ -80,6 +80,8 @@ Partial Public Class ocxReporteReposicionSugerida
 
         Listando = True
 
+        Try
+
         ' The column set depends on the grouping chosen, so old columns are dropped before
         ' loading.
         dgv.Columns.Clear()
@@ -126,6 +128,8 @@ Partial Public Class ocxReporteReposicionSugerida
         CSistema.DataGridColumnasIzquierda(dgv, New String() {})
 
         'Sumarizar
+        ' DataGridColumnasSumatoria adds group sums, so those of the previous listing go first.
+        dgv.GroupSummary.Clear()
         CSistema.DataGridColumnasSumatoria(dgv, {"Total Costo"})
 
         'Columnas Agrupadas
@@ -135,9 +139,11 @@ Partial Public Class ocxReporteReposicionSugerida
         ' Groups are expanded so every suggested row shows without clicking.
         dgv.ExpandAllGroups()
 
-        ' Reached only when the load succeeds; if an earlier step throws, Listando stays True and
-        ' later calls to Listar exit at the guard.
+        Finally
+        ' Cleared whether or not the load succeeds, so later calls to Listar are not blocked at
+        ' the guard.
         Listando = False
+        End Try
 
     End Sub
 

@@ -420,6 +420,8 @@ Public Class ReporteTests
             Dim Vendido = CDec(Valor("Select Sum(Salida - Entrada) From MovimientoExistencia Where IDEntidad=1 And IDDeposito=1 And IDProducto=3 And Operacion='VENTA' And Fecha >= @D", New SqlParameter("@D", Today.AddMonths(-3))))
             Assert.Equal(Vendido, CDec(ocx.dgv.GetRowCellValue(Fila, "Venta")))
             Assert.Equal(Vendido - Math.Max(0, Existencia), CDec(ocx.dgv.GetRowCellValue(Fila, "Sugerido")))
+            ocx.btnActualizar.PerformClick()
+            Assert.Single(ocx.dgv.GroupSummary)
         Finally
             Ejecutar("Delete From MovimientoExistencia Where IDEntidad=1 And Comprobante=@C", New SqlParameter("@C", Comprobante))
         End Try
