@@ -57,6 +57,7 @@ Partial Public Class ocxReporteResumenCaja
         Dim diagram As XYDiagram = CType(ChartControl1.Diagram, XYDiagram)
         diagram.AxisY.Label.NumericOptions.Format = NumericFormat.Number
 
+        RemoveHandler ChartControl1.CustomDrawSeriesPoint, New CustomDrawSeriesPointEventHandler(AddressOf OnCustomDrawSeriesPoint)
         AddHandler ChartControl1.CustomDrawSeriesPoint, New CustomDrawSeriesPointEventHandler(AddressOf OnCustomDrawSeriesPoint)
 
         CType(ChartControl1.Diagram, XYDiagram).AxisX.Title.Text = "Día"
