@@ -67,6 +67,8 @@ Partial Public Class ocxReporteCompra
         'Variables
         Listando = True
 
+        Try
+
         'Limpiar el Grid
         dgv.Columns.Clear()
         dgv.GroupSummary.Clear()
@@ -107,7 +109,9 @@ Partial Public Class ocxReporteCompra
         dgv.BestFitColumns()
         dgv.ExpandAllGroups()
 
-        Listando = False
+        Finally
+            Listando = False
+        End Try
 
     End Sub
 

@@ -91,6 +91,8 @@ Partial Public Class ocxReporteCompraVenta
 
         Listando = True
 
+        Try
+
         ' If neither radio is checked, @Tipo is sent as an empty string.
         Dim Tipo As String = ""
 
@@ -153,7 +155,9 @@ Partial Public Class ocxReporteCompraVenta
         ' The line chart is drawn after every listing, for both report types.
         ChartDetallado()
 
-        Listando = False
+        Finally
+            Listando = False
+        End Try
 
     End Sub
 

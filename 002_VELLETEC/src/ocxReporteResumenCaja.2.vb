@@ -31,6 +31,8 @@ Partial Public Class ocxReporteResumenCaja
         Listando = True
         MesListado = Mes
 
+        Try
+
         ' The year comes straight from the spin editor, so the query uses whatever value it holds
         ' when the call is made.
         Dim SQLCtrn As String = "Exec SpViewResumenCaja @IDEntidad=" & vgIDEntidad & ", @Año=" & Me.txtAño.EditValue & ", @Mes=" & Mes
@@ -51,8 +53,11 @@ Partial Public Class ocxReporteResumenCaja
         ' Expands the groups so each branch's daily rows show without a click.
         dgv.ExpandAllGroups()
 
-        ' Cleared only after formatting and grouping, so no reload can start partway through.
-        Listando = False
+        Finally
+            ' Cleared only after formatting and grouping, so no reload can start partway through,
+            ' and also when a step throws, so a failed load does not block the next.
+            Listando = False
+        End Try
 
     End Sub
 

@@ -15,6 +15,8 @@ Partial Public Class ocxReporteTicketDetallado
 
         Listando = True
 
+        Try
+
         'Basicos
         Dim Sql, Where, OrderBy As String
 
@@ -43,6 +45,8 @@ Partial Public Class ocxReporteTicketDetallado
         'Formato
         CSistema.DataGridColumnasNumericas(dgv, {"Cantidad", "PrecioUnitario", "Total"}, False, 2)
         CSistema.DataGridColumnasIzquierda(dgv, {"ID"})
+        ' DataGridColumnasSumatoria adds group sums, so those of the previous listing go first.
+        dgv.GroupSummary.Clear()
         CSistema.DataGridColumnasSumatoria(dgv, {"Total"})
 
         ' This must follow SqlToDataGrid, because the columns were cleared at the start and the
@@ -51,7 +55,9 @@ Partial Public Class ocxReporteTicketDetallado
         dgv.BestFitColumns()
         dgv.ExpandAllGroups()
 
-        Listando = False
+        Finally
+            Listando = False
+        End Try
 
     End Sub
 
@@ -76,9 +82,11 @@ Partial Public Class ocxReporteTicketDetallado
 
     Private Sub btnSemana_Click(sender As System.Object, e As System.EventArgs) Handles btnSemana.Click
         ' DayOfWeek counts Sunday as 0 and Monday as 1, so the week starts on Monday. For example,
-        ' on a Thursday (4) this steps back 3 days. On Sunday and Monday it starts today.
+        ' on a Thursday (4) this steps back 3 days, on Sunday 6 days. On Monday it starts today.
         If Now.DayOfWeek > 1 Then
             txtDesde.EditValue = DateTime.Now.AddDays(-(Now.DayOfWeek - 1))
+        ElseIf Now.DayOfWeek = DayOfWeek.Sunday Then
+            txtDesde.EditValue = DateTime.Now.AddDays(-6)
         Else
             txtDesde.EditValue = DateTime.Now
         End If
@@ -87,8 +95,8 @@ Partial Public Class ocxReporteTicketDetallado
     End Sub
 
     Private Sub btnMes_Click(sender As System.Object, e As System.EventArgs) Handles btnMes.Click
-        ' The text is day/month/year, so CDate reads it correctly only under a day-first culture.
-        txtDesde.EditValue = CDate("01/" & Now.Month & "/" & Now.Year)
+        ' Built from its parts, so it is the first of the month under any culture.
+        txtDesde.EditValue = New Date(Now.Year, Now.Month, 1)
         txtHasta.EditValue = Now
         Listar()
     End Sub

@@ -308,6 +308,7 @@ Public Class ReporteTests
         Const Base = " From VDetalleTicket Where IDEntidad=1 And IDCliente=3 And Fecha >= @D And Fecha < @H"
         Assert.Equal(EnPeriodo("Select Count(*)" & Base), ocx.dgv.RowCount)
         Assert.Equal(EnPeriodo("Select Sum(Case When Anulado=1 Then 0 Else Total End)" & Base), Suma(ocx.dgv, "Total"))
+        Assert.Single(ocx.dgv.GroupSummary)
     End Sub
 
     'REP-16
@@ -500,6 +501,17 @@ Public Class ReporteTests
         Finally
             Ejecutar("Delete From Deposito Where IDEntidad=1 And ID=9901")
         End Try
+    End Sub
+
+    'REP-15: tras un listado que falla (sin fecha desde) el reporte lista de nuevo
+    <Fact>
+    Public Sub TicketDetalladoListaDeNuevoTrasUnFallo()
+        Dim ocx = Abrir(Of ocxReporteTicketDetallado)()
+        ocx.txtDesde.EditValue = Nothing
+        Record.Exception(Sub() ocx.btnActualizar.PerformClick())
+        Periodo(ocx.txtDesde, ocx.txtHasta)
+        ocx.cbxCliente.EditValue = 3
+        Assert.Equal(EnPeriodo("Select Count(*) From VDetalleTicket Where IDEntidad=1 And IDCliente=3 And Fecha >= @D And Fecha < @H"), ocx.dgv.RowCount)
     End Sub
 
 End Class
