@@ -163,6 +163,7 @@ Partial Public Class ocxReporteVentaProducto
 
         ' Each summed column gets a per-group sum and a footer sum. Both use N0, so totals show no
         ' decimals even when quantities have them.
+        dgv.GroupSummary.Clear()
         For i As Integer = 0 To CReporte.ColumnasSuma.Count - 1
             dgv.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, CReporte.ColumnasSuma(i), dgv.Columns(CReporte.ColumnasSuma(i)), "{0:N0}")
             dgv.Columns(CReporte.ColumnasSuma(i)).SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
@@ -322,6 +323,8 @@ Partial Public Class ocxReporteVentaProducto
         'Primer dia de lunes de la semana
         If Now.DayOfWeek > 1 Then
             txtDesde.EditValue = DateTime.Now.AddDays(0 - (Now.DayOfWeek - 1))
+        ElseIf Now.DayOfWeek = DayOfWeek.Sunday Then
+            txtDesde.EditValue = DateTime.Now.AddDays(-6)
         Else
             txtDesde.EditValue = DateTime.Now
         End If
@@ -335,9 +338,8 @@ Partial Public Class ocxReporteVentaProducto
 
     Private Sub btnMes_Click(sender As Object, e As EventArgs) Handles btnMes.Click
 
-        ' CDate parses the text with the current culture. It yields the first of the month only
-        ' where the day comes first in dates.
-        txtDesde.EditValue = CDate("01/" & Now.Month & "/" & DateTime.Now.Year)
+        ' Built from its parts, so it is the first of the month whatever the current culture.
+        txtDesde.EditValue = New Date(DateTime.Now.Year, Now.Month, 1)
 
         'Hoy
         txtHasta.EditValue = Now
@@ -362,7 +364,7 @@ Partial Public Class ocxReporteVentaProducto
         cbxSucursal.EditValue = Nothing
     End Sub
 
-    Private Sub cbxSucursal_EditValueChanged(sender As Object, e As EventArgs) Handles cbxSucursal.EditValueChanged, cbxDeposito.EditValueChanged, cbxClasificacion1.EditValueChanged, cbxClasificacion2.EditValueChanged
+    Private Sub cbxSucursal_EditValueChanged(sender As Object, e As EventArgs) Handles cbxSucursal.EditValueChanged, cbxDeposito.EditValueChanged, cbxClasificacion1.EditValueChanged, cbxClasificacion2.EditValueChanged, cbxClasificacion3.EditValueChanged
         Call Listar()
     End Sub
 

@@ -514,4 +514,20 @@ Public Class ReporteTests
         Assert.Equal(EnPeriodo("Select Count(*) From VDetalleTicket Where IDEntidad=1 And IDCliente=3 And Fecha >= @D And Fecha < @H"), ocx.dgv.RowCount)
     End Sub
 
+    'REP-01: la tercera clasificacion lista de nuevo como las otras
+    <Fact>
+    Public Sub VentasPorProductoDeUnaTerceraClasificacion()
+        Ejecutar("Insert Into SubLinea(IDEntidad, ID, Descripcion) Values(1, 9901, 'SUBLINEA PRUEBA')")
+        Try
+            Dim ocx = Abrir(Of ocxReporteVentaProducto)()
+            Periodo(ocx.txtDesde, ocx.txtHasta)
+            ocx.rdbProducto.Checked = True
+            Assert.True(ocx.dgv.RowCount > 0)
+            ocx.cbxClasificacion3.EditValue = 9901
+            Assert.Equal(0, ocx.dgv.RowCount)
+        Finally
+            Ejecutar("Delete From SubLinea Where IDEntidad=1 And ID=9901")
+        End Try
+    End Sub
+
 End Class
