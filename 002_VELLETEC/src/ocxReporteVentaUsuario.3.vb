@@ -23,12 +23,12 @@ Partial Public Class ocxReporteVentaUsuario
 
     Private Sub btnSemana_Click(sender As Object, e As EventArgs) Handles btnSemana.Click
         ' DayOfWeek counts Sunday as 0 and Monday as 1, so Sunday and Monday both fall to the Else
-        ' branch and the range starts today. From Thursday (4), AddDays(-3) lands on Monday. The
+        ' branch, which steps back to Monday. From Thursday (4), AddDays(-3) lands on Monday. The
         ' time of day from Now is kept in the start date.
         If Now.DayOfWeek > CInt(DayOfWeek.Monday) Then
             txtDesde.EditValue = Date.Now.AddDays(0 - (Now.DayOfWeek - 1))
         Else
-            txtDesde.EditValue = Date.Now
+            txtDesde.EditValue = Date.Now.AddDays(0 - ((CInt(Now.DayOfWeek) + 6) Mod 7))
         End If
         txtHasta.EditValue = Now
         Listar()
@@ -36,9 +36,8 @@ Partial Public Class ocxReporteVentaUsuario
 
     Private Sub btnMes_Click(sender As Object, e As EventArgs) Handles btnMes.Click
 
-        ' CDate parses with the current culture, so this string gives the first of the month only
-        ' when the culture reads day before month.
-        txtDesde.EditValue = CDate("01/" & Now.Month & "/" & Now.Year)
+        ' Built from its parts, so it is the first of the month whatever the current culture.
+        txtDesde.EditValue = New Date(Now.Year, Now.Month, 1)
         txtHasta.EditValue = Now
         Listar()
     End Sub
@@ -91,7 +90,9 @@ Partial Public Class ocxReporteVentaUsuario
         ElseIf rdbUsuario.Checked = True Then
             TipoReporte = ENUMTipoReporte.Usuario
             Listar()
-
+            cbxOrdenado.Visible = True
+            cbxOrdenadoTipo.Visible = True
+            lblOrdenado.Visible = True
         End If
     End Sub
 

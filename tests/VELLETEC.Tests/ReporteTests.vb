@@ -486,6 +486,9 @@ Public Class ReporteTests
         ' Lo que vendio cada usuario son las lineas de sus tickets (no solo las facturadas).
         Dim Admin = Enumerable.Range(0, ocx.dgv.RowCount).Where(Function(i) ocx.dgv.GetRowCellValue(i, "Grupo1") = "admin")
         Assert.Equal(EnPeriodo("Select Sum(TotalDiscriminado) From VDetalleTicket Where IDEntidad=1 And Anulado=0 And Usuario='admin' And FechaEmision >= @D And FechaEmision < @H"), Admin.Sum(Function(i) CDec(ocx.dgv.GetRowCellValue(i, "TotalDiscriminado"))))
+        ocx.rdbProductoUsuario.Checked = True
+        ocx.rdbUsuario.Checked = True
+        Assert.True(ocx.cbxOrdenado.Visible)
     End Sub
 
     'REP-06: sin venta en un deposito donde no se vendio nada son todos los productos
