@@ -356,7 +356,7 @@ Partial Public Class CSistema
     Function PrimerDiaMes() As DateTime
         'fechas predeterminadas
         Try
-            PrimerDiaMes = CDate("01/" & Now.Month & "/" & Now.Year)
+            PrimerDiaMes = New Date(Now.Year, Now.Month, 1)
         Catch ex As Exception
             PrimerDiaMes = Now
         End Try
@@ -390,10 +390,12 @@ Partial Public Class CSistema
         'fechas predeterminadas
         PrimerDiaSemana = Now
         Try
-            ' Moves back to Monday: Thursday (4) steps back 3 days. Sunday and Monday return the
+            ' Moves back to Monday: Thursday (4) steps back 3 days, Sunday 6 days. Monday returns the
             ' current moment.
             If Now.DayOfWeek > 1 Then
                 PrimerDiaSemana = System.DateTime.Now.AddDays(0 - (Now.DayOfWeek - 1))
+            ElseIf Now.DayOfWeek = DayOfWeek.Sunday Then
+                PrimerDiaSemana = System.DateTime.Now.AddDays(-6)
             Else
                 PrimerDiaSemana = System.DateTime.Now
             End If

@@ -12,10 +12,12 @@ Partial Public Class ocxReporteCompra
     End Sub
 
     Private Sub btnSemana_Click(sender As System.Object, e As System.EventArgs) Handles btnSemana.Click
-        ' Sunday is 0 and Monday 1: on Thursday (4) the start moves back 3 days to Monday; on
-        ' Sunday and Monday it stays at today.
+        ' Sunday is 0 and Monday 1: on Thursday (4) the start moves back 3 days to Monday, on
+        ' Sunday 6 days; on Monday it stays at today.
         If Now.DayOfWeek > 1 Then
             txtDesde.EditValue = DateTime.Now.AddDays(+0 - (Now.DayOfWeek - 1))
+        ElseIf Now.DayOfWeek = DayOfWeek.Sunday Then
+            txtDesde.EditValue = DateTime.Now.AddDays(-6)
         Else
             txtDesde.EditValue = DateTime.Now
         End If
@@ -24,8 +26,8 @@ Partial Public Class ocxReporteCompra
     End Sub
 
     Private Sub btnMes_Click(sender As System.Object, e As System.EventArgs) Handles btnMes.Click
-        ' CDate reads this text in the current culture's date order, which must put the day first.
-        txtDesde.EditValue = CDate("01/" & Now.Month & "/" & Now.Year)
+        ' Built from its parts, so it is the first of the month whatever the culture's date order.
+        txtDesde.EditValue = New Date(Now.Year, Now.Month, 1)
         txtHasta.EditValue = Now
         Listar()
     End Sub

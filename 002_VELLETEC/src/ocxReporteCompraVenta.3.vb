@@ -3,9 +3,11 @@ Partial Public Class ocxReporteCompraVenta
 
     Private Sub btnSemanaVentas_Click(sender As System.Object, e As System.EventArgs) Handles btnSemanaVentas.Click
         ' DayOfWeek counts Sunday as 0, so Tuesday to Saturday go back to Monday, e.g. Thursday
-        ' (4) goes back 3 days; Sunday and Monday start today.
+        ' (4) goes back 3 days and Sunday 6 days; Monday starts today.
         If Now.DayOfWeek > 1 Then
             Me.txtDesdeVentas.EditValue = DateTime.Now.AddDays(0 - (Now.DayOfWeek - 1))
+        ElseIf Now.DayOfWeek = DayOfWeek.Sunday Then
+            Me.txtDesdeVentas.EditValue = DateTime.Now.AddDays(-6)
         Else
             Me.txtDesdeVentas.EditValue = DateTime.Now
         End If
@@ -13,9 +15,8 @@ Partial Public Class ocxReporteCompraVenta
     End Sub
 
     Private Sub btnEsteMesVentas_Click(sender As System.Object, e As System.EventArgs) Handles btnEsteMesVentas.Click
-        ' CDate reads this text in the current culture, so it gives the 1st only where dates read
-        ' day first.
-        Me.txtDesdeVentas.EditValue = CDate("01/" & Now.Month & "/" & Now.Year)
+        ' Built from its parts, so it gives the 1st whatever the current culture.
+        Me.txtDesdeVentas.EditValue = New Date(Now.Year, Now.Month, 1)
         Me.txtHastaVentas.EditValue = Now
     End Sub
 

@@ -283,9 +283,11 @@ Partial Public Class ocxReporteListadoClienteSaldo
 
     Private Sub btnSemana_Click(sender As Object, e As EventArgs) Handles btnSemana.Click
         ' DayOfWeek is 0 on Sunday and 1 on Monday. From Tuesday on, the range goes back to
-        ' Monday; on Thursday (4) that is 3 days. On Sunday and Monday the range starts today.
+        ' Monday; on Thursday (4) that is 3 days, on Sunday 6 days. On Monday the range starts today.
         If Now.DayOfWeek > 1 Then
             txtDesde.EditValue = DateTime.Now.AddDays(0 - (Now.DayOfWeek - 1))
+        ElseIf Now.DayOfWeek = DayOfWeek.Sunday Then
+            txtDesde.EditValue = DateTime.Now.AddDays(-6)
         Else
             txtDesde.EditValue = DateTime.Now
         End If
@@ -295,9 +297,8 @@ Partial Public Class ocxReporteListadoClienteSaldo
     End Sub
 
     Private Sub btnMes_Click(sender As Object, e As EventArgs) Handles btnMes.Click
-        ' For March this builds "01/3/" plus the year, which relies on the current culture reading
-        ' the day first.
-        txtDesde.EditValue = CDate("01/" & Now.Month & "/" & DateTime.Now.Year)
+        ' Built from its parts, so it is the first of the month whatever the current culture.
+        txtDesde.EditValue = New Date(DateTime.Now.Year, Now.Month, 1)
         txtHasta.EditValue = Now
 
         Listar()

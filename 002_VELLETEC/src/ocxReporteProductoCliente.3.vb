@@ -138,9 +138,12 @@ Partial Public Class ocxReporteProductoCliente
 
     Private Sub btnSemana_Click(sender As Object, e As EventArgs) Handles btnSemana.Click
         ' DayOfWeek counts Sunday as 0 and Monday as 1. From Tuesday to Saturday this goes back to
-        ' Monday, so Thursday (4) goes back 3 days. On Sunday and Monday the range starts today.
+        ' Monday, so Thursday (4) goes back 3 days; Sunday goes back 6 days. On Monday the range
+        ' starts today.
         If Now.DayOfWeek > 1 Then
             txtDesde.EditValue = DateTime.Now.AddDays(0 - (Now.DayOfWeek - 1))
+        ElseIf Now.DayOfWeek = DayOfWeek.Sunday Then
+            txtDesde.EditValue = DateTime.Now.AddDays(-6)
         Else
             txtDesde.EditValue = DateTime.Now
         End If
@@ -150,9 +153,8 @@ Partial Public Class ocxReporteProductoCliente
     End Sub
 
     Private Sub btnMes_Click(sender As Object, e As EventArgs) Handles btnMes.Click
-        ' The string is parsed with the current culture. It gives the first of the month only
-        ' where dates are read day first.
-        txtDesde.EditValue = CDate("01/" & Now.Month & "/" & Now.Year)
+        ' Built from its parts, so it is the first of the month whatever the current culture.
+        txtDesde.EditValue = New Date(Now.Year, Now.Month, 1)
         txtHasta.EditValue = Now
         Listar()
     End Sub
@@ -230,6 +232,11 @@ Partial Public Class ocxReporteProductoCliente
             TipoReporte = ENUMTipoReporte.ListaPrecio
             Listar()
         End If
+
+        ' The single-level reports follow the user's sort, so its controls show again.
+        cbxOrdenado.Visible = True
+        cbxOrdenadoTipo.Visible = True
+        lblOrdenado.Visible = True
 
     End Sub
 

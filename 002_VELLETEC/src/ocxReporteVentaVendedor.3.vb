@@ -15,10 +15,12 @@ Partial Public Class ocxReporteVentaVendedor
     End Sub
 
     Private Sub btnSemana_Click(sender As Object, e As EventArgs) Handles btnSemana.Click
-        ' DayOfWeek counts Sunday as 0 and Monday as 1, so on Sunday and on Monday the range
-        ' starts today. On Wednesday (3) it steps back 3 - 1 = 2 days to Monday.
+        ' DayOfWeek counts Sunday as 0 and Monday as 1, so on Monday the range starts today
+        ' and on Sunday it steps back 6 days. On Wednesday (3) it steps back 3 - 1 = 2 days to Monday.
         If (Now.DayOfWeek > 1) Then
             txtDesde.EditValue = Date.Now.AddDays(0 - (Now.DayOfWeek - DayOfWeek.Monday))
+        ElseIf (Now.DayOfWeek = DayOfWeek.Sunday) Then
+            txtDesde.EditValue = Date.Now.AddDays(-6)
         Else
             txtDesde.EditValue = Date.Now
         End If
@@ -28,9 +30,8 @@ Partial Public Class ocxReporteVentaVendedor
     End Sub
 
     Private Sub btnMes_Click(sender As Object, e As EventArgs) Handles btnMes.Click
-        ' The string puts the day first, so it gives the first of the month only under a day-first
-        ' date culture.
-        txtDesde.EditValue = CDate("01/" & Now.Month & "/" & Date.Now.Year)
+        ' The first day of the current month, independent of the date culture.
+        txtDesde.EditValue = New Date(Date.Now.Year, Now.Month, 1)
         txtHasta.EditValue = Now()
         Listar()
     End Sub
@@ -82,6 +83,9 @@ Partial Public Class ocxReporteVentaVendedor
         ElseIf rdbVendedor.Checked = True Then
             TipoReporte = ENUMTipoReporte.Vendedor
             Listar()
+            cbxOrdenado.Visible = True
+            cbxOrdenadoTipo.Visible = True
+            lblOrdenado.Visible = True
         End If
 
     End Sub

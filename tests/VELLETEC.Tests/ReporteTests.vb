@@ -97,6 +97,8 @@ Public Class ReporteTests
         ' Agrupado por vendedor: una suma por columna en cada grupo; al volver al resumen se puede ordenar.
         ocx.rdbClienteVendedor.Checked = True
         Assert.Equal(7, ocx.dgv.GroupSummary.Count)
+        ocx.rdbClienteResumen.Checked = True
+        Assert.True(ocx.cbxOrdenado.Visible)
     End Sub
 
     'REP-04
@@ -189,6 +191,9 @@ Public Class ReporteTests
         Periodo(ocx.txtDesde, ocx.txtHasta)
         ocx.btnActualizar.PerformClick()
         Assert.Equal(EnPeriodo("Select Sum(TotalDiscriminado) From VDetalleVenta Where IDEntidad=1 And Anulado=0 And FechaEmision >= @D And FechaEmision < @H"), Suma(ocx.dgv, "TotalDiscriminado"))
+        ocx.rdbProductoVendedor.Checked = True
+        ocx.rdbVendedor.Checked = True
+        Assert.True(ocx.cbxOrdenado.Visible)
     End Sub
 
     'REP-10
