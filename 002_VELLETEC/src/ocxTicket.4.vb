@@ -146,6 +146,9 @@ Partial Public Class ocxTicket
         lblMesa.Text = "---"
         ' Only the first table row is shown. With no row, lblMesa keeps "---" and stays neutral.
         dt = CSistema.ExecuteToDataTable("Select Top(1) * From VTicketMesa Where IDEntidad=" & vgIDEntidad & " And IDTransaccion=" & IDTransaccion)
+        If dt Is Nothing Then
+            Exit Sub
+        End If
 
         If dt.Rows.Count = 0 Then
             Exit Sub
