@@ -107,7 +107,9 @@ Partial Public Class ocxTicket
 
         TicketIDVendedor = frmVen.IDVendedor
         TicketVendedor = CStr(frmVen.Vendedor("Nombres"))
-        TicketVendedorNroDocumento = frmVen.Vendedor("Nombres")
+        TicketVendedorNroDocumento = frmVen.Vendedor("NroDocumento")
+        ' That setter also writes lblVendedor, which shows the name as CargarOperacion loads it.
+        lblVendedor.Text = TicketVendedor
 
         RaiseEvent TicketVendedorSeleccionado(TicketIDVendedor, TicketVendedor, TicketVendedorNroDocumentoValue)
 

@@ -222,6 +222,8 @@ Public Class VentaTests
         frm.OcxTicket1.btnVendedor.PerformClick()
         Assert.Equal("CARLOS GOMEZ", Valor("Select Vendedor From VTicket Where IDEntidad=1 And IDTransaccion=" & IDTicket(frm)))
         Assert.Equal(1, frm.OcxTicketFunciones1.IDVendedor)
+        Assert.Equal("3456789", frm.OcxTicket1.TicketVendedorNroDocumento)
+        Assert.Equal("CARLOS GOMEZ", frm.OcxTicket1.lblVendedor.Text)
         AlAbrir("frmFormaPago", Sub(f) DirectCast(f, frmFormaPago).btnCobrar.PerformClick())
         frm.OcxTicketFunciones1.btnCobrar.PerformClick()
         Assert.Equal(1, CInt(Valor("Select IDVendedor From VTicket Where IDEntidad=1 And IDTransaccion=" & IDTicket(frm))))
