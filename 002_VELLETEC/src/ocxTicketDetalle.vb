@@ -549,6 +549,12 @@ Public Class ocxTicketDetalle
             Next
         End If
 
+        ' With no lines or with grouping off the loop above does not mark a return: a return with
+        ' no observation gets it here, one given by the caller (frmDevolucion) is kept.
+        If vCantidad < 0 And vObservacion = "" Then
+            vObservacion = "Devolucion"
+        End If
+
         If CantidadDetalleItem > 0 And Agrupar = False Then
             If dgvDetalle.RowCount >= CantidadDetalleItem Then
                 MessageBox.Show("Se ha exedido la cantidad de Items por Ticket", "Atencion!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -675,12 +681,12 @@ Public Class ocxTicketDetalle
     Private Sub ButtonEdit1_Leave(sender As System.Object, e As System.EventArgs) Handles ButtonEdit1.Leave
 
         If ButtonEdit1.EditValue <> ButtonEdit1.OldEditValue Then
-            If ButtonEdit1.EditValue.ToString.Length > 0 Then
+            If ButtonEdit1.EditValue IsNot Nothing OrElse ButtonEdit1.OldEditValue IsNot Nothing Then
                 Dim Sql As String = "Exec SpTicket "
                 CSistema.ConcatenarParametro(Sql, "@IDEntidad", vgIDEntidad, False)
                 CSistema.ConcatenarParametro(Sql, "@IDTransaccion", IDTransaccionTicket, False)
                 CSistema.ConcatenarParametro(Sql, "@IDTransaccionCaja", IDTransaccionCaja, False)
-                CSistema.ConcatenarParametro(Sql, "@Observacion", ButtonEdit1.EditValue, False)
+                CSistema.ConcatenarParametro(Sql, "@Observacion", Convert.ToString(ButtonEdit1.EditValue), False)
                 CSistema.ConcatenarParametro(Sql, "@Operacion", "OBSERVACION", False)
                 CSistema.ConcatenarParametro(Sql, "@IDUsuario", vgIDUsuario, False)
                 CSistema.ConcatenarParametro(Sql, "@IDSucursal", vgIDSucursal, False)

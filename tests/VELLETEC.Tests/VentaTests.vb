@@ -586,4 +586,32 @@ Public Class VentaTests
         End Try
     End Sub
 
+    'VEN-09: una cantidad negativa es una devolucion, tambien como primera linea del ticket
+    <Fact>
+    Public Sub CantidadNegativaEnUnTicketVacioQuedaComoDevolucion()
+        frm.OcxTicketProducto1.txtBusqueda.EditValue = "ARROZ"
+        AlAbrir("frmTicketProductoCantidad", Sub(f)
+                                                      DirectCast(f, frmTicketProductoCantidad).txtCantidad.Value = -1
+                                                      DirectCast(f, frmTicketProductoCantidad).Aceptar()
+                                                  End Sub)
+        frm.OcxTicketProducto1.btnCantidad.PerformClick()
+        Assert.Equal({"ARROZ 1 KG x-1 = -9500 Devolucion"}, Lineas(frm))
+    End Sub
+
+    'VEN-13: la observacion del ticket se guarda al salir del campo, tambien cuando se borra
+    <Fact>
+    Public Sub ObservacionDelTicketBorradaSeGuarda()
+        Dim Campo = frm.OcxTicketDetalle1.ButtonEdit1
+        Dim Salir = Sub()
+                        Campo.Focus()
+                        frm.OcxTicketDetalle1.GridControl1.Focus()
+                    End Sub
+        Campo.Text = "PARA LLEVAR"
+        Salir()
+        Assert.Equal("PARA LLEVAR", Valor("Select Observacion From Ticket Where IDTransaccion=" & IDTicket(frm)))
+        Campo.Text = ""
+        Salir()
+        Assert.Equal("", Valor("Select Observacion From Ticket Where IDTransaccion=" & IDTicket(frm)))
+    End Sub
+
 End Class
