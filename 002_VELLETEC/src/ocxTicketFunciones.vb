@@ -343,6 +343,7 @@ Public Class ocxTicketFunciones
             ' With BloquearTicketImpreso on, the printed products are marked so the ticket
             ' reflects what has already been printed.
             If CBool(vgConfiguracionesTPV("BloquearTicketImpreso")) Then
+                ImpresionTicket.IDTransaccion = Me.IDTransaccion
                 ImpresionTicket.ActualizarProductosImpresos()
             End If
 
