@@ -82,7 +82,7 @@ Public Class CArchivoInicio
         Dim i As Integer = GetPrivateProfileSection(sSection, sBuffer, sBuffer.Length, sFileName)
 
         If i > 0 Then
-            sBuffer = sBuffer.Substring(0, i - 2).TrimEnd()
+            sBuffer = sBuffer.Substring(0, i - 1).TrimEnd()
             ' Splitting on both null and '=' gives a flat array that alternates key and value. A
             ' value that itself contains '=' splits further and shifts every later pair.
             arResult = sBuffer.Split(New [Char]() {ControlChars.NullChar, "="c})
@@ -102,7 +102,7 @@ Public Class CArchivoInicio
 
         If i > 0 Then
             ' Trim buffer
-            sBuffer = sBuffer.Substring(0, i - 2).TrimEnd()
+            sBuffer = sBuffer.Substring(0, i - 1).TrimEnd()
             ' Split on null 
             arResult = sBuffer.Split(New [Char]() {ControlChars.NullChar})
         End If
