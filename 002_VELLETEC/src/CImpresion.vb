@@ -66,8 +66,8 @@ Partial Public Class CImpresion
             ' Read again on every call, so a change in the settings file applies to the next
             ' print.
             MVariablesGlobales.vgImpresoraTicketFormato = CArchivoInicio.IniGet(VGArchivoINI, "IMPRESORAS", "TICKET FORMATO", "1")
-            PrintTicketVenta.PrinterSettings.DefaultPageSettings.Margins.Left = 0
-            PrintTicketVenta.PrinterSettings.DefaultPageSettings.Margins.Top = 0
+            PrintTicketVenta.DefaultPageSettings.Margins.Left = 0
+            PrintTicketVenta.DefaultPageSettings.Margins.Top = 0
             PrintTicketVenta.PrinterSettings.PrinterName = vgImpresoraTicket
 
             Dim cont As Integer = CSistema.ExecuteScalar("Select Count(*) From VDetalleTicket Where IDEntidad=" & vgIDEntidad & " And IDTransaccion=" & IDTransaccion, "", 10, True, True)
@@ -126,8 +126,8 @@ Partial Public Class CImpresion
         Try
 
             MVariablesGlobales.vgImpresoraTicketFormato = CArchivoInicio.IniGet(VGArchivoINI, "IMPRESORAS", "TICKET FORMATO", "1")
-            PrintTicketVentaTimbrado.PrinterSettings.DefaultPageSettings.Margins.Left = 0
-            PrintTicketVentaTimbrado.PrinterSettings.DefaultPageSettings.Margins.Top = 0
+            PrintTicketVentaTimbrado.DefaultPageSettings.Margins.Left = 0
+            PrintTicketVentaTimbrado.DefaultPageSettings.Margins.Top = 0
             PrintTicketVentaTimbrado.PrinterSettings.PrinterName = vgImpresoraTicket
 
             Dim cont As Integer = CSistema.ExecuteScalar("Select Count(*) From VDetalleTicket Where IDEntidad=" & vgIDEntidad & " And IDTransaccion=" & IDTransaccion, "", 10, True, True)
@@ -179,8 +179,8 @@ Partial Public Class CImpresion
 
         Try
             MVariablesGlobales.vgImpresoraTicketFormato = CArchivoInicio.IniGet(VGArchivoINI, "IMPRESORAS", "TICKET FORMATO", "1")
-            PrintMovimientoStock.PrinterSettings.DefaultPageSettings.Margins.Left = 0
-            PrintMovimientoStock.PrinterSettings.DefaultPageSettings.Margins.Top = 0
+            PrintMovimientoStock.DefaultPageSettings.Margins.Left = 0
+            PrintMovimientoStock.DefaultPageSettings.Margins.Top = 0
             PrintMovimientoStock.PrinterSettings.PrinterName = vgImpresoraTicket
             ' Prints with the document's current page settings; no paper sizing or dialog here.
             PrintMovimientoStock.Print()
@@ -201,8 +201,8 @@ Partial Public Class CImpresion
 
         Try
             MVariablesGlobales.vgImpresoraTicketFormato = CArchivoInicio.IniGet(VGArchivoINI, "IMPRESORAS", "TICKET FORMATO", "1")
-            PrintCaja.PrinterSettings.DefaultPageSettings.Margins.Left = 0
-            PrintCaja.PrinterSettings.DefaultPageSettings.Margins.Top = 0
+            PrintCaja.DefaultPageSettings.Margins.Left = 0
+            PrintCaja.DefaultPageSettings.Margins.Top = 0
             PrintCaja.PrinterSettings.PrinterName = vgImpresoraTicket
             PrintCaja.Print()
         Catch ex As Exception
@@ -225,8 +225,8 @@ Partial Public Class CImpresion
 
         Try
             MVariablesGlobales.vgImpresoraTicketFormato = CArchivoInicio.IniGet(VGArchivoINI, "IMPRESORAS", "TICKET FORMATO", "1")
-            PrintComanda.PrinterSettings.DefaultPageSettings.Margins.Left = 0
-            PrintComanda.PrinterSettings.DefaultPageSettings.Margins.Top = 0
+            PrintComanda.DefaultPageSettings.Margins.Left = 0
+            PrintComanda.DefaultPageSettings.Margins.Top = 0
 
             ' With the key absent, the default "True" sends kitchen and bar orders to the ticket
             ' printer.
@@ -286,8 +286,8 @@ Partial Public Class CImpresion
             _PageSettings.Landscape = False
 
             printDocumentCompraSugerida.DefaultPageSettings.PaperSize = _PageSettings.PaperSize
-            printDocumentCompraSugerida.PrinterSettings.DefaultPageSettings.Margins.Left = 0
-            printDocumentCompraSugerida.PrinterSettings.DefaultPageSettings.Margins.Top = 0
+            printDocumentCompraSugerida.DefaultPageSettings.Margins.Left = 0
+            printDocumentCompraSugerida.DefaultPageSettings.Margins.Top = 0
             printDocumentCompraSugerida.DefaultPageSettings.Margins = _PageSettings.Margins
 
             printDocumentCompraSugerida.Print()

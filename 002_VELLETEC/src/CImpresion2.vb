@@ -78,8 +78,8 @@ Partial Public Class CImpresion2
             vgImpresoraTicketFormato = CArchivoInicio.IniGet(VGArchivoINI, "IMPRESORAS", "TICKET FORMATO", "1")
 
             'Establecer impresora
-            PrintTicketVenta.PrinterSettings.DefaultPageSettings.Margins.Left = 0
-            PrintTicketVenta.PrinterSettings.DefaultPageSettings.Margins.Top = 0
+            PrintTicketVenta.DefaultPageSettings.Margins.Left = 0
+            PrintTicketVenta.DefaultPageSettings.Margins.Top = 0
             ' vgImpresoraTicket is filled by SeleccionarImpresora, which must run first.
             PrintTicketVenta.PrinterSettings.PrinterName = vgImpresoraTicket
 
@@ -128,8 +128,8 @@ Partial Public Class CImpresion2
             vgImpresoraTicketFormato = CArchivoInicio.IniGet(VGArchivoINI, "IMPRESORAS", "TICKET FORMATO", "1")
 
             'Establecer impresora
-            PrintTicketVentaTimbrado.PrinterSettings.DefaultPageSettings.Margins.Left = 0
-            PrintTicketVentaTimbrado.PrinterSettings.DefaultPageSettings.Margins.Top = 0
+            PrintTicketVentaTimbrado.DefaultPageSettings.Margins.Left = 0
+            PrintTicketVentaTimbrado.DefaultPageSettings.Margins.Top = 0
             PrintTicketVentaTimbrado.PrinterSettings.PrinterName = vgImpresoraTicket
 
             'Determinar el tamaño x segun los items
@@ -172,8 +172,8 @@ Partial Public Class CImpresion2
             vgImpresoraTicketFormato = CArchivoInicio.IniGet(VGArchivoINI, "IMPRESORAS", "TICKET FORMATO", "1")
 
             'Establecer impresora
-            PrintMovimientoStock.PrinterSettings.DefaultPageSettings.Margins.Left = 0
-            PrintMovimientoStock.PrinterSettings.DefaultPageSettings.Margins.Top = 0
+            PrintMovimientoStock.DefaultPageSettings.Margins.Left = 0
+            PrintMovimientoStock.DefaultPageSettings.Margins.Top = 0
             ' No paper size is set for stock movements, so the printer's default page is used.
             PrintMovimientoStock.PrinterSettings.PrinterName = vgImpresoraTicket
 
@@ -198,8 +198,8 @@ Partial Public Class CImpresion2
             vgImpresoraTicketFormato = CArchivoInicio.IniGet(VGArchivoINI, "IMPRESORAS", "TICKET FORMATO", "1")
 
             'Establecer impresora
-            PrintCaja.PrinterSettings.DefaultPageSettings.Margins.Left = 0
-            PrintCaja.PrinterSettings.DefaultPageSettings.Margins.Top = 0
+            PrintCaja.DefaultPageSettings.Margins.Left = 0
+            PrintCaja.DefaultPageSettings.Margins.Top = 0
             ' Cash reports also print on the printer's default page size.
             PrintCaja.PrinterSettings.PrinterName = vgImpresoraTicket
 
@@ -224,8 +224,8 @@ Partial Public Class CImpresion2
             vgImpresoraTicketFormato = CArchivoInicio.IniGet(VGArchivoINI, "IMPRESORAS", "TICKET FORMATO", "1")
 
             'Establecer impresora
-            PrintComanda.PrinterSettings.DefaultPageSettings.Margins.Left = 0
-            PrintComanda.PrinterSettings.DefaultPageSettings.Margins.Top = 0
+            PrintComanda.DefaultPageSettings.Margins.Left = 0
+            PrintComanda.DefaultPageSettings.Margins.Top = 0
 
             ' Unless this key is set otherwise, the kitchen order prints on the ticket printer.
             ' Otherwise the COMANDA key is used, and it is empty if missing.

@@ -35,8 +35,8 @@ Partial Public Class CImpresionTicket
             ' Format 1 (POS58) keeps the printer's own paper size. Only the other formats get a
             ' length computed from the row count.
             If vgImpresoraTicketFormato <> 1 Then
-                PrintTicketVenta.PrinterSettings.DefaultPageSettings.Margins.Left = 0
-                PrintTicketVenta.PrinterSettings.DefaultPageSettings.Margins.Top = 0
+                PrintTicketVenta.DefaultPageSettings.Margins.Left = 0
+                PrintTicketVenta.DefaultPageSettings.Margins.Top = 0
                 PrintTicketVenta.PrinterSettings.PrinterName = vgImpresoraTicket
 
                 'ARMAR PRINTDOCUMENT EN CASO DE SER EL TICKET CON FORMATO
@@ -67,8 +67,8 @@ Partial Public Class CImpresionTicket
 
             Else
 
-                PrintTicketVenta.PrinterSettings.DefaultPageSettings.Margins.Left = 0
-                PrintTicketVenta.PrinterSettings.DefaultPageSettings.Margins.Top = 0
+                PrintTicketVenta.DefaultPageSettings.Margins.Left = 0
+                PrintTicketVenta.DefaultPageSettings.Margins.Top = 0
                 PrintTicketVenta.PrinterSettings.PrinterName = vgImpresoraTicket
 
             End If
@@ -101,8 +101,8 @@ Partial Public Class CImpresionTicket
 
             vgImpresoraTicketFormato = Me.CArchivoInicio.IniGet(VGArchivoINI, "IMPRESORAS", "TICKET FORMATO", "2")
 
-            PrintTicketVentaTimbrado.PrinterSettings.DefaultPageSettings.Margins.Left = 0
-            PrintTicketVentaTimbrado.PrinterSettings.DefaultPageSettings.Margins.Top = 0
+            PrintTicketVentaTimbrado.DefaultPageSettings.Margins.Left = 0
+            PrintTicketVentaTimbrado.DefaultPageSettings.Margins.Top = 0
             PrintTicketVentaTimbrado.PrinterSettings.PrinterName = vgImpresoraTicket
 
             ' Unlike the sale ticket, there is no exit on zero rows here. An empty transaction
@@ -142,8 +142,8 @@ Partial Public Class CImpresionTicket
 
         Try
             vgImpresoraTicketFormato = Me.CArchivoInicio.IniGet(VGArchivoINI, "IMPRESORAS", "TICKET FORMATO", "2")
-            PrintCaja.PrinterSettings.DefaultPageSettings.Margins.Left = 0
-            PrintCaja.PrinterSettings.DefaultPageSettings.Margins.Top = 0
+            PrintCaja.DefaultPageSettings.Margins.Left = 0
+            PrintCaja.DefaultPageSettings.Margins.Top = 0
             PrintCaja.PrinterSettings.PrinterName = vgImpresoraTicket
             PrintCaja.Print()
         Catch ex As Exception
@@ -160,8 +160,8 @@ Partial Public Class CImpresionTicket
 
         Try
             vgImpresoraTicketFormato = Me.CArchivoInicio.IniGet(VGArchivoINI, "IMPRESORAS", "TICKET FORMATO", "2")
-            PrintMovimientoStock.PrinterSettings.DefaultPageSettings.Margins.Left = 0
-            PrintMovimientoStock.PrinterSettings.DefaultPageSettings.Margins.Top = 0
+            PrintMovimientoStock.DefaultPageSettings.Margins.Left = 0
+            PrintMovimientoStock.DefaultPageSettings.Margins.Top = 0
             PrintMovimientoStock.PrinterSettings.PrinterName = vgImpresoraTicket
             PrintMovimientoStock.Print()
         Catch ex As Exception
@@ -179,8 +179,8 @@ Partial Public Class CImpresionTicket
         Try
 
             vgImpresoraTicketFormato = Me.CArchivoInicio.IniGet(VGArchivoINI, "IMPRESORAS", "TICKET FORMATO", "2")
-            PrintComanda.PrinterSettings.DefaultPageSettings.Margins.Left = 0
-            PrintComanda.PrinterSettings.DefaultPageSettings.Margins.Top = 0
+            PrintComanda.DefaultPageSettings.Margins.Left = 0
+            PrintComanda.DefaultPageSettings.Margins.Top = 0
 
             vgUtilizarMismaImpresoraParaComanda = CBool(Me.CArchivoInicio.IniGet(VGArchivoINI, "IMPRESORAS", "MISMA IMPRESORA COMANDA", "True"))
             vgUtilizarMismaImpresoraParaBar = CBool(Me.CArchivoInicio.IniGet(VGArchivoINI, "IMPRESORAS", "MISMA IMPRESORA BAR", "True"))
@@ -279,8 +279,8 @@ Partial Public Class CImpresionTicket
             printpagesetting.Landscape = False
 
             Me.PrintDocumentCompraSugerida.DefaultPageSettings.PaperSize = printpagesetting.PaperSize
-            Me.PrintDocumentCompraSugerida.PrinterSettings.DefaultPageSettings.Margins.Left = 0
-            Me.PrintDocumentCompraSugerida.PrinterSettings.DefaultPageSettings.Margins.Top = 0
+            Me.PrintDocumentCompraSugerida.DefaultPageSettings.Margins.Left = 0
+            Me.PrintDocumentCompraSugerida.DefaultPageSettings.Margins.Top = 0
 
             Me.PrintDocumentCompraSugerida.DefaultPageSettings.Margins = printpagesetting.Margins
             'impresion del ticket

@@ -21,8 +21,8 @@ Public Class CImpresion
     ''' </summary>
     Sub ImprimirTicketVenta()
         Try
-            PrintTicketVenta.PrinterSettings.DefaultPageSettings.Margins.Left = 0
-            PrintTicketVenta.PrinterSettings.DefaultPageSettings.Margins.Top = 0
+            PrintTicketVenta.DefaultPageSettings.Margins.Left = 0
+            PrintTicketVenta.DefaultPageSettings.Margins.Top = 0
             PrintTicketVenta.PrinterSettings.PrinterName = vgImpresoraTicket
             PrintTicketVenta.Print()
         Catch ex As Exception
@@ -45,6 +45,8 @@ Public Class CImpresion
         Dim estilo As System.Drawing.FontStyle = vEstilo
         Dim TLetra As New System.Drawing.Font(fuente.Name, Convert.ToSingle(vTamaño), estilo)
         e.Graphics.DrawString(Valor, TLetra, Brushes.Black, X, Interlineado * Linea)
+        TLetra.Dispose()
+        fuente.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -64,6 +66,9 @@ Public Class CImpresion
         Dim Sf As New System.Drawing.StringFormat()
         Sf.Alignment = StringAlignment.Far
         e.Graphics.DrawString(Valor, TLetra, Brushes.Black, X, Interlineado * Linea, Sf)
+        Sf.Dispose()
+        TLetra.Dispose()
+        fuente.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -88,6 +93,9 @@ Public Class CImpresion
         End If
 
         e.Graphics.DrawString(Valor, TLetra, Brushes.Black, 90, Interlineado * Linea, Sf)
+        Sf.Dispose()
+        TLetra.Dispose()
+        fuente.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -109,6 +117,8 @@ Public Class CImpresion
         Dim estilo As System.Drawing.FontStyle = vEstilo
         Dim TLetra As New System.Drawing.Font(fuente.Name, Convert.ToSingle(vTamaño), estilo)
         e.Graphics.DrawString(Valor, TLetra, Brushes.Black, X, Interlineado * Linea)
+        TLetra.Dispose()
+        fuente.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -124,6 +134,9 @@ Public Class CImpresion
         Dim Sf As New System.Drawing.StringFormat()
         Sf.Alignment = StringAlignment.Far
         e.Graphics.DrawString(Valor, TLetra, Brushes.Black, X, Interlineado * Linea, Sf)
+        Sf.Dispose()
+        TLetra.Dispose()
+        fuente.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
@@ -149,6 +162,9 @@ Public Class CImpresion
         End If
 
         e.Graphics.DrawString(Valor, TLetra, Brushes.Black, 115, Interlineado * Linea, Sf)
+        Sf.Dispose()
+        TLetra.Dispose()
+        fuente.Dispose()
 
         If NuevaLinea = True Then
             Linea = Linea + 1
