@@ -12,22 +12,13 @@ Partial Public Class ocxReporteCompra
     End Sub
 
     Private Sub btnSemana_Click(sender As System.Object, e As System.EventArgs) Handles btnSemana.Click
-        ' Sunday is 0 and Monday 1: on Thursday (4) the start moves back 3 days to Monday, on
-        ' Sunday 6 days; on Monday it stays at today.
-        If Now.DayOfWeek > 1 Then
-            txtDesde.EditValue = DateTime.Now.AddDays(+0 - (Now.DayOfWeek - 1))
-        ElseIf Now.DayOfWeek = DayOfWeek.Sunday Then
-            txtDesde.EditValue = DateTime.Now.AddDays(-6)
-        Else
-            txtDesde.EditValue = DateTime.Now
-        End If
+        txtDesde.EditValue = CSistema.PrimerDiaSemana
         txtHasta.EditValue = Now
         Listar()
     End Sub
 
     Private Sub btnMes_Click(sender As System.Object, e As System.EventArgs) Handles btnMes.Click
-        ' Built from its parts, so it is the first of the month whatever the culture's date order.
-        txtDesde.EditValue = New Date(Now.Year, Now.Month, 1)
+        txtDesde.EditValue = CSistema.PrimerDiaMes
         txtHasta.EditValue = Now
         Listar()
     End Sub

@@ -320,23 +320,14 @@ Partial Public Class ocxReporteCompraVenta
 
     Private Sub btnSemana_Click(sender As System.Object, e As System.EventArgs) Handles btnSemanaCompras.Click
 
-        ' DayOfWeek counts Sunday as 0 and Monday as 1, so Tuesday to Saturday go back to Monday.
-        ' On Thursday (4) that is 3 days back, on Sunday 6 days. On Monday the range starts today.
-        If Now.DayOfWeek > 1 Then
-            txtDesdeCompras.EditValue = DateTime.Now.AddDays(0 - ((Now.DayOfWeek) - 1))
-        ElseIf Now.DayOfWeek = DayOfWeek.Sunday Then
-            txtDesdeCompras.EditValue = DateTime.Now.AddDays(-6)
-        Else
-            txtDesdeCompras.EditValue = DateTime.Now
-        End If
+        txtDesdeCompras.EditValue = CSistema.PrimerDiaSemana
         txtHastaCompras.EditValue = Now()
 
     End Sub
 
     Private Sub btnMes_Click(sender As System.Object, e As System.EventArgs) Handles btnMesCompras.Click
 
-        ' Built from its parts, so it is the first of the month whatever the culture's date order.
-        txtDesdeCompras.EditValue = New Date(DateTime.Now.Year, Now.Month, 1)
+        txtDesdeCompras.EditValue = CSistema.PrimerDiaMes
         txtHastaCompras.EditValue = Now()
 
     End Sub

@@ -2,21 +2,12 @@ Partial Public Class ocxReporteCompraVenta
     Inherits DevExpress.XtraEditors.XtraUserControl
 
     Private Sub btnSemanaVentas_Click(sender As System.Object, e As System.EventArgs) Handles btnSemanaVentas.Click
-        ' DayOfWeek counts Sunday as 0, so Tuesday to Saturday go back to Monday, e.g. Thursday
-        ' (4) goes back 3 days and Sunday 6 days; Monday starts today.
-        If Now.DayOfWeek > 1 Then
-            Me.txtDesdeVentas.EditValue = DateTime.Now.AddDays(0 - (Now.DayOfWeek - 1))
-        ElseIf Now.DayOfWeek = DayOfWeek.Sunday Then
-            Me.txtDesdeVentas.EditValue = DateTime.Now.AddDays(-6)
-        Else
-            Me.txtDesdeVentas.EditValue = DateTime.Now
-        End If
+        Me.txtDesdeVentas.EditValue = CSistema.PrimerDiaSemana
         Me.txtHastaVentas.EditValue = Now
     End Sub
 
     Private Sub btnEsteMesVentas_Click(sender As System.Object, e As System.EventArgs) Handles btnEsteMesVentas.Click
-        ' Built from its parts, so it gives the 1st whatever the current culture.
-        Me.txtDesdeVentas.EditValue = New Date(Now.Year, Now.Month, 1)
+        Me.txtDesdeVentas.EditValue = CSistema.PrimerDiaMes
         Me.txtHastaVentas.EditValue = Now
     End Sub
 

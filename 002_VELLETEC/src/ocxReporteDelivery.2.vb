@@ -292,16 +292,7 @@ Partial Public Class ocxReporteDelivery
 
     Private Sub btnSemana_Click(sender As Object, e As EventArgs) Handles btnSemana.Click
 
-        ' DayOfWeek is 0 for Sunday and 1 for Monday. From Tuesday to Saturday the range goes back
-        ' to Monday: Thursday (4) gives AddDays(-3). Sunday goes back 6 days to Monday, and on
-        ' Monday it starts today.
-        If Now.DayOfWeek > 1 Then
-            txtDesde.EditValue = DateTime.Now.AddDays(-(Now.DayOfWeek - 1))
-        ElseIf Now.DayOfWeek = DayOfWeek.Sunday Then
-            txtDesde.EditValue = DateTime.Now.AddDays(-6)
-        Else
-            txtDesde.EditValue = DateTime.Now
-        End If
+        txtDesde.EditValue = CSistema.PrimerDiaSemana
         txtHasta.EditValue = Now
         Listar()
 
@@ -309,9 +300,7 @@ Partial Public Class ocxReporteDelivery
 
     Private Sub btnMes_Click(sender As Object, e As EventArgs) Handles btnMes.Click
 
-        ' The date is built from its parts, so it is the first of the month under any date
-        ' culture.
-        txtDesde.EditValue = New Date(Now.Year, Now.Month, 1)
+        txtDesde.EditValue = CSistema.PrimerDiaMes
         txtHasta.EditValue = Now
         Listar()
 

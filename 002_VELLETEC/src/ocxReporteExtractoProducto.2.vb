@@ -297,16 +297,7 @@ Partial Public Class ocxReporteExtractoProducto
 
     Private Sub btnSemana_Click(sender As System.Object, e As System.EventArgs) Handles btnSemana.Click
 
-        ' DayOfWeek is 0 for Sunday and 1 for Monday. Example: Wednesday (3) goes back 2 days to
-        ' Monday. Sunday goes back 6 days to Monday, and Monday starts from today.
-        If Now.DayOfWeek > 1 Then
-            'ingresar fecha de inicio de la semana(lunes)
-            txtDesde.EditValue = DateTime.Now.AddDays(-(Now.DayOfWeek - 1))
-        ElseIf Now.DayOfWeek = DayOfWeek.Sunday Then
-            txtDesde.EditValue = DateTime.Now.AddDays(-6)
-        Else
-            txtDesde.EditValue = DateTime.Now
-        End If
+        txtDesde.EditValue = CSistema.PrimerDiaSemana
 
         txtHasta.EditValue = Now
 
@@ -315,9 +306,7 @@ Partial Public Class ocxReporteExtractoProducto
     End Sub
 
     Private Sub btnMes_Click(sender As System.Object, e As System.EventArgs) Handles btnMes.Click
-        ' The date is built from its parts, so it is the first of the month under any culture's
-        ' date order.
-        txtDesde.EditValue = New Date(Now.Year, Now.Month, 1)
+        txtDesde.EditValue = CSistema.PrimerDiaMes
         txtHasta.EditValue = Now
 
         Listar()

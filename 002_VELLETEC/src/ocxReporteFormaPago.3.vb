@@ -89,23 +89,14 @@ Partial Public Class ocxReporteFormaPago
 
     Private Sub btnSemana_Click(sender As Object, e As EventArgs) Handles btnSemana.Click
 
-        ' DayOfWeek counts Sunday as 0 and Monday as 1, so the week starts on Monday. Thursday (4)
-        ' goes back 3 days to Monday. Sunday (0) goes back 6 days to Monday; on Monday the range
-        ' is just today.
-        If Now.DayOfWeek > 1 Then
-            txtDesde.EditValue = Date.Now.AddDays(0 - (Now.DayOfWeek - 1))
-        ElseIf Now.DayOfWeek = 0 Then
-            txtDesde.EditValue = Date.Now.AddDays(-6)
-        Else
-            txtDesde.EditValue = Date.Now
-        End If
+        txtDesde.EditValue = CSistema.PrimerDiaSemana
 
         txtHasta.EditValue = Now()
         Listar()
     End Sub
 
     Private Sub btnMes_Click(sender As Object, e As EventArgs) Handles btnMes.Click
-        txtDesde.EditValue = New Date(Now.Year, Now.Month, 1)
+        txtDesde.EditValue = CSistema.PrimerDiaMes
         txtHasta.EditValue = Now()
         Listar()
     End Sub

@@ -148,15 +148,7 @@ Partial Public Class ocxReporteHistorialMascota
 
     Private Sub btnSemana_Click(sender As System.Object, e As System.EventArgs) Handles btnSemana.Click
 
-        ' DayOfWeek runs from Sunday = 0 to Saturday = 6. Tuesday to Saturday step back to Monday:
-        ' on Thursday (4) that is 3 days back, on Sunday 6 days. Monday starts the range today.
-        If Now.DayOfWeek > 1 Then
-            Me.txtDesde.EditValue = Date.Now.AddDays(0 - (Now.DayOfWeek - 1))
-        ElseIf Now.DayOfWeek = DayOfWeek.Sunday Then
-            Me.txtDesde.EditValue = Date.Now.AddDays(-6)
-        Else
-            Me.txtDesde.EditValue = Date.Now
-        End If
+        Me.txtDesde.EditValue = CSistema.PrimerDiaSemana
 
         txtHasta.EditValue = Now
 

@@ -4,9 +4,7 @@ Partial Public Class ocxReporteHistorialMascota
     Inherits DevExpress.XtraEditors.XtraUserControl
 
     Private Sub btnMes_Click(sender As Object, e As EventArgs) Handles btnMes.Click
-        ' The date is built from its parts, so this yields the first of the month under
-        ' any date format.
-        Me.txtDesde.EditValue = New Date(Now.Year, Now.Month, 1)
+        Me.txtDesde.EditValue = CSistema.PrimerDiaMes
         Me.txtHasta.EditValue = Now
         Listar()
     End Sub

@@ -155,15 +155,7 @@ Partial Public Class ocxReporteLibroCompra
 
     Private Sub btnSemana_Click(sender As System.Object, e As System.EventArgs) Handles btnSemana.Click
 
-        ' Weeks start on Monday. DayOfWeek counts Sunday as 0, so on Sunday this test fails and
-        ' the ElseIf goes back 6 days to Monday. On Thursday (4) it goes back 3 days to Monday.
-        If Now.DayOfWeek > DayOfWeek.Monday Then
-            txtDesde.EditValue = Date.Now.AddDays(0 - (Now.DayOfWeek - 1))
-        ElseIf Now.DayOfWeek = DayOfWeek.Sunday Then
-            txtDesde.EditValue = Date.Now.AddDays(-6)
-        Else
-            txtDesde.EditValue = Date.Now
-        End If
+        txtDesde.EditValue = CSistema.PrimerDiaSemana
 
         txtHasta.EditValue = Now
         Listar()
@@ -171,8 +163,7 @@ Partial Public Class ocxReporteLibroCompra
 
     Private Sub btnMes_Click(sender As System.Object, e As System.EventArgs) Handles btnMes.Click
 
-        ' The date is built from its parts, so it is the 1st of the month under any culture.
-        txtDesde.EditValue = New Date(Now.Year, Now.Month, 1)
+        txtDesde.EditValue = CSistema.PrimerDiaMes
         txtHasta.EditValue = Now
         Listar()
 

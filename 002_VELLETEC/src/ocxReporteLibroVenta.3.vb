@@ -142,15 +142,7 @@ Partial Public Class ocxReporteLibroVenta
 
     Private Sub btnSemana_Click(sender As System.Object, e As System.EventArgs) Handles btnSemana.Click
 
-        ' DayOfWeek is 0 on Sunday and 1 on Monday; on a Thursday (4) this goes back 3 days to
-        ' Monday, Sunday goes back 6 days to Monday, and Monday starts today.
-        If Now.DayOfWeek > 1 Then
-            txtDesde.EditValue = System.DateTime.Now.AddDays(0 - (Now.DayOfWeek - 1))
-        ElseIf Now.DayOfWeek = DayOfWeek.Sunday Then
-            txtDesde.EditValue = System.DateTime.Now.AddDays(-6)
-        Else
-            txtDesde.EditValue = System.DateTime.Now
-        End If
+        txtDesde.EditValue = CSistema.PrimerDiaSemana
 
 
         txtHasta.EditValue = Now
@@ -161,8 +153,7 @@ Partial Public Class ocxReporteLibroVenta
 
     Private Sub btnMes_Click(sender As System.Object, e As System.EventArgs) Handles btnMes.Click
 
-        ' The date is built from its parts, so it is the 1st of the month under any culture.
-        txtDesde.EditValue = New Date(Now.Year, Now.Month, 1)
+        txtDesde.EditValue = CSistema.PrimerDiaMes
 
         txtHasta.EditValue = Now
 

@@ -282,23 +282,14 @@ Partial Public Class ocxReporteListadoClienteSaldo
     End Sub
 
     Private Sub btnSemana_Click(sender As Object, e As EventArgs) Handles btnSemana.Click
-        ' DayOfWeek is 0 on Sunday and 1 on Monday. From Tuesday on, the range goes back to
-        ' Monday; on Thursday (4) that is 3 days, on Sunday 6 days. On Monday the range starts today.
-        If Now.DayOfWeek > 1 Then
-            txtDesde.EditValue = DateTime.Now.AddDays(0 - (Now.DayOfWeek - 1))
-        ElseIf Now.DayOfWeek = DayOfWeek.Sunday Then
-            txtDesde.EditValue = DateTime.Now.AddDays(-6)
-        Else
-            txtDesde.EditValue = DateTime.Now
-        End If
+        txtDesde.EditValue = CSistema.PrimerDiaSemana
         txtHasta.EditValue = Now
 
         Listar()
     End Sub
 
     Private Sub btnMes_Click(sender As Object, e As EventArgs) Handles btnMes.Click
-        ' Built from its parts, so it is the first of the month whatever the current culture.
-        txtDesde.EditValue = New Date(DateTime.Now.Year, Now.Month, 1)
+        txtDesde.EditValue = CSistema.PrimerDiaMes
         txtHasta.EditValue = Now
 
         Listar()

@@ -119,23 +119,14 @@ Partial Public Class ocxReporteListadoRecibo
     End Sub
 
     Private Sub btnSemana_Click(sender As Object, e As EventArgs) Handles btnSemana.Click
-        ' DayOfWeek counts Sunday as 0 and Monday as 1. Thursday (4) goes back 3 days to Monday,
-        ' Sunday goes back 6 days to Monday, and Monday starts from today.
-        If Now.DayOfWeek > 1 Then
-            Me.txtDesde.EditValue = DateTime.Now.AddDays(0 - (Now.DayOfWeek - 1))
-        ElseIf Now.DayOfWeek = DayOfWeek.Sunday Then
-            Me.txtDesde.EditValue = DateTime.Now.AddDays(-6)
-        Else
-            Me.txtDesde.EditValue = DateTime.Now
-        End If
+        Me.txtDesde.EditValue = CSistema.PrimerDiaSemana
 
         Me.txtHasta.EditValue = Now
         Listar()
     End Sub
 
     Private Sub btnMes_Click(sender As Object, e As EventArgs) Handles btnMes.Click
-        ' The date is built from its parts, so the culture's date order does not matter.
-        Me.txtDesde.EditValue = New Date(Now.Year, Now.Month, 1)
+        Me.txtDesde.EditValue = CSistema.PrimerDiaMes
         Me.txtHasta.EditValue = Now
         Listar()
     End Sub

@@ -274,22 +274,13 @@ Partial Public Class ocxReporteListadoVenta
     End Sub
 
     Private Sub btnSemana_Click(sender As System.Object, e As System.EventArgs) Handles btnSemana.Click
-        ' DayOfWeek counts Sunday as 0 and Monday as 1. On a Wednesday (3) this goes back 2 days
-        ' to Monday, Sunday goes back 6 days to Monday, and Monday starts from today.
-        If Now.DayOfWeek > DayOfWeek.Monday Then
-            txtDesde.EditValue = System.DateTime.Now.AddDays(0 - (Now.DayOfWeek - 1))
-        ElseIf Now.DayOfWeek = DayOfWeek.Sunday Then
-            txtDesde.EditValue = System.DateTime.Now.AddDays(-6)
-        Else
-            txtDesde.EditValue = System.DateTime.Now
-        End If
+        txtDesde.EditValue = CSistema.PrimerDiaSemana
         txtHasta.EditValue = Now()
         Listar()
     End Sub
 
     Private Sub btnMes_Click(sender As System.Object, e As System.EventArgs) Handles btnMes.Click
-        ' The date is built from its parts, so it is the first of the month under any culture.
-        txtDesde.EditValue = New Date(System.DateTime.Now.Year, Now.Month, 1)
+        txtDesde.EditValue = CSistema.PrimerDiaMes
         txtHasta.EditValue = Now()
         Listar()
     End Sub

@@ -75,15 +75,7 @@ Partial Public Class ocxReporteMovimientoStock
 
     Private Sub btnSemana_Click(sender As System.Object, e As System.EventArgs) Handles btnSemana.Click
 
-        ' DayOfWeek counts Sunday as 0 and Monday as 1; Thursday (4) goes back 3 days to Monday.
-        ' Sunday goes back 6 days to Monday; on Monday the range starts today.
-        If Now.DayOfWeek > 1 Then
-            txtDesde.EditValue = DateTime.Now.AddDays(0 - (Now.DayOfWeek - 1))
-        ElseIf Now.DayOfWeek = DayOfWeek.Sunday Then
-            txtDesde.EditValue = DateTime.Now.AddDays(-6)
-        Else
-            txtDesde.EditValue = DateTime.Now
-        End If
+        txtDesde.EditValue = CSistema.PrimerDiaSemana
 
         txtHasta.EditValue = Now
         Listar()
@@ -91,8 +83,7 @@ Partial Public Class ocxReporteMovimientoStock
     End Sub
 
     Private Sub btnMes_Click(sender As System.Object, e As System.EventArgs) Handles btnMes.Click
-        ' The date is built from its year, month and day parts, whatever the current culture.
-        txtDesde.EditValue = New Date(Now.Year, Now.Month, 1)
+        txtDesde.EditValue = CSistema.PrimerDiaMes
         txtHasta.EditValue = Now
         Listar()
     End Sub

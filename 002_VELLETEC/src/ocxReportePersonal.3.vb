@@ -25,24 +25,12 @@ Partial Public Class ocxReportePersonal
 
 
     Private Sub btnSemana_Click(sender As System.Object, e As System.EventArgs) Handles btnSemana.Click
-        ' DayOfWeek counts Sunday as 0 and Monday as 1, so Tuesday through Saturday step back to
-        ' Monday, and Sunday steps back 6 days; Monday starts at today. Thursday (4) goes back 3 days.
-        If Now.DayOfWeek > 1 Then
-            ' AddDays keeps the current time of day, so the start date also carries the clock time
-            ' of Now.
-            txtDesde.EditValue = Date.Now.AddDays(-(Now.DayOfWeek - 1))
-        ElseIf Now.DayOfWeek = DayOfWeek.Sunday Then
-            txtDesde.EditValue = Date.Now.AddDays(-6)
-        Else
-            txtDesde.EditValue = Date.Now
-        End If
+        txtDesde.EditValue = CSistema.PrimerDiaSemana
         txtHasta.EditValue = Now
         Listar()
     End Sub
     Private Sub btnMes_Click(sender As System.Object, e As System.EventArgs) Handles btnMes.Click
-        ' The first day of the current month, built from its parts so the culture does not
-        ' change it.
-        txtDesde.EditValue = New Date(Date.Now.Year, Now.Month, 1)
+        txtDesde.EditValue = CSistema.PrimerDiaMes
         txtHasta.EditValue = Now
         Listar()
     End Sub

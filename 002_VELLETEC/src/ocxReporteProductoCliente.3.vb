@@ -137,24 +137,14 @@ Partial Public Class ocxReporteProductoCliente
     End Sub
 
     Private Sub btnSemana_Click(sender As Object, e As EventArgs) Handles btnSemana.Click
-        ' DayOfWeek counts Sunday as 0 and Monday as 1. From Tuesday to Saturday this goes back to
-        ' Monday, so Thursday (4) goes back 3 days; Sunday goes back 6 days. On Monday the range
-        ' starts today.
-        If Now.DayOfWeek > 1 Then
-            txtDesde.EditValue = DateTime.Now.AddDays(0 - (Now.DayOfWeek - 1))
-        ElseIf Now.DayOfWeek = DayOfWeek.Sunday Then
-            txtDesde.EditValue = DateTime.Now.AddDays(-6)
-        Else
-            txtDesde.EditValue = DateTime.Now
-        End If
+        txtDesde.EditValue = CSistema.PrimerDiaSemana
         txtHasta.EditValue = Now
         Listar()
 
     End Sub
 
     Private Sub btnMes_Click(sender As Object, e As EventArgs) Handles btnMes.Click
-        ' Built from its parts, so it is the first of the month whatever the current culture.
-        txtDesde.EditValue = New Date(Now.Year, Now.Month, 1)
+        txtDesde.EditValue = CSistema.PrimerDiaMes
         txtHasta.EditValue = Now
         Listar()
     End Sub

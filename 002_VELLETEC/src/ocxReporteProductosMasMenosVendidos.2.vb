@@ -235,23 +235,14 @@ Partial Public Class ocxReporteProductosMasMenosVendidos
     End Sub
 
     Private Sub btnSemana_Click(sender As System.Object, e As System.EventArgs) Handles btnSemana.Click
-        ' DayOfWeek is 0 for Sunday and 1 for Monday. On Thursday (4) this goes back 3 days to
-        ' Monday, on Sunday 6 days; on Monday the week starts today.
-        If Now.DayOfWeek > 1 Then
-            Me.txtDesde.EditValue = DateTime.Now.AddDays(0 - (Now.DayOfWeek - 1))
-        ElseIf Now.DayOfWeek = DayOfWeek.Sunday Then
-            Me.txtDesde.EditValue = DateTime.Now.AddDays(-6)
-        Else
-            Me.txtDesde.EditValue = DateTime.Now
-        End If
+        Me.txtDesde.EditValue = CSistema.PrimerDiaSemana
 
         Me.txtHasta.EditValue = Now
         Me.Listar()
     End Sub
 
     Private Sub btnMes_Click(sender As System.Object, e As System.EventArgs) Handles btnMes.Click
-        ' Built from its parts, so it is the first of the month whatever the current culture.
-        Me.txtDesde.EditValue = New Date(Now.Year, Now.Month, 1)
+        Me.txtDesde.EditValue = CSistema.PrimerDiaMes
         Me.txtHasta.EditValue = Now
         Me.Listar()
     End Sub

@@ -81,22 +81,13 @@ Partial Public Class ocxReporteTicketDetallado
     End Sub
 
     Private Sub btnSemana_Click(sender As System.Object, e As System.EventArgs) Handles btnSemana.Click
-        ' DayOfWeek counts Sunday as 0 and Monday as 1, so the week starts on Monday. For example,
-        ' on a Thursday (4) this steps back 3 days, on Sunday 6 days. On Monday it starts today.
-        If Now.DayOfWeek > 1 Then
-            txtDesde.EditValue = DateTime.Now.AddDays(-(Now.DayOfWeek - 1))
-        ElseIf Now.DayOfWeek = DayOfWeek.Sunday Then
-            txtDesde.EditValue = DateTime.Now.AddDays(-6)
-        Else
-            txtDesde.EditValue = DateTime.Now
-        End If
+        txtDesde.EditValue = CSistema.PrimerDiaSemana
         txtHasta.EditValue = Now
         Listar()
     End Sub
 
     Private Sub btnMes_Click(sender As System.Object, e As System.EventArgs) Handles btnMes.Click
-        ' Built from its parts, so it is the first of the month under any culture.
-        txtDesde.EditValue = New Date(Now.Year, Now.Month, 1)
+        txtDesde.EditValue = CSistema.PrimerDiaMes
         txtHasta.EditValue = Now
         Listar()
     End Sub

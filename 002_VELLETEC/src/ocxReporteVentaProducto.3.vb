@@ -320,14 +320,7 @@ Partial Public Class ocxReporteVentaProducto
 
     Private Sub btnSemana_Click(sender As Object, e As EventArgs) Handles btnSemana.Click
 
-        'Primer dia de lunes de la semana
-        If Now.DayOfWeek > 1 Then
-            txtDesde.EditValue = DateTime.Now.AddDays(0 - (Now.DayOfWeek - 1))
-        ElseIf Now.DayOfWeek = DayOfWeek.Sunday Then
-            txtDesde.EditValue = DateTime.Now.AddDays(-6)
-        Else
-            txtDesde.EditValue = DateTime.Now
-        End If
+        txtDesde.EditValue = CSistema.PrimerDiaSemana
 
         'Hoy
         txtHasta.EditValue = Now
@@ -338,8 +331,7 @@ Partial Public Class ocxReporteVentaProducto
 
     Private Sub btnMes_Click(sender As Object, e As EventArgs) Handles btnMes.Click
 
-        ' Built from its parts, so it is the first of the month whatever the current culture.
-        txtDesde.EditValue = New Date(DateTime.Now.Year, Now.Month, 1)
+        txtDesde.EditValue = CSistema.PrimerDiaMes
 
         'Hoy
         txtHasta.EditValue = Now

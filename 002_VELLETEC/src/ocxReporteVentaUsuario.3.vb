@@ -22,22 +22,14 @@ Partial Public Class ocxReporteVentaUsuario
 
 
     Private Sub btnSemana_Click(sender As Object, e As EventArgs) Handles btnSemana.Click
-        ' DayOfWeek counts Sunday as 0 and Monday as 1, so Sunday and Monday both fall to the Else
-        ' branch, which steps back to Monday. From Thursday (4), AddDays(-3) lands on Monday. The
-        ' time of day from Now is kept in the start date.
-        If Now.DayOfWeek > CInt(DayOfWeek.Monday) Then
-            txtDesde.EditValue = Date.Now.AddDays(0 - (Now.DayOfWeek - 1))
-        Else
-            txtDesde.EditValue = Date.Now.AddDays(0 - ((CInt(Now.DayOfWeek) + 6) Mod 7))
-        End If
+        txtDesde.EditValue = CSistema.PrimerDiaSemana
         txtHasta.EditValue = Now
         Listar()
     End Sub
 
     Private Sub btnMes_Click(sender As Object, e As EventArgs) Handles btnMes.Click
 
-        ' Built from its parts, so it is the first of the month whatever the current culture.
-        txtDesde.EditValue = New Date(Now.Year, Now.Month, 1)
+        txtDesde.EditValue = CSistema.PrimerDiaMes
         txtHasta.EditValue = Now
         Listar()
     End Sub

@@ -15,23 +15,14 @@ Partial Public Class ocxReporteVentaVendedor
     End Sub
 
     Private Sub btnSemana_Click(sender As Object, e As EventArgs) Handles btnSemana.Click
-        ' DayOfWeek counts Sunday as 0 and Monday as 1, so on Monday the range starts today
-        ' and on Sunday it steps back 6 days. On Wednesday (3) it steps back 3 - 1 = 2 days to Monday.
-        If (Now.DayOfWeek > 1) Then
-            txtDesde.EditValue = Date.Now.AddDays(0 - (Now.DayOfWeek - DayOfWeek.Monday))
-        ElseIf (Now.DayOfWeek = DayOfWeek.Sunday) Then
-            txtDesde.EditValue = Date.Now.AddDays(-6)
-        Else
-            txtDesde.EditValue = Date.Now
-        End If
+        txtDesde.EditValue = CSistema.PrimerDiaSemana
 
         txtHasta.EditValue = Now()
         Listar()
     End Sub
 
     Private Sub btnMes_Click(sender As Object, e As EventArgs) Handles btnMes.Click
-        ' The first day of the current month, independent of the date culture.
-        txtDesde.EditValue = New Date(Date.Now.Year, Now.Month, 1)
+        txtDesde.EditValue = CSistema.PrimerDiaMes
         txtHasta.EditValue = Now()
         Listar()
     End Sub
