@@ -1,11 +1,11 @@
 -- VELLETEC: the program's own database, written in MariaDB SQL from what the code sends and reads
 -- back. The SQL Server stand-in (stubs/SqlServer) loads 002_VELLETEC/db/*.sql in name order into
--- database VELLETEC. Part 1 (files 01_*): conventions, shared tables, access, terminals, users,
+-- database VELLETEC. Files 01_*: conventions, shared tables, access, terminals, users,
 -- branches, settings, voucher types, taxes, currencies, print forms, demo data.
 --
--- CONVENTIONS (for every file of every part)
--- 1. Files: one per area. 01_* part 1, 02_* part 3 (products, stock, purchases), 03_* part 2
---    (sales, cash), 04_* part 4 (reports), 09_* views and demo data that need every part. Each file loads
+-- CONVENTIONS (for every file)
+-- 1. Files: one per area. 01_* (base), 02_* (products, stock, purchases), 03_*
+--    (sales, cash), 04_* (reports), 09_* views and demo data that need all of them. Each file loads
 --    cleanly, in order, on a fresh database (no DROP, no IF EXISTS needed); routines are written
 --    between DELIMITER $$ and DELIMITER ;. A table belongs to the area (file) that writes it; the
 --    others only read it. A view can only use tables of files loaded before it; a procedure may

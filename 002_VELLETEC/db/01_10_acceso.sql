@@ -1,4 +1,4 @@
--- Part 1, access: entities, branches, depots, terminals, profiles, users, per-profile access.
+-- Access: entities, branches, depots, terminals, profiles, users, per-profile access.
 -- Passwords are kept as SHA2(text, 256); new and reset passwords are 12345.
 
 CREATE TABLE Entidad (

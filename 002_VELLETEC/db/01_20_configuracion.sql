@@ -1,4 +1,4 @@
--- Part 1, settings: per-branch settings (vgConfiguracionesTPV), report list, bank notes,
+-- Settings: per-branch settings (vgConfiguracionesTPV), report list, bank notes,
 -- promotions, collection platforms.
 
 -- One row per branch (frmLogin keeps Rows(0) in vgConfiguracionesTPV; frmConfiguracion edits it).

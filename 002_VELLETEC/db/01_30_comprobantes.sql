@@ -1,4 +1,4 @@
--- Part 1, vouchers: operations, movement types, voucher types, points of issue with their stamps.
+-- Vouchers: operations, movement types, voucher types, points of issue with their stamps.
 -- Voucher numbers: a document that takes a number from a point of issue uses its ProximoNumero and
 -- raises it by one in the same procedure (UPDATE PuntoExpedicion SET ProximoNumero = ProximoNumero + 1
 -- WHERE IDEntidad = .. AND ID = ..); printed as ReferenciaSucursal-ReferenciaPunto-0000123.

@@ -1,4 +1,4 @@
--- Part 1, taxes and currencies. A total with tax included splits as
+-- Taxes and currencies. A total with tax included splits as
 -- TotalDiscriminado = Total / FactorDiscriminado and TotalImpuesto = Total / FactorImpuesto
 -- (10 %: 1.1 and 11; 5 %: 1.05 and 21; exempt: 1 and 0). Referencia is what CDetalleImpuesto
 -- looks taxes up by: '10%', '5%', 'EX'. Currency 1 is the local one (rate 1).

@@ -1,4 +1,4 @@
--- Part 1, printing: document kinds (Impresion), print forms with their fields and copies
+-- Printing: document kinds (Impresion), print forms with their fields and copies
 -- (CImpresion / CImpresion2 draw each field of VDetalleFormularioImpresion at its position, reading
 -- NombreCampo from the view named in Vista (header) or VistaDetalle (lines), Where IDEntidad=n And
 -- IDTransaccion=n), the printer of each form per terminal, and the report layouts (Informe).
@@ -261,7 +261,7 @@ END $$
 
 -- frmTicketFactura / frmTicketVenta (@IDTransaccion: the sale) and ocxTicketFunciones (@IDTransaccionTicket):
 -- how the sale's invoice prints, from its point of issue. IDTransaccion is the sale's ticket (0 if none).
--- Reads part 2's Ticket (IDTransaccion, IDTransaccionVenta) and Venta (IDTransaccion, IDPuntoExpedicion).
+-- Reads Ticket (IDTransaccion, IDTransaccionVenta) and Venta (IDTransaccion, IDPuntoExpedicion) of the 03_* files.
 CREATE PROCEDURE SpConfiguracionImpresion(p_IDEntidad INT, p_IDTransaccion INT, p_IDTransaccionTicket INT)
 BEGIN
   DECLARE v_IDVenta, v_IDTicket INT;

@@ -1,4 +1,4 @@
--- Part 1, a new entity (CLicencia.InfoLicencia: SpRegistrarEntidad when VEntidad has no row for the
+-- A new entity (CLicencia.InfoLicencia: SpRegistrarEntidad when VEntidad has no row for the
 -- licence's entity): the entity and the base rows any entity needs to log in and work. The demo data
 -- (01_90_demo.sql) registers entity 1 through it. Seeded numbers, the same for every entity:
 --   Sucursal 1, Deposito 1, Terminal 1 (CodigoActivacion = @CodigoTerminal), Perfil 1 ADMINISTRADOR

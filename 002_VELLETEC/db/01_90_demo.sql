@@ -1,4 +1,4 @@
--- Part 1, demo data: entity 1 with its base rows (SpRegistrarEntidad: branch, depot, terminal 1, admin / 12345
+-- Demo data: entity 1 with its base rows (SpRegistrarEntidad: branch, depot, terminal 1, admin / 12345
 -- with every access, settings, taxes, currencies, voucher types, bank notes), plus stamped points of issue,
 -- today's dollar rate and the invoice print form. Terminal 1 has a placeholder code: the program computes this
 -- machine's code and registers it through frmAccesoTerminal (SpTerminal) on first start.
@@ -19,7 +19,7 @@ INSERT INTO PuntoExpedicion (IDEntidad, ID, IDTipoComprobante, IDSucursal, Refer
   (1, 2, 1, 1, '002', 'FACTURA PREIMPRESA', '12345679', CURDATE() - INTERVAL 1 MONTH, CURDATE() + INTERVAL 11 MONTH, 1, 5000, 1, 0, 0),
   (1, 3, 2, 1, '001', 'NOTA DE CREDITO', '12345678', CURDATE() - INTERVAL 1 MONTH, CURDATE() + INTERVAL 11 MONTH, 1, 9999999, 1, 1, 1);
 
--- The pre-printed invoice: header fields from VVenta, lines from VDetalleVenta (part 2's views), two copies per sheet.
+-- The pre-printed invoice: header fields from VVenta, lines from VDetalleVenta (views of 03_70_venta.sql), two copies per sheet.
 INSERT INTO FormularioImpresion (IDEntidad, IDFormularioImpresion, IDImpresion, Descripcion, Vista, VistaDetalle, Detalle,
                                  CantidadDetalle, Copias) VALUES
   (1, 1, 1, 'FACTURA PREIMPRESA', 'VVenta', 'VDetalleVenta', 1, 10, 2);

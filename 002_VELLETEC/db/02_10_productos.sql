@@ -1,7 +1,7 @@
--- Part 3: products, classifications, barcodes, prices (per price list, wholesale, special),
+-- Products, classifications, barcodes, prices (per price list, wholesale, special),
 -- supplies, images, barcode label layouts (conventions in 01_00_convenciones.sql).
 -- Prices live in ProductoListaPrecio per list ID; ListaPrecio itself (ID, Descripcion) belongs to
--- part 2 and loads later, so VProductoListaPrecio reads the list's name through FListaPrecioDescripcion.
+-- 03_10_listaprecio.sql and loads later, so VProductoListaPrecio reads the list's name through FListaPrecioDescripcion.
 -- The price the product screen edits (Precio1, @Precio of SpProducto) is that of list 1.
 -- Stock (ExistenciaDeposito) and its movements are in 02_20_existencia.sql.
 
@@ -107,7 +107,7 @@ CREATE TABLE ProductoPrecioMayorista (
   PRIMARY KEY (IDEntidad, IDProducto)
 );
 
--- Special quantity packs offered on the sale screen (frmSeleccionarPrecioEspecial via part 4's
+-- Special quantity packs offered on the sale screen (frmSeleccionarPrecioEspecial via 04_20_productos.sql's
 -- SpViewProductoPrecioEspecial); a product with rows here has PrecioEspecial = True.
 CREATE TABLE ProductoPrecioEspecial (
   IDEntidad INT NOT NULL,
@@ -681,7 +681,7 @@ BEGIN
   SELECT v_Procesado AS Procesado, v_Mensaje AS Mensaje;
 END $$
 
--- The name of a price list (ListaPrecio is part 2's table, read when the view is queried).
+-- The name of a price list (ListaPrecio is 03_10_listaprecio.sql's table, read when the view is queried).
 CREATE FUNCTION FListaPrecioDescripcion(p_IDEntidad INT, p_ID INT) RETURNS VARCHAR(100) NOT DETERMINISTIC READS SQL DATA
   RETURN IFNULL((SELECT Descripcion FROM ListaPrecio WHERE IDEntidad = p_IDEntidad AND ID = p_ID), '') $$
 

@@ -1,11 +1,11 @@
--- Part 3: stock per depot, the stock ledger, stock movements, inventory counts and the stock
+-- Stock per depot, the stock ledger, stock movements, inventory counts and the stock
 -- control fed by the product import (conventions in 01_00_convenciones.sql).
 --
--- STOCK RULE for every part: stock changes only through SpExistenciaMover (one row of the ledger
+-- STOCK RULE for every file: stock changes only through SpExistenciaMover (one row of the ledger
 -- MovimientoExistencia plus the running ExistenciaDeposito), with Cantidad > 0 in, < 0 out, the
 -- document's IDTransaccion and an Operacion label ('COMPRA', 'VENTA', 'MOVIMIENTO', 'INVENTARIO',
 -- 'NOTA CREDITO', 'DEVOLUCION PROVEEDOR' ...). SpExistenciaRevertir undoes a whole document
--- (annulment). Sales (part 2) call: CALL SpExistenciaMover(IDEntidad, IDTransaccion, IDDeposito,
+-- (annulment). Sales (03_*) call: CALL SpExistenciaMover(IDEntidad, IDTransaccion, IDDeposito,
 -- IDProducto, -Cantidad, 'VENTA', Comprobante, CostoUnitario, PrecioUnitario, Fecha).
 
 CREATE TABLE ExistenciaDeposito (

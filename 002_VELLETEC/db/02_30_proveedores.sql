@@ -1,4 +1,4 @@
--- Part 3: suppliers and expense concepts (conventions in 01_00_convenciones.sql).
+-- Suppliers and expense concepts (conventions in 01_00_convenciones.sql).
 -- SpProveedor also takes the fields a supplier editor (frmProveedor) would send for INS / UPD.
 
 CREATE TABLE Proveedor (

@@ -1,4 +1,4 @@
--- Part 3: purchases and expenses (conventions in 01_00_convenciones.sql).
+-- Purchases and expenses (conventions in 01_00_convenciones.sql).
 -- A purchase line raises the stock of the purchase's depot and sets the product's costs
 -- (costs are typed with tax; the product keeps them without tax: cost / FactorDiscriminado).
 -- frmCompra / frmCompra2 (SpCompra + SpDetalleCompra): processed at once, EstadoCompra 'PROCESADO'.

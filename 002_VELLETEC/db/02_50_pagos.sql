@@ -1,4 +1,4 @@
--- Part 3: supplier credit notes and payment orders (conventions in 01_00_convenciones.sql).
+-- Supplier credit notes and payment orders (conventions in 01_00_convenciones.sql).
 -- Credit note: SpNotaCreditoProveedor writes the header, the screen inserts DetalleNotaCreditoProveedor
 -- and NotaCreditoProveedorCompra (the purchase it credits) itself, SpNotaCreditoProveedorProcesar
 -- applies it: a return (Devolucion) takes the goods out of stock, and every note lowers the balance

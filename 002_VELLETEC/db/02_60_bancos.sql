@@ -1,4 +1,4 @@
--- Part 3: banks and bank accounts (conventions in 01_00_convenciones.sql).
+-- Banks and bank accounts (conventions in 01_00_convenciones.sql).
 
 CREATE TABLE Banco (
   IDEntidad INT NOT NULL,

@@ -1,5 +1,5 @@
--- Part 3, demo data of entity 1 (made by 01_90_demo.sql): two product classifications with five
--- products, their barcodes, prices of price list 1 (the list part 2 creates as ID 1), opening stock
+-- Demo data of entity 1 (made by 01_90_demo.sql): two product classifications with five
+-- products, their barcodes, prices of price list 1 (the list 03_90_demo.sql creates as ID 1), opening stock
 -- in depot 1, a supplier, expense concepts, a bank with an account and a barcode label layout.
 -- Product 5 is sold by weight: scale labels 2000050 + 5-digit grams + check digit find it.
 

@@ -1,5 +1,5 @@
--- Part 2 (sales), price lists (conventions in 01_00_convenciones.sql). The prices of each list are
--- part 3's ProductoListaPrecio (IDListaPrecio); list 1 is the list of part 3's demo prices.
+-- Sales, price lists (conventions in 01_00_convenciones.sql). The prices of each list are
+-- 02_10_productos.sql's ProductoListaPrecio (IDListaPrecio); list 1 is the list of 02_90_demo.sql's prices.
 -- Predeterminado marks the list a new ticket takes when neither the customer nor the branch
 -- settings (ConfiguracionesTPV.ListaSeleccionada) name one.
 

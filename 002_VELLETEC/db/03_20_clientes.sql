@@ -1,4 +1,4 @@
--- Part 2 (sales), people: customer types, customers, vendors, staff (the person who serves a line,
+-- Sales, people: customer types, customers, vendors, staff (the person who serves a line,
 -- frmPersonal) and delivery riders. The sale screen's default customer ("consumidor final") is the
 -- one with Predeterminado = 1 (ID 1 in the demo: ocxTicket highlights every other customer, and a
 -- credit invoice refuses its RUC "XXX").

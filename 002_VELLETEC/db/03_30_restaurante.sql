@@ -1,4 +1,4 @@
--- Part 2 (sales), restaurant: salons, tables (a pending ticket sits at a table through
+-- Sales, restaurant: salons, tables (a pending ticket sits at a table through
 -- Ticket.IDMesa, see VTicketMesa), side dishes (Guarnicion, a line's IDGuarnicion), complements
 -- (groups of options a product offers, Producto.IDComplemento) and customer orders (Pedido).
 

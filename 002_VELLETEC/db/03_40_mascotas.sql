@@ -1,4 +1,4 @@
--- Part 2 (sales), pets of the customers (veterinary licence): breeds, pets, their photo. frmMascota
+-- Sales, pets of the customers (veterinary licence): breeds, pets, their photo. frmMascota
 -- saves a pet through SpMascota, then inserts its photo into MascotaFS (IDImagen 1) itself; so
 -- saving a pet drops the photo it had. MascotaFS_SinFS is the same photo as ocxMascotas reads it.
 

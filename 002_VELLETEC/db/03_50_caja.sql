@@ -1,4 +1,4 @@
--- Part 2 (sales), cash registers: a register (Caja) is opened on a terminal with an opening amount
+-- Sales, cash registers: a register (Caja) is opened on a terminal with an opening amount
 -- and closed with the amount handed in (Rendicion); tickets, receipts, payments and cash in/out
 -- movements (MovimientoCaja) carry its IDTransaccion (IDTransaccionCaja). VCaja, which adds up
 -- the cash taken, is in 03_80_pagos.sql after the payment table.

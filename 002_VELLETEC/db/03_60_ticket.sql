@@ -1,11 +1,11 @@
--- Part 2 (sales), tickets: the sale screen's document. A ticket belongs to an open register
+-- Sales, tickets: the sale screen's document. A ticket belongs to an open register
 -- (IDTransaccionCaja), starts with the default customer and his price list, and its lines
 -- (DetalleTicket) keep quantity, unit price with tax included, unit discount, tax and unit cost;
 -- the totals are computed in VDetalleTicket (tax included: TotalImpuesto = Total / FactorImpuesto).
 -- States (FTicketEstado, VTicket.Estado): Pendiente -> Cancelado (charged, SpTicketCobrar) or
 -- Credito (on account, SpTicketCredito) or Presupuesto (quote) -> Facturado (SpTicket FACTURAR
 -- made its sale) / Anulado. Only Pendiente and Presupuesto tickets take line changes. Stock
--- leaves the ticket's depot when it is charged or put on credit (part 3's SpExistenciaMover,
+-- leaves the ticket's depot when it is charged or put on credit (02_20_existencia.sql's SpExistenciaMover,
 -- operation 'VENTA'); annulling the ticket puts it back (SpExistenciaRevertir).
 -- VTicket and VTicketDelivery read the sale's number and are in 03_70_venta.sql.
 
@@ -87,7 +87,7 @@ CREATE TABLE TicketDevolucion (
   KEY (IDTransaccionTicketDevolucion, IDProducto)
 );
 
--- Bills of collection platforms paid at the register with a ticket (frmBocaCobranza; written by part 4's
+-- Bills of collection platforms paid at the register with a ticket (frmBocaCobranza; written by 04_10_caja_ticket.sql's
 -- SpBocaCobranza, read by VTicket's BocaCobranza / BocaCobranzaTotal).
 CREATE TABLE BocaCobranza (
   IDEntidad INT NOT NULL,

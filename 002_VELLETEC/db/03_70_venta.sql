@@ -1,7 +1,7 @@
--- Part 2 (sales), invoices (Venta) and credit notes (NotaCredito). A charged or credit ticket is
+-- Sales, invoices (Venta) and credit notes (NotaCredito). A charged or credit ticket is
 -- invoiced by SpTicket FACTURAR: the sale takes its number from the point of issue (ProximoNumero,
 -- or the number typed for a pre-printed form), copies the ticket's lines with their totals into
--- DetalleVenta and writes its tax totals into part 1's DetalleImpuesto (SpVentaTotalizar).
+-- DetalleVenta and writes its tax totals into 01_40_impuestos_monedas.sql's DetalleImpuesto (SpVentaTotalizar).
 -- A credit note (SpNotaCredito INS, SpNotaCreditoDetalle per line, PROCESAR) gives the stock back
 -- to the depot of each line ('NOTA CREDITO') and lowers what a credit sale still owes.
 -- Also here, because they show the sale's number: VTicket and VTicketDelivery.
@@ -174,7 +174,7 @@ CREATE VIEW VImpresionFacturaDetalleTPV AS
   JOIN Producto P ON P.IDEntidad = DV.IDEntidad AND P.ID = DV.IDProducto
   LEFT JOIN Impuesto I ON I.IDEntidad = DV.IDEntidad AND I.ID = DV.IDImpuesto;
 
--- Tax totals of any document (part 1's DetalleImpuesto; the sales and credit notes of this part).
+-- Tax totals of any document (01_40_impuestos_monedas.sql's DetalleImpuesto; the sales and credit notes of this file).
 CREATE VIEW VDetalleImpuesto AS
   SELECT D.IDEntidad, D.IDTransaccion, D.IDImpuesto, I.Descripcion AS Impuesto, I.Descripcion, I.Referencia, D.Total,
          D.TotalImpuesto, D.TotalDiscriminado, D.TotalDescuento, D.TotalDiscriminado AS TotalSinImpuesto,

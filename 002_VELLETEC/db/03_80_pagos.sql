@@ -1,4 +1,4 @@
--- Part 2 (sales), payments and receipts. frmFormaPago records each payment of a ticket (@Operacion
+-- Sales, payments and receipts. frmFormaPago records each payment of a ticket (@Operacion
 -- TICKET) or of a receipt (RECIBO) in FormaPago: cash (SpEfectivo: the amount applied, what was
 -- handed over and the change), cards (SpPagoTarjeta: 1 debit, 2 credit) and documents /
 -- transfers (SpPagoDocumento); then SpTicketCobrar settles the ticket. A receipt (Recibo) pays

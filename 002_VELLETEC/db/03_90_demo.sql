@@ -1,4 +1,4 @@
--- Part 2, demo data of entity 1: price lists (1 is the list of part 3's demo prices, the default;
+-- Demo data of entity 1: price lists (1 is the list of 02_90_demo.sql's prices, the default;
 -- 2 has no prices yet), customer types, a vendor, three customers (1 the default "consumidor
 -- final", 3 a credit customer), staff, a delivery rider, two salons with tables, side dishes, a
 -- complement and a pet. No register is open: the cashier opens one (frmApertura) and sells there.

@@ -1,7 +1,7 @@
--- Part 4, the register and the sale screen: what they list and print from part 2's tickets, payments
+-- The register and the sale screen: what they list and print from the tickets, payments
 -- and registers (read only, except SpBocaCobranza, SPViewVerificarProductoDetalleTicket UPD and
 -- SpViewTicketPresupuesto GENERAR, which write what their screens ask for).
--- A register's report (frmReporteCaja, the closing printout) adds up the same rows as part 2's VCaja:
+-- A register's report (frmReporteCaja, the closing printout) adds up the same rows as 03_80_pagos.sql's VCaja:
 -- payments of the register not annulled (FormaPago.IDTransaccionCaja) and cash movements not annulled.
 
 -- The payments of tickets and receipts (ocxReporteFormaPago): one row per payment, FormaPago named as

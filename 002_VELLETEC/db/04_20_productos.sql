@@ -1,6 +1,6 @@
--- Part 4, products and stock: what the product screens and the stock reports read from part 3's
+-- Products and stock: what the product screens and the stock reports read from the
 -- stock ledger (MovimientoExistencia), stock (ExistenciaDeposito), inventories and purchases, and
--- from part 2's tickets. Read only.
+-- from the tickets. Read only.
 
 -- The stock ledger of a product (ocxReporteExtractoProducto): one row per movement with the customer
 -- or supplier of its document; Saldo is the movement's net quantity (the screen runs the balance).

@@ -1,7 +1,7 @@
--- Part 4, the fiscal books and RG 90. A document enters the sales book (VLibroVenta) when its voucher
--- type has LibroVenta (invoices of part 2, and its processed credit notes with the negative sign of
+-- The fiscal books and RG 90. A document enters the sales book (VLibroVenta) when its voucher
+-- type has LibroVenta (invoices, and the processed credit notes with the negative sign of
 -- their type), the purchase book (VLibroCompra) when its type has LibroCompra (purchases and expenses
--- of part 3, processed supplier credit notes negative). Amounts split by tax rate, the rate being
+-- of the 02_* files, processed supplier credit notes negative). Amounts split by tax rate, the rate being
 -- (FactorDiscriminado - 1) * 100: GRAVADO = amount without tax, IVA = the tax, Exento = exempt, so
 -- Exento + GRAVADO5% + IVA5% + GRAVADO10% + IVA10% = TOTAL. An annulled document stays in the book
 -- with amounts 0. RG 90 (SpRG90) lists the same documents in the tax office's file layout.

@@ -1,9 +1,9 @@
--- Part 4, sales reports that no other file lists: the invoices list (ocxReporteListadoVenta, through
--- CReporte) and a pet's history (ocxReporteHistorialMascota). The other report panels read part 2's
--- and part 3's views (VDetalleVenta, VDetalleTicket, VTicket, VReciboTicket, VTicketDelivery,
--- VExistenciaDeposito, VDetalleCompra, VDetalleMovimiento) and this part's 04_* views.
+-- Sales reports that no other file lists: the invoices list (ocxReporteListadoVenta, through
+-- CReporte) and a pet's history (ocxReporteHistorialMascota). The other report panels read the 03_*
+-- and 02_* views (VDetalleVenta, VDetalleTicket, VTicket, VReciboTicket, VTicketDelivery,
+-- VExistenciaDeposito, VDetalleCompra, VDetalleMovimiento) and the other 04_* views.
 
--- One row per invoice with its totals from its lines (part 2's Venta / DetalleVenta).
+-- One row per invoice with its totals from its lines (Venta / DetalleVenta).
 CREATE VIEW VListadoVentas AS
   SELECT V.IDEntidad, V.IDTransaccion, V.Comprobante, V.Cliente, V.RUC, V.FechaEmision, V.NroTicket, V.Estado, V.Anulado, V.Condicion,
          V.IDSucursal, V.Sucursal, V.IDDeposito, V.Deposito, V.IDCliente, V.Usuario,

@@ -1,7 +1,7 @@
--- Part 4, electronic documents (class CDE, frmFacturacionElectronica, frmTicketFactura) and the
+-- Electronic documents (class CDE, frmFacturacionElectronica, frmTicketFactura) and the
 -- PentaAPI sales feed (CPentaAPI). CDE keeps one row per electronic document it generates (the
 -- document as sent, its code CDC and its state as the e-invoicing service answered) and one row per
--- answer of the service. SpViewPentaAPI reads part 2's VVenta and the sale's DetalleImpuesto.
+-- answer of the service. SpViewPentaAPI reads VVenta and the sale's DetalleImpuesto.
 
 CREATE TABLE DocumentoElectronico (
   IDEntidad INT NOT NULL,

@@ -1,6 +1,6 @@
--- Part 4, the auto-printer (001_VELLETECTools): 002 starts it with an invoice's IDTransaccion and a
+-- The auto-printer (001_VELLETECTools): 002 starts it with an invoice's IDTransaccion and a
 -- layout name; it fills VAutoImpresor (the invoice) and VAutoImpresorDetalle (its lines) into a data
--- set and prints them with the newest layout of that name in Informe (part 1's table). Its login,
+-- set and prints them with the newest layout of that name in Informe (01_50_impresion.sql's table). Its login,
 -- AutoImpresor, only reads these three objects.
 
 -- The invoice with its issuer, stamp, customer and totals by tax rate (with tax, as printed).

@@ -1,7 +1,7 @@
--- Part 4, demo data of entity 1: collection platforms with a blank placeholder logo (a 16x16 white PNG;
+-- Demo data of entity 1: collection platforms with a blank placeholder logo (a 16x16 white PNG;
 -- ocxPlataformaCobranzaSeleccion needs an image), the invoice layout for the auto-printer (Informe:
 -- the Crystal stand-in only needs the layout's name, Archivo is a placeholder of a few bytes, not a
--- real .rpt), and a day of business recorded through parts 2 and 3's procedures as their screens call
+-- real .rpt), and a day of business recorded through the 03_* and 02_* procedures as their screens call
 -- them, so the reports, books and the auto-printer have rows: a purchase and an expense, a register
 -- opened with three tickets (one invoiced at cash, one paid by card with a collection-point bill,
 -- one on credit and invoiced on credit), a cash exit, and the register closed with its balance.

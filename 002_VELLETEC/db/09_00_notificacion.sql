@@ -1,5 +1,5 @@
--- Part 1, notifications (frmNotificaciones): products that control stock and have none left, or less
--- than none, in a depot. Loaded after part 3, whose Producto and ExistenciaDeposito it reads.
+-- Notifications (frmNotificaciones): products that control stock and have none left, or less
+-- than none, in a depot. Loaded after the 02_* files, whose Producto and ExistenciaDeposito it reads.
 
 CREATE VIEW VNotificacion AS
   SELECT E.IDEntidad, IF(E.Existencia < 0, 'EXISTENCIA NEGATIVA', 'SIN EXISTENCIA') AS Notificacion, P.Referencia,
