@@ -33,7 +33,6 @@ Public Class AccesoTests
         Return ID
     End Function
 
-    'ACC-01
     <Fact>
     Public Sub LoginConUsuarioDemoAbreElPrincipal()
         Dim frm = Entrar("admin", "12345")
@@ -56,7 +55,6 @@ Public Class AccesoTests
         Assert.Null(Principal)
     End Sub
 
-    'ACC-02
     <Fact>
     Public Sub AccesoAutomaticoEntraComoAdminAlMostrarse()
         Ejecutar("Update Entidad Set AccesoAutomatico=1 Where IDEntidad=1")
@@ -71,7 +69,6 @@ Public Class AccesoTests
         End Try
     End Sub
 
-    'ACC-03
     <Fact>
     Public Sub TerminalNoRegistradaAbreElAltaYLaGuarda()
         Ejecutar("Update Terminal Set CodigoActivacion='OTRA' Where IDEntidad=1 And ID=1")
@@ -101,7 +98,6 @@ Public Class AccesoTests
         End Try
     End Sub
 
-    'ACC-04
     <Fact>
     Public Sub SucursalYDepositoNuevosSeGuardanDesdeLaMismaPantalla()
         Dim frm As New frmSucursalDeposito
@@ -139,7 +135,6 @@ Public Class AccesoTests
         Assert.Equal(0, CInt(Valor("Select Count(*) From Sucursal Where IDEntidad=1 And Descripcion='SUCURSAL PRUEBA'")))
     End Sub
 
-    'ACC-05
     <Fact>
     Public Sub CambiarContraseñaGuardaLaNueva()
         vgIDUsuario = NuevoUsuario("prueba05")
@@ -171,7 +166,6 @@ Public Class AccesoTests
         Assert.Equal(1, CInt(Valor("Select Count(*) From Usuario Where IDEntidad=1 And Usuario='prueba05b' And Password=SHA2('12345', 256)")))
     End Sub
 
-    'ACC-06
     <Fact>
     Public Sub CerrarSesionVuelveAlLogin()
         Entrar("admin", "12345")
@@ -181,7 +175,7 @@ Public Class AccesoTests
         Assert.Contains(Application.OpenForms.Cast(Of Form), Function(f) TypeOf f Is frmLogin AndAlso f.Visible)
     End Sub
 
-    'ACC-07 (el Si termina el programa con End; se prueba el No)
+    'El Si termina el programa con End; se prueba el No
     <Fact>
     Public Sub SalirPreguntaYConNoSeQueda()
         Entrar("admin", "12345")
@@ -191,7 +185,6 @@ Public Class AccesoTests
         Assert.NotNull(Principal)
     End Sub
 
-    'ACC-08
     <Fact>
     Public Sub UsuarioNuevoSeGuardaYSuContraseñaSeReestablece()
         Dim frm As New frmUsuario
@@ -223,7 +216,6 @@ Public Class AccesoTests
         Assert.Equal(1, CInt(Valor("Select Count(*) From Usuario Where IDEntidad=1 And Usuario='admin'")))
     End Sub
 
-    'ACC-09
     <Fact>
     Public Sub PerfilNuevoSeGuardaYSusAccesosSeNieganPorControl()
         Dim frm As New frmPerfil
@@ -248,7 +240,7 @@ Public Class AccesoTests
         End Try
     End Sub
 
-    'ACC-10 (sin camino en la interfaz: frmLogin.ConfigurarServidor no tiene quien lo llame)
+    'Sin camino en la interfaz: frmLogin.ConfigurarServidor no tiene quien lo llame
     <Fact>
     Public Sub ConexionDelServidorSeGuardaSoloSiConecta()
         Dim Usuario = vgNombreUsuarioBD, Password = vgPasswordBD

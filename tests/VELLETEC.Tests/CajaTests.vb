@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 
-''' <summary>Caja (CAJ). Lo que abre o cierra cajas lo hace en una terminal propia de la prueba, para no tocar la
+''' <summary>Caja. Lo que abre o cierra cajas lo hace en una terminal propia de la prueba, para no tocar la
 ''' caja abierta de esta terminal; al final se cierran sus cajas y se borra la terminal.</summary>
 Public Class CajaTests
     Implements IDisposable
@@ -42,7 +42,6 @@ Public Class CajaTests
         Return Principal
     End Function
 
-    'CAJ-01
     <Fact>
     Public Sub CajaEntraEnLaCajaDeLaTerminalYComoInvitadoEnLaDeOtra()
         Dim frm = AbrirVenta()
@@ -66,7 +65,6 @@ Public Class CajaTests
         Assert.False(Invitado.OcxTicketFunciones1.btnRecibo.Enabled)
     End Sub
 
-    'CAJ-02
     <Fact>
     Public Sub AperturaConRecuentoAbreLaCajaYNoSeAbreOtraEnLaMismaTerminal()
         Dim Principal = EntrarEnLaTerminal()
@@ -98,7 +96,6 @@ Public Class CajaTests
         Assert.Equal({"Atencion: Ya existe una caja abierta en esta terminal!"}, Avisos())
     End Sub
 
-    'CAJ-03
     <Fact>
     Public Sub SinCotizacionDelDiaSePideAntesDeEntrarALaCaja()
         Dim DeHoy = New CSistema().ExecuteToDataTable("Select ID, Fecha From Cotizacion Where IDEntidad=1 And Fecha >= '" & Today.ToString("yyyyMMdd") & "'")
@@ -132,7 +129,6 @@ Public Class CajaTests
         End Try
     End Sub
 
-    'CAJ-04
     <Fact>
     Public Sub ReporteDeCajaMuestraElSaldoYLoCobradoYSeImprime()
         Dim frm = AbrirVenta()
@@ -158,7 +154,6 @@ Public Class CajaTests
         Assert.Equal(Antes + 1, IO.Directory.GetFiles(Carpeta).Length)
     End Sub
 
-    'CAJ-05
     <Fact>
     Public Sub CierreSeRechazaConTicketsPendientesYCerradaVuelveAlMenu()
         Dim Caja = AbrirCajaDePrueba()
@@ -194,7 +189,6 @@ Public Class CajaTests
         Assert.Contains("Atencion: La caja ya esta cerrada!", Avisos())
     End Sub
 
-    'CAJ-06
     <Fact>
     Public Sub MovimientoDeCajaRegistraElEgresoYRechazaElImporteCero()
         Dim frm = AbrirVenta()
@@ -222,7 +216,6 @@ Public Class CajaTests
         Assert.Contains(Avisos(), Function(m) m.EndsWith("SALIDAS: " & New CSistema().FormatoMoneda(Salida + 15000, False)))
     End Sub
 
-    'CAJ-07
     <Fact>
     Public Sub AdministrarCierreCierraUnaCajaAbiertaYNoUnaCerrada()
         Dim Caja = AbrirCajaDePrueba()

@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 
-''' <summary>Clientes, vendedores, personal, sucursales, depositos y terminales (CLI). Lo que una prueba crea
+''' <summary>Clientes, vendedores, personal, sucursales, depositos y terminales. Lo que una prueba crea
 ''' lleva su nombre propio y se borra al final.</summary>
 Public Class ClienteTests
     Implements IDisposable
@@ -33,7 +33,6 @@ Public Class ClienteTests
         frm.Procesar(CSistema.NUMOperacionesABM.INS)
     End Sub
 
-    'CLI-01
     <Fact>
     Public Sub ClienteNuevoSeBuscaEnLaListaYSeElimina()
         Dialogos.Add("frmCliente", Sub(f) Cliente(DirectCast(f, frmCliente), RUC))
@@ -48,7 +47,6 @@ Public Class ClienteTests
         Assert.Equal(0, Valor("Select Count(*) From VCliente Where IDEntidad=1 And RazonSocial=@N", New SqlParameter("@N", Nombre)))
     End Sub
 
-    'CLI-02
     <Fact>
     Public Sub ClienteEditadoGuardaSusDatosYElRucRepetidoSeRechaza()
         Dim Nuevo As New frmCliente With {.Nuevo = True}
@@ -65,7 +63,7 @@ Public Class ClienteTests
         Assert.Equal({"Atencion: Ya existe un cliente con ese RUC!"}, Mensajes)
     End Sub
 
-    'CLI-03: en FACTURAR el RUC se escribe tecla a tecla en la caja de cliente, que tiene el foco, y Enter lo busca; el
+    'En FACTURAR el RUC se escribe tecla a tecla en la caja de cliente, que tiene el foco, y Enter lo busca; el
     'que no es cliente se ofrece del registro de RUC y se guarda.
     <Fact>
     Public Sub ClienteNuevoDesdeElRegistroDeRuc()
@@ -87,7 +85,6 @@ Public Class ClienteTests
         Assert.Equal("REGISTRO PRUEBA S.A.", Valor("Select RazonSocial From VCliente Where IDEntidad=1 And RUC='4444444-3'"))
     End Sub
 
-    'CLI-04
     <Fact>
     Public Sub TipoDeClienteNuevoSeGuardaYSeElimina()
         Dim frm As New frmTipoCliente
@@ -102,7 +99,6 @@ Public Class ClienteTests
         Assert.Equal(0, Valor("Select Count(*) From VTipoCliente Where IDEntidad=1 And ID=@ID", New SqlParameter("@ID", ID)))
     End Sub
 
-    'CLI-05
     <Fact>
     Public Sub VendedorNuevoSeGuardaYSeElimina()
         Dim frm As New frmVendedor
@@ -117,7 +113,6 @@ Public Class ClienteTests
         Assert.Equal(0, Valor("Select Count(*) From VVendedor Where IDEntidad=1 And ID=@ID", New SqlParameter("@ID", ID)))
     End Sub
 
-    'CLI-06
     <Fact>
     Public Sub PersonalNuevoSeGuardaYSinNombreNo()
         Dim frm As New frmPersonal
@@ -135,7 +130,6 @@ Public Class ClienteTests
         Assert.Equal(0, Valor("Select Count(*) From VPersonal Where IDEntidad=1 And ID=@ID", New SqlParameter("@ID", ID)))
     End Sub
 
-    'CLI-07, CLI-08, CLI-09
     <Fact>
     Public Sub SucursalConSuDepositoYSuTerminal()
         Dim Sucursal As New frmSucursal

@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 
-''' <summary>Compras, notas de credito y pagos a proveedores, gastos, proveedores y bancos (COM).
+''' <summary>Compras, notas de credito y pagos a proveedores, gastos, proveedores y bancos.
 ''' Cada prueba compra el producto 4 de la demostracion con un comprobante propio y lo anula al final.</summary>
 Public Class CompraTests
     Implements IDisposable
@@ -70,7 +70,6 @@ Public Class CompraTests
         Return frm
     End Function
 
-    'COM-01
     <Fact>
     Public Sub CompraSubeLaExistenciaYQuedaRegistrada()
         Dim Antes = Existencia()
@@ -112,7 +111,6 @@ Public Class CompraTests
         Assert.Equal({"Error: El comprobante ya fue registrado para este proveedor!", "Error: Introduzca el numero de comprobante!"}, Mensajes)
     End Sub
 
-    'COM-02
     <Fact>
     Public Sub CompraConGestionDePrecioFijaElPrecioDeVenta()
         Dim Precio As Decimal = Valor("Select Precio From ProductoListaPrecio Where IDEntidad=1 And IDProducto=4 And IDListaPrecio=1")
@@ -139,7 +137,6 @@ Public Class CompraTests
         End Try
     End Sub
 
-    'COM-03
     <Fact>
     Public Sub CompraPendienteSubeLaExistenciaSoloAlProcesarla()
         Dim Antes = Existencia()
@@ -163,7 +160,6 @@ Public Class CompraTests
         Assert.Equal(24000D, CDec(Compra("Total")))
     End Sub
 
-    'COM-04
     <Fact>
     Public Sub ConsultaDeComprasDelMesDevuelveLaElegida()
         Comprar(1)
@@ -192,7 +188,6 @@ Public Class CompraTests
         frm.Guardar(CSistema.NUMOperacionesRegistro.INS)
     End Sub
 
-    'COM-05
     <Fact>
     Public Sub NotaDeCreditoDeDevolucionBajaLaExistenciaYElSaldo()
         Comprar(5, True)
@@ -231,7 +226,6 @@ Public Class CompraTests
         frm.Guardar(CSistema.NUMOperacionesRegistro.INS)
     End Sub
 
-    'COM-06
     <Fact>
     Public Sub OrdenDePagoSaldaLaCompraYAnuladaDevuelveElSaldo()
         Comprar(5, True)
@@ -271,7 +265,6 @@ Public Class CompraTests
         frm.Guardar(CSistema.NUMOperacionesRegistro.INS)
     End Sub
 
-    'COM-07
     <Fact>
     Public Sub GastoSeGuardaConSuImpuesto()
         Dim ID As Integer
@@ -291,7 +284,6 @@ Public Class CompraTests
         Assert.Equal(0, Valor("Select Count(*) From VGasto Where IDEntidad=1 And Comprobante=@C", New SqlParameter("@C", Comprobante)))
     End Sub
 
-    'COM-08
     <Fact>
     Public Sub ProveedorNuevoSeListaYSeElimina()
         Dialogos.Add("frmProveedor", Sub(f)
@@ -309,7 +301,6 @@ Public Class CompraTests
         Assert.Equal(0, Valor("Select Count(*) From VProveedor Where IDEntidad=1 And RUC=@R", New SqlParameter("@R", Comprobante)))
     End Sub
 
-    'COM-09
     <Fact>
     Public Sub BancoYSuCuentaSeGuardanYElBancoConCuentasNoSeElimina()
         Try

@@ -62,7 +62,6 @@ Public Class ConfiguracionTests
         Enlace.GetType.GetMethod("OnOpenLink", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Enlace, {New DevExpress.XtraEditors.Controls.OpenLinkEventArgs("")})
     End Sub
 
-    'CFG-01
     <Fact>
     Public Sub OpcionesAbreHerramientasYCadaMosaicoSuPantalla()
         For Each Nombre In {"frmHerramientas", "frmConfiguracion", "frmImpresion", "frmImportarProducto", "frmCodigoBarraGrid", "frmCodigoBarrasImpresionMultiple"}
@@ -78,7 +77,6 @@ Public Class ConfiguracionTests
                      Mensajes.Where(Function(m) m.StartsWith("Abierto")).Distinct)
     End Sub
 
-    'CFG-02
     <Fact>
     Public Sub ConfiguracionGuardaLaSucursalYElArchivoIni()
         Dim frm = Configuracion()
@@ -95,7 +93,6 @@ Public Class ConfiguracionTests
         Assert.Equal(3, otra.cbxFormatoTicket.SelectedIndex)
     End Sub
 
-    'CFG-03
     <Fact>
     Public Sub ImpresoraDeTicketElegidaQuedaEnElIni()
         Dim Elegida As String = Nothing
@@ -113,7 +110,6 @@ Public Class ConfiguracionTests
         Assert.Equal(Elegida, CArchivoInicio.IniGet(VGArchivoINI, "IMPRESORAS", "TICKET", ""))
     End Sub
 
-    'CFG-04
     <Fact>
     Public Sub LogoSeGuardaConLaSucursalYSeElimina()
         Dim Ruta = IO.Path.Combine(IO.Path.GetTempPath, "logo_prueba.png")
@@ -134,7 +130,6 @@ Public Class ConfiguracionTests
         Assert.IsType(Of DBNull)(Valor("Select Logo From ConfiguracionesTPV Where IDEntidad=1 And IDSucursal=1"))
     End Sub
 
-    'CFG-05
     <Fact>
     Public Sub MonedaDelSistemaSeEligeTrasElEnlace()
         Dim frm = Configuracion()
@@ -146,7 +141,6 @@ Public Class ConfiguracionTests
         Assert.Equal(1, vgLicenciaMonedaSistema)
     End Sub
 
-    'CFG-06
     <Fact>
     Public Sub NombreDeFantasiaSeCambiaTrasElEnlace()
         Dim frm = Configuracion()
@@ -158,7 +152,6 @@ Public Class ConfiguracionTests
         Assert.Equal("FANTASIA PRUEBA", Valor("Select NombreFantasia From VEntidad Where IDEntidad=1"))
     End Sub
 
-    'CFG-07
     <Fact>
     Public Sub PlataformasDeCobranzaElegidasQuedanParaLaEntidad()
         Dim ID As Integer = 0, Activa As Boolean
@@ -177,7 +170,6 @@ Public Class ConfiguracionTests
         Assert.Equal(If(Activa, 1, 0), CInt(Valor("Select Count(*) From PlataformaCobranzaEntidad Where IDEntidad=1 And IDPlataformaCobranza=@ID", New SqlParameter("@ID", ID))))
     End Sub
 
-    'CFG-08
     <Fact>
     Public Sub FormatoDeTicketGenericoQuedaSeleccionadoEnElIni()
         Dim frm As New frmSeleccionarFormatoImpresion
@@ -189,7 +181,7 @@ Public Class ConfiguracionTests
         Assert.True(frm.IsDisposed)
     End Sub
 
-    'CFG-09: documento nuevo, un campo de cabecera y el documento eliminado
+    'Documento nuevo, un campo de cabecera y el documento eliminado
     <Fact>
     Public Sub FormularioDeImpresionNuevoRecibeCamposYSeElimina()
         Dialogos.Add("frmImpresionNuevo", Sub(f)
@@ -221,7 +213,7 @@ Public Class ConfiguracionTests
         End Try
     End Sub
 
-    'CFG-10: sin impresora de ticket en el INI, imprimir la pide; cancelada no se guarda
+    'Sin impresora de ticket en el INI, imprimir la pide; cancelada no se guarda
     <Fact>
     Public Sub ImpresoraDeTicketSeElijeAlImprimirSinNingunaGuardada()
         CArchivoInicio.IniWrite(VGArchivoINI, "IMPRESORAS", "TICKET", "")
@@ -237,7 +229,7 @@ Public Class ConfiguracionTests
         Assert.Equal(2, Mensajes.Count)
     End Sub
 
-    'CFG-11: una etiqueta sin descripcion se rechaza; con ella se guarda y se lista
+    'Una etiqueta sin descripcion se rechaza; con ella se guarda y se lista
     <Fact>
     Public Sub EtiquetaDeCodigoDeBarrasNuevaSeGuardaConDescripcion()
         Dialogos.Add("frmCodigoBarras", Sub(f)
@@ -261,7 +253,7 @@ Public Class ConfiguracionTests
         End Try
     End Sub
 
-    'CFG-12: el archivo de muestra generado, con un producto nuevo agregado, se importa
+    'El archivo de muestra generado, con un producto nuevo agregado, se importa
     <Fact>
     Public Sub ArchivoDeMuestraConUnProductoNuevoSeImporta()
         Dim Ruta = IO.Path.Combine(IO.Path.GetTempPath, "importar_prueba.txt")
@@ -300,7 +292,7 @@ Public Class ConfiguracionTests
         Assert.NotEqual(Ruta, frm.txtArchivo.Text)
     End Sub
 
-    'CFG-13 (sin camino en la interfaz): la apariencia elegida queda en el INI al cerrar
+    'Sin camino en la interfaz: la apariencia elegida queda en el INI al cerrar
     <Fact>
     Public Sub AparienciaElegidaQuedaEnElIniAlCerrar()
         Dim Anterior = DevExpress.LookAndFeel.UserLookAndFeel.Default.SkinName

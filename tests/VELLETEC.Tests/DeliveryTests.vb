@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 
-''' <summary>Repartidores y delivery de tickets (DEL), sobre tickets nuevos de la caja abierta que se borran al final.</summary>
+''' <summary>Repartidores y delivery de tickets, sobre tickets nuevos de la caja abierta que se borran al final.</summary>
 Public Class DeliveryTests
     Implements IDisposable
 
@@ -30,7 +30,6 @@ Public Class DeliveryTests
         Return Valor("Select IDDelivery From Ticket Where IDTransaccion=@ID", New SqlParameter("@ID", IDTicket))
     End Function
 
-    'DEL-01
     <Fact>
     Public Sub RepartidorNuevoSeGuardaYSeElimina()
         Dim frm As New frmDelivery
@@ -46,7 +45,6 @@ Public Class DeliveryTests
         Assert.Equal(0, Valor("Select Count(*) From VDelivery Where IDEntidad=1 And ID=@ID", New SqlParameter("@ID", ID)))
     End Sub
 
-    'DEL-02
     <Fact>
     Public Sub DeliveryDelTicketConLosDatosDelClienteYLiberado()
         Dim ID = Ticket()
@@ -67,7 +65,6 @@ Public Class DeliveryTests
         Assert.Equal(DBNull.Value, Repartidor(ID))
     End Sub
 
-    'DEL-03
     <Fact>
     Public Sub AsignacionPorLoteAsignaYLiberaElTicket()
         Dim ID = Ticket()

@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 
-''' <summary>Documentos electronicos (DE): la factura con timbrado electronico que se genera y se envia al
+''' <summary>Documentos electronicos: la factura con timbrado electronico que se genera y se envia al
 ''' servicio de facturacion electronica, y la consola de documentos.</summary>
 Public Class DocumentoElectronicoTests
     Implements IDisposable
@@ -44,7 +44,6 @@ Public Class DocumentoElectronicoTests
         Return c
     End Function
 
-    'DE-02
     <Fact>
     Public Sub FacturaElectronicaSeGeneraSeEnviaYQuedaAprobada()
         Dim Venta = FacturarElectronica()
@@ -55,7 +54,6 @@ Public Class DocumentoElectronicoTests
         Assert.Equal("Facturado", Estado(ID))
     End Sub
 
-    'DE-01
     <Fact>
     Public Sub ConsolaConsultaNoReenviaMandaPorCorreoYAnulaLaFacturaElectronica()
         Dim Venta = FacturarElectronica()
@@ -76,7 +74,7 @@ Public Class DocumentoElectronicoTests
         Assert.True(CBool(Documento(Venta)("DECancelado")))
     End Sub
 
-    'DE-01: buscar por numero con la casilla vaciada (sin valor) avisa, y la consola sigue listando
+    'Buscar por numero con la casilla vaciada (sin valor) avisa, y la consola sigue listando
     <Fact>
     Public Sub BuscarSinNumeroAvisaYLaConsolaSigueListando()
         Dim c As New frmFacturacionElectronica
@@ -89,7 +87,7 @@ Public Class DocumentoElectronicoTests
         Assert.Equal(c.dgvComprobante.RowCount, CInt(c.txtCantidad.EditValue))
     End Sub
 
-    'DE-01: con un token equivocado el servicio rechaza el envio y su mensaje queda en la consola; el numero,
+    'Con un token equivocado el servicio rechaza el envio y su mensaje queda en la consola; el numero,
     'nunca aprobado, se inutiliza.
     <Fact>
     Public Sub EnvioConTokenEquivocadoSeRechazaConElMensajeDelServicioYSuNumeroSeInutiliza()
@@ -111,7 +109,7 @@ Public Class DocumentoElectronicoTests
         Assert.True(CBool(Documento(Venta)("DEInutilizado")))
     End Sub
 
-    'DE-03: la entidad 409, la que el programa conecta con PentaAPI, registrada como la registra la licencia,
+    'La entidad 409, la que el programa conecta con PentaAPI, registrada como la registra la licencia,
     'con un producto, su precio, el cliente por defecto y un timbrado de autoimpresor.
     <Fact>
     Public Sub FacturaDeLaEntidadPentaAPILlegaAlServicioDeVentas()
@@ -151,7 +149,6 @@ Public Class DocumentoElectronicoTests
         End Try
     End Sub
 
-    'DE-04
     <Fact>
     Public Sub ArchivoRG90DelMesSeGeneraConLosComprobantesListados()
         Dim Carpeta = IO.Path.Combine(IO.Path.GetTempPath(), "RG90 " & ID)

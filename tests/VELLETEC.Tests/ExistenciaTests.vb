@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 
-''' <summary>Movimientos de stock, inventarios y existencia por deposito (STK), sobre el producto 4 de la
+''' <summary>Movimientos de stock, inventarios y existencia por deposito, sobre el producto 4 de la
 ''' demostracion; lo que una prueba registra lleva su observacion y se anula al final.</summary>
 Public Class ExistenciaTests
     Implements IDisposable
@@ -53,7 +53,6 @@ Public Class ExistenciaTests
         Return Movimiento(2, Cantidad)
     End Function
 
-    'STK-01
     <Fact>
     Public Sub SalidaDeStockBajaLaExistenciaYAnuladaLaDevuelve()
         Dim Antes = Existencia()
@@ -88,7 +87,6 @@ Public Class ExistenciaTests
         End Try
     End Sub
 
-    'STK-02, STK-03
     <Fact>
     Public Sub InventarioProcesadoDejaElConteoYSeListaEnLosDelDia()
         Dim Antes = Existencia()
@@ -113,7 +111,6 @@ Public Class ExistenciaTests
         Assert.Equal(7D, CDec(Lista.dgv.GetRowCellValue(BuscarFila(Lista.dgv, "IDTransaccion", ID), "Conteo")))
     End Sub
 
-    'STK-04
     <Fact>
     Public Sub ExistenciaMinimaGuardadaSeMuestraConLaExistencia()
         Try
@@ -129,7 +126,6 @@ Public Class ExistenciaTests
         End Try
     End Sub
 
-    'STK-05
     <Fact>
     Public Sub StockDelProductoPorDeposito()
         Dim frm As New frmProductoStock With {.IDProducto = 4}

@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 
-''' <summary>Facturacion (FAC): FACTURAR en la pantalla de venta con un ticket de dos arroces (19.000, IVA 5%),
+''' <summary>Facturacion: FACTURAR en la pantalla de venta con un ticket de dos arroces (19.000, IVA 5%),
 ''' la factura emitida, su anulacion, la nota de credito, los timbrados y tipos de comprobante.</summary>
 Public Class FacturacionTests
     Implements IDisposable
@@ -32,7 +32,6 @@ Public Class FacturacionTests
         Ejecutar("Delete From TipoComprobante Where IDEntidad=1 And Descripcion=@N", New SqlParameter("@N", Nombre))
     End Sub
 
-    'FAC-01
     <Fact>
     Public Sub FacturarCobraEmiteConElTimbradoElegidoYEmpiezaOtroTicket()
         Call New CArchivoInicio().IniWrite(VGArchivoINI, "frmTicketVenta", "IDTIMBRADO", "0")
@@ -74,7 +73,6 @@ Public Class FacturacionTests
         Return CInt(Valor("Select IDTransaccionVenta From VTicket Where IDEntidad=1 And IDTransaccion=" & ID))
     End Function
 
-    'FAC-02
     <Fact>
     Public Sub UltimasFacturasDelTimbradoMuestranLaEmitidaYSugierenElNumeroSiguiente()
         Dim Venta = Facturar(1)
@@ -100,7 +98,6 @@ Public Class FacturacionTests
         Terminar(IDTicket(frm))
     End Sub
 
-    'FAC-03
     <Fact>
     Public Sub FacturaSeAnulaConMotivoJuntoConSuTicket()
         Dim Venta = Facturar(1)
@@ -120,7 +117,6 @@ Public Class FacturacionTests
         Assert.Equal("Anulado", Estado(ID))
     End Sub
 
-    'FAC-04
     <Fact>
     Public Sub NotaDeCreditoDeAnulacionSeEmiteSobreLaFactura()
         Dim Venta = Facturar(1)
@@ -147,7 +143,6 @@ Public Class FacturacionTests
         Assert.Contains("Informacion: Nota de credito guardada", Avisos())
     End Sub
 
-    'FAC-05
     <Fact>
     Public Sub PuntoDeExpedicionNuevoExigeTimbradoYSeOfreceAlFacturar()
         Dim p As New frmPuntoExpedicion
@@ -170,7 +165,6 @@ Public Class FacturacionTests
         Assert.Contains(Enumerable.Range(0, t.dgv.RowCount), Function(i) t.dgv.GetRowCellValue(i, "ID") = IDPunto AndAlso t.dgv.GetRowCellValue(i, "Prox. Nro.") = "001-009-0000001")
     End Sub
 
-    'FAC-06
     <Fact>
     Public Sub TipoDeComprobanteNuevoSeGuardaYSeElimina()
         Dim t As New frmTipoComprobante
@@ -191,7 +185,6 @@ Public Class FacturacionTests
         Assert.Equal(Total - 1, CInt(Valor("Select Count(*) From TipoComprobante Where IDEntidad=1")))
     End Sub
 
-    'FAC-07
     <Fact>
     Public Sub FacturaImpresaDesdeLaPantallaDeVentaSaleEnLaImpresora()
         Dim Venta = Facturar(1)

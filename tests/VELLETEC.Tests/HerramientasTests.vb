@@ -19,7 +19,7 @@ Public Class HerramientasTests
         Loop
     End Sub
 
-    'TOL-01: los productos sin existencia se notifican (NOTIFICACIONES del menu principal)
+    'Los productos sin existencia se notifican (NOTIFICACIONES del menu principal)
     <Fact>
     Public Sub NotificacionesListanLosProductosSinExistencia()
         Dim ID As Integer = Valor("Select Max(ID)+1 From Producto Where IDEntidad=1")
@@ -41,7 +41,7 @@ Public Class HerramientasTests
         End Try
     End Sub
 
-    'TOL-02 (sin camino en la interfaz): la version publicada se compara con la del programa
+    'Sin camino en la interfaz: la version publicada se compara con la del programa
     <Fact>
     Public Sub ActualizacionSoloSeOfreceConVersionMayor()
         Dim Servidor As New Net.HttpListener
@@ -77,7 +77,7 @@ Public Class HerramientasTests
         End Try
     End Sub
 
-    'TOL-03: una consulta que falla queda en el registro de errores del mes
+    'Una consulta que falla queda en el registro de errores del mes
     <Fact>
     Public Sub ErrorDeConsultaQuedaEnElRegistroDelMes()
         Assert.Null(New CSistema().ExecuteToDataTable("Select * From TablaQueNoExiste Where IDEntidad=1"))
@@ -88,7 +88,7 @@ Public Class HerramientasTests
         Assert.StartsWith("Error:", Assert.Single(Mensajes))
     End Sub
 
-    'TOL-04: el reloj del menu principal
+    'El reloj del menu principal
     <Fact>
     Public Sub RelojDelPrincipalMuestraFechaYHora()
         Dim frm = IniciarSesion()
@@ -98,7 +98,7 @@ Public Class HerramientasTests
         Assert.Equal(Hoy.Hour.ToString("00"), frm.lblHora.Text)
     End Sub
 
-    'TOL-05: el aviso de guardado y el dialogo de espera se cierran solos; Aceptar lo confirma
+    'El aviso de guardado y el dialogo de espera se cierran solos; Aceptar lo confirma
     <Fact>
     Public Sub AvisosSeCierranSolosYLaEsperaSeConfirmaConAceptar()
         Dim Inicio = Now
@@ -117,7 +117,7 @@ Public Class HerramientasTests
         Assert.True(Espera.Procesado)
     End Sub
 
-    'TOL-05: el ping a este equipo responde; sin servidor no se envia
+    'El ping a este equipo responde; sin servidor no se envia
     <Fact>
     Public Sub PingAEsteEquipoRespondeYSinServidorNoSeEnvia()
         Dim Ping As New CPing With {.Servidor = "127.0.0.1"}

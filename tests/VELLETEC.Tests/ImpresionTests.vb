@@ -52,7 +52,6 @@ Public Class ImpresionTests
         Return ""
     End Function
 
-    'PRN-01
     <Fact>
     Public Sub TicketSeImprimeDesdeLaPantallaDeVenta()
         Dim Funciones As New ocxTicketFunciones With {.IDTransaccion = 6}
@@ -61,7 +60,6 @@ Public Class ImpresionTests
         Assert.Matches("TOTAL:\s+12\.000", Texto)
     End Sub
 
-    'PRN-02
     <Fact>
     Public Sub FacturaDeAutoimpresorSaleEnTicketTimbrado()
         Dim frm As New frmTicketFactura With {.IDTransaccion = 5}
@@ -72,7 +70,6 @@ Public Class ImpresionTests
         Assert.Contains("RUC: 80000001-1", Texto)
     End Sub
 
-    'PRN-03
     <Fact>
     Public Sub FacturaSinAutoimpresorSaleEnElFormularioDiseñado()
         Ejecutar("Update PuntoExpedicion Set AutoImpresor=0 Where IDEntidad=1 And ID=1")
@@ -95,7 +92,6 @@ Public Class ImpresionTests
         End Try
     End Sub
 
-    'PRN-04
     <Fact>
     Public Sub FacturaA4SaleDelAutoimpresorDeHerramientas()
         ' La observacion de la factura marca el PDF de esta prueba; VELLETECTools.exe esta junto al programa.
@@ -122,7 +118,6 @@ Public Class ImpresionTests
         End Try
     End Sub
 
-    'PRN-05
     <Fact>
     Public Sub ComandaSaleALaImpresoraDeCocina()
         Dim Ticket = New CSistema().ExecuteToDataTable("Select Numero, Orden From VTicket Where IDEntidad=1 And IDTransaccion=6").Rows(0)
@@ -141,7 +136,6 @@ Public Class ImpresionTests
         End Try
     End Sub
 
-    'PRN-06
     <Fact>
     Public Sub CierreDeCajaImpresoConSusFormasDePago()
         Dim frm As New frmReporteCaja With {.IDTransaccionCaja = 3}
@@ -178,7 +172,6 @@ Public Class ImpresionTests
         End Try
     End Sub
 
-    'PRN-08
     <Fact>
     Public Sub CierreDeCajaTotalizaLosProductosVendidos()
         ' La caja 3 de la demostracion: se responde que si a imprimir los productos vendidos.
@@ -188,7 +181,6 @@ Public Class ImpresionTests
         Assert.Matches("CANTIDAD: \d+ - TOTAL:\s+" & Text.RegularExpressions.Regex.Escape(Total.ToString("N0")), Texto)
     End Sub
 
-    'PRN-07
     <Fact>
     Public Sub ReposicionSugeridaSeImprime()
         ' Una venta del queso mayor que su existencia, de una transaccion propia que luego se revierte.

@@ -18,7 +18,7 @@ Public Class LicenciaTests
         File.Delete(Path.ChangeExtension(vgLicenciaPath, ".cred"))
     End Sub
 
-    'LIC-01: InfoLicencia2 reintenta sin fin mientras el servidor rechaza; se prueba su primer paso
+    'InfoLicencia2 reintenta sin fin mientras el servidor rechaza; se prueba su primer paso
     <Fact>
     Public Sub ConexionDeLicenciasRechazadaPasaAlServidorDeReserva()
         Dim Servidor = vgNombreServidorLicencia
@@ -30,7 +30,7 @@ Public Class LicenciaTests
         End Try
     End Sub
 
-    'LIC-02/LIC-03: sin licencia el inicio abre la solicitud, que sin servicio se cierra sin licencia
+    'Sin licencia el inicio abre la solicitud, que sin servicio se cierra sin licencia
     <Fact>
     Public Sub SolicitudDeLicenciaRechazadaNoDejaArchivo()
         Dim frm As New frmSolicitarLicencia
@@ -47,7 +47,7 @@ Public Class LicenciaTests
         Assert.False(File.Exists(vgLicenciaPath))
     End Sub
 
-    'LIC-04 (el RUC de prueba lleva su digito verificador en el padron Producto)
+    'El RUC de prueba lleva su digito verificador en el padron Producto
     <Fact>
     Public Sub RegistroCompletaLaRazonSocialPorRucYSinServidorNoRegistra()
         Dim Padron = "Data Source=127.0.0.1,1433;Initial Catalog=Producto;User Id=sa;Password=x"
@@ -72,7 +72,6 @@ Public Class LicenciaTests
         Assert.False(File.Exists(Path.ChangeExtension(vgLicenciaPath, ".cred")))
     End Sub
 
-    'LIC-05
     <Fact>
     Public Sub ArchivoDeLicenciaElegidoSeCopiaJuntoAlPrograma()
         Dim Origen = Path.GetTempFileName
@@ -91,7 +90,6 @@ Public Class LicenciaTests
         File.Delete(Origen)
     End Sub
 
-    'LIC-06
     <Fact>
     Public Sub InformacionDeLaLicenciaMuestraLoOtorgado()
         vgLicenciaOtorgadoRazonSocial = "EMPRESA DEMO"
@@ -105,7 +103,6 @@ Public Class LicenciaTests
         Assert.Equal(DevExpress.XtraLayout.Utils.LayoutVisibility.Never, frm.lcActivado.Visibility)
     End Sub
 
-    'LIC-07
     <Fact>
     Public Sub ActualizarLicenciaDesdeConfiguracionAbreLaLicencia()
         IniciarSesion()
@@ -117,7 +114,7 @@ Public Class LicenciaTests
         Assert.Equal({"Abierto: frmLicencia"}, Mensajes)
     End Sub
 
-    'LIC-08: la terminal en la base de datos
+    'La terminal en la base de datos
     <Fact>
     Public Sub TerminalRegistradaCargaSuDepositoYLaOtraSePregunta()
         vgIDDeposito = 0
@@ -131,7 +128,7 @@ Public Class LicenciaTests
         Assert.Contains("no esta registrada", Assert.Single(Mensajes))
     End Sub
 
-    'LIC-08: el archivo de licencia sin clave valida no habilita otra terminal ni una fecha vencida
+    'El archivo de licencia sin clave valida no habilita otra terminal ni una fecha vencida
     <Fact>
     Public Sub ArchivoDeLicenciaDeOtraTerminalYVencidoNoHabilita()
         File.WriteAllText(vgLicenciaPath, "Terminales=OTRA&FECHA INICIO=01/01/2000&FECHA FIN=01/01/2001")

@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 
-''' <summary>Mascotas (MAS): la lista y la ficha de la mascota, con un nombre propio que se borra al final.</summary>
+''' <summary>Mascotas: la lista y la ficha de la mascota, con un nombre propio que se borra al final.</summary>
 Public Class MascotaTests
     Implements IDisposable
 
@@ -16,7 +16,6 @@ Public Class MascotaTests
         Ejecutar("Delete From Mascota Where IDEntidad=1 And Nombre=@N", New SqlParameter("@N", Nombre))
     End Sub
 
-    'MAS-01, MAS-02
     <Fact>
     Public Sub MascotaNuevaConSuDuenoSeBuscaYSeElimina()
         Dialogos.Add("frmMascota", Sub(f)

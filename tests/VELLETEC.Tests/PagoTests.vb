@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 
-''' <summary>Cobro del ticket (PAG): la forma de pago que abre COBRAR en la pantalla de venta, con un ticket
+''' <summary>Cobro del ticket: la forma de pago que abre COBRAR en la pantalla de venta, con un ticket
 ''' de dos arroces (19.000).</summary>
 Public Class PagoTests
     Implements IDisposable
@@ -28,7 +28,6 @@ Public Class PagoTests
         Ejecutar("Exec SpTicketCliente @IDEntidad=1, @IDTransaccion=@ID, @IDCliente=@C, @IDTransaccionCaja=0, @IDOperacion=0, @IDUsuario=1, @IDSucursal=1, @IDDeposito=1, @IDTerminal=1", New SqlParameter("@ID", ID), New SqlParameter("@C", IDCliente))
     End Sub
 
-    'PAG-01
     <Fact>
     Public Sub CobroConTarjetaYEfectivoRegistraLosPagosYElVuelto()
         AlAbrir("frmFormaPagoTipoTarjeta", Sub(f)
@@ -51,7 +50,7 @@ Public Class PagoTests
         Assert.Equal("VER PAGO", frm.OcxTicketFunciones1.btnCobrar.Text)
     End Sub
 
-    'PAG-01: pagos que no cierran, tarjeta mayor al saldo y ticket sin productos
+    'Pagos que no cierran, tarjeta mayor al saldo y ticket sin productos
     <Fact>
     Public Sub CobroRechazaTarjetaMayorAlSaldoPagoCortoYTicketVacio()
         AlAbrir("frmFormaPagoTipoTarjeta", Sub(f)
@@ -81,7 +80,6 @@ Public Class PagoTests
         Assert.Equal("Pendiente", Estado(IDTicket(frm)))
     End Sub
 
-    'PAG-02
     <Fact>
     Public Sub VentaACreditoExigeUnClienteYDejaElSaldo()
         AlAbrir("frmFormaPago", Sub(f)
@@ -97,7 +95,6 @@ Public Class PagoTests
         Assert.Empty(Pagos())
     End Sub
 
-    'PAG-03
     <Fact>
     Public Sub PresupuestoPideElClienteYGuardaElTicketComoPresupuesto()
         Respuesta = DialogResult.Yes
@@ -114,7 +111,6 @@ Public Class PagoTests
         Assert.Equal({"Presupuesto: Desea convertir el Ticket Actual como Presupuesto?", "Atencion: El Ticket no tiene un cliente Asociado! Desea asignarlo ahora?"}, Avisos())
     End Sub
 
-    'PAG-04
     <Fact>
     Public Sub PagoRegistradoSeAnulaConMotivo()
         AlAbrir("frmFormaPago", Sub(f) DirectCast(f, frmFormaPago).btnCobrar.PerformClick())
@@ -134,7 +130,6 @@ Public Class PagoTests
         Assert.Contains("Atencion: Ingrese una motivo de anulacion en la observación!", Avisos())
     End Sub
 
-    'PAG-05
     <Fact>
     Public Sub ReestablecerQuitaLosPagosCargadosYElTotalVaAlEfectivo()
         AlAbrir("frmFormaPagoTipoTarjeta", Sub(f) DirectCast(f, frmFormaPagoTipoTarjeta).btnAceptar.PerformClick())

@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 
-''' <summary>Productos, codigos de barra, precios, clasificaciones, complementos y etiquetas (PRD). Cada prueba
+''' <summary>Productos, codigos de barra, precios, clasificaciones, complementos y etiquetas. Cada prueba
 ''' crea sus productos con frmProducto, con una descripcion propia, y los borra al final.</summary>
 Public Class ProductoTests
     Implements IDisposable
@@ -48,7 +48,6 @@ Public Class ProductoTests
         Return Valor("Select " & Campo & " From VProductoListaPrecio Where IDEntidad=1 And IDListaPrecio=1 And IDProducto=@ID", New SqlParameter("@ID", IDProducto))
     End Function
 
-    'PRD-01
     <Fact>
     Public Sub ProductoNuevoDeLaListaSeEncuentraPorCodigoYPorNombre()
         Dialogos.Add("frmProducto", Sub(f) Llenar(DirectCast(f, frmProducto), Nombre))
@@ -65,7 +64,6 @@ Public Class ProductoTests
         Assert.Equal(Nombre, frm.dgv.GetRowCellValue(0, "Descripcion"))
     End Sub
 
-    'PRD-02
     <Fact>
     Public Sub ProductoEditadoGuardaSuNuevoPrecio()
         Dim ID = Producto()
@@ -166,7 +164,6 @@ Public Class ProductoTests
         Assert.Equal(0, frm.dgv.RowCount)
     End Sub
 
-    'PRD-03
     <Fact>
     Public Sub PrecioEditadoEnLaGrillaDePreciosSeGuarda()
         Dim ID = Producto()
@@ -196,7 +193,6 @@ Public Class ProductoTests
         Assert.Equal(5000D, CDec(Dato("Precio", ID)))
     End Sub
 
-    'PRD-04
     <Fact>
     Public Sub ListaDePrecioNuevaSeGuardaYSeElimina()
         Dim frm As New frmListPrecio
@@ -211,7 +207,6 @@ Public Class ProductoTests
         Assert.Equal(0, Valor("Select Count(*) From VListaPrecio Where IDEntidad=1 And ID=@ID", New SqlParameter("@ID", ID)))
     End Sub
 
-    'PRD-05
     <Fact>
     Public Sub ClasificacionSeAsignaAlProductoSinClasificar()
         Dim ID = Producto()
@@ -223,7 +218,6 @@ Public Class ProductoTests
         Assert.Equal(2, Valor("Select IDTipoProducto From VProducto Where IDEntidad=1 And ID=@ID", New SqlParameter("@ID", ID)))
     End Sub
 
-    'PRD-06
     <Fact>
     Public Sub ComplementoConSuOpcionYGuarnicionSeGuardan()
         Dim frm As New frmComplemento
@@ -248,7 +242,6 @@ Public Class ProductoTests
         Assert.Equal(1, Valor("Select Count(*) From VGuarnicion Where IDEntidad=1 And Descripcion=@N", New SqlParameter("@N", Nombre)))
     End Sub
 
-    'PRD-07
     <Fact>
     Public Sub CargaPorCodigoDeBarraSumaALaExistencia()
         Dim ID = Producto()
@@ -269,7 +262,6 @@ Public Class ProductoTests
         Assert.Equal(9.5D, CDec(Valor("Select Existencia From VExistenciaDeposito Where IDEntidad=1 And IDDeposito=1 And IDProducto=@ID", New SqlParameter("@ID", ID2))))
     End Sub
 
-    'PRD-08
     <Fact>
     Public Sub EtiquetaDelProductoSaleALaImpresoraDeEtiquetas()
         Dim Carpeta = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
@@ -288,7 +280,7 @@ Public Class ProductoTests
         Assert.Contains("B20,60,0,E30,2,4,60,B,""7840001000042""", Etiqueta)
     End Sub
 
-    'PRD-08: en la impresion multiple se quita el producto elegido en la grilla, no el del ultimo clic
+    'En la impresion multiple se quita el producto elegido en la grilla, no el del ultimo clic
     <Fact>
     Public Sub ImpresionMultipleQuitaElProductoElegido()
         Dim frm As New frmCodigoBarrasImpresionMultiple
@@ -303,7 +295,6 @@ Public Class ProductoTests
         Assert.Equal({"7840001000011", "7840001000035"}, Enumerable.Range(0, frm.dgv.RowCount).Select(Function(i) frm.dgv.GetRowCellValue(i, "CodigoBarra").ToString))
     End Sub
 
-    'PRD-10
     <Fact>
     Public Sub HistoricoDelProductoIncluyeLosMovimientosDeHoy()
         Dim frm As New frmHistoricoProductoPrecio With {.IDProducto = 4, .Producto = "ARROZ", .CodigoBarra = "7840001000042"}

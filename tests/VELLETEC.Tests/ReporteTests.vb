@@ -53,7 +53,6 @@ Public Class ReporteTests
         Return Enumerable.Range(0, dgv.RowCount).Sum(Function(i) CDec(dgv.GetRowCellValue(i, Columna)))
     End Function
 
-    'REP-01
     <Fact>
     Public Sub VentasPorProductoDeUnaClasificacionConSuGrafico()
         Dim ocx = Abrir(Of ocxReporteVentaProducto)()
@@ -68,7 +67,6 @@ Public Class ReporteTests
         Assert.Equal(Math.Min(5, ocx.dgv.RowCount), ocx.ChartControl1.Series(1).Points.Count)
     End Sub
 
-    'REP-02
     <Fact>
     Public Sub ExtractoDeUnProductoTerminaEnSuExistencia()
         Dim ocx = Abrir(Of ocxReporteExtractoProducto)()
@@ -86,7 +84,6 @@ Public Class ReporteTests
         Assert.Equal(Existencia, CDec(ocx.dgv.GetRowCellValue(ocx.dgv.RowCount - 1, "Saldo")))
     End Sub
 
-    'REP-03
     <Fact>
     Public Sub VentasPorClienteSumanLoFacturado()
         Dim ocx = Abrir(Of ocxReporteProductoCliente)()
@@ -101,7 +98,6 @@ Public Class ReporteTests
         Assert.True(ocx.cbxOrdenado.Visible)
     End Sub
 
-    'REP-04
     <Fact>
     Public Sub ExistenciaValorizadaDeUnDeposito()
         Dim ocx = Abrir(Of ocxReporteExistenciaValorizada)()
@@ -118,7 +114,6 @@ Public Class ReporteTests
         Assert.Equal(2, ocx.dgv.GroupSummary.Count)
     End Sub
 
-    'REP-05
     <Fact>
     Public Sub ExistenciaEnDepositoPorProducto()
         Dim ocx = Abrir(Of ocxReporteExistenciaDeposito)()
@@ -130,7 +125,6 @@ Public Class ReporteTests
         Assert.Equal(1, ocx.dgv.GroupSummary.Count)
     End Sub
 
-    'REP-06
     <Fact>
     Public Sub ProductosMasYMenosVendidos()
         Dim ocx = Abrir(Of ocxReporteProductosMasMenosVendidos)()
@@ -144,7 +138,6 @@ Public Class ReporteTests
         Assert.Equal(EnPeriodo(Vendidos & "Limit 1"), CDec(ocx.dgv.GetRowCellValue(0, "Cantidad")))
     End Sub
 
-    'REP-07
     <Fact>
     Public Sub ListadoDeVentasConSusTotales()
         Dim ocx = Abrir(Of ocxReporteListadoVenta)()
@@ -155,7 +148,7 @@ Public Class ReporteTests
         Assert.Equal(EnPeriodo("Select Sum(Total)" & Base), Suma(ocx.dgv, "Total"))
     End Sub
 
-    'REP-02: el saldo anterior de un producto por kilo lleva sus decimales
+    'El saldo anterior de un producto por kilo lleva sus decimales
     <Fact>
     Public Sub ExtractoDeUnProductoPorKiloArrastraSuSaldoAnterior()
         Dim Comprobante = "PRUEBA " & Guid.NewGuid.ToString("N").Substring(0, 8)
@@ -174,7 +167,6 @@ Public Class ReporteTests
         End Try
     End Sub
 
-    'REP-08
     <Fact>
     Public Sub ListaDePreciosDeUnaLista()
         Dim ocx = Abrir(Of ocxListaPrecioProducto)()
@@ -184,7 +176,6 @@ Public Class ReporteTests
         Assert.Equal(CDec(Valor("Select Precio From VProductoListaPrecio Where IDEntidad=1 And IDListaPrecio=1 And IDProducto=4")), CDec(ocx.dgv.GetRowCellValue(Fila, "Precio")))
     End Sub
 
-    'REP-09
     <Fact>
     Public Sub VentaPorVendedorSumaLoVendido()
         Dim ocx = Abrir(Of ocxReporteVentaVendedor)()
@@ -196,7 +187,6 @@ Public Class ReporteTests
         Assert.True(ocx.cbxOrdenado.Visible)
     End Sub
 
-    'REP-10
     <Fact>
     Public Sub CuentasACobrarListanLosCreditosConSaldo()
         Dim ocx = Abrir(Of ocxReporteListadoClienteSaldo)()
@@ -211,7 +201,6 @@ Public Class ReporteTests
         Assert.Equal(EnPeriodo("Select Sum(Saldo) From VTicket Where IDEntidad=1 And Anulado=0 And FechaEmision >= @D And FechaEmision < @H"), Suma(ocx.dgv, "Saldo"))
     End Sub
 
-    'REP-11
     <Fact>
     Public Sub ListadoDeRecibosMuestraElReciboDelCliente()
         Dim Recibo As Integer = New CSistema().ExecuteToDataTable("Exec SpRecibo @IDEntidad=1, @Operacion='INS', @Numero=990011, @IDTransaccion=0, @IDOperacion=0, @IDUsuario=1, @IDSucursal=1, @IDDeposito=1, @IDTerminal=1, @IDCliente=3, @Monto=15000, @Fecha=NULL, @Observacion='RECIBO PRUEBA', @IDTransaccionCaja=0").Rows(0)("IDTransaccion")
@@ -230,7 +219,6 @@ Public Class ReporteTests
         End Try
     End Sub
 
-    'REP-12
     <Fact>
     Public Sub LibroVentaListaLasFacturasDelPeriodo()
         Dim ocx = Abrir(Of ocxReporteLibroVenta)()
@@ -242,7 +230,6 @@ Public Class ReporteTests
         Assert.Contains(Enumerable.Range(0, ocx.dgv.RowCount), Function(i) ocx.dgv.GetRowCellValue(i, "Comprobante") = "001-001-0000001")
     End Sub
 
-    'REP-13
     <Fact>
     Public Sub DeliveryListaLosTicketsDelRepartidor()
         Ejecutar("Update Ticket Set IDDelivery=1 Where IDTransaccion=6")
@@ -260,7 +247,6 @@ Public Class ReporteTests
         End Try
     End Sub
 
-    'REP-14
     <Fact>
     Public Sub FormaDePagoDeUnaTerminalYUnUsuario()
         Dim ocx = Abrir(Of ocxReporteFormaPago)()
@@ -276,7 +262,7 @@ Public Class ReporteTests
         Assert.Equal(1, ocx.dgv.GroupSummary.Count)
     End Sub
 
-    'REP-14: la vista previa de frmReporte imprime la grilla del reporte elegido (aqui exportada a Excel)
+    'La vista previa de frmReporte imprime la grilla del reporte elegido (aqui exportada a Excel)
     <Fact>
     Public Sub VistaPreviaDeFormaDePagoLlevaSuGrilla()
         Dim ocx = Abrir(Of ocxReporteFormaPago)()
@@ -304,7 +290,6 @@ Public Class ReporteTests
         End Try
     End Sub
 
-    'REP-15
     <Fact>
     Public Sub TicketDetalladoDeUnCliente()
         Dim ocx = Abrir(Of ocxReporteTicketDetallado)()
@@ -316,7 +301,6 @@ Public Class ReporteTests
         Assert.Single(ocx.dgv.GroupSummary)
     End Sub
 
-    'REP-16
     <Fact>
     Public Sub HistorialDeUnaMascotaConLicenciaSpa()
         Dim IDMascota = Valor("Select Min(IDMascota) From VMascota Where IDEntidad=1")
@@ -348,7 +332,6 @@ Public Class ReporteTests
         End Try
     End Sub
 
-    'REP-17
     <Fact>
     Public Sub VentasPorPersonalPorCliente()
         Dim ocx = Abrir(Of ocxReportePersonal)()
@@ -362,7 +345,6 @@ Public Class ReporteTests
         Assert.True(ocx.cbxOrdenado.Visible)
     End Sub
 
-    'REP-18
     <Fact>
     Public Sub ComprasVsVentasAgrupadoPorProducto()
         Dim ocx = Abrir(Of ocxReporteCompraVenta)()
@@ -374,7 +356,6 @@ Public Class ReporteTests
         Assert.Equal(EnPeriodo("Select Sum(Salida) From VCompraVentaProducto Where IDEntidad=1 And IDProducto=4 And Fecha >= @D And Fecha < @H"), CDec(ocx.dgv.GetRowCellValue(Fila, "Salida")))
     End Sub
 
-    'REP-19
     <Fact>
     Public Sub MovimientosDeStockDelPeriodo()
         Dim ocx = Abrir(Of ocxReporteMovimientoStock)()
@@ -385,7 +366,6 @@ Public Class ReporteTests
         Assert.Equal(2, ocx.dgv.GroupSummary.Count)
     End Sub
 
-    'REP-20
     <Fact>
     Public Sub RG90ListaLasFacturasDelMes()
         Dim ocx = Abrir(Of ocxRG90Venta)()
@@ -396,7 +376,6 @@ Public Class ReporteTests
         Assert.Contains(Enumerable.Range(0, ocx.dgv.RowCount), Function(i) ocx.dgv.GetRowCellValue(i, "Comprobante") = "001-001-0000002" AndAlso CDec(ocx.dgv.GetRowCellValue(i, "Total")) = 41500)
     End Sub
 
-    'REP-21
     <Fact>
     Public Sub ComprasDeUnProveedor()
         Dim ocx = Abrir(Of ocxReporteCompra)()
@@ -408,7 +387,6 @@ Public Class ReporteTests
         Assert.Contains(Enumerable.Range(0, ocx.dgv.RowCount), Function(i) ocx.dgv.GetRowCellValue(i, "Grupo").ToString.Contains("001-001-0004567"))
     End Sub
 
-    'REP-22
     <Fact>
     Public Sub ReposicionSugeridaPideLoVendidoQueFalta()
         Dim ocx = Abrir(Of ocxReporteReposicionSugerida)()
@@ -433,7 +411,6 @@ Public Class ReporteTests
         End Try
     End Sub
 
-    'REP-23
     <Fact>
     Public Sub LibroCompraListaLasComprasYFiltraLasAnuladas()
         Dim Compra = Valor("Select Min(IDTransaccion) From Compra Where IDEntidad=1 And Eliminado=0")
@@ -454,7 +431,6 @@ Public Class ReporteTests
         End Try
     End Sub
 
-    'REP-24
     <Fact>
     Public Sub ProductoMuestraSusComprasYSuStock()
         Dim ocx = Abrir(Of ocxReporteProducto)()
@@ -469,7 +445,6 @@ Public Class ReporteTests
         Assert.Equal("", ocx.tarStock.Porcentaje)
     End Sub
 
-    'REP-25
     <Fact>
     Public Sub ResumenDeCajaDelMesCuadraConLosMovimientos()
         Dim ocx = Abrir(Of ocxReporteResumenCaja)()
@@ -482,7 +457,6 @@ Public Class ReporteTests
         Assert.Equal(CDec(ocx.dgv.GetRowCellValue(Fila, "Efectivo")) + CDec(ocx.dgv.GetRowCellValue(Fila, "Debito+Trans.")) - CDec(ocx.dgv.GetRowCellValue(Fila, "Salidas")), CDec(ocx.dgv.GetRowCellValue(Fila, "Total")))
     End Sub
 
-    'REP-26
     <Fact>
     Public Sub VentasPorUsuarioSumanLoVendido()
         Dim ocx = Abrir(Of ocxReporteVentaUsuario)()
@@ -496,7 +470,7 @@ Public Class ReporteTests
         Assert.True(ocx.cbxOrdenado.Visible)
     End Sub
 
-    'REP-06: sin venta en un deposito donde no se vendio nada son todos los productos
+    'Sin venta en un deposito donde no se vendio nada son todos los productos
     <Fact>
     Public Sub ProductosSinVentaDeUnDeposito()
         Ejecutar("Insert Into Deposito(IDEntidad, ID, IDSucursal, Descripcion) Values(1, 9901, 1, 'DEPOSITO SIN VENTA')")
@@ -511,7 +485,7 @@ Public Class ReporteTests
         End Try
     End Sub
 
-    'REP-15: tras un listado que falla (sin fecha desde) el reporte lista de nuevo
+    'Tras un listado que falla (sin fecha desde) el reporte lista de nuevo
     <Fact>
     Public Sub TicketDetalladoListaDeNuevoTrasUnFallo()
         Dim ocx = Abrir(Of ocxReporteTicketDetallado)()
@@ -522,7 +496,7 @@ Public Class ReporteTests
         Assert.Equal(EnPeriodo("Select Count(*) From VDetalleTicket Where IDEntidad=1 And IDCliente=3 And Fecha >= @D And Fecha < @H"), ocx.dgv.RowCount)
     End Sub
 
-    'REP-01: la tercera clasificacion lista de nuevo como las otras
+    'La tercera clasificacion lista de nuevo como las otras
     <Fact>
     Public Sub VentasPorProductoDeUnaTerceraClasificacion()
         Ejecutar("Insert Into SubLinea(IDEntidad, ID, Descripcion) Values(1, 9901, 'SUBLINEA PRUEBA')")

@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 
-''' <summary>Salones, mesas, mapa de mesas y comandas de cocina (RES). Lo que una prueba crea lleva su nombre
+''' <summary>Salones, mesas, mapa de mesas y comandas de cocina. Lo que una prueba crea lleva su nombre
 ''' propio y se borra al final.</summary>
 Public Class RestauranteTests
     Implements IDisposable
@@ -33,7 +33,6 @@ Public Class RestauranteTests
         Return ID
     End Function
 
-    'RES-01
     <Fact>
     Public Sub SalonConSuMesaYMesaRepetidaRechazada()
         Dim Salon As New frmSalon
@@ -57,7 +56,6 @@ Public Class RestauranteTests
         Assert.Equal("MESA 7", Valor("Select Descripcion From VMesa Where IDEntidad=1 And IDSalon=@S", New SqlParameter("@S", IDSalon)))
     End Sub
 
-    'RES-02
     <Fact>
     Public Sub TicketDeMesaSeCambiaSeUneYSeLibera()
         Dim frm = VentaConMesas()
@@ -81,7 +79,6 @@ Public Class RestauranteTests
         Assert.Equal("", Ocupadas())
     End Sub
 
-    'RES-02
     <Fact>
     Public Sub MesaConTicketAbreSuTicketSinEmpezarOtro()
         Dim frm = VentaConMesas()
@@ -132,7 +129,6 @@ Public Class RestauranteTests
         Return String.Join(" ", dt.Rows.Cast(Of DataRow).Select(Function(r) r(0) & ":" & r(1)))
     End Function
 
-    'RES-03, RES-04
     <Fact>
     Public Sub ComandaEnviadaAlMonitorAvanzaDeEstado()
         Dim IDProducto As Integer = Valor("Select Max(ID)+1 From Producto Where IDEntidad=1")

@@ -102,7 +102,7 @@ Public Module PantallaVenta
 
 End Module
 
-''' <summary>Ventas y tickets (VEN), todo dentro de la pantalla de venta.</summary>
+''' <summary>Ventas y tickets, todo dentro de la pantalla de venta.</summary>
 Public Class VentaTests
     Implements IDisposable
 
@@ -118,7 +118,6 @@ Public Class VentaTests
         vgConfiguracionesTPV.RejectChanges()
     End Sub
 
-    'VEN-01
     <Fact>
     Public Sub NuevoTicketTomaElNumeroSiguienteYQuedaPendienteSinLineas()
         Dim Numero As Integer = frm.OcxTicket1.txtTicket.EditValue
@@ -128,7 +127,6 @@ Public Class VentaTests
         Assert.Equal(0, frm.OcxTicketDetalle1.dgvDetalle.RowCount)
     End Sub
 
-    'VEN-02
     <Fact>
     Public Sub NavegarMuestraElTicketAnteriorYVuelveAlUltimo()
         Escanear(frm, "7840001000042")
@@ -143,7 +141,6 @@ Public Class VentaTests
         Assert.Equal({"ARROZ 1 KG x1 = 9500"}, Lineas(frm))
     End Sub
 
-    'VEN-03
     <Fact>
     Public Sub RecuperarAnulaElTicketMarcadoYLoAbreDesdeSuTarjeta()
         Escanear(frm, "7840001000042")
@@ -164,7 +161,6 @@ Public Class VentaTests
         Assert.Equal("Anulado", frm.OcxTicket1.TicketRegistro("Estado"))
     End Sub
 
-    'VEN-04
     <Fact>
     Public Sub PresupuestoElegidoGeneraUnTicketNuevoConSusLineas()
         Escanear(frm, "7840001000042", 2)
@@ -184,7 +180,6 @@ Public Class VentaTests
         Assert.Equal({"ARROZ 1 KG x2 = 19000"}, Lineas(frm))
     End Sub
 
-    'VEN-05
     <Fact>
     Public Sub ClienteElegidoDeLaListaOPorRucQuedaEnElTicket()
         AlAbrir("frmClienteSeleccionar", Sub(f)
@@ -207,7 +202,6 @@ Public Class VentaTests
         Assert.Equal(3, frm.OcxTicketProducto1.IDCliente)
     End Sub
 
-    'VEN-06
     <Fact>
     Public Sub VendedorElegidoQuedaEnElTicketYEsExigidoAlCobrarSiSeConfigura()
         Escanear(frm, "7840001000042")
@@ -230,7 +224,6 @@ Public Class VentaTests
         Assert.Equal("Cancelado", Estado(IDTicket(frm)))
     End Sub
 
-    'VEN-07
     <Fact>
     Public Sub ListaDePrecioElegidaPasaAlTicketYALosProductos()
         AlAbrir("frmListaPrecioSeleccionar", Sub(f)
@@ -244,7 +237,6 @@ Public Class VentaTests
         Assert.Equal(2, frm.OcxTicketProducto1.OcxProductos1.IDListaPrecio)
     End Sub
 
-    'VEN-08
     <Fact>
     Public Sub CodigoDeBarrasAgregaLaLineaYElCodigoDesconocidoSeAvisa()
         Escanear(frm, "7840001000103")
@@ -258,7 +250,6 @@ Public Class VentaTests
         Assert.Equal(61000D, frm.OcxTicketFunciones1.Total)
     End Sub
 
-    'VEN-09
     <Fact>
     Public Sub ProductoBuscadoEnLaGrillaSeAgregaYSeAgrupaConLaMismaLinea()
         frm.OcxTicketProducto1.txtBusqueda.EditValue = "ARROZ"
@@ -273,7 +264,6 @@ Public Class VentaTests
         Assert.Equal("TOTAL: 38.000", frm.OcxTicketPie1.lblTotal.Text)
     End Sub
 
-    'VEN-09 (mitad y mitad)
     <Fact>
     Public Sub VentaPorMitadAgregaMedioDeCadaProducto()
         Ejecutar("Update Producto Set HabilitarVentaPorMitad=1 Where IDEntidad=1 And ID In (1,2)")
@@ -288,7 +278,6 @@ Public Class VentaTests
         End Try
     End Sub
 
-    'VEN-10
     <Fact>
     Public Sub MosaicoDeFavoritosOClasificacionAgregaSuProducto()
         frm.OcxTicketProducto1.XtraTabControl1.SelectedTabPage = frm.OcxTicketProducto1.XtraTabControl1.TabPages(1)
@@ -307,7 +296,6 @@ Public Class VentaTests
         Assert.Equal({"GASEOSA COLA 500 ML x1 = 7000", "ARROZ 1 KG x1 = 9500"}, Lineas(frm))
     End Sub
 
-    'VEN-10 (listas pulsadas seguidas)
     <Fact>
     Public Sub ListasPulsadasSeguidasMuestranSoloLaUltima()
         frm.OcxTicketProducto1.XtraTabControl1.SelectedTabPage = frm.OcxTicketProducto1.XtraTabControl1.TabPages(1)
@@ -323,7 +311,6 @@ Public Class VentaTests
         Assert.Equal({"AGUA 500", "COLA 500", "GALLETITAS"}, Mosaicos.flpProductos.Controls.Cast(Of ocxProducto).Select(Function(c) c.lblDescripcion.Text))
     End Sub
 
-    'VEN-11
     <Fact>
     Public Sub DescuentoYComplementoDelMenuDeProductoCambianLaLinea()
         frm.OcxTicketProducto1.txtBusqueda.EditValue = "ARROZ"
@@ -351,7 +338,6 @@ Public Class VentaTests
         End Try
     End Sub
 
-    'VEN-12
     <Fact>
     Public Sub StockEnDepositosMuestraLaExistenciaDelProductoElegido()
         frm.OcxTicketProducto1.txtBusqueda.EditValue = "ARROZ"
@@ -366,7 +352,6 @@ Public Class VentaTests
         Assert.Equal({"ARROZ 1 KG", CDec(Existencia)}, Fila)
     End Sub
 
-    'VEN-13
     <Fact>
     Public Sub BotonesDeLaLineaCambianCantidadObservacionYLaEliminan()
         Escanear(frm, "7840001000042")
@@ -393,7 +378,6 @@ Public Class VentaTests
         Assert.Equal(38000D, frm.OcxTicketFunciones1.Total)
     End Sub
 
-    'VEN-14
     <Fact>
     Public Sub DescuentoDelTicketAgregaUnaLineaNegativaYNoSeAplicaAUnTicketVacio()
         frm.OcxTicketFunciones1.btnDescuento.PerformClick()
@@ -410,7 +394,6 @@ Public Class VentaTests
         Assert.Equal(17100D, frm.OcxTicketFunciones1.Total)
     End Sub
 
-    'VEN-15
     <Fact>
     Public Sub DevolucionDeUnaCompraDelClienteAgregaLaLineaNegativaHastaLoVendido()
         Escanear(frm, "7840001000042", 2)
@@ -441,7 +424,7 @@ Public Class VentaTests
         Assert.Contains("Atencion: La cantidad a devolver supera la vendida! Vendido: 2,00, devuelto: 1,00", Avisos())
     End Sub
 
-    'VEN-15: aceptar antes de elegir la factura
+    'Aceptar antes de elegir la factura
     <Fact>
     Public Sub DevolucionSinFacturaAvisaAlAceptar()
         AlAbrir("frmDevolucion", Sub(f)
@@ -452,7 +435,6 @@ Public Class VentaTests
         Assert.Equal({"Atencion: Debe seleccionar al menos un producto!"}, Avisos())
     End Sub
 
-    'VEN-16
     <Fact>
     Public Sub ReciboDelClienteCobraSuTicketACreditoYLoSalda()
         Escanear(frm, "7840001000042", 2)
@@ -487,7 +469,7 @@ Public Class VentaTests
         Assert.True(CBool(Valor("Select R.Cobrado From VRecibo R Join VReciboTicket T On T.IDEntidad=R.IDEntidad And T.IDTransaccionRecibo=R.IDTransaccion Where R.IDEntidad=1 And T.IDTransaccionTicket=" & ID)))
     End Sub
 
-    'VEN-16: el mismo ticket dos veces por todo su saldo; la segunda linea se rechaza y no se pasa al cobro
+    'El mismo ticket dos veces por todo su saldo; la segunda linea se rechaza y no se pasa al cobro
     <Fact>
     Public Sub ReciboConUnaLineaRechazadaNoAbreElCobro()
         Escanear(frm, "7840001000042", 2)
@@ -519,7 +501,6 @@ Public Class VentaTests
         Assert.DoesNotContain("Abierto: frmFormaPago", Mensajes)
     End Sub
 
-    'VEN-17
     <Fact>
     Public Sub BuscarComprobanteAbreLaFacturaDelTicketFacturado()
         AlAbrir("frmBuscarComprobante", Sub(f)
@@ -538,7 +519,6 @@ Public Class VentaTests
         Assert.Equal(5, Factura)
     End Sub
 
-    'VEN-18
     <Fact>
     Public Sub ActualizarEscribeLosArchivosDelPuntoDeVentaSinConexion()
         Dim Archivo = IO.Path.Combine(vgCarpetaTemporal, "Producto.XML")
@@ -550,7 +530,6 @@ Public Class VentaTests
         Assert.True(IO.File.Exists(IO.Path.Combine(vgCarpetaTemporal, "Ticket.XML")))
     End Sub
 
-    'VEN-19
     <Fact>
     Public Sub PedidoDelMenuPrincipalAbreLosPedidosEnLugarDelMenu()
         Dim Principal = IniciarSesion()
@@ -565,7 +544,6 @@ Public Class VentaTests
         Assert.Empty(Application.OpenForms.OfType(Of frmComandaMonitor))
     End Sub
 
-    'VEN-20
     <Fact>
     Public Sub MascotasDelClienteSeMuestranConLicenciaDeSpa()
         Dim Tipo = vgLicenciaTipo
@@ -586,7 +564,7 @@ Public Class VentaTests
         End Try
     End Sub
 
-    'VEN-09: una cantidad negativa es una devolucion, tambien como primera linea del ticket
+    'Una cantidad negativa es una devolucion, tambien como primera linea del ticket
     <Fact>
     Public Sub CantidadNegativaEnUnTicketVacioQuedaComoDevolucion()
         frm.OcxTicketProducto1.txtBusqueda.EditValue = "ARROZ"
@@ -598,7 +576,7 @@ Public Class VentaTests
         Assert.Equal({"ARROZ 1 KG x-1 = -9500 Devolucion"}, Lineas(frm))
     End Sub
 
-    'VEN-13: la observacion del ticket se guarda al salir del campo, tambien cuando se borra
+    'La observacion del ticket se guarda al salir del campo, tambien cuando se borra
     <Fact>
     Public Sub ObservacionDelTicketBorradaSeGuarda()
         Dim Campo = frm.OcxTicketDetalle1.ButtonEdit1
