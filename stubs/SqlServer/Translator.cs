@@ -6,19 +6,19 @@ using System.Text.RegularExpressions;
 
 namespace SqlServerStandIn;
 
-enum K { Word, Str, Ident, Num, Var, Op, Comma, Dot, Semi, Group }
+enum TokenKind { Word, Str, Ident, Num, Var, Op, Comma, Dot, Semi, Group }
 
 class Node
 {
-    public K Kind;
+    public TokenKind Kind;
     public string Text;            // Str: the unquoted text; Ident: the unbracketed name
     public List<Node> Items;       // Group: what stands between the parentheses
     public bool FromBool;          // a Num that was written 'True' / 'False'
-    public Node(K kind, string text, List<Node> items = null) { Kind = kind; Text = text; Items = items; }
-    public bool Is(string word) => Kind == K.Word && string.Equals(Text, word, StringComparison.OrdinalIgnoreCase);
-    public bool IsOp(string op) => Kind == K.Op && Text == op;
-    public static Node W(string s) => new(K.Word, s);
-    public static Node G(List<Node> items) => new(K.Group, "", items);
+    public Node(TokenKind kind, string text, List<Node> items = null) { Kind = kind; Text = text; Items = items; }
+    public bool Is(string word) => Kind == TokenKind.Word && string.Equals(Text, word, StringComparison.OrdinalIgnoreCase);
+    public bool IsOp(string op) => Kind == TokenKind.Op && Text == op;
+    public static Node W(string s) => new(TokenKind.Word, s);
+    public static Node G(List<Node> items) => new(TokenKind.Group, "", items);
 }
 
 /// <summary>A MariaDB statement to run; Pre are SET statements that must run first.</summary>
@@ -63,7 +63,7 @@ class Translator
                 st = Exec(s);
             else if (first.Is("DECLARE"))
                 st = Declare(s);
-            else if (first.Is("SET") && (s.Count < 2 || s[1].Kind != K.Var))
+            else if (first.Is("SET") && (s.Count < 2 || s[1].Kind != TokenKind.Var))
                 st = new Stmt { Kind = "none" };  // SET NOCOUNT ON and other session options
             else
                 st = new Stmt { Sql = Emit(Level(s)), Kind = first.Text.ToLowerInvariant() };
@@ -73,7 +73,7 @@ class Translator
     }
 
     /// <summary>A batch may start with a procedure's name alone: SpX @a=...</summary>
-    static bool BareProc(Node n) => n.Kind is K.Word or K.Ident && !Keywords.Contains(n.Text) && !OtherStatements.Contains(n.Text);
+    static bool BareProc(Node n) => n.Kind is TokenKind.Word or TokenKind.Ident && !Keywords.Contains(n.Text) && !OtherStatements.Contains(n.Text);
 
     // ---- tokens -------------------------------------------------------------------------------
 
@@ -99,7 +99,7 @@ class Translator
                     if (s[i] == close) { if (At(s, i + 1) == close) { sb.Append(close); i += 2; continue; } i++; break; }
                     sb.Append(s[i++]);
                 }
-                list.Add(new Node(c == '\'' ? K.Str : K.Ident, sb.ToString()));
+                list.Add(new Node(c == '\'' ? TokenKind.Str : TokenKind.Ident, sb.ToString()));
                 continue;
             }
             int start = i;
@@ -107,28 +107,28 @@ class Translator
             {
                 while (i < s.Length && (char.IsDigit(s[i]) || s[i] == '.')) i++;
                 if (i < s.Length && (s[i] == 'e' || s[i] == 'E') && (char.IsDigit(At(s, i + 1)) || "+-".Contains(At(s, i + 1)))) { i += 2; while (i < s.Length && char.IsDigit(s[i])) i++; }
-                list.Add(new Node(K.Num, s[start..i]));
+                list.Add(new Node(TokenKind.Num, s[start..i]));
                 continue;
             }
             if (c == '@' || char.IsLetter(c) || c == '_' || c == '#')
             {
                 i++;
                 while (i < s.Length && (char.IsLetterOrDigit(s[i]) || s[i] is '_' or '@' or '#' or '$')) i++;
-                list.Add(new Node(c == '@' ? K.Var : K.Word, s[start..i]));
+                list.Add(new Node(c == '@' ? TokenKind.Var : TokenKind.Word, s[start..i]));
                 continue;
             }
             i++;
             switch (c)
             {
-                case '(': list.Add(new Node(K.Op, "(")); break;
-                case ')': list.Add(new Node(K.Op, ")")); break;
-                case ',': list.Add(new Node(K.Comma, ",")); break;
-                case '.': list.Add(new Node(K.Dot, ".")); break;
-                case ';': list.Add(new Node(K.Semi, ";")); break;
+                case '(': list.Add(new Node(TokenKind.Op, "(")); break;
+                case ')': list.Add(new Node(TokenKind.Op, ")")); break;
+                case ',': list.Add(new Node(TokenKind.Comma, ",")); break;
+                case '.': list.Add(new Node(TokenKind.Dot, ".")); break;
+                case ';': list.Add(new Node(TokenKind.Semi, ";")); break;
                 default:
                     string op = c.ToString();
                     if ("<>!".Contains(c) && i < s.Length && "=<>".Contains(s[i]) && !(c == '>' && s[i] != '=')) op += s[i++];
-                    list.Add(new Node(K.Op, op));
+                    list.Add(new Node(TokenKind.Op, op));
                     break;
             }
         }
@@ -168,12 +168,12 @@ class Translator
         {
             bool execLike = cur.Count > 0 && (cur[0].Is("EXEC") || cur[0].Is("EXECUTE") || cur[0].Is("DECLARE") || (all.Count == 0 && BareProc(cur[0])));
             bool select = t.Is("SELECT") && cur.Count > 0 && !cur[0].Is("INSERT") && !cur[^1].Is("UNION") && !cur[^1].Is("ALL") && !cur[^1].Is("EXCEPT") && !cur[^1].Is("INTERSECT");
-            if (t.Kind == K.Semi || (cur.Count > 0 && (t.Is("EXEC") || t.Is("EXECUTE") || t.Is("DECLARE") || t.Is("INSERT") || t.Is("UPDATE") || t.Is("DELETE")
+            if (t.Kind == TokenKind.Semi || (cur.Count > 0 && (t.Is("EXEC") || t.Is("EXECUTE") || t.Is("DECLARE") || t.Is("INSERT") || t.Is("UPDATE") || t.Is("DELETE")
                 || select || (execLike && t.Is("SET")))))
             {
                 if (cur.Count > 0) all.Add(cur);
                 cur = new List<Node>();
-                if (t.Kind == K.Semi) continue;
+                if (t.Kind == TokenKind.Semi) continue;
             }
             cur.Add(t);
         }
@@ -185,14 +185,14 @@ class Translator
     {
         var parts = new List<List<Node>> { new() };
         foreach (var n in items)
-            if (n.Kind == K.Comma) parts.Add(new List<Node>()); else parts[^1].Add(n);
+            if (n.Kind == TokenKind.Comma) parts.Add(new List<Node>()); else parts[^1].Add(n);
         return parts;
     }
 
     static List<Node> JoinCommas(IEnumerable<List<Node>> parts)
     {
         var list = new List<Node>();
-        foreach (var p in parts) { if (list.Count > 0) list.Add(new Node(K.Comma, ",")); list.AddRange(p); }
+        foreach (var p in parts) { if (list.Count > 0) list.Add(new Node(TokenKind.Comma, ",")); list.AddRange(p); }
         return list;
     }
 
@@ -202,14 +202,14 @@ class Translator
         Node prev = null;
         foreach (var n in items)
         {
-            if (prev != null && n.Kind != K.Dot && prev.Kind != K.Dot && n.Kind != K.Comma
-                && !(n.Kind == K.Group && prev.Kind is K.Word or K.Ident))
+            if (prev != null && n.Kind != TokenKind.Dot && prev.Kind != TokenKind.Dot && n.Kind != TokenKind.Comma
+                && !(n.Kind == TokenKind.Group && prev.Kind is TokenKind.Word or TokenKind.Ident))
                 sb.Append(' ');
             sb.Append(n.Kind switch
             {
-                K.Str => "'" + n.Text.Replace("'", "''") + "'",
-                K.Ident => "`" + n.Text.Replace("`", "``") + "`",
-                K.Group => "(" + Emit(n.Items) + ")",
+                TokenKind.Str => "'" + n.Text.Replace("'", "''") + "'",
+                TokenKind.Ident => "`" + n.Text.Replace("`", "``") + "`",
+                TokenKind.Group => "(" + Emit(n.Items) + ")",
                 _ => n.Text
             });
             prev = n;
@@ -227,26 +227,26 @@ class Translator
         {
             var n = items[i];
             var next = i + 1 < items.Count ? items[i + 1] : null;
-            if (n.Kind == K.Group) { l.Add(Node.G(Level(n.Items))); continue; }
+            if (n.Kind == TokenKind.Group) { l.Add(Node.G(Level(n.Items))); continue; }
             // dbo.X -> X
-            if ((n.Is("dbo") || (n.Kind == K.Ident && n.Text.Equals("dbo", StringComparison.OrdinalIgnoreCase))) && next?.Kind == K.Dot) { i++; continue; }
+            if ((n.Is("dbo") || (n.Kind == TokenKind.Ident && n.Text.Equals("dbo", StringComparison.OrdinalIgnoreCase))) && next?.Kind == TokenKind.Dot) { i++; continue; }
             // sys.columns -> the same columns from information_schema
-            if (n.Is("sys") && next?.Kind == K.Dot && i + 2 < items.Count && items[i + 2].Is("columns"))
+            if (n.Is("sys") && next?.Kind == TokenKind.Dot && i + 2 < items.Count && items[i + 2].Is("columns"))
             {
                 l.Add(Node.G(Nest(Tokenize("SELECT COLUMN_NAME AS name, TABLE_NAME AS object_id, ORDINAL_POSITION AS column_id FROM information_schema.COLUMNS WHERE TABLE_SCHEMA = DATABASE() ORDER BY TABLE_NAME, ORDINAL_POSITION"))));
                 l.Add(Node.W("AS")); l.Add(Node.W("sys_columns"));
                 i += 2;
                 continue;
             }
-            if (n.Kind == K.Str)
+            if (n.Kind == TokenKind.Str)
             {
                 if (n.Text.Equals("True", StringComparison.OrdinalIgnoreCase) || n.Text.Equals("False", StringComparison.OrdinalIgnoreCase))
-                    l.Add(new Node(K.Num, n.Text.Length == 4 ? "1" : "0") { FromBool = true });
+                    l.Add(new Node(TokenKind.Num, n.Text.Length == 4 ? "1" : "0") { FromBool = true });
                 else
-                    l.Add(new Node(K.Str, DateText(n.Text) ?? n.Text));
+                    l.Add(new Node(TokenKind.Str, DateText(n.Text) ?? n.Text));
                 continue;
             }
-            if (n.Kind == K.Word && next?.Kind == K.Group)
+            if (n.Kind == TokenKind.Word && next?.Kind == TokenKind.Group)
             {
                 var inner = Level(next.Items);
                 var f = Function(n.Text.ToUpperInvariant(), SplitCommas(inner));
@@ -268,16 +268,16 @@ class Translator
                 // The result keeps the first argument's type, as in SQL Server: IsNull(bitColumn, 'True')
                 // stays a bit, IsNull(Max(ID)+1, '1') a number.
                 if (args[1] is [{ FromBool: true } b]) args[1] = new List<Node> { Node.W("FBit"), Node.G(new List<Node> { b }) };
-                else if (args[1] is [{ Kind: K.Str } s] && Regex.IsMatch(s.Text, @"^-?\d+(\.\d+)?$")) args[1] = new List<Node> { new(K.Num, s.Text) };
+                else if (args[1] is [{ Kind: TokenKind.Str } s] && Regex.IsMatch(s.Text, @"^-?\d+(\.\d+)?$")) args[1] = new List<Node> { new(TokenKind.Num, s.Text) };
                 return new List<Node> { Node.W("IFNULL"), Node.G(JoinCommas(args)) };
             case "GETDATE":
-                return new List<Node> { Node.W("NOW"), Node.G(new List<Node> { new(K.Num, "3") }) };
+                return new List<Node> { Node.W("NOW"), Node.G(new List<Node> { new(TokenKind.Num, "3") }) };
             case "DATALENGTH":
                 return new List<Node> { Node.W("LENGTH"), Node.G(JoinCommas(args)) };
             case "LEN":
                 return new List<Node> { Node.W("CHAR_LENGTH"), Node.G(JoinCommas(args)) };
-            case "OBJECT_ID" when args is [[{ Kind: K.Str } s]]:
-                return new List<Node> { new(K.Str, s.Text.Split('.')[^1].Trim('[', ']')) };
+            case "OBJECT_ID" when args is [[{ Kind: TokenKind.Str } s]]:
+                return new List<Node> { new(TokenKind.Str, s.Text.Split('.')[^1].Trim('[', ']')) };
             case "CONVERT" when args.Count >= 2:
                 return CastTo(args[1], args[0]);
             case "CAST" when args.Count == 1:
@@ -298,7 +298,7 @@ class Translator
     {
         string t = type.Count > 0 ? type[0].Text.ToLowerInvariant() : "";
         if (t == "bit") return new List<Node> { Node.W("FBit"), Node.G(expr) };
-        var size = type.Count > 1 && type[1].Kind == K.Group ? type[1] : null;
+        var size = type.Count > 1 && type[1].Kind == TokenKind.Group ? type[1] : null;
         List<Node> target = t switch
         {
             "int" or "integer" or "bigint" or "smallint" or "tinyint" => new() { Node.W("SIGNED") },
@@ -309,7 +309,7 @@ class Translator
             "date" => new() { Node.W("DATE") },
             "time" => new() { Node.W("TIME") },
             "varbinary" or "binary" or "image" => new() { Node.W("BINARY") },
-            _ => size != null && size.Items.Count == 1 && size.Items[0].Kind == K.Num ? new() { Node.W("CHAR"), size } : new() { Node.W("CHAR") }
+            _ => size != null && size.Items.Count == 1 && size.Items[0].Kind == TokenKind.Num ? new() { Node.W("CHAR"), size } : new() { Node.W("CHAR") }
         };
         var inner = new List<Node>(expr) { Node.W("AS") };
         inner.AddRange(target);
@@ -337,7 +337,7 @@ class Translator
         {
             var ops = new List<List<Node>> { new() };
             foreach (var n in seg) if (n.IsOp("+")) ops.Add(new List<Node>()); else ops[^1].Add(n);
-            if (ops.Count > 1 && ops.All(o => o.Count > 0) && ops.Any(o => o.Any(n => n.Kind == K.Str)))
+            if (ops.Count > 1 && ops.All(o => o.Count > 0) && ops.Any(o => o.Any(n => n.Kind == TokenKind.Str)))
                 result.AddRange(new[] { Node.W("CONCAT"), Node.G(JoinCommas(ops)) });
             else
                 result.AddRange(seg);
@@ -345,7 +345,7 @@ class Translator
         }
         foreach (var n in l)
         {
-            bool boundary = n.Kind is K.Comma or K.Semi || (n.Kind == K.Op && !"+-*/%".Contains(n.Text)) || (n.Kind == K.Word && Keywords.Contains(n.Text));
+            bool boundary = n.Kind is TokenKind.Comma or TokenKind.Semi || (n.Kind == TokenKind.Op && !"+-*/%".Contains(n.Text)) || (n.Kind == TokenKind.Word && Keywords.Contains(n.Text));
             if (boundary) { Flush(); result.Add(n); } else seg.Add(n);
         }
         Flush();
@@ -363,9 +363,9 @@ class Translator
             int j = i + 1;
             if (j < end && (l[j].Is("DISTINCT") || l[j].Is("ALL"))) j++;
             List<Node> limit = null;
-            if (j + 1 < end && l[j].Is("TOP") && l[j + 1].Kind is K.Group or K.Num)
+            if (j + 1 < end && l[j].Is("TOP") && l[j + 1].Kind is TokenKind.Group or TokenKind.Num)
             {
-                limit = l[j + 1].Kind == K.Group ? l[j + 1].Items : new List<Node> { l[j + 1] };
+                limit = l[j + 1].Kind == TokenKind.Group ? l[j + 1].Items : new List<Node> { l[j + 1] };
                 l.RemoveRange(j, 2);
                 end -= 2;
             }
@@ -375,21 +375,21 @@ class Translator
             if (listEnd < end && l[listEnd].Is("FROM") && listEnd + 1 < end)
             {
                 int t = listEnd + 1;
-                while (t + 2 < end && l[t + 1].Kind == K.Dot) t += 2;
-                if (l[t].Kind is K.Word or K.Ident) table = l[t].Text;
+                while (t + 2 < end && l[t + 1].Kind == TokenKind.Dot) t += 2;
+                if (l[t].Kind is TokenKind.Word or TokenKind.Ident) table = l[t].Text;
                 if (t + 1 < end && l[t + 1].Is("AS") && t + 2 < end) table = l[t + 2].Text;
-                else if (t + 1 < end && l[t + 1].Kind is K.Word or K.Ident && !Keywords.Contains(l[t + 1].Text)) table = l[t + 1].Text;
+                else if (t + 1 < end && l[t + 1].Kind is TokenKind.Word or TokenKind.Ident && !Keywords.Contains(l[t + 1].Text)) table = l[t + 1].Text;
             }
             var items = SplitCommas(l.GetRange(j, listEnd - j));
             for (int k = 0; k < items.Count; k++)
             {
                 var it = items[k];
-                if (it.Count >= 3 && it[1].IsOp("=") && (it[0].Kind is K.Str or K.Ident || (it[0].Kind == K.Word && !Keywords.Contains(it[0].Text))))
-                    items[k] = it.Skip(2).Append(Node.W("AS")).Append(new Node(K.Ident, it[0].Text)).ToList();
-                else if (it.Count >= 2 && it[^2].Is("AS") && it[^1].Kind == K.Str)
-                    it[^1] = new Node(K.Ident, it[^1].Text);
-                else if (k > 0 && it is [{ Kind: K.Op, Text: "*" }] && table != null)
-                    items[k] = new List<Node> { new(K.Ident, table), new(K.Dot, "."), it[0] };
+                if (it.Count >= 3 && it[1].IsOp("=") && (it[0].Kind is TokenKind.Str or TokenKind.Ident || (it[0].Kind == TokenKind.Word && !Keywords.Contains(it[0].Text))))
+                    items[k] = it.Skip(2).Append(Node.W("AS")).Append(new Node(TokenKind.Ident, it[0].Text)).ToList();
+                else if (it.Count >= 2 && it[^2].Is("AS") && it[^1].Kind == TokenKind.Str)
+                    it[^1] = new Node(TokenKind.Ident, it[^1].Text);
+                else if (k > 0 && it is [{ Kind: TokenKind.Op, Text: "*" }] && table != null)
+                    items[k] = new List<Node> { new(TokenKind.Ident, table), new(TokenKind.Dot, "."), it[0] };
             }
             var list = JoinCommas(items);
             l.RemoveRange(j, listEnd - j);
@@ -407,13 +407,13 @@ class Translator
     Stmt Exec(List<Node> s)
     {
         int i = s[0].Is("EXEC") || s[0].Is("EXECUTE") ? 1 : 0;
-        if (i + 1 < s.Count && s[i].Kind == K.Var && s[i + 1].IsOp("=")) i += 2;  // Exec @ret = SpX
+        if (i + 1 < s.Count && s[i].Kind == TokenKind.Var && s[i + 1].IsOp("=")) i += 2;  // Exec @ret = SpX
         string name = null;
-        while (i < s.Count && s[i].Kind is K.Word or K.Ident)
+        while (i < s.Count && s[i].Kind is TokenKind.Word or TokenKind.Ident)
         {
             name = s[i].Text;
             i++;
-            if (i < s.Count && s[i].Kind == K.Dot) i++; else break;
+            if (i < s.Count && s[i].Kind == TokenKind.Dot) i++; else break;
         }
         if (name == null) throw new SqlError(102, "Incorrect syntax near 'Exec'.");
         var decl = procParams(name) ?? throw new SqlError(2812, $"Could not find stored procedure '{name}'.");
@@ -423,7 +423,7 @@ class Translator
             foreach (var a in SplitCommas(s.GetRange(i, s.Count - i)))
             {
                 var arg = a.Where(n => !n.Is("OUTPUT") && !n.Is("OUT")).ToList();
-                if (arg.Count >= 2 && arg[0].Kind == K.Var && arg[1].IsOp("="))
+                if (arg.Count >= 2 && arg[0].Kind == TokenKind.Var && arg[1].IsOp("="))
                     named[arg[0].Text.Substring(1).Trim()] = arg.Skip(2).ToList();
                 else if (arg.Count > 0)
                     positional.Add(arg);
@@ -440,15 +440,15 @@ class Translator
             var p = decl[k];
             var v = named.FirstOrDefault(x => Matches(p.Name, x.Key)).Value ?? (k < positional.Count ? positional[k] : null);
             var value = v == null || v.Count == 0 ? new List<Node> { Node.W("NULL") } : Value(v, p.DataType);
-            if (p.Mode != "IN" && !(value is [{ Kind: K.Var }]))
+            if (p.Mode != "IN" && !(value is [{ Kind: TokenKind.Var }]))
             {
                 // MariaDB takes only variables for OUT / INOUT arguments.
                 st.Pre.Add($"SET @_{p.Name} = {Emit(value)}");
-                value = new List<Node> { new(K.Var, "@_" + p.Name) };
+                value = new List<Node> { new(TokenKind.Var, "@_" + p.Name) };
             }
             args.Add(value);
         }
-        st.Sql = "CALL " + Emit(new List<Node> { new(K.Ident, name), Node.G(JoinCommas(args)) });
+        st.Sql = "CALL " + Emit(new List<Node> { new(TokenKind.Ident, name), Node.G(JoinCommas(args)) });
         return st;
     }
 
@@ -462,14 +462,14 @@ class Translator
     /// <summary>An argument of Exec: a quoted value is converted to the declared type.</summary>
     List<Node> Value(List<Node> v, string dataType)
     {
-        if (v is [{ Kind: K.Str } s])
+        if (v is [{ Kind: TokenKind.Str } s])
         {
             object c = Convert(s.Text, dataType);
             return new List<Node> {
                 c == null ? Node.W("NULL")
-                : c is decimal d ? new Node(K.Num, d.ToString(CultureInfo.InvariantCulture))
-                : c is DateTime t ? new Node(K.Str, t.ToString("yyyy-MM-dd HH:mm:ss.fff", CultureInfo.InvariantCulture))
-                : new Node(K.Str, (string)c) };
+                : c is decimal d ? new Node(TokenKind.Num, d.ToString(CultureInfo.InvariantCulture))
+                : c is DateTime t ? new Node(TokenKind.Str, t.ToString("yyyy-MM-dd HH:mm:ss.fff", CultureInfo.InvariantCulture))
+                : new Node(TokenKind.Str, (string)c) };
         }
         return Level(v);
     }
@@ -508,7 +508,7 @@ class Translator
         var sets = new List<string>();
         foreach (var d in SplitCommas(s.GetRange(1, s.Count - 1)))
         {
-            if (d.Count == 0 || d[0].Kind != K.Var) continue;
+            if (d.Count == 0 || d[0].Kind != TokenKind.Var) continue;
             int eq = d.FindIndex(n => n.IsOp("="));
             sets.Add(d[0].Text + " = " + (eq < 0 ? "NULL" : Emit(Level(d.Skip(eq + 1).ToList()))));
         }
