@@ -419,7 +419,7 @@ Public Class frmConsultaCompra
             Exit Sub
         End If
 
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             ListarOperaciones(0, " And IDProveedor = " & cbxProveedor.EditValue & " ")
         End If
     End Sub

@@ -405,7 +405,7 @@ Public Class frmConsultaGasto
             Exit Sub
         End If
 
-        If (e.KeyValue = 13) Then
+        If (e.KeyValue = Keys.Enter) Then
             ListarOperaciones(, " And IDProveedor = " & cbxProveedor.EditValue & " ")
         End If
 

@@ -490,9 +490,9 @@ siguiente:
     Private Sub frm_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
 
         Select Case e.KeyCode
-            Case 13
+            Case Keys.Enter
                 CSistema.SelectNextControl(Me, e.KeyCode)
-            Case 27
+            Case Keys.Escape
 
                 Close()
 
