@@ -247,7 +247,7 @@ Partial Public Class CImpresion2
         ImprimirTexto58(e, " ", renglones, 0, True, 6.5D, FontStyle.Regular)
         ' The print stamp uses the current user identifier and the local short date and time
         ' formats.
-        ImprimirCentrado58(e, vgUsuarioIdentificador & "  " & Now.ToShortDateString & " " & CDate(Now).ToShortTimeString, renglones, 0, True, 6.5D, FontStyle.Regular)
+        ImprimirCentrado58(e, vgUsuarioIdentificador & "  " & Now.ToShortDateString & " " & Now.ToShortTimeString, renglones, 0, True, 6.5D, FontStyle.Regular)
         ImprimirTexto58(e, " ", renglones, 0, True, 6.5D, FontStyle.Regular)
         ImprimirTexto58(e, lineDiv, renglones, 0, True, 6.5D, FontStyle.Regular)
 

@@ -262,7 +262,7 @@ Public Class frmClasificacionesProducto
         If e.RowHandle >= 0 Then
 
             Dim gView As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
-            Dim selectedVal As [Object] = CType(gView.GetRowCellValue(e.RowHandle, "Sel"), [Object])
+            Dim selectedVal As [Object] = gView.GetRowCellValue(e.RowHandle, "Sel")
 
             ' comprueba los estados de las filas
             If Not IsDBNull(selectedVal) AndAlso Convert.ToBoolean(selectedVal) = True Then
@@ -298,7 +298,7 @@ Public Class frmClasificacionesProducto
             If selectedRow >= 0 Then
 
                 Dim selected As Boolean = False
-                Dim selectedVal As [Object] = CType(gView.GetRowCellValue(selectedRow, "Sel"), [Object])
+                Dim selectedVal As [Object] = gView.GetRowCellValue(selectedRow, "Sel")
 
                 If Not IsDBNull(selectedVal) Then
                     selected = Convert.ToBoolean(selectedVal)
@@ -336,7 +336,7 @@ Public Class frmClasificacionesProducto
             If selectedRow >= 0 Then
 
                 Dim selected As Boolean = False
-                Dim selectedVal As [Object] = CType(gView.GetRowCellValue(selectedRow, "Sel"), [Object])
+                Dim selectedVal As [Object] = gView.GetRowCellValue(selectedRow, "Sel")
 
                 If Not IsDBNull(selectedVal) Then
                     selected = Convert.ToBoolean(selectedVal)

@@ -103,7 +103,7 @@ Public Class frmCodigoBarras
 
             ' An insert also rejects a printer name of only spaces; an update rejects only empty
             ' text.
-            If CType(cbxImpresora, DevExpress.XtraEditors.ComboBoxEdit).Text.Trim.Length = 0 Then
+            If cbxImpresora.Text.Trim.Length = 0 Then
                 XtraMessageBox.Show("Seleccione correctamente la impresora!", "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Return Valido
             End If
@@ -146,12 +146,12 @@ Public Class frmCodigoBarras
         ' Single quotes are doubled so the text closes the SQL literal only at its own closing
         ' quote; e.g. O'Neil is sent as 'O''Neil'.
         sql = sql & " @Descripcion='" & txtDescripcion.Text.Replace("'", "''") & "',"
-        sql = sql & " @Impresora='" & CType(cbxImpresora, DevExpress.XtraEditors.ComboBoxEdit).Text.Replace("'", "''") & "',"
+        sql = sql & " @Impresora='" & cbxImpresora.Text.Replace("'", "''") & "',"
 
-        sql = sql & " @Etiqueta1='" & CType(medEtiqueta1, DevExpress.XtraEditors.MemoEdit).Text.Replace("'", "''") & "',"
-        sql = sql & " @Etiqueta2='" & CType(medEtiqueta2, DevExpress.XtraEditors.MemoEdit).Text.Replace("'", "''") & "',"
-        sql = sql & " @Etiqueta3='" & CType(medEtiqueta3, DevExpress.XtraEditors.MemoEdit).Text.Replace("'", "''") & "',"
-        sql = sql & " @Etiqueta4='" & CType(medEtiqueta4, DevExpress.XtraEditors.MemoEdit).Text.Replace("'", "''") & "',"
+        sql = sql & " @Etiqueta1='" & medEtiqueta1.Text.Replace("'", "''") & "',"
+        sql = sql & " @Etiqueta2='" & medEtiqueta2.Text.Replace("'", "''") & "',"
+        sql = sql & " @Etiqueta3='" & medEtiqueta3.Text.Replace("'", "''") & "',"
+        sql = sql & " @Etiqueta4='" & medEtiqueta4.Text.Replace("'", "''") & "',"
 
         ' Numbers and the flag are sent as quoted text, and IsOn.ToString gives "True" or "False",
         ' so the stored procedure receives strings for these parameters.

@@ -282,7 +282,7 @@ Partial Public Class frmNotaCredito
         NewRow("Impuesto") = oRow1("Impuesto")
         ' The unit price is derived from the entered total, e.g. 30000 for 3 units gives 10000.
         ' Cantidad must not be zero.
-        NewRow("P. Uni.") = CDec(frm1.Total / frm1.Cantidad)
+        NewRow("P. Uni.") = frm1.Total / frm1.Cantidad
         NewRow("Cantidad") = frm1.Cantidad
         NewRow("Total") = frm1.Total
         NewRow("Observacion") = frm1.Observacion.ToString

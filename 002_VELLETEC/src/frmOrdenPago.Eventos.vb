@@ -83,13 +83,13 @@ Partial Public Class frmOrdenPago
 
         ' The three Total fields are refreshed from the Importe inputs above, so the sum always
         ' reflects the current inputs.
-        Dim TotalI As Decimal = CDec(txtTotalEfectivo.Value) + CDec(txtTotalDocumentos.Value) + CDec(txtTotalCheque.Value)
-        txtResultado.Value = CDec(TotalI)
+        Dim TotalI As Decimal = txtTotalEfectivo.Value + txtTotalDocumentos.Value + txtTotalCheque.Value
+        txtResultado.Value = TotalI
 
         ' Saldo is the order total minus everything paid, e.g. 1000 - (300 + 200 + 400) = 100. It
         ' goes negative when more is paid than owed. CDec throws if the label text is not a
         ' number.
-        Dim Saldo As Decimal = CDec(lblTotal.Text) - CDec(TotalI)
+        Dim Saldo As Decimal = CDec(lblTotal.Text) - TotalI
         txtTotalSaldo.Value = Saldo
 
     End Sub

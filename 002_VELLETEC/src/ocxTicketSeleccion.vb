@@ -68,7 +68,7 @@ Public Class ocxTicketSeleccion
         IVA = Registro("TotalIva")
         ' Only a positive amount is added. For example, 12000 + 350 shows 12350.
         If BocaCobranzaImporte > 0 Then
-            Total = CDec(Total) + CDec(BocaCobranzaImporte)
+            Total = Total + BocaCobranzaImporte
         End If
 
         lblTotal.Text = CSistema.FormatoMoneda(Total.ToString, False)
