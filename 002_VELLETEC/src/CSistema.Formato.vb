@@ -260,9 +260,7 @@ Partial Public Class CSistema
     End Function
 
     Function FormatoFechaBaseDatos(ByVal dtp As DateTimePicker, Optional ByVal Fecha As Boolean = True, Optional ByVal Hora As Boolean = False) As String
-        Dim res As String = ""
-        res = FormatoFechaBaseDatos(dtp.Value, Fecha, Hora)
-        Return res
+        Return FormatoFechaBaseDatos(dtp.Value, Fecha, Hora)
     End Function
 
     ''' <summary>
@@ -319,7 +317,6 @@ Partial Public Class CSistema
     End Function
 
     Function FormatoFechaBaseDatos(ByVal valor As String, ByVal Fecha As Boolean, ByVal Hora As Boolean) As String
-        Dim res As String = ""
         Dim Temp As DateTime
 
         ' Text that cannot be read as a date falls back to the current date and time.
@@ -329,8 +326,7 @@ Partial Public Class CSistema
             Temp = CDate(valor)
         End If
 
-        res = FormatoFechaBaseDatos(Temp, Fecha, Hora)
-        Return res
+        Return FormatoFechaBaseDatos(Temp, Fecha, Hora)
     End Function
 
     Function PrimerDiaAño() As DateTime

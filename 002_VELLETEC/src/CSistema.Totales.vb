@@ -187,12 +187,9 @@ Partial Public Class CSistema
     End Sub
 
     Public Function GetDateTimeString() As String
-        Dim fechaHoraNombre As String
         ' The parts are zero-padded, so the length of the result is always the same.
         Dim ahora As DateTime = DateTime.Now
-        fechaHoraNombre = ahora.ToString("yyyyMMdd_HHmmss", System.Globalization.CultureInfo.InvariantCulture)
-
-        Return fechaHoraNombre
+        Return ahora.ToString("yyyyMMdd_HHmmss", System.Globalization.CultureInfo.InvariantCulture)
     End Function
 
     Public Function GetDateTimeFormatString(Optional ByVal value As String = "") As String

@@ -579,7 +579,6 @@ Partial Public Class CSistema
     Public Function SPToString(ByVal parametros() As SqlParameter, ByVal StoreProcedure As String, Optional ByVal DeclararVariablesSalida As Boolean = True) As String
         Dim Entrada As String
         Dim Salida As String
-        Dim RetVal As String = ""
         Dim Declaracion As String = ""
         Entrada = ""
         Salida = ""
@@ -616,8 +615,7 @@ Partial Public Class CSistema
             End If
         Next
 
-        RetVal = Declaracion & " Execute " & StoreProcedure & " " & Entrada & " " & Salida
-        Return RetVal
+        Return Declaracion & " Execute " & StoreProcedure & " " & Entrada & " " & Salida
     End Function
 
     Private Function LiteralSQL(ByVal Valor As Object) As String
