@@ -84,8 +84,8 @@ Partial Public Class CImpresion
         ImprimirTextoTicketing58(e, linea, y, 0, True, New Decimal(7), FontStyle.Regular)
         ImprimirTextoTicketing58(e, "SUB TOTALES      LIQUIDACIÓN         IVA", y, 0, True, New Decimal(7), FontStyle.Bold)
         Dim lq1 As DataRow
-        Dim liq10 As String = "0"
-        Dim liq5 As String = "0"
+        Dim liqIva5 As String = "0"
+        Dim exentas As String = "0"
         Dim liqIva10 As String = "0"
         Dim iva10 As String = "0"
         Dim iva5 As String = "0"
@@ -99,13 +99,11 @@ Partial Public Class CImpresion
             End If
 
             If lq1("Impuesto").ToString.Contains("5") Then
-                ' liq10 holds the 5% tax amount and liq5 holds the exempt base, despite their
-                ' names; the print lines below read them in that sense.
                 iva5 = lq1("Total")
-                liq10 = lq1("TotalImpuesto")
+                liqIva5 = lq1("TotalImpuesto")
             End If
             If lq1("Impuesto").ToString.Contains("Exento") Then
-                liq5 = lq1("Total")
+                exentas = lq1("Total")
             End If
 
         Next
@@ -116,10 +114,10 @@ Partial Public Class CImpresion
 
         ImprimirTextoTicketing58(e, "Gravado 5%", y, 0, False, New Decimal(7), FontStyle.Regular)
         ImprimirImporteTicketing58(e, CSistema.FormatoNumero(iva5, False, 2), y, 130, False, New Decimal(7), FontStyle.Regular)
-        ImprimirImporteTicketing58(e, CSistema.FormatoNumero(liq10, False, 2), y, 190, True, New Decimal(7), FontStyle.Regular)
+        ImprimirImporteTicketing58(e, CSistema.FormatoNumero(liqIva5, False, 2), y, 190, True, New Decimal(7), FontStyle.Regular)
 
         ImprimirTextoTicketing58(e, "Exento", y, 0, False, New Decimal(7), FontStyle.Regular)
-        ImprimirImporteTicketing58(e, CSistema.FormatoNumero(liq5, False, 2), y, 130, False, New Decimal(7), FontStyle.Regular)
+        ImprimirImporteTicketing58(e, CSistema.FormatoNumero(exentas, False, 2), y, 130, False, New Decimal(7), FontStyle.Regular)
         ' Exempt sales carry no tax, so this column is fixed at zero.
         ImprimirImporteTicketing58(e, "0", y, 190, True, New Decimal(7), FontStyle.Regular)
 
