@@ -95,8 +95,7 @@ Partial Public Class CImpresion
         ImprimirTexto3NSTAR80(e, "FORMAS DE PAGO", Linea, 0, True, "Arial", 7, FontStyle.Regular, 17)
         ImprimirTexto3NSTAR80(e, linea_string, Linea, 0, True, "Arial", 7, FontStyle.Regular, 17)
 
-        ' Despite its name, this sums the Total column, not the Cantidad column.
-        Dim CantidadTotal As Decimal = 0
+        Dim TotalFormasPago As Decimal = 0
 
         For Each oRow1 As DataRow In dtCajaFormaPago.Rows
 
@@ -108,7 +107,7 @@ Partial Public Class CImpresion
             ImprimirTexto3NSTAR80(e, CSistema.FormatoMoneda(Cantidad, False), Linea, 180, False, "Arial", 7, FontStyle.Regular, 17)
             ImprimirImporte3NSTAR80(e, CSistema.FormatoMoneda(Total, False), Linea, x, False, "Arial", 7, FontStyle.Regular, 17)
 
-            CantidadTotal = CantidadTotal + oRow1("Total")
+            TotalFormasPago = TotalFormasPago + oRow1("Total")
             ' Each column of the row is drawn on the same line, so the line is advanced once here
             ' after the amount.
             Linea = Linea + 1
@@ -117,7 +116,7 @@ Partial Public Class CImpresion
 
         'Total
         ImprimirTexto3NSTAR80(e, "Total: ", Linea, 80, False, "Arial", 7, FontStyle.Regular, 17)
-        ImprimirImporte3NSTAR80(e, CSistema.FormatoMoneda(CantidadTotal, False), Linea, x, True, "Arial", 7, FontStyle.Regular, 17)
+        ImprimirImporte3NSTAR80(e, CSistema.FormatoMoneda(TotalFormasPago, False), Linea, x, True, "Arial", 7, FontStyle.Regular, 17)
 
         'Resumen
         ImprimirTexto3NSTAR80(e, linea_string, Linea, 0, True, "Arial", 7, FontStyle.Regular, 17)
