@@ -151,7 +151,7 @@ Public Class frmBuscarComprobante
         Me.Busqueda()
     End Sub
 
-    Private Sub txtBusqueda_EditValueChanged(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtBusqueda.KeyUp
+    Private Sub txtBusqueda_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtBusqueda.KeyUp
 
         Select Case e.KeyCode
 
@@ -166,7 +166,7 @@ Public Class frmBuscarComprobante
 
     End Sub
 
-    Private Sub GridControl1_Click(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles GridControl1.KeyUp
+    Private Sub GridControl1_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles GridControl1.KeyUp
 
         ' The form opens without KeyPreview, so the grid answers the form's keys itself (frm_KeyUp):
         ' Enter and F8 select, Escape closes. The search box keeps Enter for searching.

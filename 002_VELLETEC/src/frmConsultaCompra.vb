@@ -312,7 +312,7 @@ Public Class frmConsultaCompra
     ''' This runs on the form's Load event, not on a button click, so the screen always opens
     ''' listing the current calendar year's purchases.
     ''' </summary>
-    Private Sub btnRegistrosGenerales_Click(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub ListarRegistrosDelAño(sender As Object, e As EventArgs) Handles Me.Load
         ListarOperaciones(0, " And (DateDiff(YYYY, Fecha, GetDate())=0) ")
     End Sub
 
@@ -397,7 +397,7 @@ Public Class frmConsultaCompra
 
     End Sub
 
-    Private Sub dtpHasta_EditValueChanged(sender As Object, e As EventArgs) Handles dtpHasta.KeyUp
+    Private Sub dtpHasta_KeyUp(sender As Object, e As EventArgs) Handles dtpHasta.KeyUp
 
         Try
             CSistema.FormatoFechaBaseDatos(dtpHasta.EditValue)

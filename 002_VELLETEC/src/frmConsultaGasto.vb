@@ -266,7 +266,7 @@ Public Class frmConsultaGasto
         cbxUsuario.EditValue = Nothing
     End Sub
 
-    Private Sub dtpDesde_EditValueChanged(sender As Object, e As EventArgs) Handles dtpDesde.KeyUp
+    Private Sub dtpDesde_KeyUp(sender As Object, e As EventArgs) Handles dtpDesde.KeyUp
 
         Try
             CSistema.FormatoFechaBaseDatos(dtpDesde.EditValue)
@@ -277,7 +277,7 @@ Public Class frmConsultaGasto
 
     End Sub
 
-    Private Sub dtpHasta_EditValueChanged(sender As Object, e As EventArgs) Handles dtpHasta.KeyUp
+    Private Sub dtpHasta_KeyUp(sender As Object, e As EventArgs) Handles dtpHasta.KeyUp
 
         Try
             CSistema.FormatoFechaBaseDatos(dtpHasta.EditValue)

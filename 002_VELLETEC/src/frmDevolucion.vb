@@ -270,7 +270,7 @@ Public Class frmDevolucion
         Inicializar()
     End Sub
 
-    Private Sub dgw_RowCountChanged(sender As System.Object, e As System.EventArgs) Handles txtComprobanteFactura.EditValueChanged
+    Private Sub txtComprobanteFactura_EditValueChanged(sender As System.Object, e As System.EventArgs) Handles txtComprobanteFactura.EditValueChanged
         'Metodo para hacer que se pueda modificar el cliente del ticket a devolver solo cuando no haya comprobante seleccionado
         If txtComprobanteFactura.EditValue Is Nothing = False Then
             ' Once an invoice is shown, the customer is locked so it cannot change under the

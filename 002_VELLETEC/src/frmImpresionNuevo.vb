@@ -112,7 +112,7 @@ Public Class frmImpresionNuevo
         Me.Close()
     End Sub
 
-    Private Sub cbxDocumento_PropertiesChanged(sender As Object, e As System.EventArgs) Handles cbxDocumento.EditValueChanged
+    Private Sub cbxDocumento_EditValueChanged(sender As Object, e As System.EventArgs) Handles cbxDocumento.EditValueChanged
         MostrarObservacion()
     End Sub
 End Class

@@ -328,7 +328,7 @@ Partial Public Class frmNotaCredito
 
     End Sub
 
-    Private Sub dgw_RowCountChanged(sender As System.Object, e As System.EventArgs) Handles txtComprobanteFactura.EditValueChanged
+    Private Sub txtComprobanteFactura_EditValueChanged(sender As System.Object, e As System.EventArgs) Handles txtComprobanteFactura.EditValueChanged
 
     End Sub
 

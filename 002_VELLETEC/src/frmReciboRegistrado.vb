@@ -327,10 +327,7 @@ Public Class frmReciboRegistrado
 
     End Sub
 
-    ''' <summary>
-    ''' Despite its name, this runs on key release, not on value change.
-    ''' </summary>
-    Private Sub dtpHasta_EditValueChanged(sender As System.Object, e As System.EventArgs) Handles dtpHasta.KeyUp
+    Private Sub dtpHasta_KeyUp(sender As System.Object, e As System.EventArgs) Handles dtpHasta.KeyUp
         Try
             CSistema.FormatoFechaBaseDatos(dtpHasta.EditValue)
         Catch ex As Exception

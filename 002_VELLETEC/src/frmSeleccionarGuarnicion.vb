@@ -69,7 +69,7 @@ Public Class frmSeleccionarGuarnicion
     End Sub
 
 
-    Private Sub dgv_Click(sender As Object, e As System.EventArgs) Handles dgv.DoubleClick
+    Private Sub dgv_DoubleClick(sender As Object, e As System.EventArgs) Handles dgv.DoubleClick
         Seleccionar()
     End Sub
 

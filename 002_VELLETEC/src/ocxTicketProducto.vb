@@ -1152,7 +1152,7 @@ Public Class ocxTicketProducto
     ''' Runs when OcxProductos1 loads. The price list is copied only then, because the IDListaPrecio
     ''' setter does not forward to OcxProductos1.
     ''' </summary>
-    Private Sub XtraTabControl1_TabIndexChanged(sender As System.Object, e As System.EventArgs) Handles OcxProductos1.Load
+    Private Sub OcxProductos1_Load(sender As System.Object, e As System.EventArgs) Handles OcxProductos1.Load
         OcxProductos1.IDListaPrecio = Me.IDListaPrecio
         OcxProductos1.StartFavoritos()
     End Sub
