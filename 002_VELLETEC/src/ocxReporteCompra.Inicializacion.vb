@@ -115,7 +115,7 @@ Partial Public Class ocxReporteCompra
 
     End Sub
 
-    Private Sub ocxReporteVentaProducto_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ocxReporteCompra_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Inicializar()
 

@@ -36,7 +36,7 @@ Partial Public Class ocxReporteCompraVenta
         ' The handlers are called directly to fill the default sales and purchase ranges. They
         ' ignore sender and e, so throwaway objects are enough.
         btnSemanaVentas_Click(New Object, New EventArgs)
-        btnSemana_Click(New Object, New EventArgs)
+        btnSemanaCompras_Click(New Object, New EventArgs)
 
         'TIPO DE REPORTE:
         TipoReporte = ENUMTipoReporte.AgrupadoClasificacion1
@@ -301,7 +301,7 @@ Partial Public Class ocxReporteCompraVenta
 
     End Sub
 
-    Private Sub ocxReporteVentaProducto_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub ocxReporteCompraVenta_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 
@@ -311,28 +311,28 @@ Partial Public Class ocxReporteCompraVenta
 
     End Sub
 
-    Private Sub btnHoy_Click(sender As System.Object, e As System.EventArgs) Handles btnHoyCompras.Click
+    Private Sub btnHoyCompras_Click(sender As System.Object, e As System.EventArgs) Handles btnHoyCompras.Click
 
         txtDesdeCompras.EditValue = Now()
         txtHastaCompras.EditValue = Now()
 
     End Sub
 
-    Private Sub btnSemana_Click(sender As System.Object, e As System.EventArgs) Handles btnSemanaCompras.Click
+    Private Sub btnSemanaCompras_Click(sender As System.Object, e As System.EventArgs) Handles btnSemanaCompras.Click
 
         txtDesdeCompras.EditValue = CSistema.PrimerDiaSemana
         txtHastaCompras.EditValue = Now()
 
     End Sub
 
-    Private Sub btnMes_Click(sender As System.Object, e As System.EventArgs) Handles btnMesCompras.Click
+    Private Sub btnMesCompras_Click(sender As System.Object, e As System.EventArgs) Handles btnMesCompras.Click
 
         txtDesdeCompras.EditValue = CSistema.PrimerDiaMes
         txtHastaCompras.EditValue = Now()
 
     End Sub
 
-    Private Sub btnEsteAño_Click(sender As System.Object, e As System.EventArgs) Handles btnEsteAñoCompras.Click
+    Private Sub btnEsteAñoCompras_Click(sender As System.Object, e As System.EventArgs) Handles btnEsteAñoCompras.Click
 
         ' "01/01" reads the same in either day or month order.
         txtDesdeCompras.EditValue = CDate("01/01/" & Now.Year)

@@ -269,7 +269,7 @@ Partial Public Class ocxReporteDelivery
 
     End Sub
 
-    Private Sub ocxReporteVentaProducto_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub ocxReporteDelivery_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         Inicializar()
 
@@ -331,7 +331,7 @@ Partial Public Class ocxReporteDelivery
 
     End Sub
 
-    Private Sub btnDepositoNull_Click(sender As Object, e As EventArgs) Handles btnDeliveryNull.Click
+    Private Sub btnDeliveryNull_Click(sender As Object, e As EventArgs) Handles btnDeliveryNull.Click
 
         cbxDelivery.EditValue = Nothing
 

@@ -238,7 +238,7 @@ Partial Public Class ocxReporteExistenciaDeposito
         Listando = False
     End Sub
 
-    Private Sub ocxReporteVentaProducto_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub ocxReporteExistenciaDeposito_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Inicializar()
     End Sub
 
@@ -270,7 +270,7 @@ Partial Public Class ocxReporteExistenciaDeposito
         cbxClasificacion2.EditValue = Nothing
     End Sub
 
-    Private Sub GridView1_RowCellStyle(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs) Handles dgv.RowCellStyle
+    Private Sub dgv_RowCellStyle(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs) Handles dgv.RowCellStyle
         If e.Column.FieldName = "Existencia" Then
             e.Appearance.Font = New Font(e.Appearance.Font.Name, e.Appearance.Font.Size, System.Drawing.FontStyle.Bold)
         End If

@@ -351,7 +351,7 @@ Partial Public Class ocxReporteExistenciaValorizada
 
     End Function
 
-    Private Sub ocxReporteVentaProducto_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub ocxReporteExistenciaValorizada_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         Call Inicializar()
 

@@ -278,7 +278,7 @@ Partial Public Class ocxReporteExtractoProducto
 
     End Sub
 
-    Private Sub ocxReporteVentaProducto_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub ocxReporteExtractoProducto_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         Inicializar()
 

@@ -72,7 +72,7 @@ Partial Public Class ocxReporteFormaPago
 
     End Sub
 
-    Private Sub ocxReporteVentaProducto_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub ocxReporteFormaPago_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Inicializar()
     End Sub
 
@@ -108,11 +108,11 @@ Partial Public Class ocxReporteFormaPago
         Listar()
     End Sub
 
-    Private Sub btnSucursalNull_Click(sender As Object, e As EventArgs) Handles btnTerminalNull.Click
+    Private Sub btnTerminalNull_Click(sender As Object, e As EventArgs) Handles btnTerminalNull.Click
         cbxTerminal.EditValue = Nothing
     End Sub
 
-    Private Sub cbxSucursal_EditValueChanged(sender As Object, e As EventArgs) Handles cbxTerminal.EditValueChanged
+    Private Sub cbxTerminal_EditValueChanged(sender As Object, e As EventArgs) Handles cbxTerminal.EditValueChanged
         Listar()
     End Sub
 

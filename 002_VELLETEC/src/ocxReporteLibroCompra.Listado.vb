@@ -133,7 +133,7 @@ Partial Public Class ocxReporteLibroCompra
     End Function
 
     'EVENTOS
-    Private Sub ocxReporteCompraProducto_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub ocxReporteLibroCompra_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         'Inicializar
         Inicializar()
@@ -190,7 +190,7 @@ Partial Public Class ocxReporteLibroCompra
 
     End Sub
 
-    Private Sub rdbTipoReporte_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles rdbGeneral.CheckedChanged
+    Private Sub rdbGeneral_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles rdbGeneral.CheckedChanged
 
         If rdbGeneral.Checked = True Then
             TipoReporte = ENUMTipoReporte.General

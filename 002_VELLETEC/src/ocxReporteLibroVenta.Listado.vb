@@ -120,7 +120,7 @@ Partial Public Class ocxReporteLibroVenta
 
     End Function
 
-    Private Sub ocxReporteVentaProducto_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub ocxReporteLibroVenta_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         Call Inicializar()
 
@@ -186,7 +186,7 @@ Partial Public Class ocxReporteLibroVenta
 
     End Sub
 
-    Private Sub rdbTipoReporte_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles rdbGeneral.CheckedChanged
+    Private Sub rdbGeneral_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles rdbGeneral.CheckedChanged
 
         If rdbGeneral.Checked = True Then
             TipoReporte = ENUMTipoReporte.General

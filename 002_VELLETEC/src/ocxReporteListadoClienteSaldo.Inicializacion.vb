@@ -266,7 +266,7 @@ Partial Public Class ocxReporteListadoClienteSaldo
 
     End Function
 
-    Private Sub ocxReporteVentaProducto_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub ocxReporteListadoClienteSaldo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Inicializar()
     End Sub
 

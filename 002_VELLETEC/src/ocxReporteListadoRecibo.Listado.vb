@@ -102,7 +102,7 @@ Partial Public Class ocxReporteListadoRecibo
 
     End Function
 
-    Private Sub ocxReporteVentaProducto_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub ocxReporteListadoRecibo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Inicializar()
 

@@ -259,7 +259,7 @@ Partial Public Class ocxReporteListadoVenta
 
 #Region "EVENTOS"
 
-    Private Sub ocxReporteVentaProducto_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub ocxReporteListadoVenta_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Inicializar()
     End Sub
 

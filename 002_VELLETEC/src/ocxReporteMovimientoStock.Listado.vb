@@ -56,7 +56,7 @@ Partial Public Class ocxReporteMovimientoStock
 
     End Sub
 
-    Private Sub ocxReporteVentaProducto_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub ocxReporteMovimientoStock_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         Inicializar()
 
@@ -107,7 +107,7 @@ Partial Public Class ocxReporteMovimientoStock
         Listar()
     End Sub
 
-    Private Sub cbxDeposito_Click(sender As System.Object, e As System.EventArgs) Handles btnDepositoNull.Click
+    Private Sub btnDepositoNull_Click(sender As System.Object, e As System.EventArgs) Handles btnDepositoNull.Click
         cbxDeposito.EditValue = Nothing
     End Sub
 End Class

@@ -322,7 +322,7 @@ Partial Public Class ocxReportePersonal
 
 #Region "EVENTOS"
 
-    Private Sub ocxReporteVentaProducto_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub ocxReportePersonal_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Inicializar()
 

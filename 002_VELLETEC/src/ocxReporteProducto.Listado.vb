@@ -207,7 +207,7 @@ Partial Public Class ocxReporteProducto
         Listar()
     End Sub
 
-    Private Sub dgv_RowStyle(sender As Object, e As RowStyleEventArgs) Handles dgvCompra.RowStyle
+    Private Sub dgvCompra_RowStyle(sender As Object, e As RowStyleEventArgs) Handles dgvCompra.RowStyle
 
         Dim view As GridView = CType(sender, GridView)
         ' Negative handles are not data rows and have no colour value.

@@ -122,7 +122,7 @@ Partial Public Class ocxReporteProductoCliente
         End Select
     End Function
 
-    Private Sub ocxReporteVentaProducto_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub ocxReporteProductoCliente_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Inicializar()
     End Sub
 
@@ -179,7 +179,7 @@ Partial Public Class ocxReporteProductoCliente
         cbxClasificacion2.EditValue = Nothing
     End Sub
 
-    Private Sub rdbTipoReporte_CheckedChanged(sender As Object, e As EventArgs) Handles _
+    Private Sub rdbClienteVendedor_CheckedChanged(sender As Object, e As EventArgs) Handles _
         rdbClienteVendedor.CheckedChanged,
         rdbProductoCliente.CheckedChanged,
         rdbClienteResumen.CheckedChanged,

@@ -216,7 +216,7 @@ Partial Public Class ocxReporteProductosMasMenosVendidos
 
     End Sub
 
-    Private Sub ocxReporteVentaProducto_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub ocxReporteProductosMasMenosVendidos_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
 
         Me.Inicializar()
 
@@ -280,7 +280,7 @@ Partial Public Class ocxReporteProductosMasMenosVendidos
     ''' Keeps the three report modes mutually exclusive. Choosing unsold also blanks the top count,
     ''' which that listing does not use.
     ''' </summary>
-    Private Sub btnMasVendidos_CheckedChanged_1(sender As Object, e As EventArgs) Handles btnMasVendidos.CheckedChanged
+    Private Sub btnMasVendidos_CheckedChanged(sender As Object, e As EventArgs) Handles btnMasVendidos.CheckedChanged
 
         If btnMasVendidos.Checked = True Then
             btnMenosVendidos.Checked = False

@@ -147,7 +147,7 @@ Partial Public Class ocxReporteReposicionSugerida
 
     End Sub
 
-    Private Sub ocxReporteVentaProducto_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub ocxReporteReposicionSugerida_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         Inicializar()
 

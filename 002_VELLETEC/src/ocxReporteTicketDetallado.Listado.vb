@@ -61,7 +61,7 @@ Partial Public Class ocxReporteTicketDetallado
 
     End Sub
 
-    Private Sub ocxReporteVentaProducto_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub ocxReporteTicketDetallado_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         Inicializar()
 

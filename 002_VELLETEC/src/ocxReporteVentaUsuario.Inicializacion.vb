@@ -343,7 +343,7 @@ Partial Public Class ocxReporteVentaUsuario
 
     End Function
 
-    Private Sub ocxReporteVentaProducto_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub ocxReporteVentaUsuario_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         Inicializar()
 

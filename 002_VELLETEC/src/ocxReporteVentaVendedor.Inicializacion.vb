@@ -406,7 +406,7 @@ Partial Public Class ocxReporteVentaVendedor
 #End Region
 
 #Region "EVENTOS"
-    Private Sub ocxReporteVentaProducto_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub ocxReporteVentaVendedor_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         Me.Inicializar()
 
