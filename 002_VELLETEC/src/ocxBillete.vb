@@ -24,7 +24,7 @@ Public Class ocxBillete
     ''' <summary>
     ''' Only a right-button press opens the colour picker.
     ''' </summary>
-    Private Sub rdbPendientes_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btn.MouseDown
+    Private Sub btn_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btn.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Right Then
             EstablecerColor(sender)
         End If

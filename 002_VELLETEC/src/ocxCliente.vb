@@ -324,7 +324,7 @@ Public Class ocxCliente
         Agregar()
     End Sub
 
-    Private Sub Cliente_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub ocxCliente_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         btnAgregar.ButtonStyle = BorderStyles.HotFlat
         btnBuscar.ButtonStyle = BorderStyles.HotFlat
     End Sub

@@ -653,7 +653,7 @@ Public Class ocxTicketDetalle
 
     End Sub
 
-    Private Sub btnOpciones_ButtonClick(sender As System.Object, e As DevExpress.XtraBars.Docking2010.ButtonEventArgs) Handles btnOpcionesDetalle.ButtonClick
+    Private Sub btnOpcionesDetalle_ButtonClick(sender As System.Object, e As DevExpress.XtraBars.Docking2010.ButtonEventArgs) Handles btnOpcionesDetalle.ButtonClick
 
         Select Case e.Button.Properties.Caption
             Case "Eliminar"

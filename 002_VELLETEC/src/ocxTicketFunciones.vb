@@ -498,10 +498,10 @@ ImpresionTicket:
         Devolucion()
 
     End Sub
-    Private Sub btnImprimir_Click_1(sender As Object, e As EventArgs) Handles btnImprimir.Click
+    Private Sub btnImprimir_Click(sender As Object, e As EventArgs) Handles btnImprimir.Click
         Imprimir()
     End Sub
-    Private Sub SimpleButton3_Click(sender As Object, e As EventArgs) Handles btnDescuento.Click
+    Private Sub btnDescuento_Click(sender As Object, e As EventArgs) Handles btnDescuento.Click
         DescuentoTicket()
     End Sub
 

@@ -1047,7 +1047,7 @@ Public Class ocxTicketProducto
         End If
     End Sub
 
-    Private Sub btnBuscar_Click(sender As System.Object, e As System.EventArgs) Handles btnActualizar.Click
+    Private Sub btnActualizar_Click(sender As System.Object, e As System.EventArgs) Handles btnActualizar.Click
         ActualizarListaProducto()
     End Sub
 
