@@ -37,7 +37,7 @@ Public Class frmAccesoPerfil
 
     End Sub
 
-    Private Sub frm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmAccesoPerfil_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Inicializar()
     End Sub
 
@@ -45,7 +45,7 @@ Public Class frmAccesoPerfil
         Listar()
     End Sub
 
-    Private Sub frm_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
+    Private Sub frmAccesoPerfil_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
         Select Case e.KeyCode
             Case Keys.Enter
                 CSistema.SelectNextControl(Me, e.KeyCode)

@@ -81,7 +81,7 @@ Public Class frmAdministrarCierre
 
     End Sub
 
-    Private Sub frm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmAdministrarCierre_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Inicializar()
     End Sub
 
@@ -89,7 +89,7 @@ Public Class frmAdministrarCierre
         Listar()
     End Sub
 
-    Private Sub frm_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
+    Private Sub frmAdministrarCierre_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
         Select Case e.KeyCode
             Case Keys.Enter
                 CSistema.SelectNextControl(Me, e.KeyCode)

@@ -12,7 +12,7 @@ Public Class frmAparienciaConfiguracion
         DevExpress.XtraBars.Helpers.SkinHelper.InitSkinPopupMenu(PopupMenu1)
     End Sub
 
-    Private Sub frmHerramientas_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmAparienciaConfiguracion_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim user As [TPVLIB].UserSettings = New [TPVLIB].UserSettings()
         ' The application-wide active skin is read at closing.
         user.SkinName = DevExpress.LookAndFeel.UserLookAndFeel.Default.ActiveSkinName
@@ -49,7 +49,7 @@ Public Class frmAparienciaConfiguracion
     End Sub
 
   
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmAparienciaConfiguracion_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Inicializar()
 
     End Sub

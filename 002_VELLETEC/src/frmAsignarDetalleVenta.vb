@@ -50,7 +50,7 @@ Public Class frmAsignarDetalleVenta
         Cancelar()
     End Sub
 
-    Private Sub frm_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmAsignarDetalleVenta_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
         Select Case e.KeyCode
             Case Keys.Enter
                 CSistema.SelectNextControl(Me, e.KeyCode)

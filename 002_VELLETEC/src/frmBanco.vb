@@ -199,7 +199,7 @@ Public Class frmBanco
         CSistema.ControlBotonesABM(Operacion, btnBotones, vControles)
     End Sub
 
-    Private Sub frm_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmBanco_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
 
         Select Case e.KeyCode
             Case Keys.Enter
@@ -262,7 +262,7 @@ Public Class frmBanco
 
     End Sub
 
-    Private Sub frm_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmBanco_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         Inicializar()
 

@@ -134,7 +134,7 @@ Public Class frmBocaCobranza
         Me.Close()
     End Sub
 
-    Private Sub frm_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmBocaCobranza_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
         Select Case e.KeyCode
             Case Keys.Enter
                 CSistema.SelectNextControl(Me, e.KeyCode)

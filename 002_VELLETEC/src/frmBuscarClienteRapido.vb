@@ -54,7 +54,7 @@ Public Class frmBuscarClienteRapido
         Cancelar()
     End Sub
 
-    Private Sub frm_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmBuscarClienteRapido_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
         Select Case e.KeyCode
             Case Keys.F8
                 Aceptar()

@@ -106,7 +106,7 @@ Public Class frmBuscarComprobante
         Me.Close()
     End Sub
 
-    Private Sub frmClienteSeleccionar_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmBuscarComprobante_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         Inicializar()
 
@@ -129,7 +129,7 @@ Public Class frmBuscarComprobante
 
     End Sub
 
-    Private Sub frm_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmBuscarComprobante_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
 
         Select e.KeyCode
 

@@ -66,11 +66,11 @@ Public Class frmBuscarProducto
 
     End Sub
 
-    Private Sub frm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmBuscarProducto_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Inicializar()
     End Sub
 
-    Private Sub frm_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
+    Private Sub frmBuscarProducto_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
         Select Case e.KeyCode
             Case Keys.Enter
                 If txtBusqueda.Focused Then

@@ -132,7 +132,7 @@ Public Class frmCajaRecuentoEfectivo
         Cancelar()
     End Sub
 
-    Private Sub frm_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmCajaRecuentoEfectivo_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
         Select Case e.KeyCode
             Case Keys.F8
                 Aceptar()

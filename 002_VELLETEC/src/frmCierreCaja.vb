@@ -104,7 +104,7 @@ Public Class frmCierreCaja
         End Select
     End Sub
 
-    Private Sub frmApertura_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCierreCaja_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Inicializar()
     End Sub
 

@@ -161,7 +161,7 @@ Public Class frmClasificacion1
 
     End Sub
 
-    Private Sub frm_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
+    Private Sub frmClasificacion1_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
 
         Select Case e.KeyCode
 
@@ -226,7 +226,7 @@ Public Class frmClasificacion1
 
     End Sub
 
-    Private Sub frm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmClasificacion1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Inicializar()
 

@@ -456,15 +456,15 @@ Public Class frmClasificacionesProducto
         Inicializar()
     End Sub
 
-    Private Sub SimpleButton3_Click(sender As Object, e As EventArgs) Handles btnAdministrarClasificacion1.Click
+    Private Sub btnAdministrarClasificacion1_Click(sender As Object, e As EventArgs) Handles btnAdministrarClasificacion1.Click
         AdministrarClasificacion1()
     End Sub
 
-    Private Sub SimpleButton4_Click(sender As Object, e As EventArgs) Handles btnAdministrarClasificacion2.Click
+    Private Sub btnAdministrarClasificacion2_Click(sender As Object, e As EventArgs) Handles btnAdministrarClasificacion2.Click
         AdministrarClasificacion2()
     End Sub
 
-    Private Sub SimpleButton5_Click(sender As Object, e As EventArgs) Handles btnAdministrarClasificacion3.Click
+    Private Sub btnAdministrarClasificacion3_Click(sender As Object, e As EventArgs) Handles btnAdministrarClasificacion3.Click
         AdministrarClasificacion3()
     End Sub
 
@@ -472,19 +472,19 @@ Public Class frmClasificacionesProducto
         Asociar()
     End Sub
 
-    Private Sub SimpleButton6_Click(sender As Object, e As EventArgs) Handles btnCancelarClasificacion1.Click
+    Private Sub btnCancelarClasificacion1_Click(sender As Object, e As EventArgs) Handles btnCancelarClasificacion1.Click
 
         lbClasificacion1.SelectedIndex = -1
 
     End Sub
 
-    Private Sub SimpleButton7_Click(sender As Object, e As EventArgs) Handles btnCancelarClasificacion2.Click
+    Private Sub btnCancelarClasificacion2_Click(sender As Object, e As EventArgs) Handles btnCancelarClasificacion2.Click
 
         lbClasificacion2.SelectedIndex = -1
 
     End Sub
 
-    Private Sub SimpleButton8_Click(sender As Object, e As EventArgs) Handles btnCancelarClasificacion3.Click
+    Private Sub btnCancelarClasificacion3_Click(sender As Object, e As EventArgs) Handles btnCancelarClasificacion3.Click
 
         lbClasificacion3.SelectedIndex = -1
 
@@ -571,7 +571,7 @@ Public Class frmClasificacionesProducto
         Inicializar()
     End Sub
 
-    Private Sub SimpleButton3_Click_2(sender As Object, e As EventArgs) Handles SimpleButton3.Click
+    Private Sub SimpleButton3_Click(sender As Object, e As EventArgs) Handles SimpleButton3.Click
         Inicializar()
     End Sub
 

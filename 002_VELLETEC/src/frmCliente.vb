@@ -237,7 +237,7 @@ Public Class frmCliente
     '' EVENTOS
     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
 
-    Private Sub frm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmCliente_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         'inicializamos
         Inicializar()
@@ -246,7 +246,7 @@ Public Class frmCliente
 
 #End Region
 
-    Private Sub frm_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
+    Private Sub frmCliente_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
         'SI APRIETA ENTER PASA AL SIGUIENTE CONTROL
         Select Case e.KeyCode
             Case Is = Keys.Enter

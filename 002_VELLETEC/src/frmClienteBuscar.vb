@@ -60,11 +60,11 @@ Public Class frmClienteBuscar
 
     End Sub
 
-    Private Sub frm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmClienteBuscar_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Inicializar()
     End Sub
 
-    Private Sub frm_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
+    Private Sub frmClienteBuscar_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
         Select Case e.KeyCode
             Case Keys.Enter
                 If txtBusqueda.Focused Then

@@ -174,7 +174,7 @@ Public Class frmClienteSeleccionar
                 Exportar()
         End Select
     End Sub
-    Private Sub frm_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmClienteSeleccionar_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
         Select Case e.KeyCode
             Case Keys.Enter
                 CSistema.SelectNextControl(Me, e.KeyCode)

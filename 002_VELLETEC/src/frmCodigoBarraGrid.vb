@@ -45,7 +45,7 @@ Public Class frmCodigoBarraGrid
 
     End Sub
 
-    Private Sub frm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmCodigoBarraGrid_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Inicializar()
     End Sub
 
@@ -53,7 +53,7 @@ Public Class frmCodigoBarraGrid
         Editar(False)
     End Sub
 
-    Private Sub frm_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
+    Private Sub frmCodigoBarraGrid_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
         Select Case e.KeyCode
             Case Keys.Enter
                 If GridControl1.Focused Then

@@ -256,12 +256,12 @@ Public Class frmCodigoBarras
 
 #Region "EVENTOS"
 
-    Private Sub frmSucursal_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmCodigoBarras_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         TeclaFuncion(e)
 
     End Sub
 
-    Private Sub frmSucursal_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmCodigoBarras_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Inicializar()
     End Sub
 

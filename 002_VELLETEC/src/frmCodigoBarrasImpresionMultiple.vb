@@ -254,7 +254,7 @@ Public Class frmCodigoBarrasImpresionMultiple
 
     End Sub
 
-    Private Sub frmImprimirCodigoTabla_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmCodigoBarrasImpresionMultiple_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
 
         If e.KeyCode = Keys.Enter Then
 
@@ -269,7 +269,7 @@ Public Class frmCodigoBarrasImpresionMultiple
 
     End Sub
 
-    Private Sub GridView1_RowClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowClickEventArgs) Handles dgv.RowClick
+    Private Sub dgv_RowClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowClickEventArgs) Handles dgv.RowClick
         Index = e.RowHandle
     End Sub
 

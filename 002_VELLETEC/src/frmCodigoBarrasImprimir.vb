@@ -213,7 +213,7 @@ Public Class frmCodigoBarrasImprimir
     ''' CodigoBarras, Descripcion, Precio and Cantidad must be set before the form is shown, because
     ''' loading reads them.
     ''' </summary>
-    Private Sub frmImprimirCodigoBarra_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCodigoBarrasImprimir_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Inicializar()
     End Sub
 

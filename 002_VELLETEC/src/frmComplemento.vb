@@ -224,11 +224,11 @@ Public Class frmComplemento
 
     End Sub
 
-    Private Sub frmProductoInsumo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmComplemento_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Inicializar()
     End Sub
 
-    Private Sub btnAceptar_Click(sender As Object, e As EventArgs) Handles btnAgregarDetalleComplemento.Click
+    Private Sub btnAgregarDetalleComplemento_Click(sender As Object, e As EventArgs) Handles btnAgregarDetalleComplemento.Click
         AgregarDetalle()
     End Sub
 

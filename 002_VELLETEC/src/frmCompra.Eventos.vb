@@ -19,7 +19,7 @@ Partial Public Class frmCompra
 
 #Region "EVENTOS"
 
-    Private Sub cbxSucursal_EditValueChanged_1(sender As Object, e As EventArgs) Handles cbxSucursal.EditValueChanged
+    Private Sub cbxSucursal_EditValueChanged(sender As Object, e As EventArgs) Handles cbxSucursal.EditValueChanged
 
         ' A cleared branch leaves the warehouse list as it was instead of querying with an empty
         ' branch ID.

@@ -373,7 +373,7 @@ Partial Public Class frmCompra
     End Sub
 
     'EVENTOS
-    Private Sub frmCompraStock_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmCompra_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
 
         ' Skips the focus advance on the number box so its navigation keys stay there.
         If txtNro.Focused = True Then
@@ -408,7 +408,7 @@ Partial Public Class frmCompra
         End If
 
     End Sub
-    Private Sub frmCompraStock_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmCompra_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Inicializar()
     End Sub
     Private Sub txtNro_KeyUp(sender As Object, e As KeyEventArgs) Handles txtNro.KeyUp
@@ -468,10 +468,10 @@ Partial Public Class frmCompra
         End Select
 
     End Sub
-    Private Sub btnCompraStock_Click(sender As Object, e As EventArgs) Handles btnMovimientoStock.Click
+    Private Sub btnMovimientoStock_Click(sender As Object, e As EventArgs) Handles btnMovimientoStock.Click
         Consultar()
     End Sub
-    Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles btnGuardar.Click
+    Private Sub btnGuardar_Click(sender As Object, e As EventArgs) Handles btnGuardar.Click
 
         ' vNuevo alone decides between insert and update.
         If vNuevo = True Then
@@ -481,7 +481,7 @@ Partial Public Class frmCompra
         End If
 
     End Sub
-    Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles btnSalir.Click
+    Private Sub btnSalir_Click(sender As Object, e As EventArgs) Handles btnSalir.Click
         ' The prompt appears only for an unsaved new purchase that has lines; No is the default
         ' button.
         If vNuevo = True And dtDetalle.Rows.Count > 0 Then
@@ -522,7 +522,7 @@ Partial Public Class frmCompra
     ''' Header fields are checked in this order; the first empty one gets focus and a warning, and
     ''' the barcode control is not switched to Administrador until all are filled.
     ''' </summary>
-    Private Sub ocxCodigoBarra1_GotFocus() Handles OcxCodigoBarra1.Foco
+    Private Sub OcxCodigoBarra1_Foco() Handles OcxCodigoBarra1.Foco
 
         If cbxDeposito.EditValue Is Nothing Then
             cbxDeposito.Focus()
@@ -559,7 +559,7 @@ Partial Public Class frmCompra
         OcxCodigoBarra1.btnAceptarVisible = True
 
     End Sub
-    Private Sub cbxDepositoEntrada_EditValueChanged(sender As Object, e As EventArgs) Handles cbxDeposito.EditValueChanged
+    Private Sub cbxDeposito_EditValueChanged(sender As Object, e As EventArgs) Handles cbxDeposito.EditValueChanged
 
         ' Clearing the depot leaves the barcode control with the previously chosen depot.
         If cbxDeposito.EditValue Is Nothing Then

@@ -138,7 +138,7 @@ Partial Public Class frmCompra2
 
 #End Region
 
-    Private Sub frmCompraStock_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmCompra2_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
 
         'Si estamos insertando en los detalles
         If txtNro.Focused = True Then
@@ -217,7 +217,7 @@ Partial Public Class frmCompra2
         End If
 
     End Sub
-    Private Sub frmCompraStock_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCompra2_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         'Inicializamos clases
         Inicializar()
@@ -283,10 +283,10 @@ Partial Public Class frmCompra2
         Exit Sub
 
     End Sub
-    Private Sub btnCompraStock_Click(sender As System.Object, e As System.EventArgs) Handles btnMovimientoStock.Click
+    Private Sub btnMovimientoStock_Click(sender As System.Object, e As System.EventArgs) Handles btnMovimientoStock.Click
         Consultar()
     End Sub
-    Private Sub SimpleButton1_Click(sender As System.Object, e As System.EventArgs) Handles btnGuardar.Click
+    Private Sub btnGuardar_Click(sender As System.Object, e As System.EventArgs) Handles btnGuardar.Click
 
         ' vNuevo chooses between insert and update.
         If vNuevo = True Then
@@ -298,7 +298,7 @@ Partial Public Class frmCompra2
         Guardar(CSistema.NUMOperacionesRegistro.UPD)
 
     End Sub
-    Private Sub SimpleButton2_Click(sender As System.Object, e As System.EventArgs) Handles btnSalir.Click
+    Private Sub btnSalir_Click(sender As System.Object, e As System.EventArgs) Handles btnSalir.Click
 
         'Confirmamos
         If vNuevo = True And dtDetalle.Rows.Count > 0 Then
@@ -326,7 +326,7 @@ Partial Public Class frmCompra2
     Private Sub ImprimirCodigoBarrasToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ImprimirCodigoBarrasToolStripMenuItem.Click
         ImprimirCodigoBarras()
     End Sub
-    Private Sub ocxCodigoBarra1_GotFocus() Handles OcxCodigoBarra1.Foco
+    Private Sub OcxCodigoBarra1_Foco() Handles OcxCodigoBarra1.Foco
 
         ' Header fields are checked in screen order. The first empty one gets focus and a warning.
         ' Administrator mode and the accept button are enabled only when all five are filled.
@@ -364,7 +364,7 @@ Partial Public Class frmCompra2
         OcxCodigoBarra1.btnAceptarVisible = True
 
     End Sub
-    Private Sub cbxDepositoEntrada_EditValueChanged(sender As System.Object, e As System.EventArgs) Handles cbxDeposito.EditValueChanged
+    Private Sub cbxDeposito_EditValueChanged(sender As System.Object, e As System.EventArgs) Handles cbxDeposito.EditValueChanged
 
         ' With no deposit selected, the barcode control keeps the deposit it already had.
         If cbxDeposito.EditValue Is Nothing = True Then

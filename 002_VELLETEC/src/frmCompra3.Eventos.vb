@@ -267,7 +267,7 @@ Partial Public Class frmCompra3
 
 #Region "EVENTOS FORMULARIO PRINCIPAL"
 
-    Private Sub frmCompraStock_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmCompra3_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
 
         ' These two fields handle their own keys (navigation and loading the line), so the form
         ' must not move focus away from them.
@@ -355,7 +355,7 @@ Partial Public Class frmCompra3
 
 #Region "EVENTOS DE CONTROLES"
 
-    Private Sub frmCompraStock_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCompra3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Inicializar()
 
 
@@ -417,18 +417,18 @@ Partial Public Class frmCompra3
         End Select
     End Sub
 
-    Private Sub btnCompraStock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMovimientoStock.Click
+    Private Sub btnMovimientoStock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMovimientoStock.Click
         Consultar()
 
     End Sub
 
 
-    Private Sub SimpleButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGuardar.Click
+    Private Sub btnGuardar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGuardar.Click
         Guardar()
 
     End Sub
 
-    Private Sub SimpleButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSalir.Click
+    Private Sub btnSalir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSalir.Click
 
         ' The user is asked before closing only when there are unsaved detail rows, either on a
         ' new purchase or during an edit.
@@ -486,7 +486,7 @@ Partial Public Class frmCompra3
     ''' Header data must be complete before products can be entered. Checks run in this order, and
     ''' the first missing field gets focus and a warning.
     ''' </summary>
-    Private Sub ocxCodigoBarra1_GotFocus() Handles OcxCodigoBarra1.Foco
+    Private Sub OcxCodigoBarra1_Foco() Handles OcxCodigoBarra1.Foco
 
         If cbxDeposito.EditValue Is Nothing = True Then
             cbxDeposito.Focus()
@@ -524,7 +524,7 @@ Partial Public Class frmCompra3
 
     End Sub
 
-    Private Sub cbxDepositoEntrada_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbxDeposito.EditValueChanged
+    Private Sub cbxDeposito_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbxDeposito.EditValueChanged
         ' A cleared deposit is ignored, so the barcode control keeps the last deposit it was
         ' given.
         If cbxDeposito.EditValue Is Nothing = True Then

@@ -170,7 +170,7 @@ Public Class frmConcepto
 
     End Sub
 
-    Private Sub frm_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
+    Private Sub frmConcepto_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
 
         Select Case e.KeyCode
 
@@ -244,7 +244,7 @@ Public Class frmConcepto
 
     End Sub
 
-    Private Sub frm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmConcepto_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Inicializar()
     End Sub
 

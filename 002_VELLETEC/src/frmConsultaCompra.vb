@@ -316,7 +316,7 @@ Public Class frmConsultaCompra
         ListarOperaciones(0, " And (DateDiff(YYYY, Fecha, GetDate())=0) ")
     End Sub
 
-    Private Sub dtbRegistrosPorFecha_Click(sender As Object, e As EventArgs) Handles btnRegistrosPorFecha.Click
+    Private Sub btnRegistrosPorFecha_Click(sender As Object, e As EventArgs) Handles btnRegistrosPorFecha.Click
 
         If IsDate(dtpDesde.EditValue) = False Or IsDate(dtpHasta.EditValue) = False Then
 
@@ -438,7 +438,7 @@ Public Class frmConsultaCompra
         SeleccionarRegistro()
     End Sub
 
-    Private Sub dgv_RowStyle(sender As Object, e As Views.Grid.RowStyleEventArgs) Handles dgvOperacion.RowStyle
+    Private Sub dgvOperacion_RowStyle(sender As Object, e As Views.Grid.RowStyleEventArgs) Handles dgvOperacion.RowStyle
         Dim View As Views.Grid.GridView = sender
         Dim Estado As String
 

@@ -292,7 +292,7 @@ Public Class frmConsultaGasto
     ''' Colors rows by the displayed Estado text. Values other than the three listed keep the
     ''' default appearance.
     ''' </summary>
-    Private Sub dgv_RowStyle(ByVal sender As Object, _
+    Private Sub dgvOperacion_RowStyle(ByVal sender As Object, _
                         ByVal e As DevExpress.XtraGrid.Views.Grid.RowStyleEventArgs) Handles dgvOperacion.RowStyle
         Dim detailView As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
 
@@ -318,24 +318,24 @@ Public Class frmConsultaGasto
 
     End Sub
 
-    Private Sub btnRegistrosDelDia_Click_1(sender As Object, e As EventArgs) Handles btnRegistrosDelDia.Click
+    Private Sub btnRegistrosDelDia_Click(sender As Object, e As EventArgs) Handles btnRegistrosDelDia.Click
         ' DateDiff counts calendar boundaries crossed, so 0 means the same day as the server date.
         ' With MM, 31 Jan against 1 Feb gives 1, so only the current calendar month qualifies.
         ListarOperaciones(0, " And (DateDiff(dd, Fecha, GetDate())=0) ")
     End Sub
-    Private Sub btnRegistrosDelMes_Click_1(sender As Object, e As EventArgs) Handles btnRegistrosDelMes.Click
+    Private Sub btnRegistrosDelMes_Click(sender As Object, e As EventArgs) Handles btnRegistrosDelMes.Click
 
         ListarOperaciones(0, " And (DateDiff(MM, Fecha, GetDate())=0) ")
 
     End Sub
 
-    Private Sub btnRegistrosAnuales_Click_1(sender As Object, e As EventArgs) Handles btnRegistrosAnuales.Click
+    Private Sub btnRegistrosAnuales_Click(sender As Object, e As EventArgs) Handles btnRegistrosAnuales.Click
 
         ListarOperaciones(0, " And (DateDiff(YYYY, Fecha, GetDate())=0) ")
 
     End Sub
 
-    Private Sub dtbRegistrosPorFecha_Click(sender As Object, e As EventArgs) Handles btnRegistrosPorFecha.Click
+    Private Sub btnRegistrosPorFecha_Click(sender As Object, e As EventArgs) Handles btnRegistrosPorFecha.Click
 
         ' Both pickers must hold dates, and years below 1000 are rejected before they reach the
         ' SQL date literal.

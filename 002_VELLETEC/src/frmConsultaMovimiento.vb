@@ -92,7 +92,7 @@ Public Class frmConsultaMovimiento
 
     End Sub
 
-    Private Sub frm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmConsultaMovimiento_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Inicializar()
         ListarOperaciones(CSistema.PrimerDiaAño, CSistema.UltimoDiaAño)
     End Sub
@@ -128,7 +128,7 @@ Public Class frmConsultaMovimiento
         SeleccionarRegistro()
     End Sub
 
-    Private Sub frm_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
+    Private Sub frmConsultaMovimiento_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
         Select Case e.KeyCode
             Case Keys.Enter
                 If txtNumero.Focused And IsNumeric(txtNumero.Text) Then

@@ -202,7 +202,7 @@ Public Class frmCuentaBancaria
     End Sub
 
     'EVENTOS
-    Private Sub frm_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmCuentaBancaria_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
 
         Select Case e.KeyCode
 
@@ -274,7 +274,7 @@ Public Class frmCuentaBancaria
         ObtenerInformacion()
     End Sub
 
-    Private Sub frm_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCuentaBancaria_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
 
         'Inicializamos
         Inicializar()

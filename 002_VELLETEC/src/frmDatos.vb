@@ -458,17 +458,17 @@ Public Class frmDatos
     ''' handlers. Keep their captions out of Seleccion, or a matching Case would also run from
     ''' TileControl1.ItemClick and open the screen twice.
     ''' </summary>
-    Private Sub tiSucursal_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles btnSucursal.ItemClick
+    Private Sub btnSucursal_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles btnSucursal.ItemClick
         Dim frm As New frmSucursal
         FGMostrarFormulario(Me, frm, "Sucursales", FormBorderStyle.None, FormStartPosition.CenterScreen, True, True, False, True)
     End Sub
 
-    Private Sub tiDeposito_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles btnDeposito.ItemClick
+    Private Sub btnDeposito_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles btnDeposito.ItemClick
         Dim frm As New frmDeposito
         FGMostrarFormulario(Me, frm, "Depósitos", FormBorderStyle.None, FormStartPosition.CenterScreen, True, True, False, True)
     End Sub
 
-    Private Sub tiUsuarios_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles btnUsuario.ItemClick
+    Private Sub btnUsuario_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles btnUsuario.ItemClick
         Dim frm As New frmUsuario
         FGMostrarFormulario(Me, frm, "Usuarios", FormBorderStyle.None, FormStartPosition.CenterScreen, True, True, False, True)
     End Sub

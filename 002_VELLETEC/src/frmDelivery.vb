@@ -182,7 +182,7 @@ Public Class frmDelivery
         CSistema.ControlBotonesABM(Operacion, btnBotones, vControles)
 
     End Sub
-    Private Sub frm_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmDelivery_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
 
         Select Case e.KeyCode
 
@@ -237,7 +237,7 @@ Public Class frmDelivery
         ObtenerInformacion()
     End Sub
 
-    Private Sub frm_Load(sender As Object, e As System.EventArgs) Handles Me.Load
+    Private Sub frmDelivery_Load(sender As Object, e As System.EventArgs) Handles Me.Load
         Inicializar()
     End Sub
 End Class

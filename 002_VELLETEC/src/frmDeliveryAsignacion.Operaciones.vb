@@ -159,7 +159,7 @@ Partial Public Class frmDeliveryAsignacion
         Cerrar()
     End Sub
 
-    Private Sub dgv_RowStyle(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowStyleEventArgs) Handles dgvPendiente.RowStyle
+    Private Sub dgvPendiente_RowStyle(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowStyleEventArgs) Handles dgvPendiente.RowStyle
         Dim View As DevExpress.XtraGrid.Views.Grid.GridView = sender
         If e.RowHandle >= 0 Then
 

@@ -201,7 +201,7 @@ Public Class frmDeposito
 
     End Sub
 
-    Private Sub frm_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmDeposito_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
 
         Select Case e.KeyCode
             Case Keys.Enter
@@ -281,7 +281,7 @@ Public Class frmDeposito
         ObtenerInformacion()
     End Sub
 
-    Private Sub frm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmDeposito_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Inicializar()
     End Sub
 

@@ -266,7 +266,7 @@ Public Class frmDevolucion
     Private Sub btnCancelar_Click(sender As System.Object, e As System.EventArgs) Handles btnCancelar.Click
         Me.Close()
     End Sub
-    Private Sub frmTicketRecibo_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmDevolucion_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Inicializar()
     End Sub
 
@@ -284,7 +284,7 @@ Public Class frmDevolucion
 
     End Sub
 
-    Private Sub Me_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
+    Private Sub frmDevolucion_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
 
         Select Case e.KeyCode
             Case Keys.Enter
@@ -302,7 +302,7 @@ Public Class frmDevolucion
     End Sub
 
     'EVENTOS PARA CONTROLAR EL KEY ENTER o TAB COMO EDITOR EN EL GRID
-    Private Sub dgvProducto_ColumnPositionChanged(sender As System.Object, e As System.EventArgs) Handles dgvProducto.FocusedColumnChanged
+    Private Sub dgvProducto_FocusedColumnChanged(sender As System.Object, e As System.EventArgs) Handles dgvProducto.FocusedColumnChanged
         'Le da poder escribir en las columnas de Sel y Cant. Devolver solamente
         If dgvProducto.FocusedColumn.ToString = "Sel" Or dgvProducto.FocusedColumn.ToString = "Cant. Devolver" Then
             ' Only Sel and Cant. Devolver can be edited. Every other column is read-only.
@@ -316,14 +316,14 @@ Public Class frmDevolucion
     ''' <summary>
     ''' Runs while a value is still being changed, so the totals follow every tick.
     ''' </summary>
-    Private Sub dgvProducto_CellValueChanged(sender As System.Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles dgvProducto.CellValueChanging
+    Private Sub dgvProducto_CellValueChanging(sender As System.Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles dgvProducto.CellValueChanging
         CalcularTotales()
     End Sub
 
     ''' <summary>
     ''' After Sel is ticked, focus jumps to Cant. Devolver so the quantity can be typed next.
     ''' </summary>
-    Private Sub dgvProducto_CellEndEdit(sender As Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles dgvProducto.CellValueChanged
+    Private Sub dgvProducto_CellValueChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles dgvProducto.CellValueChanged
         ' When End Editing then test cell:
         If dgvProducto.FocusedColumn.VisibleIndex = dgvProducto.Columns("Sel").VisibleIndex Then
             'Esto mueve el foco a la columna cantidad a devolver si el celEndEdit es en la columna Sel

@@ -85,7 +85,7 @@ Public Class frmEstablecerDescuento
     End Sub
 
 
-    Private Sub frmEstablecerPrecio_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmEstablecerDescuento_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Inicializar()
     End Sub
 

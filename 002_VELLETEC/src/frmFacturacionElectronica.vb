@@ -402,7 +402,7 @@ Public Class frmFacturacionElectronica
     ''' Only the Hasta date reloads the list; changing Desde alone waits for Hasta or the refresh
     ''' button.
     ''' </summary>
-    Private Sub dtpHasta_EditValueChanged(sender As Object, e As EventArgs) Handles txtHasta.EditValueChanged
+    Private Sub txtHasta_EditValueChanged(sender As Object, e As EventArgs) Handles txtHasta.EditValueChanged
         Listar()
     End Sub
 

@@ -696,7 +696,7 @@ Public Class frmFormaPago
         Call Cancelar()
     End Sub
 
-    Private Sub frmMovimientoCaja_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmFormaPago_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
 
         Select Case e.KeyCode
 
@@ -716,7 +716,7 @@ Public Class frmFormaPago
 
     End Sub
 
-    Private Sub btnTarjeta_Click(sender As Object, e As EventArgs) Handles btnTarjetaDebito.Click
+    Private Sub btnTarjetaDebito_Click(sender As Object, e As EventArgs) Handles btnTarjetaDebito.Click
         Call Tarjeta(False)
     End Sub
 
@@ -733,7 +733,7 @@ Public Class frmFormaPago
         CalcularTotales()
     End Sub
 
-    Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles btnCredito.Click
+    Private Sub btnCredito_Click(sender As Object, e As EventArgs) Handles btnCredito.Click
         Call TicketCredito()
     End Sub
 

@@ -53,17 +53,17 @@ Partial Public Class frmGasto
     Private Sub btnMovimientoStock_Click(sender As System.Object, e As System.EventArgs) Handles btnMovimientoStock.Click
         Consultar()
     End Sub
-    Private Sub lkComprobante_OpenLink_1(sender As Object, e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs) Handles lkComprobante.OpenLink
+    Private Sub lkComprobante_OpenLink(sender As Object, e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs) Handles lkComprobante.OpenLink
         AdministrarTipoComprobante()
 
     End Sub
 
-    Private Sub lkConcepto_OpenLink_1(sender As Object, e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs) Handles lkConcepto.OpenLink
+    Private Sub lkConcepto_OpenLink(sender As Object, e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs) Handles lkConcepto.OpenLink
         AdministrarConcepto()
 
     End Sub
 
-    Private Sub lklProveedor_OpenLink_1(sender As Object, e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs) Handles lklProveedor.OpenLink
+    Private Sub lklProveedor_OpenLink(sender As Object, e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs) Handles lklProveedor.OpenLink
         Dim frm As New frmProveedor
         frm.Nuevo = True
 

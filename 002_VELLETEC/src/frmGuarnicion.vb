@@ -111,19 +111,19 @@ Public Class frmGuarnicion
         End Select
     End Sub
 
-    Private Sub frmProductoInsumo_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmGuarnicion_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         Inicializar()
 
     End Sub
 
-    Private Sub btnComplementoAgregar_Click(sender As System.Object, e As System.EventArgs) Handles btnAgregar.Click
+    Private Sub btnAgregar_Click(sender As System.Object, e As System.EventArgs) Handles btnAgregar.Click
 
         Agregar()
 
     End Sub
 
-    Private Sub btnComplementoEliminar_Click(sender As System.Object, e As System.EventArgs) Handles btnEliminar.Click
+    Private Sub btnEliminar_Click(sender As System.Object, e As System.EventArgs) Handles btnEliminar.Click
 
         Eliminar()
 

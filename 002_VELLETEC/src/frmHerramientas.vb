@@ -36,12 +36,12 @@ Public Class frmHerramientas
         Seleccion(e.Item.Text)
     End Sub
 
-    Private Sub tiConfiguracionCodigoBarras_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.TileItemEventArgs) Handles btnConfiguracionCodigoBarras.ItemClick
+    Private Sub btnConfiguracionCodigoBarras_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.TileItemEventArgs) Handles btnConfiguracionCodigoBarras.ItemClick
         Dim oFrm As New frmCodigoBarraGrid
         FGMostrarFormulario(Me, oFrm, "Configuración de Códigos de Barras", FormBorderStyle.None, FormStartPosition.CenterScreen, True, True, True, True)
     End Sub
 
-    Private Sub tiImprimirCodigoBarras_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.TileItemEventArgs) Handles btnImprimirCodigoBarras.ItemClick
+    Private Sub btnImprimirCodigoBarras_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.TileItemEventArgs) Handles btnImprimirCodigoBarras.ItemClick
         Dim oFrm As New frmCodigoBarrasImpresionMultiple
         FGMostrarFormulario(Me, oFrm, "Impresión de Códigos de Barras", FormBorderStyle.None, FormStartPosition.CenterScreen, True, True, True, True)
     End Sub

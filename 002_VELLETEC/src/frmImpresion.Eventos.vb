@@ -64,11 +64,11 @@ Partial Public Class frmImpresion
         CargarDocumento()
     End Sub
 
-    Private Sub cbxDocumento_PropertyChanged(sender As Object, e As EventArgs) Handles cbxDocumento.PropertiesChanged
+    Private Sub cbxDocumento_PropertiesChanged(sender As Object, e As EventArgs) Handles cbxDocumento.PropertiesChanged
         CargarDocumento()
     End Sub
 
-    Private Sub dgvCabecera_SelectionChanged(sender As Object, e As EventArgs) Handles dgvCabecera.FocusedRowChanged
+    Private Sub dgvCabecera_FocusedRowChanged(sender As Object, e As EventArgs) Handles dgvCabecera.FocusedRowChanged
         If dgvCabecera.SelectedRowsCount = 0 Then
             Exit Sub
         End If
@@ -80,7 +80,7 @@ Partial Public Class frmImpresion
         AgregarCampo(dgvCabecera, False)
     End Sub
 
-    Private Sub dgvCabecera_CellEndEdit(sender As Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles dgvCabecera.CellValueChanged
+    Private Sub dgvCabecera_CellValueChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles dgvCabecera.CellValueChanged
         ModificarCampo(dgvCabecera, False)
     End Sub
 
@@ -113,7 +113,7 @@ Partial Public Class frmImpresion
         Previsualizar(True)
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnEstablecerPapel.Click
+    Private Sub btnEstablecerPapel_Click(sender As Object, e As EventArgs) Handles btnEstablecerPapel.Click
         EstablecerPapel()
     End Sub
 
@@ -134,11 +134,11 @@ Partial Public Class frmImpresion
         AgregarCampo(dgvDetalle, True)
     End Sub
 
-    Private Sub dgvDetalle_CellEndEdit(sender As Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles dgvDetalle.CellValueChanged
+    Private Sub dgvDetalle_CellValueChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles dgvDetalle.CellValueChanged
         ModificarCampo(dgvDetalle, False)
     End Sub
 
-    Private Sub dgvDetalle_SelectionChanged(sender As Object, e As EventArgs) Handles dgvDetalle.FocusedRowChanged
+    Private Sub dgvDetalle_FocusedRowChanged(sender As Object, e As EventArgs) Handles dgvDetalle.FocusedRowChanged
         If dgvDetalle.SelectedRowsCount = 0 Then
             Exit Sub
         End If

@@ -105,7 +105,7 @@ Public Class frmImpresionAgregarCampo
 
     End Sub
 
-    Private Sub frmImpresionAgregarCabecera_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmImpresionAgregarCampo_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         Inicializar()
 

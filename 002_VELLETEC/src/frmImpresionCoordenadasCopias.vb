@@ -82,7 +82,7 @@ Public Class frmImpresionCoordenadasCopias
 
     End Sub
 
-    Private Sub dgvCabecera_FocusedColumnChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedColumnChangedEventArgs) Handles dgv.FocusedColumnChanged
+    Private Sub dgv_FocusedColumnChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedColumnChangedEventArgs) Handles dgv.FocusedColumnChanged
 
         ' Descripcion stays read-only; only the other columns can be edited.
         If dgv.FocusedColumn.ToString = "Descripcion" Then

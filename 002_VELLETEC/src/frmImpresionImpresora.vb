@@ -202,12 +202,12 @@ Public Class frmImpresionImpresora
     ''' <summary>
     ''' Every focus change reloads the editors and puts the buttons back in update state.
     ''' </summary>
-    Private Sub lvPaisLista_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lvLista.FocusedRowChanged
+    Private Sub lvLista_FocusedRowChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lvLista.FocusedRowChanged
         ObtenerInformacion()
         EstablecerBotones(CSistema.NUMOperacionesABM.UPD)
     End Sub
 
-    Private Sub frmFormularioImpresionTerminal_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmImpresionImpresora_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Me.Inicializar()
     End Sub
 
@@ -215,7 +215,7 @@ Public Class frmImpresionImpresora
     ''' Dispatch goes by caption, so captions must match the designer buttons; "Imprimir" has no
     ''' case and does nothing.
     ''' </summary>
-    Private Sub btnBotones_Click(sender As System.Object, e As DevExpress.XtraBars.Docking2010.ButtonEventArgs) Handles btnBotones.ButtonClick
+    Private Sub btnBotones_ButtonClick(sender As System.Object, e As DevExpress.XtraBars.Docking2010.ButtonEventArgs) Handles btnBotones.ButtonClick
 
         Select Case e.Button.Properties.Caption
             Case "Nuevo"

@@ -541,7 +541,7 @@ Public Class frmInventario
 
     End Sub
 
-    Private Sub frmMovimientoStock_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmInventario_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
 
         If txtNro.Focused = True Then
             Exit Sub
@@ -549,11 +549,11 @@ Public Class frmInventario
 
     End Sub
 
-    Private Sub frmMovimientoStock_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmInventario_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Inicializar()
     End Sub
 
-    Private Sub btnMovimientoStock_Click(sender As Object, e As EventArgs) Handles MyBase.Click
+    Private Sub frmInventario_Click(sender As Object, e As EventArgs) Handles MyBase.Click
         Consultar()
     End Sub
 
@@ -613,11 +613,11 @@ Public Class frmInventario
     End Sub
 
     
-    Private Sub btnMovimientoStock_Click_1(sender As Object, e As EventArgs) Handles btnMovimientoStock.Click
+    Private Sub btnMovimientoStock_Click(sender As Object, e As EventArgs) Handles btnMovimientoStock.Click
         Consultar()
     End Sub
 
-    Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles btnGuardar.Click
+    Private Sub btnGuardar_Click(sender As Object, e As EventArgs) Handles btnGuardar.Click
         If vNuevo = True Then
             Guardar(CSistema.NUMOperacionesRegistro.INS)
         Else
@@ -632,7 +632,7 @@ Public Class frmInventario
         End If
     End Sub
 
-    Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles btnSalir.Click
+    Private Sub btnSalir_Click(sender As Object, e As EventArgs) Handles btnSalir.Click
         Me.Close()
     End Sub
 
@@ -669,7 +669,7 @@ Public Class frmInventario
     End Sub
 
   
-    Private Sub SimpleButton2_Click_1(sender As Object, e As EventArgs) Handles btnAgregarClasificacion1.Click
+    Private Sub btnAgregarClasificacion1_Click(sender As Object, e As EventArgs) Handles btnAgregarClasificacion1.Click
     End Sub
 
     Private Sub OcxCodigoBarra2_ProductoSeleccionado(IDProducto As Integer) Handles OcxCodigoBarra2.ProductoSeleccionado

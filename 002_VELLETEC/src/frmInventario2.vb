@@ -144,7 +144,7 @@ Public Class frmInventario2
         Me.Close()
     End Sub
 
-    Private Sub GridView1_RowCellStyle(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs) Handles dgv.RowCellStyle
+    Private Sub dgv_RowCellStyle(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs) Handles dgv.RowCellStyle
 
         Dim GridView As DevExpress.XtraGrid.Views.Grid.GridView = sender
 

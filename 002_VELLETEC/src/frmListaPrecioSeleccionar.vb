@@ -61,7 +61,7 @@ Public Class frmListaPrecioSeleccionar
         Seleccionar()
     End Sub
 
-    Private Sub frm_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmListaPrecioSeleccionar_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
         Select Case e.KeyCode
             Case Keys.Enter, Keys.F8
                 Seleccionar()

@@ -330,14 +330,14 @@ Public Class frmMascota
 
     End Sub
 
-    Private Sub frm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmMascota_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         'Funciones 
         Inicializar()
 
     End Sub
 
-    Private Sub cbxClasificacion1_KeyUp(sender As Object, e As KeyEventArgs) Handles cbxRaza.KeyUp
+    Private Sub cbxRaza_KeyUp(sender As Object, e As KeyEventArgs) Handles cbxRaza.KeyUp
 
         If e.KeyCode = Windows.Forms.Keys.F2 Then
             AdministrarClasificacion1()
@@ -345,7 +345,7 @@ Public Class frmMascota
 
     End Sub
 
-    Private Sub lklClasificacion1_OpenLink(sender As Object, e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs) Handles lklRaza.OpenLink
+    Private Sub lklRaza_OpenLink(sender As Object, e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs) Handles lklRaza.OpenLink
         AdministrarClasificacion1()
     End Sub
 
@@ -377,7 +377,7 @@ Public Class frmMascota
 
     End Sub
 
-    Private Sub frmMovimientoCaja_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
+    Private Sub frmMascota_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
 
         Select Case e.KeyCode
             Case Keys.Enter
@@ -400,11 +400,11 @@ Public Class frmMascota
         pbxImagen.Image = Nothing
     End Sub
 
-    Private Sub bntQuitarClasificacion1_Click(sender As Object, e As EventArgs) Handles bntQuitarRaza.Click
+    Private Sub bntQuitarRaza_Click(sender As Object, e As EventArgs) Handles bntQuitarRaza.Click
         cbxRaza.EditValue = Nothing
     End Sub
 
-    Private Sub btnQuitarClasificacion2_Click_1(sender As Object, e As EventArgs) Handles btnQuitarCliente.Click
+    Private Sub btnQuitarCliente_Click(sender As Object, e As EventArgs) Handles btnQuitarCliente.Click
         cbxCliente.EditValue = Nothing
     End Sub
 

@@ -194,7 +194,7 @@ Public Class frmMascotaSeleccionar
     End Sub
 
 
-    Private Sub frm_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
+    Private Sub frmMascotaSeleccionar_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
 
 
         Select Case e.KeyCode

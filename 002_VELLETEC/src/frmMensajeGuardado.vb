@@ -33,7 +33,7 @@ Public Class frmMensajeGuardado
         End If
     End Sub
 
-    Private Sub frmMesajeGuardado_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmMensajeGuardado_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         lblSegundos.Text = "0"
         ProgressPanel1.Caption = "Por favor espere"
         ProgressPanel1.Description = "Guardando..."

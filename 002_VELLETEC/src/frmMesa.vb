@@ -196,7 +196,7 @@ Public Class frmMesa
 
     End Sub
 
-    Private Sub frm_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmMesa_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
 
         Select Case e.KeyCode
 
@@ -274,7 +274,7 @@ Public Class frmMesa
         ObtenerInformacion()
     End Sub
 
-    Private Sub frm_Load(sender As Object, e As System.EventArgs) Handles Me.Load
+    Private Sub frmMesa_Load(sender As Object, e As System.EventArgs) Handles Me.Load
         Inicializar()
     End Sub
 

@@ -349,7 +349,7 @@ Partial Public Class frmMovimientoStock
         Inicializar()
     End Sub
 
-    Private Sub btnMovimientoStock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Click
+    Private Sub frmMovimientoStock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Click
         Administrar()
     End Sub
 
@@ -419,11 +419,11 @@ Partial Public Class frmMovimientoStock
         End Select
     End Sub
 
-    Private Sub btnMovimientoStock_Click_1(sender As System.Object, e As System.EventArgs) Handles btnMovimientoStock.Click
+    Private Sub btnMovimientoStock_Click(sender As System.Object, e As System.EventArgs) Handles btnMovimientoStock.Click
         Consultar()
     End Sub
 
-    Private Sub SimpleButton1_Click(sender As System.Object, e As System.EventArgs) Handles btnGuardar.Click
+    Private Sub btnGuardar_Click(sender As System.Object, e As System.EventArgs) Handles btnGuardar.Click
         ' vNuevo decides between insert and update.
         If vNuevo = True Then
             Guardar(CSistema.NUMOperacionesRegistro.INS)
@@ -432,7 +432,7 @@ Partial Public Class frmMovimientoStock
         End If
     End Sub
 
-    Private Sub SimpleButton2_Click(sender As System.Object, e As System.EventArgs) Handles btnSalir.Click
+    Private Sub btnSalir_Click(sender As System.Object, e As System.EventArgs) Handles btnSalir.Click
         Me.Close()
     End Sub
 
@@ -487,7 +487,7 @@ Partial Public Class frmMovimientoStock
         End If
     End Sub
 
-    Private Sub OcxCodigoBarra2_GotFocus() Handles OcxCodigoBarra2.Foco
+    Private Sub OcxCodigoBarra2_Foco() Handles OcxCodigoBarra2.Foco
         ' A warning is shown only when both deposits are empty, and focus is sent back to the
         ' operation type.
         If cbxDepositoEntrada.EditValue Is Nothing Then

@@ -315,7 +315,7 @@ Partial Public Class frmNotaCredito
         GuardarInformacion()
     End Sub
 
-    Private Sub frmTicketRecibo_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmNotaCredito_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         ' When the form is opened to annul an invoice, Inicializar is skipped and Guardar closes
         ' the form instead of reloading the note.
@@ -332,7 +332,7 @@ Partial Public Class frmNotaCredito
 
     End Sub
 
-    Private Sub frmMovimientoCaja_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmNotaCredito_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
 
         Select Case e.KeyCode
 
@@ -360,7 +360,7 @@ Partial Public Class frmNotaCredito
         SeleccionarTimbrado()
     End Sub
 
-    Private Sub dgvProducto_ColumnPositionChanged(sender As System.Object, e As System.EventArgs) Handles dgvProducto.FocusedColumnChanged
+    Private Sub dgvProducto_FocusedColumnChanged(sender As System.Object, e As System.EventArgs) Handles dgvProducto.FocusedColumnChanged
 
         ' Only the selection and quantity-to-return columns accept edits. The match is on the
         ' column's text exactly as written here.

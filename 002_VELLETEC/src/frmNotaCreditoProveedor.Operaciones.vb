@@ -338,7 +338,7 @@ Partial Public Class frmNotaCreditoProveedor
 
     End Sub
 
-    Private Sub frmNotaCreditoProveedorStock_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmNotaCreditoProveedor_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Inicializar()
 
     End Sub
@@ -424,7 +424,7 @@ Partial Public Class frmNotaCreditoProveedor
 
     End Sub
 
-    Private Sub SimpleButton1_Click(sender As System.Object, e As System.EventArgs) Handles btnGuardar.Click
+    Private Sub btnGuardar_Click(sender As System.Object, e As System.EventArgs) Handles btnGuardar.Click
 
         ' vNuevo decides between insert and update. The same button serves both.
         If vNuevo = True Then
@@ -435,7 +435,7 @@ Partial Public Class frmNotaCreditoProveedor
 
     End Sub
 
-    Private Sub SimpleButton2_Click(sender As System.Object, e As System.EventArgs) Handles btnSalir.Click
+    Private Sub btnSalir_Click(sender As System.Object, e As System.EventArgs) Handles btnSalir.Click
         Me.Close()
 
     End Sub
@@ -460,7 +460,7 @@ Partial Public Class frmNotaCreditoProveedor
 
     End Sub
 
-    Private Sub ocxCodigoBarra1_GotFocus() Handles OcxCodigoBarra1.Foco
+    Private Sub OcxCodigoBarra1_Foco() Handles OcxCodigoBarra1.Foco
 
         ' The warehouse is checked first and is the only check that stops here. The remaining
         ' checks only move focus and warn.
@@ -498,7 +498,7 @@ Partial Public Class frmNotaCreditoProveedor
 
     End Sub
 
-    Private Sub cbxDepositoEntrada_EditValueChanged(sender As Object, e As EventArgs) Handles cbxDeposito.EditValueChanged
+    Private Sub cbxDeposito_EditValueChanged(sender As Object, e As EventArgs) Handles cbxDeposito.EditValueChanged
 
         If cbxDeposito.EditValue Is Nothing Then
             Exit Sub
@@ -510,7 +510,7 @@ Partial Public Class frmNotaCreditoProveedor
 
     End Sub
 
-    Private Sub cbxSucursal_EditValueChanged_1(sender As Object, e As EventArgs) Handles cbxSucursal.EditValueChanged
+    Private Sub cbxSucursal_EditValueChanged(sender As Object, e As EventArgs) Handles cbxSucursal.EditValueChanged
 
 
         If Not cbxSucursal.EditValue Is Nothing Then

@@ -161,7 +161,7 @@ Public Class frmNotaCreditoSeleccionarFactura
 
     End Sub
 
-    Private Sub frmConsultaMovimiento_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmNotaCreditoSeleccionarFactura_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         Inicializar()
 
@@ -181,7 +181,7 @@ Public Class frmNotaCreditoSeleccionarFactura
 
     End Sub
 
-    Private Sub frmConsultaMovimiento_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmNotaCreditoSeleccionarFactura_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
 
         If e.KeyCode = Keys.Escape Then
             Me.Close()

@@ -94,7 +94,7 @@ Public Class frmNotaCreditoSeleccionarFactura2
 
     End Sub
 
-    Private Sub frmConsultaMovimiento_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmNotaCreditoSeleccionarFactura2_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         Inicializar()
 
@@ -115,7 +115,7 @@ Public Class frmNotaCreditoSeleccionarFactura2
 
     End Sub
 
-    Private Sub frmConsultaMovimiento_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmNotaCreditoSeleccionarFactura2_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
 
         If e.KeyCode = Keys.Escape Then
             Me.Close()

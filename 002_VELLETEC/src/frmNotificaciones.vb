@@ -29,7 +29,7 @@ Public Class frmNotificaciones
 
     End Sub
 
-    Private Sub frmSeleccionarClasificacion1_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub frmNotificaciones_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         Call Inicializar()
 

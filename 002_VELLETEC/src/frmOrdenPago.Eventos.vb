@@ -157,7 +157,7 @@ Partial Public Class frmOrdenPago
 
     End Sub
 
-    Private Sub frmOrdenPagoStock_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmOrdenPago_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         'Inicializar
         Inicializar()
@@ -297,7 +297,7 @@ Partial Public Class frmOrdenPago
     ''' <summary>
     ''' Clicking the total label recalculates the totals and balance on demand.
     ''' </summary>
-    Private Sub LabelControl2_Click(sender As System.Object, e As System.EventArgs) Handles lblTotal.Click
+    Private Sub lblTotal_Click(sender As System.Object, e As System.EventArgs) Handles lblTotal.Click
         CalcularTotales()
     End Sub
 

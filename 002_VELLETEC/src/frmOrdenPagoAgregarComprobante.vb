@@ -131,7 +131,7 @@ Public Class frmOrdenPagoAgregarComprobante
         End If
 
     End Sub
-    Private Sub frmConsultaMovimiento_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmOrdenPagoAgregarComprobante_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
 
         If e.KeyCode = Keys.Escape Then
             Me.Close()

@@ -250,7 +250,7 @@ Public Class frmPagoRegistrado
         Me.Close()
     End Sub
 
-    Private Sub WindowsUIButtonPanel1_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.Docking2010.ButtonEventArgs) Handles btnOpciones.ButtonClick
+    Private Sub btnOpciones_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.Docking2010.ButtonEventArgs) Handles btnOpciones.ButtonClick
 
         ' Buttons are matched by caption, so renaming a caption in the designer silently stops its
         ' action. "Eliminar" has no case and does nothing.

@@ -179,7 +179,7 @@ Partial Public Class frmPedido
         CargarOperacion()
 
     End Sub
-    Private Sub frm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmPedido_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Inicializar()
     End Sub
 
@@ -196,7 +196,7 @@ Partial Public Class frmPedido
         Me.Close()
     End Sub
 
-    Private Sub dgvProducto_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgvDetalle.KeyUp
+    Private Sub dgvDetalle_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgvDetalle.KeyUp
 
         ' The Delete key in the detail grid removes the product.
         If e.KeyCode = Keys.Delete Then

@@ -148,7 +148,7 @@ Public Class frmPerfil
 
     End Sub
 
-    Private Sub frm_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
+    Private Sub frmPerfil_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
 
         Select Case e.KeyCode
 
@@ -213,7 +213,7 @@ Public Class frmPerfil
 
     End Sub
 
-    Private Sub frm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmPerfil_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Inicializar()
 

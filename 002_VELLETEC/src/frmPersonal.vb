@@ -196,7 +196,7 @@ Public Class frmPersonal
     End Sub
 
     'EVENTOS
-    Private Sub frm_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmPersonal_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
 
         Select Case e.KeyCode
             Case Keys.Enter
@@ -271,7 +271,7 @@ Public Class frmPersonal
         ObtenerInformacion()
     End Sub
 
-    Private Sub frm_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmPersonal_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Inicializar()
     End Sub
 End Class

@@ -212,7 +212,7 @@ Public Class frmPrincipal
         Inicializar()
     End Sub
 
-    Private Sub SimpleButton1_Click(sender As System.Object, e As System.EventArgs) Handles btnReporte.Click
+    Private Sub btnReporte_Click(sender As System.Object, e As System.EventArgs) Handles btnReporte.Click
         Reportes()
     End Sub
 
@@ -232,7 +232,7 @@ Public Class frmPrincipal
         CerrarSesion()
     End Sub
 
-    Private Sub SimpleButton1_Click_1(sender As System.Object, e As System.EventArgs) Handles SimpleButton1.Click
+    Private Sub SimpleButton1_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton1.Click
         Me.WindowState = FormWindowState.Minimized
     End Sub
 End Class

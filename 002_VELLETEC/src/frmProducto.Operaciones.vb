@@ -367,7 +367,7 @@ Partial Public Class frmProducto
 
 #Region "EVENTOS"
 
-    Private Sub frm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmProducto_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Inicializar()
     End Sub
     Private Sub cbxClasificacion1_KeyUp(sender As Object, e As KeyEventArgs) Handles cbxClasificacion1.KeyUp
@@ -405,7 +405,7 @@ Partial Public Class frmProducto
     ''' F8 saves the same way as the accept button. Enter is caught but does nothing, and Escape
     ''' closes without saving.
     ''' </summary>
-    Private Sub frmMovimientoCaja_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
+    Private Sub frmProducto_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
 
         Select Case (e.KeyCode)
 
@@ -441,10 +441,10 @@ Partial Public Class frmProducto
     Private Sub bntQuitarClasificacion1_Click(sender As Object, e As EventArgs) Handles bntQuitarClasificacion1.Click
         cbxClasificacion1.EditValue = Nothing
     End Sub
-    Private Sub btnQuitarClasificacion2_Click_1(sender As Object, e As EventArgs) Handles btnQuitarClasificacion2.Click
+    Private Sub btnQuitarClasificacion2_Click(sender As Object, e As EventArgs) Handles btnQuitarClasificacion2.Click
         cbxClasificacion2.EditValue = Nothing
     End Sub
-    Private Sub btnQuitarClasificacion3_Click_1(sender As Object, e As EventArgs) Handles btnQuitarClasificacion3.Click
+    Private Sub btnQuitarClasificacion3_Click(sender As Object, e As EventArgs) Handles btnQuitarClasificacion3.Click
         cbxClasificacion3.EditValue = Nothing
     End Sub
     Private Sub btnBuscar_Click(sender As Object, e As EventArgs) Handles btnBuscar.Click

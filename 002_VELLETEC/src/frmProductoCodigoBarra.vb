@@ -148,7 +148,7 @@ Public Class frmProductoCodigoBarra
 
     End Sub
 
-    Private Sub frmProductoProductoCodigoBarra_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmProductoCodigoBarra_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Inicializar()
 

@@ -487,7 +487,7 @@ siguiente:
     ''' 13 is Enter and 27 is Escape. Escape closes without the unsaved-changes prompt that Salir
     ''' shows.
     ''' </summary>
-    Private Sub frm_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmProductoListaPrecio_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
 
         Select Case e.KeyCode
             Case Keys.Enter
@@ -575,13 +575,13 @@ siguiente:
 
     End Sub
 
-    Private Sub frm_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub frmProductoListaPrecio_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         Inicializar()
 
     End Sub
 
-    Private Sub frm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub frmProductoListaPrecio_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
 
         If vFuenteNegrita IsNot Nothing Then
             vFuenteNegrita.Dispose()

@@ -53,7 +53,7 @@ Public Class frmProductoPrecioPorcentaje
 
     End Sub
 
-    Private Sub frm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmProductoPrecioPorcentaje_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Inicializar()
     End Sub
 
@@ -63,7 +63,7 @@ Public Class frmProductoPrecioPorcentaje
         End If
     End Sub
 
-    Private Sub frm_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
+    Private Sub frmProductoPrecioPorcentaje_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
         Select Case e.KeyCode
             Case Keys.Enter
                 If txtPrecio.Focused Then

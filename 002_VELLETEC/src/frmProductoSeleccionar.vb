@@ -414,7 +414,7 @@ Public Class frmProductoSeleccionar
 
     End Sub
 
-    Private Sub WindowsUIButtonPanel2_ButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.ButtonEventArgs) Handles btnOpciones.ButtonClick
+    Private Sub btnOpciones_ButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.ButtonEventArgs) Handles btnOpciones.ButtonClick
 
         Select Case e.Button.Properties.Caption
 

@@ -352,7 +352,7 @@ Public Class frmPuntoExpedicion
     CSistema.ControlBotonesABM(Operacion, btnBotones, vControles)
   End Sub
 
-  Private Sub frm_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+  Private Sub frmPuntoExpedicion_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
 
     Select Case e.KeyCode
       Case Keys.Enter
@@ -402,7 +402,7 @@ Public Class frmPuntoExpedicion
     ObtenerInformacion()
   End Sub
 
-  Private Sub frm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+  Private Sub frmPuntoExpedicion_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     Inicializar()
   End Sub
 

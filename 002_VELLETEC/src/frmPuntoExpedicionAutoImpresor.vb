@@ -65,7 +65,7 @@ Public Class frmPuntoExpedicionAutoImpresor
 
     End Sub
 
-    Private Sub frm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmPuntoExpedicionAutoImpresor_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Inicializar()
     End Sub
 
@@ -82,7 +82,7 @@ Public Class frmPuntoExpedicionAutoImpresor
         cbxFormato.Enabled = chkA4.Checked
     End Sub
 
-    Private Sub frm_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
+    Private Sub frmPuntoExpedicionAutoImpresor_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
         Select Case e.KeyCode
             Case Keys.Enter
                 CSistema.SelectNextControl(Me, e.KeyCode)

@@ -255,7 +255,7 @@ Public Class frmReciboRegistrado
         ListarOperaciones()
     End Sub
 
-    Private Sub frmConsultaMovimiento_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
+    Private Sub frmReciboRegistrado_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
         Inicializar()
     End Sub
 
@@ -269,13 +269,13 @@ Public Class frmReciboRegistrado
         ListarOperaciones()
     End Sub
 
-    Private Sub btnRegistrosGenerales_Click(sender As System.Object, e As System.EventArgs) Handles btnRegistrosAnuales.Click
+    Private Sub btnRegistrosAnuales_Click(sender As System.Object, e As System.EventArgs) Handles btnRegistrosAnuales.Click
         dtpDesde.EditValue = CSistema.PrimerDiaAño()
         dtpHasta.EditValue = CSistema.UltimoDiaAño()
         ListarOperaciones()
     End Sub
 
-    Private Sub dtbRegistrosPorFecha_Click(sender As System.Object, e As System.EventArgs) Handles btnRegistrosPorFecha.Click
+    Private Sub btnRegistrosPorFecha_Click(sender As System.Object, e As System.EventArgs) Handles btnRegistrosPorFecha.Click
 
         If IsDate(dtpDesde.EditValue) = False Or IsDate(dtpHasta.EditValue) = False Then
             MessageBox.Show("Ingrese un rango de fechas valido!", "Atención", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -297,7 +297,7 @@ Public Class frmReciboRegistrado
 
     End Sub
 
-    Private Sub txtNumero_KeyUp(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles txtNumeroTicket.KeyUp
+    Private Sub txtNumeroTicket_KeyUp(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles txtNumeroTicket.KeyUp
         If e.KeyCode <> Windows.Forms.Keys.Enter Then
             Exit Sub
         End If
@@ -305,7 +305,7 @@ Public Class frmReciboRegistrado
         txtNumeroRecibo.Focus()
     End Sub
 
-    Private Sub frmConsultaMovimiento_KeyUp(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmReciboRegistrado_KeyUp(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         If e.KeyCode = Keys.Escape Then
             Me.Close()
         End If

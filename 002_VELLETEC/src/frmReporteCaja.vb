@@ -145,7 +145,7 @@ Public Class frmReporteCaja
         Me.Close()
     End Sub
 
-    Private Sub frm_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmReporteCaja_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
         Select Case e.KeyCode
             Case Keys.F4
                 Listar()

@@ -177,7 +177,7 @@ Public Class frmSalon
 
     End Sub
 
-    Private Sub frm_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
+    Private Sub frmSalon_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
 
         Select Case e.KeyCode
 
@@ -257,7 +257,7 @@ Public Class frmSalon
         Call ObtenerInformacion()
     End Sub
 
-    Private Sub frm_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSalon_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Call Inicializar()
     End Sub
 

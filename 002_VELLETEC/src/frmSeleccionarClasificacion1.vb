@@ -76,7 +76,7 @@ Public Class frmSeleccionarClasificacion1
         Seleccionar()
     End Sub
 
-    Private Sub frm_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmSeleccionarClasificacion1_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
         Select Case e.KeyCode
             Case Keys.Enter
                 Seleccionar()

@@ -74,7 +74,7 @@ Public Class frmSeleccionarClasificacion2
 
     End Sub
 
-    Private Sub frmSeleccionarClasificacion1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmSeleccionarClasificacion2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Inicializar()
 

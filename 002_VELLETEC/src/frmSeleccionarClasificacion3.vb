@@ -72,7 +72,7 @@ Public Class frmSeleccionarClasificacion3
         Me.Close()
     End Sub
 
-    Private Sub frmSeleccionarClasificacion1_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
+    Private Sub frmSeleccionarClasificacion3_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
         Inicializar()
     End Sub
 

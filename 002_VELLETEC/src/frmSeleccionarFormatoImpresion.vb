@@ -77,7 +77,7 @@ Public Class frmSeleccionarFormatoImpresion
         End If
     End Sub
 
-    Private Sub rdbPOS50_CheckedChanged(sender As Object, e As EventArgs) Handles rdbPOS58.CheckedChanged
+    Private Sub rdbPOS58_CheckedChanged(sender As Object, e As EventArgs) Handles rdbPOS58.CheckedChanged
         If rdbPOS58.Checked = True Then
             Label2.ForeColor = Color.Black
         Else

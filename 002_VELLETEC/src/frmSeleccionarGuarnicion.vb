@@ -62,7 +62,7 @@ Public Class frmSeleccionarGuarnicion
         Me.Close()
     End Sub
 
-    Private Sub frmSeleccionarPersonal1_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSeleccionarGuarnicion_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
 
         Inicializar()
 

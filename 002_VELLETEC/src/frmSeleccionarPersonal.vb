@@ -83,7 +83,7 @@ Public Class frmSeleccionarPersonal
         Seleccionar()
     End Sub
 
-    Private Sub frm_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmSeleccionarPersonal_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
         Select Case e.KeyCode
             Case Keys.Enter, Keys.F8
                 Seleccionar()

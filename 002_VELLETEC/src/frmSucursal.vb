@@ -237,7 +237,7 @@ Public Class frmSucursal
 
 #Region "Eventos"
 
-    Private Sub frm_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmSucursal_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         Select Case e.KeyCode
             Case Keys.Enter
                 CSistema.SelectNextControl(Me, e.KeyCode)
@@ -309,7 +309,7 @@ Public Class frmSucursal
         ObtenerInformacion()
     End Sub
 
-    Private Sub frm_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSucursal_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Inicializar()
     End Sub
 

@@ -208,7 +208,7 @@ Public Class frmSucursalDeposito
     ''' Dispatch is by caption text, so a caption changed in the designer stops its case from
     ''' running. Imprimir has no case and does nothing here.
     ''' </summary>
-    Private Sub btnDeposito_ButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.ButtonEventArgs) Handles btnBotones.ButtonClick
+    Private Sub btnBotones_ButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.ButtonEventArgs) Handles btnBotones.ButtonClick
 
         'Boton presionado
         Select Case e.Button.Properties.Caption

@@ -9,7 +9,7 @@ Public Class frmTerminal
     Dim vNuevo As Boolean
     Dim vControles() As Control
 
-    Sub frm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Sub frmTerminal_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Inicializar()
     End Sub
 
@@ -197,7 +197,7 @@ Public Class frmTerminal
 
     End Sub
 
-    Private Sub frm_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmTerminal_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
 
         Select Case e.KeyCode
 

@@ -128,7 +128,7 @@ Public Class frmTicket
         OcxTicketProducto1.OcxMesas1.BMesas = False
     End Sub
 
-    Private Sub frm_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmTicket_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
         If e.KeyCode = Keys.Escape Then
             Salir()
         End If

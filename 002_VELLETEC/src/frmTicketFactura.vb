@@ -472,7 +472,7 @@ Public Class frmTicketFactura
     ''' Buttons are told apart only by their caption text. Inicializar and ControlarAcceso also look
     ''' them up by caption, so renaming a button in the designer silently breaks all three.
     ''' </summary>
-    Private Sub WindowsUIButtonPanel1_ButtonClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.Docking2010.ButtonEventArgs) Handles btnOpciones.ButtonClick
+    Private Sub btnOpciones_ButtonClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.Docking2010.ButtonEventArgs) Handles btnOpciones.ButtonClick
 
         Dim Tag As String = e.Button.Properties.Caption
 

@@ -386,7 +386,7 @@ Public Class frmTicketRecibo
     ''' This form-level key handler also sees keys typed in child controls because KeyPreview is set
     ''' in Inicializar.
     ''' </summary>
-    Private Sub frmMovimientoCaja_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmTicketRecibo_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
         Select Case e.KeyCode
             Case Keys.Escape
                 Me.Close()

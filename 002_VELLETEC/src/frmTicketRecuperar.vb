@@ -465,7 +465,7 @@ Public Class frmTicketRecuperar
 
     End Sub
 
-    Private Sub WindowsUIButtonPanel1_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.Docking2010.ButtonEventArgs) Handles btnOpciones.ButtonClick
+    Private Sub btnOpciones_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.Docking2010.ButtonEventArgs) Handles btnOpciones.ButtonClick
 
         Select Case e.Button.Properties.Caption
 

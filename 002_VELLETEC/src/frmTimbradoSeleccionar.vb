@@ -69,7 +69,7 @@ Public Class frmTimbradoSeleccionar
 
     End Sub
 
-    Private Sub frmTicketRecuperar_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmTimbradoSeleccionar_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         Call Inicializar()
 

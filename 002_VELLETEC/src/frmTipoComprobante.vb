@@ -222,7 +222,7 @@ Public Class frmTipoComprobante
     ''' <summary>
     ''' Escape closes the form. Enter moves to the next control.
     ''' </summary>
-    Private Sub frm_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
+    Private Sub frmTipoComprobante_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
 
         Select Case e.KeyCode
 
@@ -303,7 +303,7 @@ Public Class frmTipoComprobante
         ObtenerInformacion()
     End Sub
 
-    Private Sub frm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmTipoComprobante_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Inicializar()
     End Sub
 

@@ -24,12 +24,12 @@ Public Class frmTipoReporte
         Inicializar()
     End Sub
 
-    Private Sub btnResumido_Click_1(sender As Object, e As EventArgs) Handles btnResumido.Click
+    Private Sub btnResumido_Click(sender As Object, e As EventArgs) Handles btnResumido.Click
         Resumido = True
         Me.Close()
     End Sub
 
-    Private Sub btnDetallado_Click_1(sender As Object, e As EventArgs) Handles btnDetallado.Click
+    Private Sub btnDetallado_Click(sender As Object, e As EventArgs) Handles btnDetallado.Click
         Detallado = True
         Me.Close()
     End Sub

@@ -243,7 +243,7 @@ Public Class frmUsuario
     End Sub
 
 
-    Private Sub frm_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
+    Private Sub frmUsuario_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
 
         Select Case e.KeyCode
             Case Keys.Enter : CSistema.SelectNextControl(Me, e.KeyCode)
@@ -303,7 +303,7 @@ Public Class frmUsuario
         ObtenerInformacion()
     End Sub
 
-    Private Sub frm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmUsuario_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Inicializar()
     End Sub
 

@@ -214,7 +214,7 @@ Public Class frmVendedor
         CSistema.ControlBotonesABM(Operacion, btnBotones, vControles)
 
     End Sub
-    Private Sub frm_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmVendedor_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
 
         Select Case e.KeyCode
 
@@ -287,7 +287,7 @@ Public Class frmVendedor
         ObtenerInformacion()
 
     End Sub
-    Private Sub frm_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub frmVendedor_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         Inicializar()
 

@@ -166,7 +166,7 @@ Public Class frmVendedorSeleccionar
         Me.Busqueda()
     End Sub
 
-    Private Sub frmClienteSeleccionar_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmVendedorSeleccionar_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Inicializar()
 
@@ -195,7 +195,7 @@ Public Class frmVendedorSeleccionar
     ''' <summary>
     ''' Escape closes without touching Procesado, so the caller sees it unchanged.
     ''' </summary>
-    Private Sub frm_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmVendedorSeleccionar_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
 
         Select Case e.KeyCode
             Case Keys.Enter

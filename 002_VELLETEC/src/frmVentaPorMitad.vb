@@ -83,7 +83,7 @@ Public Class frmVentaPorMitad
 
     End Sub
 
-    Private Sub frmMitad_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmVentaPorMitad_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Inicializar()
     End Sub
 
