@@ -38,7 +38,7 @@ Public Class frmCantidad
         Me.Close()
     End Sub
 
-    Private Sub frmPosCantidad_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
+    Private Sub frmCantidad_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
         Select Case e.KeyCode
 
             Case Keys.Escape
@@ -48,7 +48,7 @@ Public Class frmCantidad
         e.SuppressKeyPress = True
     End Sub
 
-    Private Sub frmPosCantidad_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCantidad_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Me.Inicializar()
     End Sub
 

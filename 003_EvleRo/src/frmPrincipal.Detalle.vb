@@ -668,7 +668,7 @@ Partial Public Class frmPrincipal
         Imprimir()
     End Sub
 
-    Private Sub SimpleButton1_Click_1(sender As Object, e As EventArgs) Handles btnAnular.Click
+    Private Sub btnAnular_Click(sender As Object, e As EventArgs) Handles btnAnular.Click
         Anular()
     End Sub
 

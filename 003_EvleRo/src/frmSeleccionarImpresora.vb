@@ -44,11 +44,11 @@ Public Class frmSeleccionarImpresora
     Public Sub Cancelar()
         Me.Close()
     End Sub
-    Private Sub frmSeleccionarImpresoras_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmSeleccionarImpresora_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Inicializar()
     End Sub
 
-    Private Sub btnAceptar_Click(sender As Object, e As EventArgs) Handles btnSeleccionar.Click
+    Private Sub btnSeleccionar_Click(sender As Object, e As EventArgs) Handles btnSeleccionar.Click
         Seleccionar()
     End Sub
 
