@@ -168,7 +168,7 @@ Public Class frmBuscarComprobante
 
     Private Sub GridControl1_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles GridControl1.KeyUp
 
-        ' The form opens without KeyPreview, so the grid answers the form's keys itself (frm_KeyUp):
+        ' The form opens without KeyPreview, so the grid answers the form's keys itself (frmBuscarComprobante_KeyUp):
         ' Enter and F8 select, Escape closes. The search box keeps Enter for searching.
         Select Case e.KeyCode
 

@@ -31,7 +31,7 @@ Public Class frmDevolucion
         'INICIAR COntroles
         Me.KeyPreview = True
         ' A button that is not on the form becomes the accept button, so Enter presses none of the
-        ' form's buttons. Me_KeyUp uses Enter to move to the next control.
+        ' form's buttons. frmDevolucion_KeyUp uses Enter to move to the next control.
         Me.AcceptButton = New System.Windows.Forms.Button
         txtTotal.Text = CSistema.FormatoMoneda(Total)
 

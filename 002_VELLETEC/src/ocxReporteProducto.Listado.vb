@@ -90,7 +90,7 @@ Partial Public Class ocxReporteProducto
             End If
 
 
-            ' Stored as an ARGB integer in the hidden column, which dgv_RowStyle reads back as the
+            ' Stored as an ARGB integer in the hidden column, which dgvCompra_RowStyle reads back as the
             ' row background.
             dgvCompra.GetDataRow(i)("Color") = Color.FromArgb(r, g, 0).ToArgb
 
