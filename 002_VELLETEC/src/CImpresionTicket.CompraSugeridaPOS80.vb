@@ -120,7 +120,7 @@ Partial Public Class CImpresionTicket
         Dim FuenteTexto As New Font("Ticketing", 10, FontStyle.Regular)
         Dim FuenteTextoSmall As New Font("Ticketing", 7, FontStyle.Regular)
         Dim FuenteTituloNegrita As New Font("Ticketing", 10, FontStyle.Bold)
-        Dim Pelota As New SolidBrush(Color.Black)
+        Dim FontBrush As New SolidBrush(Color.Black)
 
         Dim TotalCantidad As Integer
         Dim TotalArticulos As Integer
@@ -146,33 +146,33 @@ Partial Public Class CImpresionTicket
         Usuario = vgUsuario
 
         'Titulos
-        e.Graphics.DrawString(Titulo, FuenteTituloNegrita, Pelota, 5, PosY)
+        e.Graphics.DrawString(Titulo, FuenteTituloNegrita, FontBrush, 5, PosY)
         PosY = PosY + 20
 
         'Titulo de la Auditoria
-        e.Graphics.DrawString("REPOSICION", FuenteTexto, Pelota, 0, PosY)
+        e.Graphics.DrawString("REPOSICION", FuenteTexto, FontBrush, 0, PosY)
         PosY = PosY + 20
 
-        e.Graphics.DrawString("FECHA: " & FechaImpresion & " HORA: " & HoraImpresion, FuenteTextoSmall, Pelota, 0, PosY)
+        e.Graphics.DrawString("FECHA: " & FechaImpresion & " HORA: " & HoraImpresion, FuenteTextoSmall, FontBrush, 0, PosY)
         PosY = PosY + 20
 
         'Usuario
-        e.Graphics.DrawString("USUARIO: " & Usuario, FuenteTextoSmall, Pelota, 0, PosY)
+        e.Graphics.DrawString("USUARIO: " & Usuario, FuenteTextoSmall, FontBrush, 0, PosY)
         PosY = PosY + 20
 
         'Separador
-        e.Graphics.DrawString(New String("-"c, TamañoSeparador), FuenteTexto, Pelota, 0, PosY)
+        e.Graphics.DrawString(New String("-"c, TamañoSeparador), FuenteTexto, FontBrush, 0, PosY)
         PosY = PosY + 20
 
         'Titulos 2da parte
-        e.Graphics.DrawString("CANT.", FuenteTextoSmall, Pelota, 0, PosY)
-        e.Graphics.DrawString("COD.", FuenteTextoSmall, Pelota, 38, PosY)
-        e.Graphics.DrawString("DESC.", FuenteTextoSmall, Pelota, 80, PosY)
-        e.Graphics.DrawString("COSTO UNI.", FuenteTextoSmall, Pelota, 230, PosY)
+        e.Graphics.DrawString("CANT.", FuenteTextoSmall, FontBrush, 0, PosY)
+        e.Graphics.DrawString("COD.", FuenteTextoSmall, FontBrush, 38, PosY)
+        e.Graphics.DrawString("DESC.", FuenteTextoSmall, FontBrush, 80, PosY)
+        e.Graphics.DrawString("COSTO UNI.", FuenteTextoSmall, FontBrush, 230, PosY)
         PosY = PosY + 20
 
         'Separador
-        e.Graphics.DrawString(New String("-"c, TamañoSeparador), FuenteTexto, Pelota, 0, PosY)
+        e.Graphics.DrawString(New String("-"c, TamañoSeparador), FuenteTexto, FontBrush, 0, PosY)
         PosY = PosY + 20
 
         'Inicializamos el total
@@ -234,38 +234,38 @@ Partial Public Class CImpresionTicket
         Next
 
         'Separador
-        e.Graphics.DrawString(New String("-"c, TamañoSeparador), FuenteTexto, Pelota, 0, PosY)
+        e.Graphics.DrawString(New String("-"c, TamañoSeparador), FuenteTexto, FontBrush, 0, PosY)
         PosY = PosY + 20
 
         'Total
         Linea = CInt(PosY / 17)
         ' Field(Of Decimal) throws if "Costo Uni." is DBNull or is not a Decimal column.
         Total = dtDetalle.AsEnumerable().Sum(Function(x) CDec(x("Sugerido")) * x.Field(Of Decimal)("Costo Uni."))
-        e.Graphics.DrawString("TOTAL: ", FuenteTituloNegrita, Pelota, 0, PosY)
+        e.Graphics.DrawString("TOTAL: ", FuenteTituloNegrita, FontBrush, 0, PosY)
         ImprimirImporteMatricial80(e, Total.ToString("N0"), Linea, 290, False, "Arial", 8, FontStyle.Bold, 17)
         PosY = PosY + 20
         Linea = Linea + 1
 
         'Total de Articulos
-        e.Graphics.DrawString("TOTAL ARTÍCULOS DIF: ", FuenteTextoSmall, Pelota, 0, PosY)
+        e.Graphics.DrawString("TOTAL ARTÍCULOS DIF: ", FuenteTextoSmall, FontBrush, 0, PosY)
         ImprimirImporteMatricial80(e, TotalArticulos.ToString, Linea, 290, False, "Arial", 8, FontStyle.Bold, 17)
         PosY = PosY + 20
         Linea = Linea + 1
 
         'Total de Cantidad
-        e.Graphics.DrawString("TOTAL CANTIDAD: ", FuenteTextoSmall, Pelota, 0, PosY)
+        e.Graphics.DrawString("TOTAL CANTIDAD: ", FuenteTextoSmall, FontBrush, 0, PosY)
         ImprimirImporteMatricial80(e, TotalCantidad.ToString("N0"), Linea, 290, False, "Arial", 8, FontStyle.Bold, 17)
         PosY = PosY + 20
         Linea = Linea + 1
 
         'Separador
-        e.Graphics.DrawString(New String("="c, TamañoSeparador), FuenteTexto, Pelota, 0, PosY)
+        e.Graphics.DrawString(New String("="c, TamañoSeparador), FuenteTexto, FontBrush, 0, PosY)
         PosY = PosY + 20
 
         FuenteTexto.Dispose()
         FuenteTextoSmall.Dispose()
         FuenteTituloNegrita.Dispose()
-        Pelota.Dispose()
+        FontBrush.Dispose()
 
     End Sub
 
