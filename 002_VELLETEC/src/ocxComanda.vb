@@ -240,9 +240,9 @@ Public Class ocxComanda
         dgv.Columns("Producto").ColumnEdit = MemoEdit
         MemoEdit.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
         dgv.OptionsView.RowAutoHeight = True
-        Dim Dodo As New DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit
-        Dodo.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
-        dgv.Columns("Cantidad").ColumnEdit = Dodo
+        Dim MemoEditCantidad As New DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit
+        MemoEditCantidad.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        dgv.Columns("Cantidad").ColumnEdit = MemoEditCantidad
         dgv.OptionsView.RowAutoHeight = True
 
     End Sub
