@@ -26,7 +26,7 @@ Partial Public Class CImpresion
         Dim Linea As Integer
         Linea = 1
 
-        Dim Valor7 As String = "--------------------------------------"
+        Dim Separador As String = "--------------------------------------"
         Dim fuente As String = "Courier New"
         Dim tamaño As Integer = 6
         Dim RazonSocial As String
@@ -48,7 +48,7 @@ Partial Public Class CImpresion
             ImprimirCentradoTicketing58(e, "TEL: " & vgConfiguracionesTPV("TelefonoTicket"), Linea, 0, True, 7, FontStyle.Bold)
         End If
 
-        ImprimirTexto58(e, Valor7, Linea, 0, True, 6.5, FontStyle.Bold)
+        ImprimirTexto58(e, Separador, Linea, 0, True, 6.5, FontStyle.Bold)
 
 
         ' The transaction must exist. Rows(0) throws on an empty result.
@@ -103,7 +103,7 @@ Partial Public Class CImpresion
             ImprimirTexto58(e, "CLIENTE: " & dr("Cliente"), Linea, 0, True, 6.5, FontStyle.Bold)
         End If
 
-        ImprimirTexto58(e, Valor7, Linea, 0, True, 6.5, FontStyle.Bold)
+        ImprimirTexto58(e, Separador, Linea, 0, True, 6.5, FontStyle.Bold)
 
         'Observacion, si existe
         If dr("Observacion").ToString = Nothing Then
@@ -121,7 +121,7 @@ Partial Public Class CImpresion
         ImprimirTexto58(e, "DESCRIPCION", Linea, 0, True, 6.5, FontStyle.Bold)
         ImprimirTexto58(e, "COD. BAR. CANT. PR.UNIT. SUBTOTAL", Linea, 0, True, 6.5, FontStyle.Bold)
 
-        ImprimirTexto58(e, Valor7, Linea, 0, True, 6.5, FontStyle.Bold)
+        ImprimirTexto58(e, Separador, Linea, 0, True, 6.5, FontStyle.Bold)
 
         Dim CodBarra As String = ""
 
@@ -157,7 +157,7 @@ Partial Public Class CImpresion
 
         Next
 
-        ImprimirTexto58(e, Valor7, Linea, 0, True, 6.5, FontStyle.Bold)
+        ImprimirTexto58(e, Separador, Linea, 0, True, 6.5, FontStyle.Bold)
 
         ImprimirTexto58(e, " ", Linea, 5, True, 6.5, FontStyle.Regular)
 
@@ -187,12 +187,12 @@ Partial Public Class CImpresion
         Next
 
         If dtFormaPago.Rows.Count = 0 Then
-            ImprimirTexto58(e, Valor7, Linea, 0, True, 6.5, FontStyle.Bold)
+            ImprimirTexto58(e, Separador, Linea, 0, True, 6.5, FontStyle.Bold)
         Else
             ' After the payment loop, Linea sits two rows past the last label. Linea - 1 puts the
             ' separator directly under the last payment. With no payments nothing has advanced, so
             ' the current row is used.
-            ImprimirTexto58(e, Valor7, Linea - 1, 0, True, 6.5, FontStyle.Bold)
+            ImprimirTexto58(e, Separador, Linea - 1, 0, True, 6.5, FontStyle.Bold)
         End If
 
         ImprimirTexto58(e, " ", Linea, 5, True, 6.5, FontStyle.Regular)
@@ -201,7 +201,7 @@ Partial Public Class CImpresion
 
         ImprimirCentrado58(e, "### GRACIAS POR SU PREFERENCIA ###", Linea, 0, True, 6, FontStyle.Bold)
 
-        ImprimirTexto58(e, Valor7, Linea, 0, True, 6.5, FontStyle.Bold)
+        ImprimirTexto58(e, Separador, Linea, 0, True, 6.5, FontStyle.Bold)
 
 
     End Sub
@@ -224,14 +224,14 @@ Partial Public Class CImpresion
         Dim Linea As Integer
         Linea = 1
 
-        Dim Valor7 As String = "--------------------------------------"
+        Dim Separador As String = "--------------------------------------"
 
         ImprimirCentrado(e, vgLicenciaOtorgadoRazonSocial, Linea, 5, True, "Arial", 8)
 
         dr = dtTicket.Rows(0)
         ImprimirCentrado(e, "MOVIMIENTO DE STOCK : " & CSistema.FormatSeisDigito(dr("Numero")), Linea, 5, True, "Arial", 8)
 
-        ImprimirTexto(e, Valor7, Linea, 5, True, "Arial", 8, 17)
+        ImprimirTexto(e, Separador, Linea, 5, True, "Arial", 8, 17)
 
         ' Operation names longer than 6 characters are cut to 7, e.g. "TRANSFERENCIA" becomes
         ' "TRANSFE".
@@ -246,7 +246,7 @@ Partial Public Class CImpresion
         ImprimirTexto(e, "Comprobante: " & dr("Comprobante") & " - Usuario: " & dr("Usuario"), Linea, 5, True, "Arial", 8, 17)
         ImprimirTexto(e, "Fec. Ope: " & dr("FechaTransaccion"), Linea, 5, True, "Arial", 8, 17)
 
-        ImprimirTexto(e, Valor7, Linea, 5, True, "Arial", 8, 17)
+        ImprimirTexto(e, Separador, Linea, 5, True, "Arial", 8, 17)
 
         If dtDetalleTicket.Rows.Count > 0 Then drDet = dtDetalleTicket.Rows(0)
 
@@ -254,7 +254,7 @@ Partial Public Class CImpresion
         ImprimirTexto(e, "Cod. Barra", Linea, 220, False, "Arial", 8, 17)
         ImprimirTexto(e, "Cant.", Linea, 360, True, "Arial", 8, 17)
 
-        ImprimirTexto(e, Valor7, Linea, 5, True, "Arial", 8, 17)
+        ImprimirTexto(e, Separador, Linea, 5, True, "Arial", 8, 17)
 
         Dim NomArticulo As String
         Dim CodBarraArticulo As String
@@ -289,7 +289,7 @@ Partial Public Class CImpresion
         Next
 
 
-        ImprimirTexto(e, Valor7, Linea, 5, True, "Arial", 8, 17)
+        ImprimirTexto(e, Separador, Linea, 5, True, "Arial", 8, 17)
 
         ImprimirTexto(e, " ", Linea, 5, True, "Arial", 8, 17)
 
@@ -308,7 +308,7 @@ Partial Public Class CImpresion
         ' This extra row adds space below the blank rows before the closing rule.
         Linea = Linea + 1
 
-        ImprimirTexto(e, Valor7, Linea, 5, True, "Arial", 8, 17)
+        ImprimirTexto(e, Separador, Linea, 5, True, "Arial", 8, 17)
 
     End Sub
 
@@ -330,14 +330,14 @@ Partial Public Class CImpresion
         Linea = 1
 
         ' This rule is longer than the 58 mm one to span the wider paper.
-        Dim Valor7 As String = "____________________________________________________________________________"
+        Dim Separador As String = "____________________________________________________________________________"
 
         ImprimirTexto3NSTAR80(e, vgLicenciaOtorgadoRazonSocial, Linea, 45, True, "Arial", 12, FontStyle.Bold, 10)
 
         dr = dtTicket.Rows(0)
         ImprimirTexto3NSTAR80(e, "MOVIMIENTO DE STOCK : " & CSistema.FormatSeisDigito(dr("Numero")), Linea, 45, True, "Arial", 8, FontStyle.Bold, 17)
 
-        ImprimirTexto3NSTAR80(e, Valor7, Linea, 0, True, "Arial", 7, FontStyle.Regular, 17)
+        ImprimirTexto3NSTAR80(e, Separador, Linea, 0, True, "Arial", 7, FontStyle.Regular, 17)
 
         ImprimirTexto3NSTAR80(e, "Fecha: " & dr("Fecha") & " - Operacion: " & dr("Operacion"), Linea, 0, True, "Arial", 7, FontStyle.Regular, 17)
         ImprimirTexto3NSTAR80(e, "Motivo: " & dr("Observacion"), Linea, 0, True, "Arial", 7, FontStyle.Regular, 17)
@@ -346,7 +346,7 @@ Partial Public Class CImpresion
         ImprimirTexto3NSTAR80(e, "Comprobante: " & dr("Comprobante") & " - Usuario: " & dr("Usuario"), Linea, 0, True, "Arial", 7, FontStyle.Regular, 17)
         ImprimirTexto3NSTAR80(e, "Fec. Ope: " & dr("FechaTransaccion"), Linea, 0, True, "Arial", 7, FontStyle.Regular, 17)
 
-        ImprimirTexto3NSTAR80(e, Valor7, Linea, 0, True, "Arial", 7, FontStyle.Regular, 17)
+        ImprimirTexto3NSTAR80(e, Separador, Linea, 0, True, "Arial", 7, FontStyle.Regular, 17)
 
         If dtDetalleTicket.Rows.Count > 0 Then drDet = dtDetalleTicket.Rows(0)
 
@@ -355,7 +355,7 @@ Partial Public Class CImpresion
         ImprimirTexto3NSTAR80(e, "Cant.", Linea, 180, False, "Arial", 7, FontStyle.Regular, 17)
         ImprimirTexto3NSTAR80(e, "Total", Linea, 250, True, "Arial", 7, FontStyle.Regular, 17)
 
-        ImprimirTexto3NSTAR80(e, Valor7, Linea, 0, True, "Arial", 7, FontStyle.Regular, 17)
+        ImprimirTexto3NSTAR80(e, Separador, Linea, 0, True, "Arial", 7, FontStyle.Regular, 17)
 
         For Each drDet In dtDetalleTicket.Rows
 
@@ -384,7 +384,7 @@ Partial Public Class CImpresion
 
         Next
 
-        ImprimirTexto3NSTAR80(e, Valor7, Linea, 0, True, "Arial", 7, FontStyle.Regular, 17)
+        ImprimirTexto3NSTAR80(e, Separador, Linea, 0, True, "Arial", 7, FontStyle.Regular, 17)
 
         ImprimirTexto3NSTAR80(e, "Registros: ", Linea, 5, False, "Arial", 7, FontStyle.Regular, 17)
 
@@ -401,7 +401,7 @@ Partial Public Class CImpresion
 
         ' Uses ImprimirTexto, whose 17-unit spacing matches the rows above, so the closing rule
         ' falls in line.
-        ImprimirTexto(e, Valor7, Linea, 5, True, "Arial", 8, 17)
+        ImprimirTexto(e, Separador, Linea, 5, True, "Arial", 8, 17)
 
 
     End Sub
