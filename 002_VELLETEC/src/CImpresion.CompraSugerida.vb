@@ -230,7 +230,7 @@ Partial Public Class CImpresion
         Dim Parametros As String = ""
 
         'Conexion
-        Parametros = Parametros & """Data Source=" & vgNombreServidor & ";Initial Catalog=" & vgNombreBaseDatos & ";User Id=AutoImpresor;Password=PASSWORD_PLACEHOLDER;Connection Timeout=10"""
+        Parametros = Parametros & """Data Source=" & vgNombreServidor & ";Initial Catalog=" & vgNombreBaseDatos & ";" & My.Settings.AutoImpresorLogin & ";Connection Timeout=10"""
         ' Arguments are positional: connection, entity, transaction, format, printer, dialog flag.
         Parametros = Parametros & " """ & vgIDEntidad & """"
 

@@ -308,7 +308,7 @@ Partial Public Class CImpresionTicket
         ' The tool receives six quoted arguments in this order: connection string, entity,
         ' transaction, report name, printer, dialog flag. Embedded quotes are stripped from each
         ' value so that none can end its quoted argument early.
-        Retorno = Retorno & """Data Source=" & Replace(vgNombreServidor, """", "") & ";Initial Catalog=" & Replace(vgNombreBaseDatos, """", "") & ";" & "User Id=AutoImpresor;Password=PASSWORD_PLACEHOLDER;Connection Timeout=10" & """"
+        Retorno = Retorno & """Data Source=" & Replace(vgNombreServidor, """", "") & ";Initial Catalog=" & Replace(vgNombreBaseDatos, """", "") & ";" & My.Settings.AutoImpresorLogin & ";Connection Timeout=10" & """"
         Retorno = Retorno & " " & """" & vgIDEntidad
         Retorno = Retorno & """ " & """" & IDTransaccion
         Retorno = Retorno & """ " & """" & Replace(FormatoRPT, """", "")

@@ -60,6 +60,15 @@ Namespace My
                 Return CType(Me("AutoImpresorDS"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("User Id=AutoImpresor;Password=PASSWORD_PLACEHOLDER")>  _
+        Public ReadOnly Property AutoImpresorLogin() As String
+            Get
+                Return CType(Me("AutoImpresorLogin"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
