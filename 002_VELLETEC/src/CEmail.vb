@@ -11,7 +11,7 @@ Public Class CEmail
 			smtp.Credentials = New System.Net.NetworkCredential("sender@mailhost.example", "SMTP_PASSWORD_PLACEHOLDER")
 			smtp.Port = 25
 			smtp.Host = "mail.mailhost.example"
-			smtp.EnableSsl = False
+			smtp.EnableSsl = True
 
 
 			Dim q As String
