@@ -394,7 +394,6 @@ Partial Public Class CImpresion
 
         Me.PrintDocument.PrinterSettings.PrinterName = Impresora
 
-        AddHandler Me.PrintDocument.PrintPage, AddressOf PrintDocument_PrintPage
         Me.PrintDocument.Print()
 
     End Sub

@@ -580,7 +580,6 @@ Partial Public Class CImpresion2
 
         PrintDocument.PrinterSettings.PrinterName = Impresora
 
-        AddHandler PrintDocument.PrintPage, AddressOf PrintDocument_PrintPage
         ' ¡Imprimir!
         PrintDocument.Print()
 

@@ -9,6 +9,8 @@ Public Class ImpresionTests
 
     Dim CArchivoInicio As New CArchivoInicio
     ReadOnly Impresoras As New Dictionary(Of String, String)
+    ''' <summary>El ultimo PDF que Impreso leyo en este hilo.</summary>
+    <ThreadStatic> Shared UltimoPdf As String
 
     Public Sub New()
         Preparar()
@@ -45,6 +47,7 @@ Public Class ImpresionTests
                 Dim Proceso = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & Pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = Text.Encoding.UTF8})
                 Dim Salida = Proceso.StandardOutput.ReadToEnd
                 Proceso.WaitForExit()
+                UltimoPdf = Pdf
                 If Patrones.All(Function(p) Text.RegularExpressions.Regex.IsMatch(Salida, p)) Then Return Salida
             Next
             Threading.Thread.Sleep(100)
@@ -85,6 +88,9 @@ Public Class ImpresionTests
             Assert.Matches("(?m)^\s*\d\d/\d\d/\d{4}\s*$", Texto)
             Assert.Matches("1\s+ARROZ 1 KG\s+9\.500\s+9\.500", Texto)
             Assert.Matches("(?m)^\s*29\.500\s*$", Texto)
+            ' La hoja se dibuja una vez: dibujada dos veces, gs lee cada letra doble (JJUUAANN).
+            Dim Dibujo = Process.Start(New ProcessStartInfo("gs", "-q -sDEVICE=txtwrite -o - """ & UltimoPdf & """") With {.UseShellExecute = False, .RedirectStandardOutput = True}).StandardOutput.ReadToEnd
+            Assert.Contains("JUAN PEREZ", Dibujo)
         Finally
             vgIDFormularioImpresionFacura = Nothing
             vgImpresoraFactura = Nothing
