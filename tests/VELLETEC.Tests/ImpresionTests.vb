@@ -63,6 +63,35 @@ Public Class ImpresionTests
         Assert.Matches("TOTAL:\s+12\.000", Texto)
     End Sub
 
+    ''' <summary>El ticket de filas fijas (formato 5, STAR SJ) cobrado con tarjeta y efectivo: cada forma de pago en su fila.</summary>
+    <Fact>
+    Public Sub TicketDeFilasFijasConDosFormasDePago()
+        CerrarFormularios()
+        Dim frm = AbrirVenta()
+        Escanear(frm, "7840001000042", 2)
+        Dim ID = IDTicket(frm)
+        Try
+            AlAbrir("frmFormaPagoTipoTarjeta", Sub(f)
+                                                   DirectCast(f, frmFormaPagoTipoTarjeta).txtImporte.EditValue = 10000
+                                                   DirectCast(f, frmFormaPagoTipoTarjeta).btnAceptar.PerformClick()
+                                               End Sub)
+            AlAbrir("frmFormaPago", Sub(f)
+                                        DirectCast(f, frmFormaPago).btnTarjetaCredito.PerformClick()
+                                        DirectCast(f, frmFormaPago).txtImporte.EditValue = 9000
+                                        DirectCast(f, frmFormaPago).btnCobrar.PerformClick()
+                                    End Sub)
+            frm.OcxTicketFunciones1.btnCobrar.PerformClick()
+            CArchivoInicio.IniWrite(VGArchivoINI, "IMPRESORAS", "TICKET FORMATO", "5")
+            Dim Numero = New CSistema().FormatSeisDigito(Valor("Select Numero From VTicket Where IDTransaccion=@ID", New SqlParameter("@ID", ID)))
+            Dim Texto = Impreso(AddressOf New CImpresion With {.IDTransaccion = ID}.ImprimirTicketVenta, "TICKET NRO: " & Numero)
+            Assert.Matches("(?m)^\s*TARJETA CREDITO:\s+10\.000\s*$", Texto)
+            Assert.Matches("(?m)^\s*EFECTIVO:\s+9\.000\s*$", Texto)
+        Finally
+            CArchivoInicio.IniWrite(VGArchivoINI, "IMPRESORAS", "TICKET FORMATO", "2")
+            Terminar(ID)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub FacturaDeAutoimpresorSaleEnTicketTimbrado()
         Dim frm As New frmTicketFactura With {.IDTransaccion = 5}
