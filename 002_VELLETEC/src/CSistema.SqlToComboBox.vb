@@ -23,10 +23,10 @@ Partial Public Class CSistema
 
             'Validar si el usuario paso una cadena de conexion para ver si la utilizamos o no
             If CadenaConexion <> "" Then
-                ' The given string replaces VGCadenaConexion itself, so it stays in effect for
-                ' later calls that pass none. Passing one also skips the IDEntidad check.
-                VGCadenaConexion = CadenaConexion
+                ' The given string is used for this call only; VGCadenaConexion stays as it is.
+                ' Passing one also skips the IDEntidad check.
             Else
+                CadenaConexion = VGCadenaConexion
                 'Si control entidad esta en TRUE controlamos que haya una condicion que incluye la entidad
                 If ControlarEntidad = True Then
                     'Validamos que la consulta tenga el Where que controla la entidad
@@ -41,7 +41,7 @@ Partial Public Class CSistema
             End If
 
             'Creamos un nuevo SqlConnection con la Cadena de Conexion establecida en el proyecto
-            Using con As New SqlConnection(VGCadenaConexion)
+            Using con As New SqlConnection(CadenaConexion)
 
                 'Creamos un dataAdapter para ejecutar la consulta que llego hasta este metodo
                 Using da As New SqlDataAdapter(consulta, con)
@@ -83,13 +83,13 @@ Partial Public Class CSistema
         Try
 
             'Validar si el usuario paso una cadena de conexion para ver si la utilizamos o no
-            If CadenaConexion <> "" Then
-                ' The given string replaces VGCadenaConexion, not just the one used for this call.
-                VGCadenaConexion = CadenaConexion
+            If CadenaConexion = "" Then
+                ' Without one, VGCadenaConexion. A given string serves this call only.
+                CadenaConexion = VGCadenaConexion
             End If
 
             'Creamos un nuevo SqlConnection con la Cadena de Conexion establecida en el proyecto
-            Using con As New SqlConnection(VGCadenaConexion)
+            Using con As New SqlConnection(CadenaConexion)
 
                 'Creamos un dataAdapter para ejecutar la consulta que llego hasta este metodo
                 Using da As New SqlDataAdapter(consulta, con)
@@ -133,13 +133,13 @@ Partial Public Class CSistema
         Try
 
             'Validar si el usuario paso una cadena de conexion para ver si la utilizamos o no
-            If CadenaConexion <> "" Then
-                ' The given string replaces VGCadenaConexion, not just the one used for this call.
-                VGCadenaConexion = CadenaConexion
+            If CadenaConexion = "" Then
+                ' Without one, VGCadenaConexion. A given string serves this call only.
+                CadenaConexion = VGCadenaConexion
             End If
 
             'Creamos un nuevo SqlConnection con la Cadena de Conexion establecido en el proyecto
-            Using Con As New SqlConnection(VGCadenaConexion)
+            Using Con As New SqlConnection(CadenaConexion)
 
                 'Creamos un dataAdapter para ejecutar la consulta que llego hasta este metodo
                 Using da As New SqlDataAdapter(consulta, Con)
