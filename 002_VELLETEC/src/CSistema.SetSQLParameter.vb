@@ -446,10 +446,9 @@ Partial Public Class CSistema
     Public Sub SqlToLv(ByVal lv As ListView, ByVal consulta As String, Optional ByVal vConexion As String = "")
         Try
 
-            ' A non-empty connection string replaces the shared VGCadenaConexion, so later calls
-            ' that pass none use it too.
-            If vConexion <> "" Then VGCadenaConexion = vConexion
-            Dim dataAd As New SqlClient.SqlDataAdapter(consulta, VGCadenaConexion)
+            ' A non-empty connection string is used for this call only; VGCadenaConexion stays as it is.
+            If vConexion = "" Then vConexion = VGCadenaConexion
+            Dim dataAd As New SqlClient.SqlDataAdapter(consulta, vConexion)
             Dim ds As New DataSet
             dataAd.Fill(ds, "Resultado")
             Dim lvitem As New ListViewItem

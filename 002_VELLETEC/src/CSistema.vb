@@ -26,15 +26,15 @@ Partial Public Class CSistema
         Dim cant As Integer
 
         Dim ExisteEntidad As Boolean
-        If vConexion <> "" Then
-            VGCadenaConexion = vConexion
+        If vConexion = "" Then
+            vConexion = VGCadenaConexion
         End If
 
         Try
 
             SQL = "Exec " & StoreProcedure & vbCrLf
             cmd = New SqlClient.SqlCommand
-            cn = New SqlClient.SqlConnection(VGCadenaConexion)
+            cn = New SqlClient.SqlConnection(vConexion)
             cs = cn.State
             Try
                 If cn.State = ConnectionState.Closed Then
@@ -125,8 +125,8 @@ Partial Public Class CSistema
         If IDTerminal = 0 Then
             IDTerminal = vgIDTerminal
         End If
-        If vConexion <> "" Then
-            VGCadenaConexion = vConexion
+        If vConexion = "" Then
+            vConexion = VGCadenaConexion
         End If
 
         Dim Consulta As String
@@ -144,7 +144,7 @@ Partial Public Class CSistema
 
         Consulta = SPToString(Parametros, "SpTransaccion", True)
 
-        Dim Dt As DataTable = ExecuteToDataTable(Consulta, VGCadenaConexion, 10, True, True, True)
+        Dim Dt As DataTable = ExecuteToDataTable(Consulta, vConexion, 10, True, True, True)
 
         If Dt Is Nothing = False Then
             If Dt.Rows.Count > 0 Then
@@ -223,8 +223,8 @@ Partial Public Class CSistema
         Dim RetVal As New DataTable
 
         Try
-            If vConexion <> "" Then
-                VGCadenaConexion = vConexion
+            If vConexion = "" Then
+                vConexion = VGCadenaConexion
             End If
 
             Dim cn As String = "Provider=vfpoledb.1;Data Source=" & Path & ";Collating Sequence=general;"
@@ -251,8 +251,8 @@ Partial Public Class CSistema
 
         Try
 
-            If vConexion <> "" Then
-                VGCadenaConexion = vConexion
+            If vConexion = "" Then
+                vConexion = VGCadenaConexion
             End If
 
             Dim MiConexion As System.Data.OleDb.OleDbConnection
@@ -281,8 +281,8 @@ Partial Public Class CSistema
         Dim RetVal As DataTable = Nothing
         Try
 
-            If vConexion <> "" Then
-                VGCadenaConexion = vConexion
+            If vConexion = "" Then
+                vConexion = VGCadenaConexion
             End If
 
             Dim dt As New DataTable
@@ -405,8 +405,8 @@ Partial Public Class CSistema
 
     Public Function ExecuteReader(ByVal consulta As String, Optional ByVal vConexion As String = "") As SqlDataReader
         Dim RetVal As SqlDataReader = Nothing
-        If vConexion <> "" Then
-            VGCadenaConexion = vConexion
+        If vConexion = "" Then
+            vConexion = VGCadenaConexion
         End If
 
         Dim cmd As SqlClient.SqlCommand
@@ -416,7 +416,7 @@ Partial Public Class CSistema
 
 
         cmd = New SqlClient.SqlCommand
-        cn = New SqlClient.SqlConnection(VGCadenaConexion)
+        cn = New SqlClient.SqlConnection(vConexion)
         cs = cn.State
         Try
             If cn.State = ConnectionState.Closed Then
@@ -553,11 +553,11 @@ Partial Public Class CSistema
 
     Public Function CerrarConexion(Optional ByVal vConexion As String = "") As Boolean
         Dim retval As Boolean = False
-        If vConexion <> "" Then
-            VGCadenaConexion = vConexion
+        If vConexion = "" Then
+            vConexion = VGCadenaConexion
         End If
 
-        Dim cn As New SqlClient.SqlConnection(VGCadenaConexion)
+        Dim cn As New SqlClient.SqlConnection(vConexion)
         Dim cs As ConnectionState = cn.State
 
         Try

@@ -132,4 +132,21 @@ Public Class HerramientasTests
         Assert.Equal(9999, SinServidor.RoundtripTime)
     End Sub
 
+    'Una lista o un combo cargados del padron Producto no cambian la base de las consultas siguientes
+    <Fact>
+    Public Sub CargarDeOtraBaseNoCambiaLaBaseDelPrograma()
+        Dim Principal = vgCadenaConexion
+        Dim Padron = "Data Source=127.0.0.1,1433;Initial Catalog=Producto;User Id=sa;Password=x"
+        Dim CSistema As New CSistema
+        Dim Lista As New ListView
+        CSistema.SqlToLv(Lista, "Select CodigoBarra, Descripcion From Producto", Padron)
+        Assert.NotEmpty(Lista.Items)
+        Assert.Equal(Principal, vgCadenaConexion)
+        Dim Combo As New DevExpress.XtraEditors.LookUpEdit
+        CSistema.SqlToComboBox(Combo, "Select CodigoBarra, Descripcion From Producto", Padron)
+        Assert.NotEmpty(DirectCast(Combo.Properties.DataSource, DataTable).Rows)
+        Assert.Equal(Principal, vgCadenaConexion)
+        Assert.Equal(1, CSistema.ExecuteToDataTable("Select RazonSocial From VEntidad Where IDEntidad=1").Rows.Count)
+    End Sub
+
 End Class
