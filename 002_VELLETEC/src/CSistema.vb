@@ -422,16 +422,15 @@ Partial Public Class CSistema
             If cn.State = ConnectionState.Closed Then
                 cn.Open()
             End If
-            dr = cmd.ExecuteReader
-            Using dr
-                While dr.Read()
-                    Console.WriteLine(dr.GetValue(0))
-                End While
-            End Using
+            cmd.Connection = cn
+            cmd.CommandText = consulta
+            ' The connection stays open for the caller to read; closing the reader closes it.
+            dr = cmd.ExecuteReader(CommandBehavior.CloseConnection)
+            RetVal = dr
         Catch ex As Exception
             CargarError(ex, "CSistema", "ExecuteReader", "", consulta, True)
         Finally
-            If cs = ConnectionState.Closed Then
+            If cs = ConnectionState.Closed And RetVal Is Nothing Then
                 cn.Close()
             End If
         End Try

@@ -149,4 +149,15 @@ Public Class HerramientasTests
         Assert.Equal(1, CSistema.ExecuteToDataTable("Select RazonSocial From VEntidad Where IDEntidad=1").Rows.Count)
     End Sub
 
+    'ExecuteReader devuelve las filas de la consulta, abiertas hasta cerrar el lector
+    <Fact>
+    Public Sub ExecuteReaderDevuelveLasFilasDeLaConsulta()
+        Using Lector = New CSistema().ExecuteReader("Select RazonSocial From VEntidad Where IDEntidad=1")
+            Assert.NotNull(Lector)
+            Assert.True(Lector.Read())
+            Assert.Equal(Valor("Select RazonSocial From VEntidad Where IDEntidad=1"), Lector(0))
+        End Using
+        Assert.Empty(Mensajes)
+    End Sub
+
 End Class
