@@ -63,6 +63,8 @@ Public Class frmSeleccionarFormatoImpresion
         If rdbPOS58.Checked = True Then vgImpresoraTicketFormato = 1
         If rdbPOS80.Checked = True Then vgImpresoraTicketFormato = 2
         If rdbMatricial.Checked = True Then vgImpresoraTicketFormato = 3
+        ' -1 is no format, as the empty choice of frmConfiguracion: the ticket layouts draw nothing.
+        If rdbSinImpresora.Checked = True Then vgImpresoraTicketFormato = -1
         varArch.IniWrite(VGArchivoINI, "IMPRESORAS", "TICKET FORMATO", vgImpresoraTicketFormato)
         Me.Close()
     End Sub

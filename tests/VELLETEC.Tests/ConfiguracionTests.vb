@@ -181,6 +181,18 @@ Public Class ConfiguracionTests
         Assert.True(frm.IsDisposed)
     End Sub
 
+    'Sin impresora de tickets (SIN CONFIGURAR) no deja en el INI el formato que habia
+    <Fact>
+    Public Sub SinImpresoraDeTicketNoGuardaElFormatoAnterior()
+        CArchivoInicio.IniWrite(VGArchivoINI, "IMPRESORAS", "TICKET FORMATO", "2")
+        vgImpresoraTicketFormato = 2
+        Dim frm As New frmSeleccionarFormatoImpresion
+        frm.Show()
+        frm.rdbSinImpresora.Checked = True
+        frm.btnGuardar.PerformClick()
+        Assert.Equal("-1", CArchivoInicio.IniGet(VGArchivoINI, "IMPRESORAS", "TICKET FORMATO", ""))
+    End Sub
+
     'Documento nuevo, un campo de cabecera y el documento eliminado
     <Fact>
     Public Sub FormularioDeImpresionNuevoRecibeCamposYSeElimina()
