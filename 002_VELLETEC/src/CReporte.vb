@@ -206,6 +206,7 @@ Public Class CReporte
         XLS
         TXT
         HTML
+        RTF
     End Enum
 
     Private SQLValue As String
@@ -298,6 +299,21 @@ Public Class CReporte
 
                 'Exportar bajo el formato correspondiente
                 obj.ExportToText(Guardar.FileName)
+
+            Case ENUMOpcion.RTF
+                'Aplicar filtro
+                Guardar.Filter = "Archivos Word|*.rtf"
+
+                'obtener resultado
+                Dim Resultado = Guardar.ShowDialog()
+
+                'Validar
+                If Not Resultado = DialogResult.OK Then
+                    Return
+                End If
+
+                'Exportar bajo el formato correspondiente
+                obj.ExportToRtf(Guardar.FileName)
 
         End Select
 

@@ -557,7 +557,7 @@ Partial Public Class CSistema
     End Function
 
     ''' <summary>
-    ''' Exporta un gridview desde el motor del DevExpress a PDF, XLS, HTML o TXT
+    ''' Exporta un gridview desde el motor del DevExpress a PDF, XLS, HTML, TXT o Word (RTF)
     ''' </summary>
     ''' <param name="dgv">Objeto GridView a exportar</param>
     ''' <remarks></remarks>
@@ -623,6 +623,16 @@ Partial Public Class CSistema
                 End If
 
                 oGrid.ExportToText(sfd.FileName)
+
+            Case CReporte.ENUMOpcion.rtf
+
+                sfd.Filter = "Archivos Word|*.rtf"
+
+                If sfd.ShowDialog = Windows.Forms.DialogResult.OK = False Then
+                    Exit Sub
+                End If
+
+                oGrid.ExportToRtf(sfd.FileName)
 
         End Select
 

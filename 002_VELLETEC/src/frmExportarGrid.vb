@@ -24,7 +24,7 @@ Public Class frmExportarGrid
     End Sub
 
     Private Sub btnWord_Click(sender As Object, e As EventArgs) Handles btnWord.Click
-        Me.Opcion = ocxExportarGrid.ENUMOpcion.TXT
+        Me.Opcion = ocxExportarGrid.ENUMOpcion.RTF
         Seleccionado = True
 
         Me.Close()

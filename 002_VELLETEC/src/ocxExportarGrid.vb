@@ -8,6 +8,7 @@ Public Class ocxExportarGrid
         XLS
         TXT
         HTML
+        RTF
     End Enum
     Public Delegate Sub OpcionSeleccionadaEventHandler(ByVal opcion As ENUMOpcion)
     Event OpcionSeleccionada As OpcionSeleccionadaEventHandler
@@ -99,6 +100,13 @@ Public Class ocxExportarGrid
                             Exit Sub
                         Else
                             ctrDataGrid.ExportToText(SaveFileDialog1.FileName)
+                        End If
+                    Case ENUMOpcion.RTF
+                        SaveFileDialog1.Filter = "Archivos Word|*.rtf"
+                        If SaveFileDialog1.ShowDialog <> Windows.Forms.DialogResult.OK Then
+                            Exit Sub
+                        Else
+                            ctrDataGrid.ExportToRtf(SaveFileDialog1.FileName)
                         End If
                 End Select
                 MessageBox.Show("Listado Exportado!")

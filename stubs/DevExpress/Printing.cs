@@ -279,6 +279,28 @@ namespace DevExpress.XtraPrinting
             foreach (var texts in t.Texts) lines.Add(string.Join("\t", texts));
             File.WriteAllLines(path, lines, Encoding.UTF8);
         }
+
+        /// <summary>A Word document (RTF): the table with its header row and its group and footer rows in bold.</summary>
+        public static void Rtf(GridTable t, string path)
+        {
+            var rtf = new StringBuilder("{\\rtf1\\ansi\\deff0{\\fonttbl{\\f0 Arial;}}\\fs18\n");
+            void Row(IList<string> texts, bool bold)
+            {
+                rtf.Append("\\trowd");
+                for (int i = 0, x = 0; i < texts.Count; i++) rtf.Append("\\cellx").Append(x += (int)(t.Widths[i] * 20));
+                rtf.Append("\\pard\\intbl");
+                foreach (var text in texts)
+                {
+                    rtf.Append(bold ? "\\b " : " ");
+                    foreach (var c in text ?? "") rtf.Append(c == '\\' || c == '{' || c == '}' ? "\\" + c : c > 127 ? "\\u" + (short)c + "?" : c.ToString());
+                    rtf.Append(bold ? "\\b0\\cell" : "\\cell");
+                }
+                rtf.Append("\\row\n");
+            }
+            Row(t.Captions, true);
+            for (int r = 0; r < t.Texts.Count; r++) Row(t.Texts[r], t.Spans.Contains(r) || r == t.Footer);
+            File.WriteAllText(path, rtf.Append("}\n").ToString(), Encoding.ASCII);
+        }
     }
 
     /// <summary>The links of a printing system; a link added prints through it.</summary>
@@ -368,6 +390,7 @@ namespace DevExpress.XtraGrid
         public void ExportToXlsx(string filePath) => DocumentWriter.Sheet(new[] { GridTable.From(this) }, filePath, true);
         public void ExportToHtml(string filePath) => DocumentWriter.Html(GridTable.From(this), filePath);
         public void ExportToText(string filePath) => DocumentWriter.Text(GridTable.From(this), filePath);
+        public void ExportToRtf(string filePath) => DocumentWriter.Rtf(GridTable.From(this), filePath);
     }
 }
 
@@ -380,6 +403,7 @@ namespace DevExpress.XtraGrid.Views.Grid
         public void ExportToXls(string filePath) => GridControl.ExportToXls(filePath);
         public void ExportToHtml(string filePath) => GridControl.ExportToHtml(filePath);
         public void ExportToText(string filePath) => GridControl.ExportToText(filePath);
+        public void ExportToRtf(string filePath) => GridControl.ExportToRtf(filePath);
     }
 }
 

@@ -160,4 +160,28 @@ Public Class HerramientasTests
         Assert.Empty(Mensajes)
     End Sub
 
+    'La lista de clientes exportada con WORD queda en un documento de Word (RTF), no en texto plano
+    <Fact>
+    Public Sub ExportarConWordGuardaUnDocumentoDeWord()
+        Dim Ruta = IO.Path.Combine(IO.Path.GetTempPath, "Clientes" & Guid.NewGuid.ToString("N") & ".rtf")
+        Dialogos("frmExportarGrid") = Sub(f) DirectCast(f, frmExportarGrid).btnWord.PerformClick()
+        Dialogos("DialogForm") = Archivo(Ruta)
+        IniciarSesion()
+        Dim frm As New frmClienteSeleccionar With {.Administrador = True}
+        frm.Show()
+        frm.Busqueda()
+        Pulsar(frm.btnBotones, "Exportar")
+        Dim Ruta2 = IO.Path.ChangeExtension(Ruta, ".2.rtf")
+        Dialogos("DialogForm") = Archivo(Ruta2)
+        Call New CReporte().ExportarGridView(frm.GridControl1)
+        Try
+            Assert.StartsWith("{\rtf1", IO.File.ReadAllText(Ruta))
+            Assert.StartsWith("{\rtf1", IO.File.ReadAllText(Ruta2))
+            Assert.Contains("Listado Exportado!", Mensajes.Last)
+        Finally
+            IO.File.Delete(Ruta)
+            IO.File.Delete(Ruta2)
+        End Try
+    End Sub
+
 End Class
