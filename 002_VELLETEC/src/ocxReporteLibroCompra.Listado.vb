@@ -206,7 +206,7 @@ Partial Public Class ocxReporteLibroCompra
             lblOrdenado.Visible = False
 
         Else
-            If rdbGeneral.Checked = True Then
+            If rdbGeneral.Checked = False Then
                 TipoReporte = ENUMTipoReporte.Detalle
                 chkIncluirAnulados.Checked = False
                 chkSoloAnulados.Checked = False

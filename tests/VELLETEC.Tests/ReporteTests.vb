@@ -426,6 +426,10 @@ Public Class ReporteTests
             Assert.Equal(EnPeriodo(Base & "1"), ocx.dgv.RowCount)
             ' Listado de nuevo, cada grupo suma una vez cada importe y el TOTAL.
             Assert.Equal(6, ocx.dgv.GroupSummary.Count)
+            ' Sin el general, el detalle quita las casillas de anuladas y lista de nuevo sin ellas.
+            ocx.rdbGeneral.Checked = False
+            Assert.False(ocx.chkSoloAnulados.Visible)
+            Assert.Equal(EnPeriodo(Base & "0"), ocx.dgv.RowCount)
         Finally
             Ejecutar("Update Compra Set Eliminado=0 Where IDTransaccion=@C", New SqlParameter("@C", Compra))
         End Try
