@@ -196,7 +196,7 @@ Partial Public Class ocxReporteLibroVenta
             cbxOrdenado.Visible = False
             cbxOrdenadoTipo.Visible = False
             lblOrdenado.Visible = False
-        ElseIf rdbGeneral.Checked = True Then
+        ElseIf rdbGeneral.Checked = False Then
             TipoReporte = ENUMTipoReporte.Detalle
             chkIncluirAnulados.Checked = False
             chkSoloAnulados.Checked = False

@@ -228,6 +228,12 @@ Public Class ReporteTests
         Assert.Equal(EnPeriodo("Select Count(*)" & Base), ocx.dgv.RowCount)
         Assert.Equal(EnPeriodo("Select Sum([IVA10%])" & Base), Suma(ocx.dgv, "[IVA10%]"))
         Assert.Contains(Enumerable.Range(0, ocx.dgv.RowCount), Function(i) ocx.dgv.GetRowCellValue(i, "Comprobante") = "001-001-0000001")
+        ' Sin el general, el detalle quita las casillas de anuladas y lista de nuevo sin ellas.
+        ocx.chkSoloAnulados.EditValue = True
+        ocx.btnActualizar.PerformClick()
+        ocx.rdbGeneral.Checked = False
+        Assert.False(ocx.chkSoloAnulados.Visible)
+        Assert.Equal(EnPeriodo("Select Count(*)" & Base), ocx.dgv.RowCount)
     End Sub
 
     <Fact>
