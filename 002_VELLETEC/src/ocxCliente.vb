@@ -199,10 +199,10 @@ Public Class ocxCliente
             'Precisar el cliente
             oRow = dt.Rows(0)
 
-            txtRazonSocial.EditValue = oRow("RazonSocial")
             ' Writing the RUC can raise TextChanged, which calls Limpiar while the box has focus.
-            ' The ID, row and flag below must stay after this line.
+            ' The business name, ID, row and flag below must stay after this line.
             txtRUC.EditValue = oRow("RUC")
+            txtRazonSocial.EditValue = oRow("RazonSocial")
 
             'IDCliente
             Me.IDCliente = oRow("ID")

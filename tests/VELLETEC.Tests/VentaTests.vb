@@ -202,6 +202,24 @@ Public Class VentaTests
         Assert.Equal(3, frm.OcxTicketProducto1.IDCliente)
     End Sub
 
+    'El RUC escrito tecla a tecla en la caja, que tiene el foco, con un espacio de mas al final; Enter lo busca.
+    <Fact>
+    Public Sub ClienteHalladoPorRucMuestraSuNombre()
+        vgConfiguracionesTPV("AgregarClientePorRuc") = True
+        Dim Nombre = ""
+        AlAbrir("frmBuscarClienteRapido", Sub(f)
+                                                   Dim c = DirectCast(f, frmBuscarClienteRapido).OcxCliente1
+                                                   For Each Caracter In "1234567-9 "
+                                                       c.txtRUC.Text &= Caracter
+                                                   Next
+                                                   GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c.txtRUC, {New KeyEventArgs(Keys.Enter)})
+                                                   Nombre = c.txtRazonSocial.Text
+                                               End Sub)
+        frm.OcxTicket1.btnCliente.PerformClick()
+        Assert.Equal("JUAN PEREZ", frm.OcxTicket1.TicketRegistro("Cliente"))
+        Assert.Equal("JUAN PEREZ", Nombre)
+    End Sub
+
     <Fact>
     Public Sub VendedorElegidoQuedaEnElTicketYEsExigidoAlCobrarSiSeConfigura()
         Escanear(frm, "7840001000042")
