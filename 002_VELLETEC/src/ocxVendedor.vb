@@ -16,11 +16,11 @@ Public Class ocxVendedor
 
         ' An ID of zero or less looks the salesperson up by the typed reference instead.
         If vIDVendedor > 0 Then
-            Where = "Select * From VVendedor Where ID='" & vIDVendedor & "' "
+            Where = "Select * From VVendedor Where IDEntidad=" & vgIDEntidad & " And ID='" & vIDVendedor & "' "
         Else
             ' Single quotes are doubled so a code containing an apostrophe stays inside the SQL
             ' literal.
-            Where = "Select * From VVendedor Where Referencia='" & Convert.ToString(txtReferencia.EditValue).Replace("'", "''") & "' "
+            Where = "Select * From VVendedor Where IDEntidad=" & vgIDEntidad & " And Referencia='" & Convert.ToString(txtReferencia.EditValue).Replace("'", "''") & "' "
         End If
 
         Dim dt As DataTable = CSistema.ExecuteToDataTable(Where, "", 30, True, True, True)

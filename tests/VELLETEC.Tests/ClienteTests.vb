@@ -113,6 +113,22 @@ Public Class ClienteTests
         Assert.Equal(0, Valor("Select Count(*) From VVendedor Where IDEntidad=1 And ID=@ID", New SqlParameter("@ID", ID)))
     End Sub
 
+    'En el pedido la referencia del vendedor se escribe en su caja, que tiene el foco, y Enter la busca.
+    <Fact>
+    Public Sub VendedorHalladoPorReferenciaMuestraSuNombre()
+        Dim frm As New frmPedido
+        frm.Show()
+        frm.Activate()
+        Dim v = frm.OcxVendedor2
+        v.txtReferencia.Focus()
+        For Each Caracter In "V01"
+            v.txtReferencia.Text &= Caracter
+        Next
+        GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(v.txtReferencia, {New KeyEventArgs(Keys.Enter)})
+        Assert.True(v.Seleccionado)
+        Assert.Equal("CARLOS GOMEZ", v.txtRazonSocial.Text)
+    End Sub
+
     <Fact>
     Public Sub PersonalNuevoSeGuardaYSinNombreNo()
         Dim frm As New frmPersonal
