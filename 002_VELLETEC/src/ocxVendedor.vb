@@ -37,10 +37,10 @@ Public Class ocxVendedor
 
         ' If several rows match, only the first is used.
         oRow = dt.Rows(0)
-        txtRazonSocial.EditValue = oRow("RazonSocial")
-        ' The ID, row and flag are set after this write because it can raise TextChanged, and
+        ' The name, ID, row and flag are set after this write because it can raise TextChanged, and
         ' Limpiar while the box has focus.
         txtReferencia.EditValue = oRow("Referencia")
+        txtRazonSocial.EditValue = oRow("RazonSocial")
         Me.IDVendedor = oRow("ID")
         Me.Vendedor = oRow
         Me.Seleccionado = True

@@ -113,7 +113,7 @@ Public Class ClienteTests
         Assert.Equal(0, Valor("Select Count(*) From VVendedor Where IDEntidad=1 And ID=@ID", New SqlParameter("@ID", ID)))
     End Sub
 
-    'En el pedido la referencia del vendedor se escribe en su caja, que tiene el foco, y Enter la busca.
+    'En el pedido la referencia del vendedor se escribe en su caja, que tiene el foco (en minusculas), y Enter la busca.
     <Fact>
     Public Sub VendedorHalladoPorReferenciaMuestraSuNombre()
         Dim frm As New frmPedido
@@ -121,7 +121,7 @@ Public Class ClienteTests
         frm.Activate()
         Dim v = frm.OcxVendedor2
         v.txtReferencia.Focus()
-        For Each Caracter In "V01"
+        For Each Caracter In "v01"
             v.txtReferencia.Text &= Caracter
         Next
         GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(v.txtReferencia, {New KeyEventArgs(Keys.Enter)})
