@@ -208,7 +208,7 @@ Public Class frmClienteSeleccionar
                 End If
         End Select
     End Sub
-    Private Sub GridControl1_KeyUp(sender As Object, e As KeyEventArgs) Handles dgv.KeyUp, GridControl1.KeyUp
+    Private Sub dgv_KeyUp(sender As Object, e As KeyEventArgs) Handles dgv.KeyUp
         ' Administrators edit with Enter unless Venta is set; everyone else picks the row.
         If e.KeyCode = Keys.Enter Then
             If Administrador = True Then

@@ -247,7 +247,7 @@ Public Class frmMascotaSeleccionar
 
 
     End Sub
-    Private Sub GridControl1_KeyUp(sender As Object, e As KeyEventArgs) Handles dgv.KeyUp, GridControl1.KeyUp
+    Private Sub dgv_KeyUp(sender As Object, e As KeyEventArgs) Handles dgv.KeyUp
 
         Select Case e.KeyCode
             ' Non-administrators always pick on Enter. Administrators pick only when Venta is

@@ -234,7 +234,7 @@ Public Class frmVendedorSeleccionar
     ''' With MultiSelect off, one row is selected whenever a row is focused, so releasing any key in
     ''' the grid picks that salesperson.
     ''' </summary>
-    Private Sub GridControl1_KeyUp(sender As Object, e As KeyEventArgs) Handles GridControl1.KeyUp, dgv.KeyUp
+    Private Sub dgv_KeyUp(sender As Object, e As KeyEventArgs) Handles dgv.KeyUp
         If dgv.SelectedRowsCount = 1 Then
             Seleccionar()
         End If

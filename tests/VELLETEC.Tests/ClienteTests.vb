@@ -48,6 +48,18 @@ Public Class ClienteTests
     End Sub
 
     <Fact>
+    Public Sub EnterEnLaListaAbreElClienteUnaSolaVez()
+        Dialogos.Add("frmCliente", Nothing)
+        Dim frm As New frmClienteSeleccionar With {.Administrador = True}
+        frm.Show()
+        frm.txtBusqueda.EditValue = "PEREZ"
+        frm.Busqueda()
+        frm.GridControl1.Focus()
+        GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm.GridControl1, {New KeyEventArgs(Keys.Enter)})
+        Assert.Equal({"Abierto: frmCliente"}, Mensajes)
+    End Sub
+
+    <Fact>
     Public Sub ClienteEditadoGuardaSusDatosYElRucRepetidoSeRechaza()
         Dim Nuevo As New frmCliente With {.Nuevo = True}
         Nuevo.Show()
