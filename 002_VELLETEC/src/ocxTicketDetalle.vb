@@ -9,8 +9,8 @@ Public Class ocxTicketDetalle
     Dim vProducto As String = "Producto"
 
     'Eventos
-    Event ProductoInsertado(ByVal IDProducto As Integer, ByVal ID As Integer, ByVal Cantidad As Integer)
-    Event ProductoEliminado(ByVal IDProducto As Integer, ByVal ID As Integer, ByVal Cantidad As Integer)
+    Event ProductoInsertado(ByVal IDProducto As Integer, ByVal ID As Integer, ByVal Cantidad As Decimal)
+    Event ProductoEliminado(ByVal IDProducto As Integer, ByVal ID As Integer, ByVal Cantidad As Decimal)
     Event ProductoModificado(ByVal IDProducto As Integer, ByVal ID As Integer)
     Event ListadoActualizado()
 

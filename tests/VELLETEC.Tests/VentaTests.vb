@@ -397,6 +397,16 @@ Public Class VentaTests
     End Sub
 
     <Fact>
+    Public Sub LineaDeCantidadFraccionariaSeAvisaConSuCantidad()
+        Dim Cantidades As New List(Of Decimal)
+        AddHandler frm.OcxTicketDetalle1.ProductoInsertado, Sub(IDProducto, ID, Cantidad) Cantidades.Add(Cantidad)
+        AddHandler frm.OcxTicketDetalle1.ProductoEliminado, Sub(IDProducto, ID, Cantidad) Cantidades.Add(Cantidad)
+        Escanear(frm, "7840001000042", 1.5D)
+        Pulsar(frm.OcxTicketDetalle1.btnOpcionesDetalle, "Eliminar")
+        Assert.Equal({1.5D, 1.5D}, Cantidades)
+    End Sub
+
+    <Fact>
     Public Sub DescuentoDelTicketAgregaUnaLineaNegativaYNoSeAplicaAUnTicketVacio()
         frm.OcxTicketFunciones1.btnDescuento.PerformClick()
         Assert.Equal({"Atencion: No se puede aplicar un descuneto a un ticket vacio!"}, Mensajes)
