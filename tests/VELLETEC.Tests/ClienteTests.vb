@@ -60,6 +60,18 @@ Public Class ClienteTests
     End Sub
 
     <Fact>
+    Public Sub AceptarConLaListaVaciaNoEligeNinguno()
+        Dim frm As New frmClienteSeleccionar
+        frm.Show()
+        Pulsar(frm.WindowsUIButtonPanel1, "Aceptar")
+        frm.txtBusqueda.EditValue = Nombre
+        frm.Busqueda()
+        Pulsar(frm.WindowsUIButtonPanel1, "Aceptar")
+        Assert.False(frm.Procesado)
+        Assert.Empty(Mensajes)
+    End Sub
+
+    <Fact>
     Public Sub ClienteEditadoGuardaSusDatosYElRucRepetidoSeRechaza()
         Dim Nuevo As New frmCliente With {.Nuevo = True}
         Nuevo.Show()
