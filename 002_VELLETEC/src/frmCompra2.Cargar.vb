@@ -118,7 +118,7 @@ Partial Public Class frmCompra2
                 ' Quantities add up, e.g. 3 already listed plus 2 scanned gives 5.
                 oRow("Cantidad") = Cantidad + CDec(oRow("Cantidad").ToString)
                 oRow("PrecioUnitario") = txtCosto.EditValue
-                oRow("Total") = oRow("Total") + txtSubTotal.EditValue
+                oRow("Total") = oRow("Cantidad") * CDec(txtCosto.EditValue)
 
                 ' The taxable base covers the whole accumulated quantity at the current cost, e.g.
                 ' cost 110, factor 1.1, quantity 5 gives 500; with a Total of 550 the tax is 50.

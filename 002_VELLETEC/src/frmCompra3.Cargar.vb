@@ -143,10 +143,10 @@ Partial Public Class frmCompra3
                 oRow("FactorDiscriminado") = OcxCodigoBarra1.FactorDiscriminado
                 oRow("Cantidad") = Cantidad + CDec(oRow("Cantidad").ToString)
                 oRow("PrecioUnitario") = txtCosto.EditValue
-                oRow("Total") = oRow("Total") + txtSubTotal.EditValue
-                ' Recomputed over the whole merged quantity at the current cost, while Total adds
-                ' only the new subtotal. Example: cost 110, factor 1.1, quantity 3 gives 300, and
-                ' a Total of 330 leaves 30 of tax.
+                oRow("Total") = oRow("Cantidad") * CDec(txtCosto.EditValue)
+                ' Recomputed over the whole merged quantity at the current cost, as Total is.
+                ' Example: cost 110, factor 1.1, quantity 3 gives 300, and a Total of 330 leaves
+                ' 30 of tax.
                 oRow("TotalDiscriminado") = (txtCosto.EditValue / oRow("factordiscriminado")) * oRow("Cantidad")
                 oRow("TotalImpuesto") = (oRow("Total") - oRow("TotalDiscriminado"))
                 oRow("PrecioVenta") = txtPrecioVenta.EditValue

@@ -137,6 +137,27 @@ Public Class CompraTests
         End Try
     End Sub
 
+    ''' <summary>El mismo producto otra vez a otro costo en frmCompra2: No deja el costo anterior, Si el nuevo,
+    ''' y la linea vale su cantidad por el costo que queda.</summary>
+    <Fact>
+    Public Sub CostoDistintoDelMismoProductoDejaLaLineaAlCostoElegido()
+        Dim frm As New frmCompra2
+        frm.Show()
+        frm.Nuevo()
+        frm.cbxProveedor.EditValue = 1
+        For Each Linea In {(3D, 6000D, DialogResult.No), (2D, 7000D, DialogResult.No), (1D, 8000D, DialogResult.Yes)}
+            Respuesta = Linea.Item3
+            frm.OcxCodigoBarra1.txtCodigo.EditValue = Arroz
+            frm.OcxCodigoBarra1.Buscar()
+            frm.txtCantidad.EditValue = Linea.Item1
+            frm.txtCosto.EditValue = Linea.Item2
+            frm.CargarProducto()
+            If Linea.Item2 = 7000D Then Assert.Equal(30000D, CDec(frm.dgvProducto.GetRowCellValue(0, "Total")))
+        Next
+        Assert.Equal(8000D, CDec(frm.dgvProducto.GetRowCellValue(0, "PrecioUnitario")))
+        Assert.Equal(48000D, CDec(frm.dgvProducto.GetRowCellValue(0, "Total")))
+    End Sub
+
     <Fact>
     Public Sub CompraPendienteSubeLaExistenciaSoloAlProcesarla()
         Dim Antes = Existencia()
