@@ -22,13 +22,13 @@ Partial Public Class frmPedido
 
         Dim consulta As String = ""
         If IDTransaccion > 0 Then
-            consulta = "Select * From VPedido Where IDTransaccion=" & IDTransaccion
+            consulta = "Select * From VPedido Where IDEntidad=" & vgIDEntidad & " And IDTransaccion=" & IDTransaccion
         Else
             Dim Numero As Long = 0
             ' If the text is not a number, Numero stays 0 and the query searches for order number
             ' 0.
             Long.TryParse(Convert.ToString(txtNro.EditValue), Numero)
-            consulta = "Select * From VPedido Where Numero=" & Numero
+            consulta = "Select * From VPedido Where IDEntidad=" & vgIDEntidad & " And Numero=" & Numero
         End If
 
         Dim oRow As DataRow
@@ -90,7 +90,7 @@ Partial Public Class frmPedido
         ' IDTransaccion now holds the ID of the row found, so the detail follows the loaded order
         ' even when it was looked up by number.
         If IDTransaccion > 0 Then
-            SQL = "Select * From VDetallePedido Where IDTransaccion=" & IDTransaccion
+            SQL = "Select * From VDetallePedido Where IDEntidad=" & vgIDEntidad & " And IDTransaccion=" & IDTransaccion
         End If
 
         dtDetalle = Nothing
