@@ -56,7 +56,6 @@ Partial Public Class frmPedido
         CSistema.CargarRowEnControl(oRow, "IDSucursal", cbxSucursal)
         CSistema.CargarRowEnControl(oRow, "Numero", txtNro)
         CSistema.CargarRowEnControl(oRow, "Fecha", txtFecha)
-        CSistema.CargarRowEnControl(oRow, "FechaEntrada", txtFecha)
         CSistema.CargarRowEnControl(oRow, "IDDeposito", cbxDeposito)
         CSistema.CargarRowEnControl(oRow, "IDTipoComprobante", cbxTipoComprobante)
         CSistema.CargarRowEnControl(oRow, "Comprobante", txtComprobante)

@@ -146,4 +146,20 @@ Public Class PagoTests
         Assert.Equal({"Efectivo Efectivo 0 19000 19000 0"}, Pagos())
     End Sub
 
+    ''' <summary>Un pedido guardado, abierto en frmPedido: la fecha que muestra es la del pedido, no la de entrada.</summary>
+    <Fact>
+    Public Sub PedidoCargadoMuestraLaFechaDelPedido()
+        Dim IDPedido As Integer = Valor("Insert Into Transaccion (IDEntidad, IDUsuario, IDSucursal, IDDeposito, IDTerminal) Values (1, 1, 1, 1, 1); Select LAST_INSERT_ID()")
+        Try
+            Ejecutar("Insert Into Pedido (IDTransaccion, IDEntidad, Numero, Fecha, FechaEntrada, IDSucursal, IDDeposito, IDVendedor) Values (@ID, 1, 0, '2026-03-02', '2026-03-09', 1, 1, 1)", New SqlParameter("@ID", IDPedido))
+            Dim Pedido As New frmPedido
+            Pedido.Show()
+            Pedido.CargarOperacion(IDPedido)
+            Assert.Equal(#3/2/2026#, CDate(Pedido.txtFecha.EditValue))
+        Finally
+            Ejecutar("Delete From Pedido Where IDTransaccion=@ID", New SqlParameter("@ID", IDPedido))
+            Ejecutar("Delete From Transaccion Where IDTransaccion=@ID", New SqlParameter("@ID", IDPedido))
+        End Try
+    End Sub
+
 End Class
