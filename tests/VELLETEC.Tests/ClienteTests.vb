@@ -55,7 +55,7 @@ Public Class ClienteTests
         frm.txtBusqueda.EditValue = "PEREZ"
         frm.Busqueda()
         frm.GridControl1.Focus()
-        GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm.GridControl1, {New KeyEventArgs(Keys.Enter)})
+        Soltar(frm.GridControl1, Keys.Enter)
         Assert.Equal({"Abierto: frmCliente"}, Mensajes)
     End Sub
 
@@ -102,7 +102,7 @@ Public Class ClienteTests
                                              For Each Caracter In "4444444-3"
                                                  c.txtRUC.Text &= Caracter
                                              Next
-                                             GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c.txtRUC, {New KeyEventArgs(Keys.Enter)})
+                                             Soltar(c.txtRUC, Keys.Enter)
                                          End Sub)
         frm.OcxTicket1.btnCliente.PerformClick()
         Assert.Equal("REGISTRO PRUEBA S.A.", frm.OcxTicket1.TicketRegistro("Cliente"))
@@ -148,7 +148,7 @@ Public Class ClienteTests
         For Each Caracter In "v01"
             v.txtReferencia.Text &= Caracter
         Next
-        GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(v.txtReferencia, {New KeyEventArgs(Keys.Enter)})
+        Soltar(v.txtReferencia, Keys.Enter)
         Assert.True(v.Seleccionado)
         Assert.Equal("CARLOS GOMEZ", v.txtRazonSocial.Text)
     End Sub

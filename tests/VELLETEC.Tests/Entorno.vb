@@ -110,6 +110,11 @@ Public Module Entorno
         DirectCast(Teclado.GetType.GetField("key_state_table", Flags).GetValue(Teclado), Byte())(Tecla) = If(Pulsada, &H80, 0)
     End Sub
 
+    ''' <summary>Suelta la tecla en el control (su KeyUp), como al teclearla alli.</summary>
+    Public Sub Soltar(Control As Control, Tecla As Keys)
+        GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Control, {New KeyEventArgs(Tecla)})
+    End Sub
+
     Public Sub CerrarFormularios()
         For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList
             frm.Close()

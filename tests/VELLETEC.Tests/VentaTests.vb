@@ -212,7 +212,7 @@ Public Class VentaTests
                                                    For Each Caracter In "1234567-9 "
                                                        c.txtRUC.Text &= Caracter
                                                    Next
-                                                   GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c.txtRUC, {New KeyEventArgs(Keys.Enter)})
+                                                   Soltar(c.txtRUC, Keys.Enter)
                                                    Nombre = c.txtRazonSocial.Text
                                                End Sub)
         frm.OcxTicket1.btnCliente.PerformClick()
