@@ -84,6 +84,8 @@ Partial Public Class ocxReportePersonal
 
         Listando = True
 
+        Try
+
         ' Columns from the previous report kind are removed first, because each kind returns a
         ' different set of columns.
         dgv.Columns.Clear()
@@ -206,7 +208,9 @@ Partial Public Class ocxReportePersonal
 
         End If
 
-        Listando = False
+        Finally
+            Listando = False
+        End Try
     End Sub
 
     ''' <summary>

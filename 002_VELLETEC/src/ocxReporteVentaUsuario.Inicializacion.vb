@@ -91,6 +91,8 @@ Partial Public Class ocxReporteVentaUsuario
 
         Listando = True
 
+        Try
+
         ' Columns are cleared so those from a previous report type don't stay behind when the
         ' result shape changes.
         dgv.Columns.Clear()
@@ -239,7 +241,9 @@ Partial Public Class ocxReporteVentaUsuario
 
         End If
 
-        Listando = False
+        Finally
+            Listando = False
+        End Try
 
     End Sub
 

@@ -106,6 +106,8 @@ Partial Public Class ocxReporteVentaVendedor
 
         Me.Listando = True
 
+        Try
+
         'Limpiamos las columnas
         Me.dgv.Columns.Clear()
         Me.dgv.GroupSummary.Clear()
@@ -256,7 +258,9 @@ Partial Public Class ocxReporteVentaVendedor
             Me.Chart()
         End If
 
-        Me.Listando = False
+        Finally
+            Me.Listando = False
+        End Try
 
     End Sub
     ''' <summary>

@@ -185,6 +185,12 @@ Public Class ReporteTests
         ocx.rdbProductoVendedor.Checked = True
         ocx.rdbVendedor.Checked = True
         Assert.True(ocx.cbxOrdenado.Visible)
+        ' Tras un listado que falla (sin fecha desde) lista de nuevo con el filtro elegido.
+        ocx.txtDesde.EditValue = Nothing
+        Record.Exception(Sub() ocx.btnActualizar.PerformClick())
+        Periodo(ocx.txtDesde, ocx.txtHasta)
+        ocx.cbxSucursal.EditValue = 99
+        Assert.Equal(0, ocx.dgv.RowCount)
     End Sub
 
     <Fact>
@@ -349,6 +355,12 @@ Public Class ReporteTests
         ocx.rdbProductoPersonal.Checked = True
         ocx.rdbPersonal.Checked = True
         Assert.True(ocx.cbxOrdenado.Visible)
+        ' Tras un listado que falla (sin fecha desde) lista de nuevo con el filtro elegido.
+        ocx.txtDesde.EditValue = Nothing
+        Record.Exception(Sub() ocx.btnActualizar.PerformClick())
+        Periodo(ocx.txtDesde, ocx.txtHasta)
+        ocx.cbxSucursal.EditValue = 99
+        Assert.Equal(0, ocx.dgv.RowCount)
     End Sub
 
     <Fact>
@@ -478,6 +490,12 @@ Public Class ReporteTests
         ocx.rdbProductoUsuario.Checked = True
         ocx.rdbUsuario.Checked = True
         Assert.True(ocx.cbxOrdenado.Visible)
+        ' Tras un listado que falla (sin fecha desde) lista de nuevo con el filtro elegido.
+        ocx.txtDesde.EditValue = Nothing
+        Record.Exception(Sub() ocx.btnActualizar.PerformClick())
+        Periodo(ocx.txtDesde, ocx.txtHasta)
+        ocx.cbxSucursal.EditValue = 99
+        Assert.Equal(0, ocx.dgv.RowCount)
     End Sub
 
     'Sin venta en un deposito donde no se vendio nada son todos los productos
