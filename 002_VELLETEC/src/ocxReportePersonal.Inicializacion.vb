@@ -196,6 +196,8 @@ Partial Public Class ocxReportePersonal
             Case Else
                 Dim SortOrder As DevExpress.Data.ColumnSortOrder
                 SortOrder = DevExpress.Data.ColumnSortOrder.Ascending
+                If cbxOrdenadoTipo.SelectedIndex = 1 Then SortOrder = DevExpress.Data.ColumnSortOrder.Descending
+                dgv.Columns(Ordenado()).SortOrder = SortOrder
 
         End Select
 

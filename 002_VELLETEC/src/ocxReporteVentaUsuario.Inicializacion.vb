@@ -226,6 +226,9 @@ Partial Public Class ocxReporteVentaUsuario
                 dgv.Columns("Producto").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
 
             Case Else
+                Dim Orden As DevExpress.Data.ColumnSortOrder = DevExpress.Data.ColumnSortOrder.Ascending
+                If cbxOrdenadoTipo.SelectedIndex = 1 Then Orden = DevExpress.Data.ColumnSortOrder.Descending
+                dgv.Columns(Ordenado()).SortOrder = Orden
 
         End Select
 

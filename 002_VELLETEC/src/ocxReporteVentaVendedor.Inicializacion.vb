@@ -239,8 +239,8 @@ Partial Public Class ocxReporteVentaVendedor
 
         Next
 
-        ' Sort orders are set after grouping and summaries are in place. Only Vendedor and
-        ' Producto set one.
+        ' Sort orders are set after grouping and summaries are in place. Vendedor and Producto
+        ' sort by a fixed column; the other types follow the order combos.
         Select Case Me.TipoReporte
 
             Case ENUMTipoReporte.Vendedor
@@ -248,6 +248,11 @@ Partial Public Class ocxReporteVentaVendedor
 
             Case ENUMTipoReporte.Producto
                 Me.dgv.Columns("Vendedor").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
+
+            Case Else
+                Dim Orden As DevExpress.Data.ColumnSortOrder = DevExpress.Data.ColumnSortOrder.Ascending
+                If Me.cbxOrdenadoTipo.SelectedIndex = 1 Then Orden = DevExpress.Data.ColumnSortOrder.Descending
+                Me.dgv.Columns(Me.Ordenado()).SortOrder = Orden
 
         End Select
 
