@@ -174,6 +174,7 @@ Partial Public Class ocxReporteListadoClienteSaldo
 
         'Limpiar Grilla
         dgv.Columns.Clear()
+        dgv.GroupSummary.Clear()
 
         Dim Listado As New CReporte()
         Dim Select1 As Boolean = False

@@ -205,6 +205,7 @@ Public Class ReporteTests
         ocx.rdbTipoCliente.Checked = True
         Assert.Empty(Mensajes)
         Assert.Equal(EnPeriodo("Select Sum(Saldo) From VTicket Where IDEntidad=1 And Anulado=0 And FechaEmision >= @D And FechaEmision < @H"), Suma(ocx.dgv, "Saldo"))
+        Assert.Equal(2, ocx.dgv.GroupSummary.Count)
     End Sub
 
     <Fact>
