@@ -84,6 +84,12 @@ Partial Public Class ocxReporteListadoClienteSaldo
             Exit Sub
         End If
 
+        ' The customer-type report chosen in its radio is listed by Listar1.
+        If TipoReporte = ENUMTipoReporte.TipoCliente Then
+            Listar1()
+            Exit Sub
+        End If
+
         Listando = True
 
         'Limpiar Grilla

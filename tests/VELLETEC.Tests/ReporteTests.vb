@@ -206,6 +206,10 @@ Public Class ReporteTests
         Assert.Empty(Mensajes)
         Assert.Equal(EnPeriodo("Select Sum(Saldo) From VTicket Where IDEntidad=1 And Anulado=0 And FechaEmision >= @D And FechaEmision < @H"), Suma(ocx.dgv, "Saldo"))
         Assert.Equal(2, ocx.dgv.GroupSummary.Count)
+        ' Actualizado con el tipo de cliente elegido, sigue listando por tipo de cliente.
+        ocx.btnActualizar.PerformClick()
+        Assert.Equal("TipoCliente", ocx.dgv.Columns("Grupo1").Caption)
+        Assert.Equal(EnPeriodo("Select Sum(Saldo) From VTicket Where IDEntidad=1 And Anulado=0 And FechaEmision >= @D And FechaEmision < @H"), Suma(ocx.dgv, "Saldo"))
     End Sub
 
     <Fact>
