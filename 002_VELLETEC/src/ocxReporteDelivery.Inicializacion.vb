@@ -179,7 +179,7 @@ Partial Public Class ocxReporteDelivery
             Case ENUMTipoReporte.Detallado
                 dgv.Columns("Cliente").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
             Case ENUMTipoReporte.Agrupado
-                dgv.Columns("Delivery").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
+                dgv.Columns("Grupo1").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
             Case Else
                 Dim NodoProducto As DevExpress.Data.ColumnSortOrder = DevExpress.Data.ColumnSortOrder.Ascending
         End Select
@@ -200,6 +200,12 @@ Partial Public Class ocxReporteDelivery
     End Sub
 
     Sub Listar()
+
+        ' The Agrupado report is built by Listar2; this lists the Detallado one.
+        If TipoReporte = ENUMTipoReporte.Agrupado Then
+            Listar2()
+            Exit Sub
+        End If
 
         ' This is the same re-entry guard as in Listar2. Every exit path has to reset Listando.
         If Listando = True Then
@@ -338,18 +344,18 @@ Partial Public Class ocxReporteDelivery
     End Sub
 
     ''' <summary>
-    ''' rdbResumido sets ENUMTipoReporte.Detallado, and rdbDetallado sets Agrupado.
+    ''' rdbResumido sets ENUMTipoReporte.Agrupado, and rdbDetallado sets Detallado.
     ''' </summary>
     Private Sub rdbTipoReporte_CheckedChanged(sender As Object, e As EventArgs) Handles rdbResumido.CheckedChanged, rdbDetallado.CheckedChanged
 
         If rdbResumido.Checked = True Then
-            TipoReporte = ENUMTipoReporte.Detallado
+            TipoReporte = ENUMTipoReporte.Agrupado
             Listar()
             Exit Sub
         End If
 
         If rdbDetallado.Checked = True Then
-            TipoReporte = ENUMTipoReporte.Agrupado
+            TipoReporte = ENUMTipoReporte.Detallado
             Listar()
             Exit Sub
         End If

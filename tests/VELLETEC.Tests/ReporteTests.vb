@@ -259,6 +259,13 @@ Public Class ReporteTests
             Assert.Equal(EnPeriodo("Select Sum(Total) From VTicketDelivery Where IDEntidad=1 And IDDelivery=1 And Anulado=0 And Fecha >= @D And Fecha < @H"), Suma(ocx.dgv, "Total"))
             ocx.cbxSucursal.EditValue = 99
             Assert.Equal(0, ocx.dgv.RowCount)
+            ' Resumido lista una fila por repartidor y cliente; Detallado vuelve a los tickets.
+            ocx.cbxSucursal.EditValue = Nothing
+            ocx.rdbResumido.Checked = True
+            Assert.Equal(EnPeriodo("Select Count(Distinct Delivery, Cliente) From VTicketDelivery Where IDEntidad=1 And IDDelivery=1 And Anulado=0 And Fecha >= @D And Fecha < @H"), ocx.dgv.RowCount)
+            Assert.Equal("PEDRO ACOSTA", ocx.dgv.GetRowCellValue(0, "Grupo1"))
+            ocx.rdbDetallado.Checked = True
+            Assert.Contains(Enumerable.Range(0, ocx.dgv.RowCount), Function(i) CInt(ocx.dgv.GetRowCellValue(i, "IDTransaccion")) = 6)
         Finally
             Ejecutar("Update Ticket Set IDDelivery=Null Where IDTransaccion=6")
         End Try
