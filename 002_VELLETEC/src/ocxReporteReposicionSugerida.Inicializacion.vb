@@ -59,8 +59,8 @@ Partial Public Class ocxReporteReposicionSugerida
         ' A combo left empty adds no condition and leaves Where as it was.
         If cbx.EditValue Is Nothing Then Exit Sub
 
-        ' Where must already hold a Where clause. Example: campo "IDLinea" with value 4 appends
-        ' "And IDLinea=4" on a new line.
+        ' Where must already hold a row filter. Example: campo "IDClasificacion2" with value 4
+        ' appends "And IDClasificacion2=4" on a new line.
         Where = Where & vbCrLf & "And " & campo & "=" & cbx.EditValue
 
     End Sub
@@ -117,8 +117,17 @@ Partial Public Class ocxReporteReposicionSugerida
         CSistema.ConcatenarParametro(SQL, "@Grupo", TipoReporte.ToString, False)
         CSistema.ConcatenarParametro(SQL, "@IncluirNegativos", chkIncluirNegativos.EditValue, False)
 
+        'Clasificaciones
+        ' The procedure takes no classification, so the chosen ones filter its rows by their hidden
+        ' ID columns, in the grid and in what btnImprimir prints.
+        Dim Where As String = "True"
+        AplicarFiltro(cbxClasificacion1, "IDClasificacion1", Where)
+        AplicarFiltro(cbxClasificacion2, "IDClasificacion2", Where)
+        AplicarFiltro(cbxClasificacion3, "IDClasificacion3", Where)
+
         'Llamamos a la funcion
         CSistema.SqlToDataGrid(dgv, SQL, "", 30, True)
+        GridControl1.DataSource = New DataView(GridControl1.DataSource, Where, "", DataViewRowState.CurrentRows).ToTable
 
         'Quitar las columnas
         CSistema.DataGridColumnasOculas(dgv, {"IDProducto", "IDClasificacion1", "Clasificacion1", "IDClasificacion2", "Clasificacion2", "IDClasificacion3", "Clasificacion3", "Referencia"})

@@ -436,6 +436,13 @@ Public Class ReporteTests
             Assert.Equal(Vendido - Math.Max(0, Existencia), CDec(ocx.dgv.GetRowCellValue(Fila, "Sugerido")))
             ocx.btnActualizar.PerformClick()
             Assert.Single(ocx.dgv.GroupSummary)
+            ' Con otra clasificacion (el producto 3 es de la 2) no se sugiere; con la suya, si.
+            ocx.cbxClasificacion1.EditValue = 1
+            ocx.btnActualizar.PerformClick()
+            Assert.DoesNotContain(Enumerable.Range(0, ocx.dgv.RowCount), Function(i) CInt(ocx.dgv.GetRowCellValue(i, "IDProducto")) = 3)
+            ocx.cbxClasificacion1.EditValue = 2
+            ocx.btnActualizar.PerformClick()
+            Assert.Contains(Enumerable.Range(0, ocx.dgv.RowCount), Function(i) CInt(ocx.dgv.GetRowCellValue(i, "IDProducto")) = 3)
         Finally
             Ejecutar("Delete From MovimientoExistencia Where IDEntidad=1 And Comprobante=@C", New SqlParameter("@C", Comprobante))
         End Try
