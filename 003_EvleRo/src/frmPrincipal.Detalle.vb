@@ -317,6 +317,11 @@ Partial Public Class frmPrincipal
 
     Public Sub SumarProducto()
 
+        If EstadoTicket() <> ENUMEstadoTicket.Pendiente Then
+            MessageBox.Show("El ticket no esta habilitado para su edicion!", "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
+        End If
+
         Dim IDProducto As Integer = CSistema.GetRowCellValue(dgvDetalle, "IDProducto")
 
         Dim Filas As DataRow() = DS.Tables("DetalleTicket").Select("Numero='" & txtTicket.EditValue & "' And IDProducto='" & IDProducto & "'")
@@ -338,6 +343,11 @@ Partial Public Class frmPrincipal
     End Sub
 
     Public Sub RestarProducto()
+
+        If EstadoTicket() <> ENUMEstadoTicket.Pendiente Then
+            MessageBox.Show("El ticket no esta habilitado para su edicion!", "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
+        End If
 
         Dim IDProducto As Integer = CSistema.GetRowCellValue(dgvDetalle, "IDProducto")
 

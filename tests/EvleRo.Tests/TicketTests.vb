@@ -120,6 +120,13 @@ Public Class TicketTests
         frm.dgvDetalle.FocusedRowHandle = If(frm.dgvDetalle.GetRowCellValue(0, "Producto") = Primera, 1, 0)
         frm.btnDetalleEliminar.PerformClick()
         Assert.Equal(Primera, Lineas(frm).Single()("Producto"))
+        ' Ticket 1 is charged: plus and minus leave its line as it is.
+        frm.btnTicketAnterior.PerformClick()
+        frm.btnDetalleMas.PerformClick()
+        Assert.Equal(2D, Cantidad(frm, 0))
+        frm.btnDetalleMenos.PerformClick()
+        Assert.Equal(2D, Cantidad(frm, 0))
+        Assert.Equal(2, Mensajes.Where(Function(m) m = "El ticket no esta habilitado para su edicion!").Count)
     End Sub
 
     <Fact>
