@@ -220,17 +220,17 @@ Partial Public Class frmNotaCreditoProveedor
         NewRow("PrecioUnitario") = txtCosto.EditValue
         NewRow("Total") = txtCantidad.Value * CDec(txtCosto.EditValue)
 
-        ' A factor of 1 means the line carries no tax, so the whole unit cost counts as the
+        ' A factor of 1 means the line carries no tax, so the whole line total counts as the
         ' discriminated amount.
         If factorImpuesto = 1 Then
             NewRow("TotalImpuesto") = 0
-            NewRow("TotalDiscriminado") = txtCosto.EditValue
+            NewRow("TotalDiscriminado") = NewRow("Total")
         Else
-            ' Both amounts are per unit, taken from the unit cost rather than the line total.
-            ' ListarDetalle multiplies them by Cantidad. For example, a cost of 110 with
-            ' factorImpuesto 11 gives 10 per unit, or 30 for 3 units.
-            NewRow("TotalImpuesto") = txtCosto.EditValue / factorImpuesto
-            NewRow("TotalDiscriminado") = txtCosto.EditValue / factorDiscriminado
+            ' Both amounts are for the whole line, taken from the line total, as the saved detail
+            ' and the tax detail read them. For example, 3 units at a cost of 110 with
+            ' factorImpuesto 11 give 30.
+            NewRow("TotalImpuesto") = NewRow("Total") / factorImpuesto
+            NewRow("TotalDiscriminado") = NewRow("Total") / factorDiscriminado
         End If
 
         dtDetalle.Rows.Add(NewRow)
@@ -332,8 +332,8 @@ Partial Public Class frmNotaCreditoProveedor
         ' The totals are read through the grid's row handles, so they cover the rows the view
         ' currently holds.
         For i As Integer = 0 To dgvProducto.RowCount - 1
-            pTotalIVA = pTotalIVA + (dgvProducto.GetRowCellValue(i, "TotalImpuesto") * dgvProducto.GetRowCellValue(i, "Cantidad"))
-            pTotalDesc = pTotalDesc + (dgvProducto.GetRowCellValue(i, "TotalDiscriminado") * dgvProducto.GetRowCellValue(i, "Cantidad"))
+            pTotalIVA = pTotalIVA + dgvProducto.GetRowCellValue(i, "TotalImpuesto")
+            pTotalDesc = pTotalDesc + dgvProducto.GetRowCellValue(i, "TotalDiscriminado")
         Next
 
         txtCantidadTotal.Text = pPosicion

@@ -167,9 +167,14 @@ Partial Public Class frmNotaCreditoProveedor
         Next
         Dim dr As DataRow = dtDetalle.AsEnumerable.ElementAtOrDefault(dgvProducto.FocusedRowHandle)
 
-        ' Only the focused line's Total is recomputed, for example 3 × 1500 = 4500. Other totals
-        ' on the line keep their values.
+        ' Only the focused line is recomputed, for example 3 × 1500 = 4500, with its tax and
+        ' discriminated amounts taken from that total.
         dr.Item("Total") = dr.Item("cantidad") * dr.Item("PrecioUnitario")
+        Dim vTotalDiscriminado As Decimal = 0
+        Dim vTotalImpuesto As Decimal = 0
+        CSistema.CalcularIVA(dr.Item("IDImpuesto"), dr.Item("Total"), True, False, vTotalDiscriminado, vTotalImpuesto)
+        dr.Item("TotalDiscriminado") = vTotalDiscriminado
+        dr.Item("TotalImpuesto") = vTotalImpuesto
 
 
         ListarDetalle()

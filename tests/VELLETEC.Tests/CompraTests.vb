@@ -197,7 +197,7 @@ Public Class CompraTests
     End Sub
 
     ''' <summary>Nota de credito de devolucion de 2 unidades de la compra a credito del comprobante.</summary>
-    Private Sub NotaCredito(frm As frmNotaCreditoProveedor)
+    Private Sub NotaCredito(frm As frmNotaCreditoProveedor, Optional AntesDeGuardar As Action(Of frmNotaCreditoProveedor) = Nothing)
         frm.Nuevo()
         frm.cbxProveedor.EditValue = 1
         frm.cbxComprobante.EditValue = Comprobante
@@ -206,6 +206,7 @@ Public Class CompraTests
         frm.OcxCodigoBarra1.Buscar()
         frm.txtCantidad.EditValue = 2D
         frm.CargarProducto()
+        If AntesDeGuardar IsNot Nothing Then AntesDeGuardar(frm)
         frm.Guardar(CSistema.NUMOperacionesRegistro.INS)
     End Sub
 
@@ -217,6 +218,15 @@ Public Class CompraTests
         Assert.Equal(Antes - 2, Existencia())
         Assert.Equal(18000D, CDec(Compra("Saldo")))
         Assert.Equal(12000D, CDec(Valor("Select Total From VNotaCreditoProveedor Where IDEntidad=1 And Comprobante=@C And Anulado=0", New SqlParameter("@C", Comprobante & "-NC"))))
+    End Sub
+
+    <Fact>
+    Public Sub MasEnLaNotaDeCreditoGuardaElImpuestoDeLaNuevaCantidad()
+        Comprar(5, True)
+        Administracion("Nota de Credito Proveedor", Sub(frm As frmNotaCreditoProveedor) NotaCredito(frm, Sub(f) Pulsar(f.btnOpcionesDetalles, "MAS")))
+        Dim Nota = New CSistema().ExecuteToDataTable("Select D.Cantidad, D.Total, D.TotalImpuesto, D.TotalDiscriminado, N.TotalImpuesto As Impuesto, (Select Sum(I.TotalImpuesto) From DetalleImpuesto I Where I.IDTransaccion=N.IDTransaccion) As Detalle From DetalleNotaCreditoProveedor D Join NotaCreditoProveedor N On N.IDTransaccion=D.IDTransaccion Where N.IDEntidad=1 And N.NroComprobante=@C And N.Anulado=0", {New SqlParameter("@C", Comprobante & "-NC")}).Rows(0)
+        ' 3 x 6000 al 5 %: 18000 / 21 de impuesto y 18000 / 1,05 discriminado, en guaranies.
+        Assert.Equal({3D, 18000D, 857D, 17143D, 857D, 857D}, Nota.ItemArray.Select(Function(v) CDec(v)))
     End Sub
 
     <Fact>
