@@ -260,8 +260,18 @@ Partial Public Class frmNotaCreditoProveedor
                         Exit Sub
                     End If
 
-                Catch ex As Exception
+                    ' SpNotaCreditoProveedorProcesar reports a failure through Procesado and explains
+                    ' it in Mensaje. The note then stays unprocessed, without its tax detail.
+                    If CBool(dt("Procesado")) = False Then
+                        MessageBox.Show(dt("Mensaje").ToString, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        CargarOperacion(IDTransaccion)
+                        Exit Sub
+                    End If
 
+                Catch ex As Exception
+                    MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    CargarOperacion(IDTransaccion)
+                    Exit Sub
                 End Try
 
                 'Detalle de Impuestos

@@ -352,8 +352,18 @@ Partial Public Class frmOrdenPago
                         Exit Sub
                     End If
 
-                Catch ex As Exception
+                    ' SpOrdenPagoProcesar reports a failure through Procesado and explains it in
+                    ' Mensaje. The order then stays unprocessed, without its tax detail.
+                    If CBool(oRow("Procesado")) = False Then
+                        MessageBox.Show(oRow("Mensaje").ToString, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        CargarOperacion(IDTransaccion)
+                        Exit Sub
+                    End If
 
+                Catch ex As Exception
+                    MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    CargarOperacion(IDTransaccion)
+                    Exit Sub
                 End Try
 
                 'GUARDAMOS EL DETALLE DE LOS IMPUESTOS
