@@ -52,7 +52,7 @@ Public Class frmReciboRegistrado
         Me.AcceptButton = New System.Windows.Forms.Button
 
         'OBTENEMOS EL ID OPERACION
-        IDOperacion = CSistema.ObtenerIDOperacion("frmMovimientoStock", "MOVIMIENTOS", "MOV")
+        IDOperacion = CSistema.ObtenerIDOperacion("frmTicketRecibo", "PAGOS POR RECIBO", "REC")
 
         'CONTROLES
         txtNumeroRecibo.Text = Nothing

@@ -471,7 +471,9 @@ Public Class VentaTests
         AlAbrir("frmFormaPago", Sub(f) DirectCast(f, frmFormaPago).btnCredito.PerformClick())
         frm.OcxTicketFunciones1.btnCobrar.PerformClick()
         Assert.Equal(19000D, CDec(Valor("Select Saldo From VTicket Where IDEntidad=1 And IDTransaccion=" & ID)))
+        Dim Operacion = 0
         AlAbrir("frmReciboRegistrado", Sub(f)
+                                           Operacion = DirectCast(f, frmReciboRegistrado).IDOperacion
                                            DirectCast(f, frmReciboRegistrado).btnAgregar.PerformClick()
                                            f.Close()
                                        End Sub)
@@ -492,6 +494,8 @@ Public Class VentaTests
                                     DirectCast(f, frmFormaPago).btnCobrar.PerformClick()
                                 End Sub)
         frm.OcxTicketFunciones1.btnRecibo.PerformClick()
+        ' La pantalla de recibos anula y abre recibos con la operacion de los recibos (REC).
+        Assert.Equal(CInt(Valor("Select ID From Operacion Where IDEntidad=1 And Codigo='REC'")), Operacion)
         Assert.Equal("19.000", Total)
         Assert.Equal(0D, CDec(Valor("Select Saldo From VTicket Where IDEntidad=1 And IDTransaccion=" & ID)))
         Assert.True(CBool(Valor("Select R.Cobrado From VRecibo R Join VReciboTicket T On T.IDEntidad=R.IDEntidad And T.IDTransaccionRecibo=R.IDTransaccion Where R.IDEntidad=1 And T.IDTransaccionTicket=" & ID)))
