@@ -454,7 +454,7 @@ Public Class frmReporte
         ' objeto is late-bound, so Controls and GetType are resolved at run time.
         If objeto.controls.Count > 0 Then
             For Each ctr1 As Control In objeto.Controls
-                Exportar(frm, opcion, ctr1)
+                Exportar(frm, opcion, ctr1, Path)
             Next
         End If
 

@@ -312,6 +312,14 @@ Public Class ReporteTests
         Finally
             IO.File.Delete(Ruta)
         End Try
+        ' Exportar a otro formato lleva la ruta hasta la grilla del panel.
+        Dim Html = IO.Path.ChangeExtension(Ruta, ".html")
+        CType(ocx.ParentForm, frmReporte).Exportar(CType(ocx.ParentForm, frmReporte), DevExpress.XtraPrinting.ExportTarget.Html, ocx, Html)
+        Try
+            Assert.Contains("Importe", IO.File.ReadAllText(Html))
+        Finally
+            IO.File.Delete(Html)
+        End Try
     End Sub
 
     <Fact>
