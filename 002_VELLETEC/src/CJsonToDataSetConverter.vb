@@ -33,10 +33,13 @@ Public Class CJsonToDataSetConverter
     End Function
 
     Private Shared Sub CreateTableRecursive(ByVal dataSet As DataSet, ByVal jsonObject As JObject, ByVal tableName As String)
-        Dim table As New DataTable(tableName)
-        ' Added before recursing, so a nested object or array whose name matches an existing table
-        ' makes Tables.Add throw. That sends the whole conversion to the error path.
-        dataSet.Tables.Add(table)
+        ' A nested object whose name matches an existing table, e.g. the same property under two
+        ' parents, adds its columns and its row to that table.
+        Dim table As DataTable = dataSet.Tables(tableName)
+        If table Is Nothing Then
+            table = New DataTable(tableName)
+            dataSet.Tables.Add(table)
+        End If
 
         ' Agrega columnas a la tabla para cada propiedad del objeto JSON
         For Each [property] As JProperty In jsonObject.Properties()
@@ -71,11 +74,17 @@ Public Class CJsonToDataSetConverter
     End Sub
 
     Private Shared Sub CreateTableFromArray(ByVal dataSet As DataSet, ByVal jsonArray As JArray, ByVal tableName As String)
-        Dim table As New DataTable(tableName)
-        dataSet.Tables.Add(table)
+        ' An array whose name matches an existing table adds its values to that table.
+        Dim table As DataTable = dataSet.Tables(tableName)
+        If table Is Nothing Then
+            table = New DataTable(tableName)
+            dataSet.Tables.Add(table)
+        End If
 
         ' Agrega una columna a la tabla para cada valor en el arreglo
-        table.Columns.Add("Value", GetType(String))
+        If Not table.Columns.Contains("Value") Then
+            table.Columns.Add("Value", GetType(String))
+        End If
         ' Items are not expanded, so an object inside an array stays as JSON text. An empty array
         ' gives a table with no rows.
         For Each item As JToken In jsonArray

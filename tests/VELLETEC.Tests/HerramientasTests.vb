@@ -160,6 +160,15 @@ Public Class HerramientasTests
         Assert.Empty(Mensajes)
     End Sub
 
+    'Un JSON con el mismo objeto y la misma lista bajo dos padres se convierte en sus tablas, no en la tabla Error
+    <Fact>
+    Public Sub JsonConObjetosDelMismoNombreDaSusTablas()
+        Dim ds = CJsonToDataSetConverter.ConvertJsonToDataSet("{""cliente"":{""direccion"":{""ciudad"":""ASUNCION""},""telefonos"":[""1""]},""emisor"":{""direccion"":{""ciudad"":""LUQUE""},""telefonos"":[""2""]}}")
+        Assert.False(ds.Tables.Contains("Error"))
+        Assert.Equal({"ASUNCION", "LUQUE"}, ds.Tables("direccion").Rows.Cast(Of DataRow).Select(Function(r) r("ciudad").ToString))
+        Assert.Equal({"1", "2"}, ds.Tables("telefonos").Rows.Cast(Of DataRow).Select(Function(r) r("Value").ToString))
+    End Sub
+
     'La lista de clientes exportada con WORD queda en un documento de Word (RTF), no en texto plano
     <Fact>
     Public Sub ExportarConWordGuardaUnDocumentoDeWord()
