@@ -50,6 +50,13 @@ Public Class ocxComandas
 
             DetalleComanda = CSistema.ExecuteToDataTable("Exec SpViewComandaMonitor @IDEntidad=" & vgIDEntidad & ", @Tipo='DETALLE' ", "", 30, True, True, True)
 
+            ' A failed query has already shown its error: the cards listed before stay, and the
+            ' completion events are not raised.
+            If Comanda Is Nothing OrElse DetalleComanda Is Nothing Then
+                flpComandas.Visible = True
+                Exit Sub
+            End If
+
             UltimaActualizacion = Now
 
 
@@ -79,12 +86,14 @@ Public Class ocxComandas
             Next
 
         Catch ex As Exception
-
-
+            ' A card that fails to load shows its error; the panel is shown with the cards loaded
+            ' so far, and the completion events are not raised.
+            CSistema.CargarError(ex, "ocxComandas", "Listar")
+            flpComandas.Visible = True
+            Exit Sub
         End Try
 
-        ' This runs outside the Try, so the panel is shown again and both events are raised even
-        ' when a query or card load fails.
+        ' Reached only when the listing succeeded.
         flpComandas.Visible = True
 
         RaiseEvent Terminado()
@@ -107,6 +116,11 @@ Public Class ocxComandas
         Comanda = CSistema.ExecuteToDataTable("Exec SpViewComandaMonitor @IDEntidad=" & vgIDEntidad & ", @Tipo='CABECERA' ", "", 30, True, True, True)
 
         DetalleComanda = CSistema.ExecuteToDataTable("Exec SpViewComandaMonitor @IDEntidad=" & vgIDEntidad & ", @Tipo='DETALLE' ", "", 30, True, True, True)
+
+        ' A failed query has already shown its error: the cards listed before stay.
+        If Comanda Is Nothing OrElse DetalleComanda Is Nothing Then
+            Exit Sub
+        End If
 
         'Limpiar
         For i As Integer = flpComandas.Controls.Count - 1 To 0 Step -1
@@ -141,6 +155,12 @@ Public Class ocxComandas
 
             Dim Encontrado As Boolean = False
 
+            ' A failed query has already shown its error: this pass changes no card, and the next
+            ' one reads again.
+            If dt Is Nothing Then
+                dt = New DataTable
+            End If
+
             For Each oRow As DataRow In dt.Rows
 
                 'Si es el ultimo da de alta
@@ -171,6 +191,11 @@ Public Class ocxComandas
                     ' The whole detail table is queried again for every new order found in this
                     ' pass.
                     DetalleComanda = CSistema.ExecuteToDataTable("Exec SpViewComandaMonitor @IDEntidad=" & vgIDEntidad & ", @Tipo='DETALLE' ", "", 30, True, True, True)
+                    ' Without its detail the order is left for the next pass.
+                    If DetalleComanda Is Nothing Then
+                        oItem.Dispose()
+                        Continue For
+                    End If
                     oItem.Detalle = CData.FiltrarDataTable(DetalleComanda, "IDTransaccion=" & oRow("IDTransaccion"))
                     oItem.Comanda = oRow
                     oItem.Cargar()

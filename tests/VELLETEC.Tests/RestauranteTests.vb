@@ -149,6 +149,32 @@ Public Class RestauranteTests
         Assert.DoesNotContain("Abierto: frmPedido", Mensajes)
         Dim Monitor = Application.OpenForms.OfType(Of frmComandaMonitor).Single
         Dim Comanda = Monitor.OcxComandas1.flpComandas.Controls.OfType(Of ocxComanda).Single(Function(c) c.Comanda("IDTransaccion") = ID)
+        ' Con la base caida, ACTUALIZAR y el listado de comandas dejan las tarjetas y no dan el listado por cambiado,
+        ' y la relectura de cada 5 segundos sigue tras una lectura fallida.
+        Dim Comandas As New ocxComandas
+        Dim Cambios = 0
+        AddHandler Comandas.ListadoCambiado, Sub() Cambios += 1
+        Comandas.CargarComandas()
+        Dim Cadena = vgCadenaConexion
+        vgCadenaConexion = Cadena.Replace("VELLETEC", "NoExiste")
+        Try
+            Comandas.CargarComandas()
+            Monitor.btnActualizar.PerformClick()
+            Dim Avisos = Mensajes.Count
+            Dim Limite = Now.AddSeconds(7)
+            Do Until Mensajes.Count > Avisos OrElse Now > Limite
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            Loop
+        Finally
+            vgCadenaConexion = Cadena
+        End Try
+        Threading.Thread.Sleep(300)
+        Dim Relectura = CType(GetType(ocxComandas).GetField("Tarea", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Monitor.OcxComandas1), Threading.Thread)
+        Assert.True(Relectura.IsAlive)
+        Assert.Equal(1, Cambios)
+        Assert.Contains(Comandas.flpComandas.Controls.OfType(Of ocxComanda), Function(c) c.Comanda("IDTransaccion") = ID)
+        Assert.Contains(Comanda, Monitor.OcxComandas1.flpComandas.Controls.OfType(Of ocxComanda))
         Comanda.btnOperacion.PerformClick()
         Comanda.CalcularTiempoEspera() ' el reloj de cada segundo de la tarjeta: la hora de entrada como TimeSpan
         Monitor.btnSalir.PerformClick()
