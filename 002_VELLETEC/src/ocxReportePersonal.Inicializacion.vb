@@ -76,8 +76,8 @@ Partial Public Class ocxReportePersonal
 
     Sub Listar()
 
-        ' Listar exits while a listing is in progress, so every exit below must set Listando back
-        ' to False or later listings are silently skipped.
+        ' Listar exits while a listing is in progress, so the Finally below sets Listando back to
+        ' False on every exit, or later listings would be silently skipped.
         If Listando = True Then
             Exit Sub
         End If
@@ -136,9 +136,8 @@ Partial Public Class ocxReportePersonal
         Reporte.ArmarSQL()
         CSistema.SqlToDataGrid(Me.dgv, Reporte.SQL, , 30)
 
-        ' No columns means the query returned nothing to show. Listando is reset before leaving.
+        ' No columns means the query returned nothing to show.
         If dgv.Columns.Count = 0 Then
-            Listando = False
             Exit Sub
         End If
 

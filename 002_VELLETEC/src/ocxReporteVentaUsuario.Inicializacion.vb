@@ -83,8 +83,8 @@ Partial Public Class ocxReporteVentaUsuario
 
     Sub Listar()
 
-        ' This guard blocks nested runs. Every exit path below has to reset Listando, or the
-        ' report can never refresh again.
+        ' This guard blocks nested runs. The Finally below resets Listando on every exit, or the
+        ' report could never refresh again.
         If Listando = True Then
             Exit Sub
         End If
@@ -158,10 +158,8 @@ Partial Public Class ocxReporteVentaUsuario
 
         CSistema.SqlToDataGrid(dgv, oReporte.SQL, "", 30, True)
 
-        ' Everything below looks up columns by name, so an empty result must stop here. The flag
-        ' is reset first.
+        ' Everything below looks up columns by name, so an empty result must stop here.
         If dgv.Columns.Count = 0 Then
-            Listando = False
             Exit Sub
         End If
 

@@ -174,10 +174,8 @@ Partial Public Class ocxReporteVentaVendedor
 
         Me.CSistema.SqlToDataGrid(Me.dgv, cReporte.SQL, "", 30, True)
 
-        ' An empty result has to clear Listando here. Without that, every later Listar call would
-        ' return at once.
+        ' An empty result stops here; the Finally clears Listando.
         If Me.dgv.Columns.Count = 0 Then
-            Me.Listando = False
             Exit Sub
         End If
 
